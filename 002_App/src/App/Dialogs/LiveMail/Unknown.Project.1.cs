@@ -1,0 +1,652 @@
+using System;
+using Base;
+using Configuration2;
+using Dialogs2;
+using Dialogs3;
+using Permissions;
+using norroRo.Class;
+
+namespace App.Dialogs.LiveMail
+{
+	[global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated]
+	internal partial class ScheduleForm : global::System.Windows.Forms.Form
+	{
+		private global::System.ComponentModel.IContainer components;
+
+		/// <summary>
+		/// The field is reached through the property of the name given. Use that property, not the
+		/// field, when reading or replacing the control.
+		/// </summary>
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckBoxWeeklyTuesday")]
+		private global::System.Windows.Forms.CheckBox _CheckBoxWeeklyTuesday;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("GroupBox2")]
+		private global::System.Windows.Forms.GroupBox _GroupBox2;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckBoxNoPassword")]
+		private global::System.Windows.Forms.CheckBox _CheckBoxNoPassword;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("ButtonShowPassword")]
+		private global::System.Windows.Forms.Button _ButtonShowPassword;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("PictureBoxShowPassword")]
+		private global::System.Windows.Forms.PictureBox _PictureBoxShowPassword;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckBoxRunMissed")]
+		private global::System.Windows.Forms.CheckBox _CheckBoxRunMissed;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckBoxRunIdle")]
+		private global::System.Windows.Forms.CheckBox _CheckBoxRunIdle;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("TextBox2")]
+		private global::System.Windows.Forms.TextBox _TextBox2;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label12")]
+		private global::System.Windows.Forms.Label _Label12;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("TextBox1")]
+		private global::System.Windows.Forms.TextBox _TextBox1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label11")]
+		private global::System.Windows.Forms.Label _Label11;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckBoxWeeklyMonday")]
+		private global::System.Windows.Forms.CheckBox _CheckBoxWeeklyMonday;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("ComboBoxDailyRunEveryInterval")]
+		private global::System.Windows.Forms.ComboBox _ComboBoxDailyRunEveryInterval;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label9")]
+		private global::System.Windows.Forms.Label _Label9;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("NumericUpDownWeeklyEveryWeeks")]
+		private global::System.Windows.Forms.NumericUpDown _NumericUpDownWeeklyEveryWeeks;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label8")]
+		private global::System.Windows.Forms.Label _Label8;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("DateTimePickerWeeklyTime")]
+		private global::System.Windows.Forms.DateTimePicker _DateTimePickerWeeklyTime;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("DateTimePickerWeeklyDate")]
+		private global::System.Windows.Forms.DateTimePicker _DateTimePickerWeeklyDate;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label4")]
+		private global::System.Windows.Forms.Label _Label4;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckBoxWeeklyFriday")]
+		private global::System.Windows.Forms.CheckBox _CheckBoxWeeklyFriday;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("NumericUpDownDailyRunEveryValue")]
+		private global::System.Windows.Forms.NumericUpDown _NumericUpDownDailyRunEveryValue;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckBoxWeeklyThursday")]
+		private global::System.Windows.Forms.CheckBox _CheckBoxWeeklyThursday;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckBoxWeeklyWednesday")]
+		private global::System.Windows.Forms.CheckBox _CheckBoxWeeklyWednesday;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("DateTimePickerDailyDate")]
+		private global::System.Windows.Forms.DateTimePicker _DateTimePickerDailyDate;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label7")]
+		private global::System.Windows.Forms.Label _Label7;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckBoxDailyRunEvery")]
+		private global::System.Windows.Forms.CheckBox _CheckBoxDailyRunEvery;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label6")]
+		private global::System.Windows.Forms.Label _Label6;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("NumericUpDownEveryDays")]
+		private global::System.Windows.Forms.NumericUpDown _NumericUpDownEveryDays;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("RadioButtonDailyEveryDays")]
+		private global::System.Windows.Forms.RadioButton _RadioButtonDailyEveryDays;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("GroupBox1")]
+		private global::System.Windows.Forms.GroupBox _GroupBox1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("TabPage7")]
+		private global::System.Windows.Forms.TabPage _TabPage7;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckedListBoxMonthlyMonths")]
+		private global::System.Windows.Forms.CheckedListBox _CheckedListBoxMonthlyMonths;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label15")]
+		private global::System.Windows.Forms.Label _Label15;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label14")]
+		private global::System.Windows.Forms.Label _Label14;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckedListBoxMonthlyDays")]
+		private global::System.Windows.Forms.CheckedListBox _CheckedListBoxMonthlyDays;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("DateTimePickerMonthlyDate")]
+		private global::System.Windows.Forms.DateTimePicker _DateTimePickerMonthlyDate;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("DateTimePickerMonthlyTime")]
+		private global::System.Windows.Forms.DateTimePicker _DateTimePickerMonthlyTime;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label10")]
+		private global::System.Windows.Forms.Label _Label10;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("PictureBox1")]
+		private global::System.Windows.Forms.PictureBox _PictureBox1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Button2")]
+		private global::System.Windows.Forms.Button _Button2;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Button1")]
+		private global::System.Windows.Forms.Button _Button1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckBoxWeeklySaturday")]
+		private global::System.Windows.Forms.CheckBox _CheckBoxWeeklySaturday;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckBoxWeeklySunday")]
+		private global::System.Windows.Forms.CheckBox _CheckBoxWeeklySunday;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("TabPage6")]
+		private global::System.Windows.Forms.TabPage _TabPage6;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label13")]
+		private global::System.Windows.Forms.Label _Label13;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("TabPage2")]
+		private global::System.Windows.Forms.TabPage _TabPage2;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("DateTimePickerOnceDate")]
+		private global::System.Windows.Forms.DateTimePicker _DateTimePickerOnceDate;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("DateTimePickerOnceTime")]
+		private global::System.Windows.Forms.DateTimePicker _DateTimePickerOnceTime;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label2")]
+		private global::System.Windows.Forms.Label _Label2;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("TabPage1")]
+		private global::System.Windows.Forms.TabPage _TabPage1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("TabControl1")]
+		private global::System.Windows.Forms.TabControl _TabControl1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("TabPage3")]
+		private global::System.Windows.Forms.TabPage _TabPage3;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("DateTimePickerEventDate")]
+		private global::System.Windows.Forms.DateTimePicker _DateTimePickerEventDate;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("DateTimePickerEventTime")]
+		private global::System.Windows.Forms.DateTimePicker _DateTimePickerEventTime;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label3")]
+		private global::System.Windows.Forms.Label _Label3;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("RadioButtonEventLogon")]
+		private global::System.Windows.Forms.RadioButton _RadioButtonEventLogon;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("RadioButtonEventStartup")]
+		private global::System.Windows.Forms.RadioButton _RadioButtonEventStartup;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("TabPage4")]
+		private global::System.Windows.Forms.TabPage _TabPage4;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("ComboBoxPeriodicallyInterval")]
+		private global::System.Windows.Forms.ComboBox _ComboBoxPeriodicallyInterval;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("NumericUpDownPeriodicallyValue")]
+		private global::System.Windows.Forms.NumericUpDown _NumericUpDownPeriodicallyValue;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label1")]
+		private global::System.Windows.Forms.Label _Label1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("TabPage5")]
+		private global::System.Windows.Forms.TabPage _TabPage5;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("RadioButtonDailyEveryDay")]
+		private global::System.Windows.Forms.RadioButton _RadioButtonDailyEveryDay;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("DateTimePickerDailyTime")]
+		private global::System.Windows.Forms.DateTimePicker _DateTimePickerDailyTime;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label5")]
+		private global::System.Windows.Forms.Label _Label5;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("LabelHeader")]
+		private global::System.Windows.Forms.Label _LabelHeader;
+
+		/// <summary>
+		/// A Windows Forms timer raises Tick on the UI thread, so its handler can use the form's
+		/// controls directly. It must not block, or the dialog stops responding.
+		/// </summary>
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Timer1")]
+		private global::System.Windows.Forms.Timer _Timer1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label21")]
+		private global::System.Windows.Forms.Label _Label21;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label20")]
+		private global::System.Windows.Forms.Label _Label20;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckBox2")]
+		private global::System.Windows.Forms.CheckBox _CheckBox2;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckBox1")]
+		private global::System.Windows.Forms.CheckBox _CheckBox1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckBox3")]
+		private global::System.Windows.Forms.CheckBox _CheckBox3;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckBox4")]
+		private global::System.Windows.Forms.CheckBox _CheckBox4;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckBox5")]
+		private global::System.Windows.Forms.CheckBox _CheckBox5;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CheckBox6")]
+		private global::System.Windows.Forms.CheckBox _CheckBox6;
+
+		private IniFile iniFile;
+
+		internal string sharedText;
+
+		[NonSerialized]
+		internal static StringResolver Lookup;
+
+		/// <summary>
+		/// Load and FormClosed are attached here, before the controls exist. They only fire later,
+		/// once the form is shown and closed.
+		/// </summary>
+		public ScheduleForm()
+		{
+			Load += new global::System.EventHandler(ScheduleForm_Load);
+			FormClosed += new global::System.Windows.Forms.FormClosedEventHandler(ScheduleForm_FormClosed);
+			// Created before InitializeComponent, so it is already set if events raised while the
+			// designer code assigns control values reach handlers that read it.
+			iniFile = new IniFile(GlobalState.Separator);
+			// Stays null until a caller or handler assigns it.
+			sharedText = null;
+			InitializeComponent();
+		}
+	}
+}
+namespace Dialogs2
+{
+	[global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated]
+	internal partial class CategoryTreeForm : global::System.Windows.Forms.Form
+	{
+		private global::System.ComponentModel.IContainer components;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("TreeView1")]
+		private global::System.Windows.Forms.TreeView _TreeView1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("ImageList1")]
+		private global::System.Windows.Forms.ImageList _ImageList1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Button2")]
+		private global::System.Windows.Forms.Button _Button2;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Button1")]
+		private global::System.Windows.Forms.Button _Button1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label21")]
+		private global::System.Windows.Forms.Label _Label21;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label20")]
+		private global::System.Windows.Forms.Label _Label20;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("LabelHeader")]
+		private global::System.Windows.Forms.Label _LabelHeader;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("PictureBox1")]
+		private global::System.Windows.Forms.PictureBox _PictureBox1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("ContextMenuStrip1")]
+		private global::System.Windows.Forms.ContextMenuStrip _ContextMenuStrip1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CollapseAllToolStripMenuItem")]
+		private global::System.Windows.Forms.ToolStripMenuItem _CollapseAllToolStripMenuItem;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("ExpandAllToolStripMenuItem")]
+		private global::System.Windows.Forms.ToolStripMenuItem _ExpandAllToolStripMenuItem;
+
+		private IniFile iniFile;
+
+		/// <summary>
+		/// Null until assigned; nothing in the constructor sets it or secondValue.
+		/// </summary>
+		internal string firstValue;
+
+		internal string secondValue;
+
+		[NonSerialized]
+		internal static StringResolver Lookup;
+
+		public CategoryTreeForm()
+		{
+			Load += new global::System.EventHandler(CategoryTreeForm_Load);
+			FormClosed += new global::System.Windows.Forms.FormClosedEventHandler(CategoryTreeForm_FormClosed);
+			// Created before InitializeComponent, so handlers fired during control setup can
+			// already use it.
+			iniFile = new IniFile(GlobalState.Separator);
+			InitializeComponent();
+		}
+	}
+}
+namespace AccountSettings
+{
+	[global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated]
+	internal partial class EditorForm : global::System.Windows.Forms.Form
+	{
+		private global::System.ComponentModel.IContainer components;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("ToolStrip1")]
+		private global::System.Windows.Forms.ToolStrip _ToolStrip1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("ToolStripButton1")]
+		private global::System.Windows.Forms.ToolStripButton _ToolStripButton1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("ToolStripButton2")]
+		private global::System.Windows.Forms.ToolStripButton _ToolStripButton2;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("StatusStrip1")]
+		private global::System.Windows.Forms.StatusStrip _StatusStrip1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("ToolStripStatusLabel1")]
+		private global::System.Windows.Forms.ToolStripStatusLabel _ToolStripStatusLabel1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("SaveFileDialog1")]
+		private global::System.Windows.Forms.SaveFileDialog _SaveFileDialog1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("TabControl1")]
+		private global::System.Windows.Forms.TabControl _TabControl1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("TabPage1")]
+		private global::System.Windows.Forms.TabPage _TabPage1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("TabPage2")]
+		private global::System.Windows.Forms.TabPage _TabPage2;
+
+		/// <summary>
+		/// DoWork runs off the UI thread, so code there must not touch the Scintilla editors or
+		/// other controls directly. Progress and completion events come back on the UI thread when
+		/// the worker is started from it.
+		/// </summary>
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("BackgroundWorker1")]
+		private global::System.ComponentModel.BackgroundWorker _BackgroundWorker1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Scintilla1")]
+		private global::ScintillaNET.Scintilla _Scintilla1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Scintilla2")]
+		private global::ScintillaNET.Scintilla _Scintilla2;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("PrintDialog1")]
+		private global::System.Windows.Forms.PrintDialog _PrintDialog1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("PrintDocument1")]
+		private global::System.Drawing.Printing.PrintDocument _PrintDocument1;
+
+		private IniFile iniFile;
+
+		private global::System.Drawing.Font editorFont;
+
+		private string workingText;
+
+		private global::ScintillaNET.Scintilla activeEditor;
+
+		internal string fileName;
+
+		internal string savedText;
+
+		internal MessageWindow documentState;
+
+		[NonSerialized]
+		internal static StringResolver Lookup;
+
+		public EditorForm()
+		{
+			Load += new global::System.EventHandler(EditorForm_Load);
+			// Shown fires after Load, once the form is first displayed. Work that needs the
+			// visible window belongs in EditorForm_Shown, not EditorForm_Load.
+			Shown += new global::System.EventHandler(EditorForm_Shown);
+			FormClosed += new global::System.Windows.Forms.FormClosedEventHandler(EditorForm_FormClosed);
+			// Created before InitializeComponent, for the same reason as in the other
+			// settings-reading forms.
+			iniFile = new IniFile(GlobalState.Separator);
+			InitializeComponent();
+		}
+	}
+}
+namespace Mail
+{
+	[global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated]
+	internal partial class PasswordEntryForm : global::System.Windows.Forms.Form
+	{
+		private global::System.ComponentModel.IContainer components;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Button2")]
+		private global::System.Windows.Forms.Button _Button2;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Button1")]
+		private global::System.Windows.Forms.Button _Button1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label2")]
+		private global::System.Windows.Forms.Label _Label2;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("TextBox1")]
+		private global::System.Windows.Forms.TextBox _TextBox1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label1")]
+		private global::System.Windows.Forms.Label _Label1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("PictureBox1")]
+		private global::System.Windows.Forms.PictureBox _PictureBox1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label7")]
+		private global::System.Windows.Forms.Label _Label7;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label6")]
+		private global::System.Windows.Forms.Label _Label6;
+
+		/// <summary>
+		/// Null until assigned; the constructor does not set it.
+		/// </summary>
+		internal string enteredPassword;
+
+		[NonSerialized]
+		internal static StringResolver Lookup;
+
+		public PasswordEntryForm()
+		{
+			Load += new global::System.EventHandler(PasswordEntryForm_Load);
+			FormClosed += new global::System.Windows.Forms.FormClosedEventHandler(PasswordEntryForm_FormClosed);
+			// Like PasswordShowForm, this form creates no IniFile before InitializeComponent.
+			InitializeComponent();
+		}
+	}
+}
+namespace Models
+{
+	[global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated]
+	internal partial class PasswordShowForm : global::System.Windows.Forms.Form
+	{
+		private global::System.ComponentModel.IContainer components;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("ButtonShowPassword")]
+		private global::System.Windows.Forms.Button _ButtonShowPassword;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("PictureBoxShowPassword")]
+		private global::System.Windows.Forms.PictureBox _PictureBoxShowPassword;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Button2")]
+		private global::System.Windows.Forms.Button _Button2;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Button1")]
+		private global::System.Windows.Forms.Button _Button1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label2")]
+		private global::System.Windows.Forms.Label _Label2;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("TextBox1")]
+		private global::System.Windows.Forms.TextBox _TextBox1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label1")]
+		private global::System.Windows.Forms.Label _Label1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("PictureBox1")]
+		private global::System.Windows.Forms.PictureBox _PictureBox1;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label7")]
+		private global::System.Windows.Forms.Label _Label7;
+
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("Label6")]
+		private global::System.Windows.Forms.Label _Label6;
+
+		[NonSerialized]
+		internal static StringResolver Lookup;
+
+		/// <summary>
+		/// Unlike the schedule, tree and editor dialogs, this form creates no IniFile.
+		/// </summary>
+		public PasswordShowForm()
+		{
+			Load += new global::System.EventHandler(PasswordShowForm_Load);
+			FormClosed += new global::System.Windows.Forms.FormClosedEventHandler(PasswordShowForm_FormClosed);
+			InitializeComponent();
+		}
+	}
+}
+namespace Base
+{
+	/// <summary>
+	/// Abstract base for the key and licence data classes. Its constructor fills description before
+	/// any subclass field is set.
+	/// </summary>
+	internal abstract class ComponentBase
+	{
+		protected internal string description;
+
+		/// <summary>
+		/// Static and shared by every ComponentBase subclass, so one assignment serves them all. It
+		/// is a separate field from the Lookup fields on the forms.
+		/// </summary>
+		[NonSerialized]
+		internal static StringResolver Lookup;
+
+		protected ComponentBase()
+		{
+			// Runs before any derived constructor body, so every subclass calls Lookup here. That
+			// includes a KeyConfiguration built only to be replaced. Lookup must be assigned
+			// before the first such object is created, or construction throws a
+			// NullReferenceException.
+			description = Lookup.Invoke(3456);
+		}
+	}
+}
+namespace Dialogs2
+{
+	internal class KeyConfiguration : ComponentBase
+	{
+		private int[] keyParts;
+
+		private bool[] features;
+
+		private bool enabled;
+
+		public KeyConfiguration()
+		{
+			// A fresh configuration starts with a single part holding 1.
+			keyParts = new int[] { 1 };
+			// Eight flags, all off, so a fresh configuration enables none of them.
+			features = new bool[] { false, false, false, false, false, false, false, false };
+			// A fresh configuration starts enabled even though no feature flag is set.
+			enabled = true;
+		}
+	}
+}
+namespace App.Dialogs.LiveMail
+{
+	internal class SerialKeyValidator : ComponentBase
+	{
+		private KeyConfiguration keyConfiguration;
+
+		private ConfigStore configStore;
+
+		private Random random;
+
+		/// <summary>
+		/// Neither constructor sets this, so it is null until assigned.
+		/// </summary>
+		private string serialKey;
+
+		/// <summary>
+		/// Not called during construction; only the inherited Lookup is.
+		/// </summary>
+		[NonSerialized]
+		internal static StringResolver Lookup3;
+
+		public SerialKeyValidator()
+		{
+			keyConfiguration = new KeyConfiguration();
+			configStore = new ConfigStore();
+			// The parameterless Random constructor seeds from the system clock. Validators created
+			// within the same clock tick produce the same sequence.
+			random = new Random();
+		}
+
+		public SerialKeyValidator(KeyConfiguration _serialKeyConfiguration)
+		{
+			// Built only to be overwritten at the end of this constructor.
+			keyConfiguration = new KeyConfiguration();
+			configStore = new ConfigStore();
+			random = new Random();
+			// Replaces the default built above, so passing null leaves keyConfiguration null. The
+			// discarded default has still run the ComponentBase constructor, so Lookup is needed
+			// even when a configuration is passed in.
+			keyConfiguration = _serialKeyConfiguration;
+		}
+	}
+}
+namespace App.Dialogs.Tree
+{
+	internal class LicenseInfo : ComponentBase
+	{
+		internal KeyConfiguration keyConfiguration;
+
+		internal ConfigStore configStore;
+
+		private string defaultKey;
+
+		internal string licenseKey;
+
+		/// <summary>
+		/// Separate from the inherited Lookup. Both are invoked while an instance is built: Lookup
+		/// by the base constructor, Lookup2 by the constructors here.
+		/// </summary>
+		[NonSerialized]
+		internal static StringResolver Lookup2;
+
+		public LicenseInfo()
+		{
+			keyConfiguration = new KeyConfiguration();
+			configStore = new ConfigStore();
+			// defaultKey and licenseKey are resolved from the same id. A new LicenseInfo therefore
+			// starts with licenseKey holding the default value until something replaces it.
+			defaultKey = Lookup2.Invoke(3469);
+			licenseKey = Lookup2.Invoke(3469);
+		}
+
+		public LicenseInfo(KeyConfiguration _serialKeyConfiguration)
+		{
+			keyConfiguration = new KeyConfiguration();
+			configStore = new ConfigStore();
+			defaultKey = Lookup2.Invoke(3469);
+			licenseKey = Lookup2.Invoke(3469);
+			// Same pattern as SerialKeyValidator: the default configuration is dropped, and a null
+			// argument leaves the field null. Both Lookup and Lookup2 must be set before this
+			// constructor runs.
+			keyConfiguration = _serialKeyConfiguration;
+		}
+	}
+}

@@ -1,0 +1,37 @@
+using System.Collections.Generic;
+using Microsoft.VisualBasic;
+using App.Models;
+using App.Core;
+using App.Dialogs.LiveMail;
+using norroRo.API.WindowsMail;
+namespace App.Models
+{
+	/// <summary>
+	/// The SQL query form casts the account combo box's SelectedItem to this type, so items there
+	/// must be instances of it.
+	/// </summary>
+	internal class AccountProfile
+	{
+	
+		internal string displayName;
+		private object data;
+		public AccountProfile()
+		{
+		}
+	}
+	
+}
+namespace App.Core
+{
+	internal class FolderSelection
+	{
+	
+		internal App.Archive.ExportKind folderInfo;
+		private object data;
+		internal System.Collections.Generic.List<string> selectedFolders;
+		public FolderSelection()
+		{
+		}
+	}
+	
+}

@@ -1,0 +1,33 @@
+namespace App.Models
+{
+	using System;
+	using System.Reflection;
+	using System.Security;
+	using App.Dialogs.WindowsMail;
+	using Dialogs2;
+	using Utilities;
+
+	internal class ProxyInfo
+	{
+		internal string Proxy;
+
+		[NonSerialized]
+		internal static StringResolver Resolver;
+
+		static ProxyInfo()
+		{
+			TypeRegistry.hdk(typeof(ProxyInfo));
+			bool isLicensed = false;
+			Assembly assembly = Holder190.Instance1();
+			string assemblyName = Holder191.Instance2(assembly);
+			// Each holder calls its own validator method, and a failure here disables only this
+			// type.
+			if (!LicenseValidator.lso(assemblyName, true, out isLicensed)
+				|| !isLicensed
+				|| !Holder186.Instance4(Holder191.Instance4(assembly), Resolver(3124)))
+			{
+				throw new SecurityException(Resolver(3149));
+			}
+		}
+	}
+}

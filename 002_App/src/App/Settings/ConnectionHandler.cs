@@ -1,0 +1,36 @@
+namespace App.Settings
+{
+	using System;
+	using System.Reflection;
+	using System.Security;
+	using App.Dialogs;
+	using App.Dialogs.WindowsMail;
+	using Dialogs2;
+	using Utilities;
+
+	internal class ConnectionHandler
+	{
+		private ConnectionChannel channel;
+
+		[NonSerialized]
+		internal static StringResolver Resolver;
+
+		/// <summary>
+		/// Any of the three failed checks throws the same SecurityException, so callers cannot tell
+		/// which one failed.
+		/// </summary>
+		static ConnectionHandler()
+		{
+			TypeRegistry.hdk(typeof(ConnectionHandler));
+			bool isLicensed = false;
+			Assembly assembly = Holder190.Instance1();
+			string assemblyName = Holder191.Instance2(assembly);
+			if (!LicenseValidator.lsk(assemblyName, true, out isLicensed)
+				|| !isLicensed
+				|| !Holder186.Instance4(Holder191.Instance4(assembly), Resolver(3127)))
+			{
+				throw new SecurityException(Resolver(3152));
+			}
+		}
+	}
+}

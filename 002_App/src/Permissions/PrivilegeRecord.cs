@@ -1,0 +1,35 @@
+namespace Permissions
+{
+	using System;
+	using System.Reflection;
+	using System.Security;
+	using App.Dialogs.WindowsMail;
+	using Dialogs2;
+	using Utilities;
+
+	internal class PrivilegeRecord
+	{
+		private MailShelf.UserPrivilege privilege;
+
+		[NonSerialized]
+		internal static StringResolver Resolver;
+
+		/// <summary>
+		/// Once this throws, the type stays unusable in this AppDomain, because a static
+		/// constructor is never retried.
+		/// </summary>
+		static PrivilegeRecord()
+		{
+			TypeRegistry.hdk(typeof(PrivilegeRecord));
+			bool isLicensed = false;
+			Assembly assembly = Holder190.Instance1();
+			string assemblyName = Holder191.Instance2(assembly);
+			if (!LicenseValidator.lrq(assemblyName, true, out isLicensed)
+				|| !isLicensed
+				|| !Holder186.Instance4(Holder191.Instance4(assembly), Resolver(3177)))
+			{
+				throw new SecurityException(Resolver(3202));
+			}
+		}
+	}
+}
