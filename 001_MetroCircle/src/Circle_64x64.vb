@@ -1,7 +1,7 @@
 Public Class Circle_64x64
     Private ViewNum As Integer
     Private Cycle As Integer
-    Private CSize As Size
+    Private CSize As New Size(64, 64)
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Wraps the index back to 0 after the last frame, e.g. 9 becomes 0 with ten frames.
@@ -9,8 +9,8 @@ Public Class Circle_64x64
         PictureBox1.Image = CircleArray(ViewNum)
     End Sub
 
-    Private CircleArray As List(Of Bitmap)
-    Private Sub Circle_64x64_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private CircleArray As New List(Of Bitmap)
+    Private Sub Circle_64x64_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PictureBox1.BackgroundImage() = Startup.ImageResources.Static64
         CircleArray.Add(Startup.ImageResources.Rotate1_64)
         CircleArray.Add(Startup.ImageResources.Rotate2_64)

@@ -319,8 +319,12 @@ Public Class SqlInstallWizard
                     End If
                 End If
 
+                ' The download host is a setting; its default is the address above.
+                Dim DownloadHost As String = Environment.GetEnvironmentVariable("SQLSERVER_DOWNLOAD_HOST")
+                If Not String.IsNullOrEmpty(DownloadHost) Then SqlServerDownloadUrl = SqlServerDownloadUrl.Replace("https://downloads.example", DownloadHost)
+
                 SqlServerDownloadPath = Path.GetTempPath() & Path.GetFileName(SqlServerDownloadUrl)
-                If Directory.Exists(SqlServerDownloadPath) Then Directory.Delete(SqlServerDownloadPath, True)
+                If File.Exists(SqlServerDownloadPath) Then File.Delete(SqlServerDownloadPath)
 
                 Dim DownloadMessage As String = Localization.ResourceStrings.SqlServerDownload.Replace("{DownloadName}", InstallationTypeName)
                 DownloadMessage = DownloadMessage.Replace("{DownloadSize}", Startup.AssemblyVerifier.FormatDownloadSize(Startup.AssemblyVerifier.GetDownloadSize(Me, SqlServerDownloadUrl), Me))
