@@ -15,6 +15,12 @@ namespace App.Models
 	
 		internal string displayName;
 		private object data;
+
+		internal object Value
+		{
+			get { return data; }
+			set { data = value; }
+		}
 		public AccountProfile()
 		{
 		}
@@ -28,6 +34,12 @@ namespace App.Core
 	
 		internal App.Archive.ExportKind folderInfo;
 		private object data;
+
+		internal object AccountObject
+		{
+			get { return data; }
+			set { data = value; }
+		}
 		internal System.Collections.Generic.List<string> selectedFolders;
 		public FolderSelection()
 		{

@@ -1,0 +1,9 @@
+namespace ColumnSorting
+{
+	/// <summary>
+	/// The sender of an archived message.
+	/// </summary>
+	internal class Contact
+	{
+	}
+}

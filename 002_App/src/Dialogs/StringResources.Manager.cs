@@ -1,0 +1,135 @@
+namespace Dialogs
+{
+    using System.Resources;
+
+    internal sealed partial class StringResources
+    {
+        /// <summary>
+        /// The embedded resource set, created on first use. It holds none of the hidden entries,
+        /// so every lookup gives null.
+        /// </summary>
+        internal static ResourceManager ResourceManager
+        {
+            get
+            {
+                if (resourceMan == null)
+                {
+                    resourceMan = new ResourceManager("Dialogs.StringResources", typeof(StringResources).Assembly);
+                }
+                return resourceMan;
+            }
+        }
+
+        internal static string AskToDeleteMessage
+        {
+            get
+            {
+                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73626), resourceCulture);
+            }
+        }
+
+        internal static string CurrentlyLoggedOnUserNoDisable
+        {
+            get
+            {
+                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73651), resourceCulture);
+            }
+        }
+
+        internal static string CurrentlyLoggedOnUserNotDeleted
+        {
+            get
+            {
+                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73676), resourceCulture);
+            }
+        }
+
+        internal static string InternalMultiUserDatabaseDoesNotExists
+        {
+            get
+            {
+                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73701), resourceCulture);
+            }
+        }
+
+        internal static string ScheduleAskForTriggerRemoval
+        {
+            get
+            {
+                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73726), resourceCulture);
+            }
+        }
+
+        internal static string ScheduleEndTask
+        {
+            get
+            {
+                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73751), resourceCulture);
+            }
+        }
+
+        internal static string SelectMozillaBasedPortableLocation
+        {
+            get
+            {
+                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73776), resourceCulture);
+            }
+        }
+
+        internal static string ShareFolderFailed
+        {
+            get
+            {
+                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73801), resourceCulture);
+            }
+        }
+
+        internal static string ShortcutDescription
+        {
+            get
+            {
+                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73826), resourceCulture);
+            }
+        }
+
+        internal static string ShortcutText
+        {
+            get
+            {
+                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73851), resourceCulture);
+            }
+        }
+
+        internal static string StringSelected
+        {
+            get
+            {
+                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73876), resourceCulture);
+            }
+        }
+
+        internal static string WebsiteBug
+        {
+            get
+            {
+                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73901), resourceCulture);
+            }
+        }
+
+        internal static string WebsiteIdeas
+        {
+            get
+            {
+                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73926), resourceCulture);
+            }
+        }
+
+        internal static string WebsiteLink
+        {
+            get
+            {
+                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73951), resourceCulture);
+            }
+        }
+    }
+}

@@ -1,0 +1,10 @@
+namespace Dialogs2
+{
+	/// <summary>
+	/// Where the archive database lives.
+	/// </summary>
+	internal enum ConnectionChannel
+	{
+		SharedFolder
+	}
+}
