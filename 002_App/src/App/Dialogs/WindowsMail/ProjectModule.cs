@@ -34,6 +34,30 @@ namespace App.Dialogs.WindowsMail
 			WebServicesHolder = new ThreadStaticHolder<WebServicesCollection>();
 		}
 
+		internal static global::Models.MyComputer Computer
+		{
+			[DebuggerHidden]
+			get { return ComputerHolder.GetInstance; }
+		}
+
+		internal static global::App.Export.ApplicationInfo Application
+		{
+			[DebuggerHidden]
+			get { return ApplicationHolder.GetInstance; }
+		}
+
+		internal static User User
+		{
+			[DebuggerHidden]
+			get { return UserHolder.GetInstance; }
+		}
+
+		internal static FormsCollection Forms
+		{
+			[DebuggerHidden]
+			get { return FormsHolder.GetInstance; }
+		}
+
 		[MyGroupCollection("System.Windows.Forms.Form", "Create__Instance__", "Dispose__Instance__", "My.MyProject.Forms")]
 		[EditorBrowsable(EditorBrowsableState.Never)]
 		internal sealed class FormsCollection
