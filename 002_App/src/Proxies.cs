@@ -15,6 +15,11 @@ using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.CompilerServices;
 using norroRo.Class;
 
+internal static class Holder009
+{
+	internal static readonly Func<object, object, object> Instance1 = Operators.ConcatenateObject;
+}
+
 internal static class Holder022
 {
 	internal static readonly Func<DbDataAdapter, DataTable, int> Instance2 = (adapter, table) => adapter.Fill(table);
@@ -28,6 +33,51 @@ internal static class Holder023
 internal static class Holder024
 {
 	internal static readonly Func<DataRow, string, object> Instance2 = (row, column) => row[column];
+}
+
+internal static class Holder027
+{
+	internal static readonly Func<object, Type, string, object[], string[], Type[], bool[], object> Instance1 = NewLateBinding.LateGet;
+}
+
+internal static class Holder028
+{
+	internal static readonly Func<object, TreeNodeCollection> Instance2 = treeView => ((TreeView)treeView).Nodes;
+}
+
+internal static class Holder029
+{
+	internal static readonly Func<object, string, bool, TreeNode[]> Instance2 = (nodes, key, searchAllChildren) => ((TreeNodeCollection)nodes).Find(key, searchAllChildren);
+}
+
+internal static class Holder030
+{
+	internal static readonly Action<object, TreeNode> Instance2 = (treeView, node) => ((TreeView)treeView).SelectedNode = node;
+}
+
+internal static class Holder031
+{
+	internal static readonly Func<object, DataGridViewCellStyle> Instance2 = cell => ((DataGridViewCell)cell).Style;
+}
+
+internal static class Holder052
+{
+	internal static readonly Func<string, double> Instance1 = Conversions.ToDouble;
+}
+
+internal static class Holder056
+{
+	internal static readonly Func<object, bool> Instance1 = Conversions.ToBoolean;
+}
+
+internal static class Holder075
+{
+	internal static readonly Func<object, TreeNode> Instance2 = treeView => ((TreeView)treeView).SelectedNode;
+}
+
+internal static class Holder078
+{
+	internal static readonly Func<string, string[], StringSplitOptions, string[]> Instance2 = (text, separators, options) => text.Split(separators, options);
 }
 
 internal static class Holder103
@@ -54,6 +104,12 @@ internal static class Holder186
 {
 	internal static readonly Func<string, string, bool> Instance6 = (text, part) => text.Contains(part);
 	internal static readonly Func<string, string, bool> Instance4 = string.Equals;
+}
+
+internal static class Holder187
+{
+	internal static readonly Func<string, string, string, string> Instance2 = (text, oldValue, newValue) => text.Replace(oldValue, newValue);
+	internal static readonly Func<Regex, string, string, string> Instance4 = (regex, input, replacement) => regex.Replace(input, replacement);
 }
 
 internal static class Holder188
@@ -113,110 +169,6 @@ internal static class Holder196
 	internal static readonly Action<SqlConnection> Instance70 = connection => connection.Close();
 }
 
-internal static class ApplicationContext
-{
-	internal static readonly Func<string> UserInfo = () => Application.ProductName;
-	internal static readonly Func<string> iyu = () => Application.ProductName;
-	internal static readonly Func<string> NewLine = () => Environment.NewLine;
-}
-
-internal static class CertificateFileReader
-{
-	internal static readonly Func<string, string, string, string> PathBuilder = string.Concat;
-}
-
-internal static class DataRowAccessor
-{
-	internal static readonly Func<DataRowCollection, int, DataRow> GetItem = (rows, index) => rows[index];
-}
-
-internal static class ErrorRecovery
-{
-	internal static readonly Action ApplicationExit = Application.Exit;
-}
-
-internal static class MessageBoxPresenter
-{
-	internal static readonly Func<string, string, MessageBoxButtons, MessageBoxIcon, DialogResult> MessageBoxService = MessageBox.Show;
-}
-
-internal static class PathValidator
-{
-	internal static readonly Func<string, bool> IsEmpty = string.IsNullOrEmpty;
-	internal static readonly Func<string, bool> Validator = System.IO.File.Exists;
-}
-
-internal static class ResourceFormatter
-{
-	internal static readonly Func<string, string, string> LocalizedText = string.Concat;
-}
-
-internal static class SqlParameterBinder
-{
-	internal static readonly Func<SqlParameterCollection, SqlParameter, SqlParameter> Add = (parameters, parameter) => parameters.Add(parameter);
-}
-
-internal static class SqlParameterSource
-{
-	internal static readonly Func<SqlCommand, SqlParameterCollection> GetParameters = command => command.Parameters;
-}
-
-internal static class Holder009
-{
-	internal static readonly Func<object, object, object> Instance1 = Operators.ConcatenateObject;
-}
-
-internal static class Holder027
-{
-	internal static readonly Func<object, Type, string, object[], string[], Type[], bool[], object> Instance1 = NewLateBinding.LateGet;
-}
-
-internal static class Holder028
-{
-	internal static readonly Func<object, TreeNodeCollection> Instance2 = treeView => ((TreeView)treeView).Nodes;
-}
-
-internal static class Holder029
-{
-	internal static readonly Func<object, string, bool, TreeNode[]> Instance2 = (nodes, key, searchAllChildren) => ((TreeNodeCollection)nodes).Find(key, searchAllChildren);
-}
-
-internal static class Holder030
-{
-	internal static readonly Action<object, TreeNode> Instance2 = (treeView, node) => ((TreeView)treeView).SelectedNode = node;
-}
-
-internal static class Holder031
-{
-	internal static readonly Func<object, DataGridViewCellStyle> Instance2 = cell => ((DataGridViewCell)cell).Style;
-}
-
-internal static class Holder052
-{
-	internal static readonly Func<string, double> Instance1 = Conversions.ToDouble;
-}
-
-internal static class Holder056
-{
-	internal static readonly Func<object, bool> Instance1 = Conversions.ToBoolean;
-}
-
-internal static class Holder075
-{
-	internal static readonly Func<object, TreeNode> Instance2 = treeView => ((TreeView)treeView).SelectedNode;
-}
-
-internal static class Holder078
-{
-	internal static readonly Func<string, string[], StringSplitOptions, string[]> Instance2 = (text, separators, options) => text.Split(separators, options);
-}
-
-internal static class Holder187
-{
-	internal static readonly Func<string, string, string, string> Instance2 = (text, oldValue, newValue) => text.Replace(oldValue, newValue);
-	internal static readonly Func<Regex, string, string, string> Instance4 = (regex, input, replacement) => regex.Replace(input, replacement);
-}
-
 internal static class Holder197
 {
 	internal static readonly Action<Control, bool> Instance46 = (control, enabled) => control.Enabled = enabled;
@@ -225,6 +177,13 @@ internal static class Holder197
 internal static class AccountLookup
 {
 	internal static readonly Func<object, object, bool, object> CompareNotEqual = Operators.CompareObjectNotEqual;
+}
+
+internal static class ApplicationContext
+{
+	internal static readonly Func<string> UserInfo = () => Application.ProductName;
+	internal static readonly Func<string> iyu = () => Application.ProductName;
+	internal static readonly Func<string> NewLine = () => Environment.NewLine;
 }
 
 internal static class BooleanValueReader
@@ -250,6 +209,11 @@ internal static class CellGetter
 internal static class CellValueSetter
 {
 	internal static readonly Action<object, object> SetValue = (cell, value) => ((DataGridViewCell)cell).Value = value;
+}
+
+internal static class CertificateFileReader
+{
+	internal static readonly Func<string, string, string, string> PathBuilder = string.Concat;
 }
 
 internal static class CertificateWriter
@@ -286,6 +250,11 @@ internal static class CultureCompare
 	internal static readonly Func<string, string, bool, int> FileAttributeReader = Operators.CompareString;
 }
 
+internal static class DataRowAccessor
+{
+	internal static readonly Func<DataRowCollection, int, DataRow> GetItem = (rows, index) => rows[index];
+}
+
 internal static class EnumeratorCurrentReader
 {
 	internal static readonly Func<object, object> Current = enumerator => ((IEnumerator)enumerator).Current;
@@ -299,6 +268,11 @@ internal static class EnumeratorFactory
 {
 	internal static readonly Func<object, IEnumerator> GetEnumerator = items => ((IEnumerable)items).GetEnumerator();
 	internal static readonly Func<IEnumerable, IEnumerator> Create = items => items.GetEnumerator();
+}
+
+internal static class ErrorRecovery
+{
+	internal static readonly Action ApplicationExit = Application.Exit;
 }
 
 internal static class ExtensionChecker
@@ -335,6 +309,22 @@ internal static class ListViewSelector
 	internal static readonly Func<ListView, ListView.SelectedListViewItemCollection> SelectedItemsOf = listView => listView.SelectedItems;
 }
 
+internal static class MessageBoxPresenter
+{
+	internal static readonly Func<string, string, MessageBoxButtons, MessageBoxIcon, DialogResult> MessageBoxService = MessageBox.Show;
+}
+
+internal static class PathValidator
+{
+	internal static readonly Func<string, bool> IsEmpty = string.IsNullOrEmpty;
+	internal static readonly Func<string, bool> Validator = System.IO.File.Exists;
+}
+
+internal static class ResourceFormatter
+{
+	internal static readonly Func<string, string, string> LocalizedText = string.Concat;
+}
+
 internal static class RowIndexer
 {
 	internal static readonly Func<object, int, DataGridViewRow> Item = (rows, index) => ((DataGridViewRowCollection)rows)[index];
@@ -344,6 +334,16 @@ internal static class SearchOptionWriter
 {
 	internal static readonly Action<object, string, string, string> Instance = (ini, section, key, value) => ((IniFile)ini).IniWriteString(section, key, value);
 	internal static readonly Action<object, string, string, string> Write = (ini, section, key, value) => ((IniFile)ini).IniWriteString(section, key, value);
+}
+
+internal static class SqlParameterBinder
+{
+	internal static readonly Func<SqlParameterCollection, SqlParameter, SqlParameter> Add = (parameters, parameter) => parameters.Add(parameter);
+}
+
+internal static class SqlParameterSource
+{
+	internal static readonly Func<SqlCommand, SqlParameterCollection> GetParameters = command => command.Parameters;
 }
 
 internal static class StringSlicer

@@ -10,5 +10,4 @@ namespace Permissions
 			get { return global::MailShelf.My.MySettings.Default; }
 		}
 	}
-
 }
