@@ -69,6 +69,30 @@ Public Class Circle_20x20
         Visible = False
     End Sub
 
+    ''' <summary>
+    ''' The colour behind the circle's frames.
+    ''' </summary>
+    Public Property Circle_Color As Color
+        Get
+            Return PictureBox1.BackColor
+        End Get
+        Set(value As Color)
+            PictureBox1.BackColor = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Whether the circle is shown and turning: setting it starts or stops the animation.
+    ''' </summary>
+    Public Property shown As Boolean
+        Get
+            Return Timer1.Enabled
+        End Get
+        Set(value As Boolean)
+            If value Then StartCircle() Else StopCircle()
+        End Set
+    End Property
+
 #End Region
 
 End Class

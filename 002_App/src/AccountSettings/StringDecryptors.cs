@@ -48,6 +48,13 @@ namespace AccountSettings {
             static StringTable02() {
                 App.Dialogs.WindowsMail.TypeRegistry.Initialize(typeof(StringTable02));
             }
+
+            /// <summary>
+            /// The stored settings of the profile, when it is a profile of this kind.
+            /// </summary>
+            internal string ExportProfile(string profileName) {
+                return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5131));
+            }
         }
         internal struct StringTable03 {
             [NonSerialized]
@@ -55,6 +62,13 @@ namespace AccountSettings {
             
             static StringTable03() {
                 App.Dialogs.WindowsMail.TypeRegistry.Initialize(typeof(StringTable03));
+            }
+
+            /// <summary>
+            /// The stored settings of the profile, when it is a profile of this kind.
+            /// </summary>
+            internal string ExportProfile(string profileName) {
+                return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5140));
             }
         }
         internal struct StringTable04 {
@@ -64,6 +78,13 @@ namespace AccountSettings {
             static StringTable04() {
                 App.Dialogs.WindowsMail.TypeRegistry.Initialize(typeof(StringTable04));
             }
+
+            /// <summary>
+            /// The stored settings of the profile, when it is a profile of this kind.
+            /// </summary>
+            internal string ExportProfile(string profileName) {
+                return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5149));
+            }
         }
         internal struct StringTable05 {
             [NonSerialized]
@@ -71,6 +92,13 @@ namespace AccountSettings {
             
             static StringTable05() {
                 App.Dialogs.WindowsMail.TypeRegistry.Initialize(typeof(StringTable05));
+            }
+
+            /// <summary>
+            /// The stored settings of the profile, when it is a profile of this kind.
+            /// </summary>
+            internal string ExportProfile(string profileName) {
+                return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5162));
             }
         }
         internal struct StringTable06 {
@@ -80,6 +108,22 @@ namespace AccountSettings {
             static StringTable06() {
                 App.Dialogs.WindowsMail.TypeRegistry.Initialize(typeof(StringTable06));
             }
+
+            /// <summary>
+            /// The stored settings of the profile, when it is a profile of this kind.
+            /// </summary>
+            internal string ExportProfile(string profileName) {
+                return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5175));
+            }
+
+            /// <summary>
+            /// The Mozilla-based client that the profile archives.
+            /// </summary>
+            internal string GetClientName(string profileName) {
+                string client;
+                Utilities.LicenseValidator.LoadProfile(profileName).TryGetValue("MozillaLikeClient", out client);
+                return client;
+            }
         }
         internal struct StringTable07 {
             [NonSerialized]
@@ -87,6 +131,13 @@ namespace AccountSettings {
             
             static StringTable07() {
                 App.Dialogs.WindowsMail.TypeRegistry.Initialize(typeof(StringTable07));
+            }
+
+            /// <summary>
+            /// The stored settings of the profile, when it is a profile of this kind.
+            /// </summary>
+            internal string ExportProfile(string profileName) {
+                return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5192));
             }
         }
         internal struct StringTable08 {
@@ -96,6 +147,13 @@ namespace AccountSettings {
             static StringTable08() {
                 App.Dialogs.WindowsMail.TypeRegistry.Initialize(typeof(StringTable08));
             }
+
+            /// <summary>
+            /// The stored settings of the profile, when it is a profile of this kind.
+            /// </summary>
+            internal string ExportProfile(string profileName) {
+                return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5213));
+            }
         }
         internal struct StringTable09 {
             [NonSerialized]
@@ -103,6 +161,13 @@ namespace AccountSettings {
             
             static StringTable09() {
                 App.Dialogs.WindowsMail.TypeRegistry.Initialize(typeof(StringTable09));
+            }
+
+            /// <summary>
+            /// The stored settings of the profile, when it is a profile of this kind.
+            /// </summary>
+            internal string ExportProfile(string profileName) {
+                return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5230));
             }
         }
         internal struct StringTable10 {
@@ -112,6 +177,13 @@ namespace AccountSettings {
             static StringTable10() {
                 App.Dialogs.WindowsMail.TypeRegistry.Initialize(typeof(StringTable10));
             }
+
+            /// <summary>
+            /// The stored settings of the profile, when it is a profile of this kind.
+            /// </summary>
+            internal string ExportProfile(string profileName) {
+                return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5251));
+            }
         }
         internal struct StringTable11 {
             [NonSerialized]
@@ -119,6 +191,13 @@ namespace AccountSettings {
             
             static StringTable11() {
                 App.Dialogs.WindowsMail.TypeRegistry.Initialize(typeof(StringTable11));
+            }
+
+            /// <summary>
+            /// The stored settings of the profile, when it is a profile of this kind.
+            /// </summary>
+            internal string ExportProfile(string profileName) {
+                return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5260));
             }
         }
         internal struct StringTable12 {
@@ -128,6 +207,13 @@ namespace AccountSettings {
             static StringTable12() {
                 App.Dialogs.WindowsMail.TypeRegistry.Initialize(typeof(StringTable12));
             }
+
+            /// <summary>
+            /// The stored settings of the profile, when it is a profile of this kind.
+            /// </summary>
+            internal string ExportProfile(string profileName) {
+                return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5265));
+            }
         }
         internal struct StringTable13 {
             [NonSerialized]
@@ -136,6 +222,13 @@ namespace AccountSettings {
             static StringTable13() {
                 App.Dialogs.WindowsMail.TypeRegistry.Initialize(typeof(StringTable13));
             }
+
+            /// <summary>
+            /// The stored settings of the profile, when it is a profile of this kind.
+            /// </summary>
+            internal string ExportProfile(string profileName) {
+                return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5278));
+            }
         }
         internal struct StringTable14 {
             [NonSerialized]
@@ -143,6 +236,13 @@ namespace AccountSettings {
             
             static StringTable14() {
                 App.Dialogs.WindowsMail.TypeRegistry.Initialize(typeof(StringTable14));
+            }
+
+            /// <summary>
+            /// The stored settings of the profile, when it is a profile of this kind.
+            /// </summary>
+            internal string ExportProfile(string profileName) {
+                return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5291));
             }
         }
         internal struct StringTable15 {

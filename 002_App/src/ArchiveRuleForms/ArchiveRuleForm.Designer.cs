@@ -1,4 +1,5 @@
 #pragma warning disable 1591
+using norroRo.Class;
 namespace ArchiveRuleForms
 {
     [global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]

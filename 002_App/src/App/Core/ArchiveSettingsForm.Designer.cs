@@ -1,4 +1,5 @@
 #pragma warning disable 1591
+using norroRo.Class;
 namespace App.Core
 {
     [global::Microsoft.VisualBasic.CompilerServices.DesignerGenerated()]

@@ -24,6 +24,14 @@ namespace App.Models
 		public AccountProfile()
 		{
 		}
+
+		/// <summary>
+		/// The account combo boxes show the profile by its name.
+		/// </summary>
+		public override string ToString()
+		{
+			return displayName;
+		}
 	}
 	
 }

@@ -2,7 +2,6 @@ using Microsoft.VisualBasic;
 using System;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
-using norroRo.API.SpamAssassin;
 using norroRo.API.WindowsLiveMail;
 using norroRo.API.WindowsMail;
 namespace App.Settings

@@ -1,0 +1,909 @@
+using System;
+using System.Collections.Generic;
+using System.Diagnostics;
+using System.Runtime.CompilerServices;
+using System.Windows.Forms;
+using Utilities;
+
+namespace App.Core
+{
+	internal partial class ArchiveSettingsForm
+	{
+		internal bool isCreatingNewProfile;
+		internal string ProfileName;
+
+		/// <summary>
+		/// Lists the Outlook profiles of the current user, as Outlook keeps them in the registry,
+		/// then fills the dialog from the stored profile when it edits one.
+		/// </summary>
+		private void Form_Load(object sender, EventArgs e)
+		{
+			ComboBoxAccountEmail.Items.Clear();
+			using (Microsoft.Win32.RegistryKey profiles = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(@"Software\Microsoft\Office\16.0\Outlook\Profiles"))
+			{
+				foreach (string name in profiles == null ? new string[0] : profiles.GetSubKeyNames())
+				{
+					ComboBoxAccountEmail.Items.Add(new App.Models.AccountProfile { displayName = name, Value = profiles.Name + @"\" + name });
+				}
+			}
+			LicenseValidator.LoadProfileForm(this, ProfileName);
+		}
+
+		private void Form_Shown(object sender, EventArgs e)
+		{
+			if (ComboBoxAccountEmail.SelectedIndex < 0 && ComboBoxAccountEmail.Items.Count > 0)
+			{
+				ComboBoxAccountEmail.SelectedIndex = 0;
+			}
+			ComboBoxAccountEmail.Focus();
+		}
+
+		private void Form_FormClosing(object sender, System.Windows.Forms.FormClosingEventArgs e)
+		{
+			if (DialogResult == DialogResult.OK && !LicenseValidator.RequiredFieldsFilled(ComboBoxAccountEmail, RadioButtonSpecificFolders.Checked ? TextBoxIncludedFolders : null))
+			{
+				e.Cancel = true;
+			}
+		}
+
+		private void Form_FormClosed(object sender, System.Windows.Forms.FormClosedEventArgs e)
+		{
+			if (DialogResult == DialogResult.OK)
+			{
+				accountProfile = (App.Models.AccountProfile)ComboBoxAccountEmail.SelectedItem;
+				SelectedAccount = ComboBoxAccountEmail.Text;
+				LicenseValidator.SaveProfileForm(this, ProfileName ?? SelectedAccount, LicenseValidator.Resolver(5162));
+			}
+			ProfileName = null;
+			isCreatingNewProfile = false;
+		}
+
+		internal virtual System.Windows.Forms.Button Button1 {
+			get { return this._Button1; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Button1 = value; }
+		}
+
+		internal virtual System.Windows.Forms.TabControl TabControl1 {
+			get { return this._TabControl1; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._TabControl1 = value; }
+		}
+
+		internal virtual System.Windows.Forms.TabPage TabPage1 {
+			get { return this._TabPage1; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._TabPage1 = value; }
+		}
+
+		internal virtual System.Windows.Forms.TabPage TabPage2 {
+			get { return this._TabPage2; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._TabPage2 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label4 {
+			get { return this._Label4; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label4 = value; }
+		}
+
+		internal virtual System.Windows.Forms.RadioButton RadioButtonSpecificFolders {
+			get { return this._RadioButtonSpecificFolders; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._RadioButtonSpecificFolders = value; }
+		}
+
+		internal virtual System.Windows.Forms.RadioButton RadioButtonAllFolders {
+			get { return this._RadioButtonAllFolders; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._RadioButtonAllFolders = value; }
+		}
+
+		internal virtual System.Windows.Forms.TextBox TextBoxExcludedFolders {
+			get { return this._TextBoxExcludedFolders; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._TextBoxExcludedFolders = value; }
+		}
+
+		internal virtual System.Windows.Forms.TextBox TextBoxIncludedFolders {
+			get { return this._TextBoxIncludedFolders; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._TextBoxIncludedFolders = value; }
+		}
+
+		internal virtual System.Windows.Forms.TabPage TabPage3 {
+			get { return this._TabPage3; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._TabPage3 = value; }
+		}
+
+		internal virtual System.Windows.Forms.ComboBox ComboBoxDeleteMessageOlderInterval {
+			get { return this._ComboBoxDeleteMessageOlderInterval; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._ComboBoxDeleteMessageOlderInterval = value; }
+		}
+
+		internal virtual System.Windows.Forms.NumericUpDown NumericUpDownDeleteMessageOlderValue {
+			get { return this._NumericUpDownDeleteMessageOlderValue; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._NumericUpDownDeleteMessageOlderValue = value; }
+		}
+
+		internal virtual System.Windows.Forms.RadioButton RadioButtonDeleteMessageOlderThan {
+			get { return this._RadioButtonDeleteMessageOlderThan; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._RadioButtonDeleteMessageOlderThan = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label1 {
+			get { return this._Label1; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label1 = value; }
+		}
+
+		internal virtual System.Windows.Forms.ComboBox ComboBoxDeleteSpecificAfterArchivingInterval {
+			get { return this._ComboBoxDeleteSpecificAfterArchivingInterval; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._ComboBoxDeleteSpecificAfterArchivingInterval = value; }
+		}
+
+		internal virtual System.Windows.Forms.NumericUpDown NumericUpDownDeleteSpecificAfterArchivingValue {
+			get { return this._NumericUpDownDeleteSpecificAfterArchivingValue; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._NumericUpDownDeleteSpecificAfterArchivingValue = value; }
+		}
+
+		internal virtual System.Windows.Forms.RadioButton RadioButtonDeleteSpecificAfterArchiving {
+			get { return this._RadioButtonDeleteSpecificAfterArchiving; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._RadioButtonDeleteSpecificAfterArchiving = value; }
+		}
+
+		internal virtual System.Windows.Forms.RadioButton RadioButtonDeleteAfterArchiving {
+			get { return this._RadioButtonDeleteAfterArchiving; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._RadioButtonDeleteAfterArchiving = value; }
+		}
+
+		internal virtual System.Windows.Forms.RadioButton RadioButtonDeleteNever {
+			get { return this._RadioButtonDeleteNever; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._RadioButtonDeleteNever = value; }
+		}
+
+		internal virtual System.Windows.Forms.TabPage TabPage4 {
+			get { return this._TabPage4; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._TabPage4 = value; }
+		}
+
+		internal virtual System.Windows.Forms.RadioButton RadioButtonStaticArchiving {
+			get { return this._RadioButtonStaticArchiving; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._RadioButtonStaticArchiving = value; }
+		}
+
+		internal virtual System.Windows.Forms.RadioButton RadioButtonDynamicArchiving {
+			get { return this._RadioButtonDynamicArchiving; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._RadioButtonDynamicArchiving = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label25 {
+			get { return this._Label25; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label25 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label32 {
+			get { return this._Label32; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label32 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label33 {
+			get { return this._Label33; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label33 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label18 {
+			get { return this._Label18; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label18 = value; }
+		}
+
+		internal virtual System.Windows.Forms.PictureBox PictureBox1 {
+			get { return this._PictureBox1; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._PictureBox1 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label LabelHeader {
+			get { return this._LabelHeader; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._LabelHeader = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label20 {
+			get { return this._Label20; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label20 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label21 {
+			get { return this._Label21; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label21 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Button Button2 {
+			get { return this._Button2; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Button2 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Timer Timer1 {
+			get { return this._Timer1; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Timer1 = value; }
+		}
+
+		internal virtual System.ComponentModel.BackgroundWorker BackgroundWorker1 {
+			get { return this._BackgroundWorker1; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._BackgroundWorker1 = value; }
+		}
+
+		internal virtual System.ComponentModel.BackgroundWorker BackgroundWorker2 {
+			get { return this._BackgroundWorker2; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._BackgroundWorker2 = value; }
+		}
+
+		internal virtual MetroCircle.Circle_20x20 Circle_20x202 {
+			get { return this._Circle_20x202; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Circle_20x202 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label23 {
+			get { return this._Label23; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label23 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label26 {
+			get { return this._Label26; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label26 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label24 {
+			get { return this._Label24; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label24 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label28 {
+			get { return this._Label28; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label28 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label27 {
+			get { return this._Label27; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label27 = value; }
+		}
+
+		internal virtual System.Windows.Forms.LinkLabel LinkLabelAddIncluded {
+			get { return this._LinkLabelAddIncluded; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._LinkLabelAddIncluded = value; }
+		}
+
+		internal virtual System.Windows.Forms.TabPage TabPage7 {
+			get { return this._TabPage7; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._TabPage7 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label29 {
+			get { return this._Label29; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label29 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label30 {
+			get { return this._Label30; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label30 = value; }
+		}
+
+		internal virtual System.Windows.Forms.CheckBox CheckBoxExcludeBlacklist {
+			get { return this._CheckBoxExcludeBlacklist; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._CheckBoxExcludeBlacklist = value; }
+		}
+
+		internal virtual System.Windows.Forms.CheckBox CheckBoxExcludeSpam {
+			get { return this._CheckBoxExcludeSpam; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._CheckBoxExcludeSpam = value; }
+		}
+
+		internal virtual System.Windows.Forms.ComboBox ComboBoxRangeUnit {
+			get { return this._ComboBoxRangeUnit; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._ComboBoxRangeUnit = value; }
+		}
+
+		internal virtual System.Windows.Forms.NumericUpDown NumericUpDownRangeInterval {
+			get { return this._NumericUpDownRangeInterval; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._NumericUpDownRangeInterval = value; }
+		}
+
+		internal virtual System.Windows.Forms.DateTimePicker DateTimePickerDate {
+			get { return this._DateTimePickerDate; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._DateTimePickerDate = value; }
+		}
+
+		internal virtual System.Windows.Forms.DateTimePicker DateTimePickerTime {
+			get { return this._DateTimePickerTime; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._DateTimePickerTime = value; }
+		}
+
+		internal virtual System.Windows.Forms.RadioButton RadioButtonArchiveOnlyOlderRange {
+			get { return this._RadioButtonArchiveOnlyOlderRange; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._RadioButtonArchiveOnlyOlderRange = value; }
+		}
+
+		internal virtual System.Windows.Forms.RadioButton RadioButtonArchiveOnlyOlderDate {
+			get { return this._RadioButtonArchiveOnlyOlderDate; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._RadioButtonArchiveOnlyOlderDate = value; }
+		}
+
+		internal virtual System.Windows.Forms.CheckBox CheckBoxArchiveOnlyOlder {
+			get { return this._CheckBoxArchiveOnlyOlder; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._CheckBoxArchiveOnlyOlder = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label31 {
+			get { return this._Label31; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label31 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label35 {
+			get { return this._Label35; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label35 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label36 {
+			get { return this._Label36; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label36 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label39 {
+			get { return this._Label39; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label39 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label38 {
+			get { return this._Label38; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label38 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label37 {
+			get { return this._Label37; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label37 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label40 {
+			get { return this._Label40; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label40 = value; }
+		}
+
+		internal virtual System.Windows.Forms.ComboBox ComboBoxAccountEmail {
+			get { return this._ComboBoxAccountEmail; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._ComboBoxAccountEmail = value; }
+		}
+
+		internal virtual System.Windows.Forms.TabPage TabPage5 {
+			get { return this._TabPage5; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._TabPage5 = value; }
+		}
+
+		internal virtual System.Windows.Forms.ListView ListViewUsers {
+			get { return this._ListViewUsers; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._ListViewUsers = value; }
+		}
+
+		internal virtual System.Windows.Forms.ColumnHeader ColumnHeader1 {
+			get { return this._ColumnHeader1; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._ColumnHeader1 = value; }
+		}
+
+		internal virtual System.Windows.Forms.ColumnHeader ColumnHeader2 {
+			get { return this._ColumnHeader2; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._ColumnHeader2 = value; }
+		}
+
+		internal virtual System.Windows.Forms.ColumnHeader ColumnHeader3 {
+			get { return this._ColumnHeader3; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._ColumnHeader3 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label2 {
+			get { return this._Label2; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label2 = value; }
+		}
+
+		internal virtual MetroCircle.Circle_64x64 Circle_64x641 {
+			get { return this._Circle_64x641; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Circle_64x641 = value; }
+		}
+
+		internal virtual System.Windows.Forms.TableLayoutPanel TableLayoutPanel1 {
+			get { return this._TableLayoutPanel1; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._TableLayoutPanel1 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Panel Panel1 {
+			get { return this._Panel1; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Panel1 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Panel Panel2 {
+			get { return this._Panel2; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Panel2 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label3 {
+			get { return this._Label3; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label3 = value; }
+		}
+
+		internal virtual System.Windows.Forms.CheckBox CheckBoxAllowDuplicates {
+			get { return this._CheckBoxAllowDuplicates; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._CheckBoxAllowDuplicates = value; }
+		}
+
+		internal virtual System.ServiceProcess.ServiceController ServiceController1 {
+			get { return this._ServiceController1; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._ServiceController1 = value; }
+		}
+
+		[DebuggerStepThrough]
+		private void InitializeComponent()
+		{
+			this.components = new System.ComponentModel.Container();
+			this.Button1 = new System.Windows.Forms.Button();
+			this.TabControl1 = new System.Windows.Forms.TabControl();
+			this.TabPage1 = new System.Windows.Forms.TabPage();
+			this.TabPage2 = new System.Windows.Forms.TabPage();
+			this.Label4 = new System.Windows.Forms.Label();
+			this.RadioButtonSpecificFolders = new System.Windows.Forms.RadioButton();
+			this.RadioButtonAllFolders = new System.Windows.Forms.RadioButton();
+			this.TextBoxExcludedFolders = new System.Windows.Forms.TextBox();
+			this.TextBoxIncludedFolders = new System.Windows.Forms.TextBox();
+			this.TabPage3 = new System.Windows.Forms.TabPage();
+			this.ComboBoxDeleteMessageOlderInterval = new System.Windows.Forms.ComboBox();
+			this.NumericUpDownDeleteMessageOlderValue = new System.Windows.Forms.NumericUpDown();
+			this.RadioButtonDeleteMessageOlderThan = new System.Windows.Forms.RadioButton();
+			this.Label1 = new System.Windows.Forms.Label();
+			this.ComboBoxDeleteSpecificAfterArchivingInterval = new System.Windows.Forms.ComboBox();
+			this.NumericUpDownDeleteSpecificAfterArchivingValue = new System.Windows.Forms.NumericUpDown();
+			this.RadioButtonDeleteSpecificAfterArchiving = new System.Windows.Forms.RadioButton();
+			this.RadioButtonDeleteAfterArchiving = new System.Windows.Forms.RadioButton();
+			this.RadioButtonDeleteNever = new System.Windows.Forms.RadioButton();
+			this.TabPage4 = new System.Windows.Forms.TabPage();
+			this.RadioButtonStaticArchiving = new System.Windows.Forms.RadioButton();
+			this.RadioButtonDynamicArchiving = new System.Windows.Forms.RadioButton();
+			this.Label25 = new System.Windows.Forms.Label();
+			this.Label32 = new System.Windows.Forms.Label();
+			this.Label33 = new System.Windows.Forms.Label();
+			this.Label18 = new System.Windows.Forms.Label();
+			this.PictureBox1 = new System.Windows.Forms.PictureBox();
+			this.LabelHeader = new System.Windows.Forms.Label();
+			this.Label20 = new System.Windows.Forms.Label();
+			this.Label21 = new System.Windows.Forms.Label();
+			this.Button2 = new System.Windows.Forms.Button();
+			this.Timer1 = new System.Windows.Forms.Timer(this.components);
+			this.BackgroundWorker1 = new System.ComponentModel.BackgroundWorker();
+			this.BackgroundWorker2 = new System.ComponentModel.BackgroundWorker();
+			this.Circle_20x202 = new MetroCircle.Circle_20x20();
+			this.Label23 = new System.Windows.Forms.Label();
+			this.Label26 = new System.Windows.Forms.Label();
+			this.Label24 = new System.Windows.Forms.Label();
+			this.Label28 = new System.Windows.Forms.Label();
+			this.Label27 = new System.Windows.Forms.Label();
+			this.LinkLabelAddIncluded = new System.Windows.Forms.LinkLabel();
+			this.TabPage7 = new System.Windows.Forms.TabPage();
+			this.Label29 = new System.Windows.Forms.Label();
+			this.Label30 = new System.Windows.Forms.Label();
+			this.CheckBoxExcludeBlacklist = new System.Windows.Forms.CheckBox();
+			this.CheckBoxExcludeSpam = new System.Windows.Forms.CheckBox();
+			this.ComboBoxRangeUnit = new System.Windows.Forms.ComboBox();
+			this.NumericUpDownRangeInterval = new System.Windows.Forms.NumericUpDown();
+			this.DateTimePickerDate = new System.Windows.Forms.DateTimePicker();
+			this.DateTimePickerTime = new System.Windows.Forms.DateTimePicker();
+			this.RadioButtonArchiveOnlyOlderRange = new System.Windows.Forms.RadioButton();
+			this.RadioButtonArchiveOnlyOlderDate = new System.Windows.Forms.RadioButton();
+			this.CheckBoxArchiveOnlyOlder = new System.Windows.Forms.CheckBox();
+			this.Label31 = new System.Windows.Forms.Label();
+			this.Label35 = new System.Windows.Forms.Label();
+			this.Label36 = new System.Windows.Forms.Label();
+			this.Label39 = new System.Windows.Forms.Label();
+			this.Label38 = new System.Windows.Forms.Label();
+			this.Label37 = new System.Windows.Forms.Label();
+			this.Label40 = new System.Windows.Forms.Label();
+			this.ComboBoxAccountEmail = new System.Windows.Forms.ComboBox();
+			this.TabPage5 = new System.Windows.Forms.TabPage();
+			this.ListViewUsers = new System.Windows.Forms.ListView();
+			this.ColumnHeader1 = new System.Windows.Forms.ColumnHeader();
+			this.ColumnHeader2 = new System.Windows.Forms.ColumnHeader();
+			this.ColumnHeader3 = new System.Windows.Forms.ColumnHeader();
+			this.Label2 = new System.Windows.Forms.Label();
+			this.Circle_64x641 = new MetroCircle.Circle_64x64();
+			this.TableLayoutPanel1 = new System.Windows.Forms.TableLayoutPanel();
+			this.Panel1 = new System.Windows.Forms.Panel();
+			this.Panel2 = new System.Windows.Forms.Panel();
+			this.Label3 = new System.Windows.Forms.Label();
+			this.CheckBoxAllowDuplicates = new System.Windows.Forms.CheckBox();
+			this.ServiceController1 = new System.ServiceProcess.ServiceController();
+			this.SuspendLayout();
+			this.Button1.Name = "Button1";
+			this.Button1.Text = "OK";
+			this.Button1.DialogResult = System.Windows.Forms.DialogResult.OK;
+			this.Button1.Dock = System.Windows.Forms.DockStyle.Bottom;
+			this.TabControl1.Name = "TabControl1";
+			this.TabControl1.Dock = System.Windows.Forms.DockStyle.Fill;
+			this.TabPage1.Name = "TabPage1";
+			this.TabPage2.Name = "TabPage2";
+			this.Label4.Name = "Label4";
+			this.Label4.AutoSize = true;
+			this.Label4.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonSpecificFolders.Name = "RadioButtonSpecificFolders";
+			this.RadioButtonSpecificFolders.Text = "Only I want to specify folders which should be archived.";
+			this.RadioButtonSpecificFolders.AutoSize = true;
+			this.RadioButtonSpecificFolders.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonAllFolders.Name = "RadioButtonAllFolders";
+			this.RadioButtonAllFolders.Text = "All of my folders should be archived.";
+			this.RadioButtonAllFolders.AutoSize = true;
+			this.RadioButtonAllFolders.Checked = true;
+			this.RadioButtonAllFolders.Dock = System.Windows.Forms.DockStyle.Top;
+			this.TextBoxExcludedFolders.Name = "TextBoxExcludedFolders";
+			this.TextBoxExcludedFolders.AccessibleName = "Excluded folders";
+			this.TextBoxExcludedFolders.Dock = System.Windows.Forms.DockStyle.Top;
+			this.TextBoxIncludedFolders.Name = "TextBoxIncludedFolders";
+			this.TextBoxIncludedFolders.AccessibleName = "Included folders";
+			this.TextBoxIncludedFolders.Dock = System.Windows.Forms.DockStyle.Top;
+			this.TabPage3.Name = "TabPage3";
+			this.ComboBoxDeleteMessageOlderInterval.Name = "ComboBoxDeleteMessageOlderInterval";
+			this.ComboBoxDeleteMessageOlderInterval.AccessibleName = "Unit";
+			this.ComboBoxDeleteMessageOlderInterval.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList;
+			this.ComboBoxDeleteMessageOlderInterval.Items.AddRange(new object[] { "days", "weeks", "months", "years" });
+			this.ComboBoxDeleteMessageOlderInterval.SelectedIndex = 0;
+			this.ComboBoxDeleteMessageOlderInterval.Dock = System.Windows.Forms.DockStyle.Top;
+			this.NumericUpDownDeleteMessageOlderValue.Name = "NumericUpDownDeleteMessageOlderValue";
+			this.NumericUpDownDeleteMessageOlderValue.AccessibleName = "Interval";
+			this.NumericUpDownDeleteMessageOlderValue.Minimum = 1;
+			this.NumericUpDownDeleteMessageOlderValue.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonDeleteMessageOlderThan.Name = "RadioButtonDeleteMessageOlderThan";
+			this.RadioButtonDeleteMessageOlderThan.Text = "Delete messages older than:";
+			this.RadioButtonDeleteMessageOlderThan.AutoSize = true;
+			this.RadioButtonDeleteMessageOlderThan.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label1.Name = "Label1";
+			this.Label1.Text = "Unit:";
+			this.Label1.AutoSize = true;
+			this.Label1.Dock = System.Windows.Forms.DockStyle.Top;
+			this.ComboBoxDeleteSpecificAfterArchivingInterval.Name = "ComboBoxDeleteSpecificAfterArchivingInterval";
+			this.ComboBoxDeleteSpecificAfterArchivingInterval.AccessibleName = "Unit";
+			this.ComboBoxDeleteSpecificAfterArchivingInterval.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList;
+			this.ComboBoxDeleteSpecificAfterArchivingInterval.Items.AddRange(new object[] { "days", "weeks", "months", "years" });
+			this.ComboBoxDeleteSpecificAfterArchivingInterval.SelectedIndex = 0;
+			this.ComboBoxDeleteSpecificAfterArchivingInterval.Dock = System.Windows.Forms.DockStyle.Top;
+			this.NumericUpDownDeleteSpecificAfterArchivingValue.Name = "NumericUpDownDeleteSpecificAfterArchivingValue";
+			this.NumericUpDownDeleteSpecificAfterArchivingValue.AccessibleName = "Interval";
+			this.NumericUpDownDeleteSpecificAfterArchivingValue.Minimum = 1;
+			this.NumericUpDownDeleteSpecificAfterArchivingValue.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonDeleteSpecificAfterArchiving.Name = "RadioButtonDeleteSpecificAfterArchiving";
+			this.RadioButtonDeleteSpecificAfterArchiving.Text = "Delete messages this long after archiving:";
+			this.RadioButtonDeleteSpecificAfterArchiving.AutoSize = true;
+			this.RadioButtonDeleteSpecificAfterArchiving.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonDeleteAfterArchiving.Name = "RadioButtonDeleteAfterArchiving";
+			this.RadioButtonDeleteAfterArchiving.Text = "Delete messages after archiving";
+			this.RadioButtonDeleteAfterArchiving.AutoSize = true;
+			this.RadioButtonDeleteAfterArchiving.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonDeleteNever.Name = "RadioButtonDeleteNever";
+			this.RadioButtonDeleteNever.Text = "Never delete messages from the source";
+			this.RadioButtonDeleteNever.AutoSize = true;
+			this.RadioButtonDeleteNever.Checked = true;
+			this.RadioButtonDeleteNever.Dock = System.Windows.Forms.DockStyle.Top;
+			this.TabPage4.Name = "TabPage4";
+			this.RadioButtonStaticArchiving.Name = "RadioButtonStaticArchiving";
+			this.RadioButtonStaticArchiving.Text = "No, I would like to keep the messages in their original folders.";
+			this.RadioButtonStaticArchiving.AutoSize = true;
+			this.RadioButtonStaticArchiving.Checked = true;
+			this.RadioButtonStaticArchiving.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonDynamicArchiving.Name = "RadioButtonDynamicArchiving";
+			this.RadioButtonDynamicArchiving.Text = "Yes, I would like to keep the messages in corresponding folders.";
+			this.RadioButtonDynamicArchiving.AutoSize = true;
+			this.RadioButtonDynamicArchiving.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label25.Name = "Label25";
+			this.Label25.Text = "Note: If you are using a provider or feature that requires multiple folders, set " +
+"options that allow you to choose which folders to use.";
+			this.Label25.AutoSize = true;
+			this.Label25.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label32.Name = "Label32";
+			this.Label32.Text = "Select the way in which archived messages should be \r\nstored in your email accou" +
+"nt.";
+			this.Label32.AutoSize = true;
+			this.Label32.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label33.Name = "Label33";
+			this.Label33.AutoSize = true;
+			this.Label33.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label18.Name = "Label18";
+			this.Label18.AutoSize = true;
+			this.Label18.Dock = System.Windows.Forms.DockStyle.Top;
+			this.PictureBox1.Name = "PictureBox1";
+			this.PictureBox1.Size = new System.Drawing.Size(35, 35);
+			this.PictureBox1.Dock = System.Windows.Forms.DockStyle.Top;
+			this.LabelHeader.Name = "LabelHeader";
+			this.LabelHeader.Text = "Create New Profile";
+			this.LabelHeader.AutoSize = true;
+			this.LabelHeader.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label20.Name = "Label20";
+			this.Label20.Text = "Email Account Profile ";
+			this.Label20.AutoSize = true;
+			this.Label20.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label21.Name = "Label21";
+			this.Label21.Text = "Next, _please select _a folder where our _application should _start archive your" +
+" emails.";
+			this.Label21.AutoSize = true;
+			this.Label21.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Button2.Name = "Button2";
+			this.Button2.Text = "Cancel";
+			this.Button2.DialogResult = System.Windows.Forms.DialogResult.Cancel;
+			this.Button2.Dock = System.Windows.Forms.DockStyle.Bottom;
+			this.Circle_20x202.Name = "Circle_20x202";
+			this.Circle_20x202.Visible = false;
+			this.Circle_20x202.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label23.Name = "Label23";
+			this.Label23.Text = "Authenticate with the new profile";
+			this.Label23.AutoSize = true;
+			this.Label23.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label26.Name = "Label26";
+			this.Label26.AutoSize = true;
+			this.Label26.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label24.Name = "Label24";
+			this.Label24.AutoSize = true;
+			this.Label24.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label28.Name = "Label28";
+			this.Label28.AutoSize = true;
+			this.Label28.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label27.Name = "Label27";
+			this.Label27.AutoSize = true;
+			this.Label27.Dock = System.Windows.Forms.DockStyle.Top;
+			this.LinkLabelAddIncluded.Name = "LinkLabelAddIncluded";
+			this.LinkLabelAddIncluded.Text = "Secondary proviso: All of the following folders should \r\nbe archived.";
+			this.LinkLabelAddIncluded.AutoSize = true;
+			this.LinkLabelAddIncluded.Dock = System.Windows.Forms.DockStyle.Top;
+			this.TabPage7.Name = "TabPage7";
+			this.Label29.Name = "Label29";
+			this.Label29.Text = "Select the Items that should not be included in the Archiving and the validity of" +
+" the searching results.";
+			this.Label29.AutoSize = true;
+			this.Label29.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label30.Name = "Label30";
+			this.Label30.Text = "Exclude already...";
+			this.Label30.AutoSize = true;
+			this.Label30.Dock = System.Windows.Forms.DockStyle.Top;
+			this.CheckBoxExcludeBlacklist.Name = "CheckBoxExcludeBlacklist";
+			this.CheckBoxExcludeBlacklist.Text = "Blacklisted members";
+			this.CheckBoxExcludeBlacklist.AutoSize = true;
+			this.CheckBoxExcludeBlacklist.Dock = System.Windows.Forms.DockStyle.Top;
+			this.CheckBoxExcludeSpam.Name = "CheckBoxExcludeSpam";
+			this.CheckBoxExcludeSpam.Text = "SPAM messages";
+			this.CheckBoxExcludeSpam.AutoSize = true;
+			this.CheckBoxExcludeSpam.Dock = System.Windows.Forms.DockStyle.Top;
+			this.ComboBoxRangeUnit.Name = "ComboBoxRangeUnit";
+			this.ComboBoxRangeUnit.AccessibleName = "Unit";
+			this.ComboBoxRangeUnit.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList;
+			this.ComboBoxRangeUnit.Items.AddRange(new object[] { "days", "weeks", "months", "years" });
+			this.ComboBoxRangeUnit.SelectedIndex = 0;
+			this.ComboBoxRangeUnit.Dock = System.Windows.Forms.DockStyle.Top;
+			this.NumericUpDownRangeInterval.Name = "NumericUpDownRangeInterval";
+			this.NumericUpDownRangeInterval.AccessibleName = "Interval";
+			this.NumericUpDownRangeInterval.Minimum = 1;
+			this.NumericUpDownRangeInterval.Dock = System.Windows.Forms.DockStyle.Top;
+			this.DateTimePickerDate.Name = "DateTimePickerDate";
+			this.DateTimePickerDate.AccessibleName = "Date";
+			this.DateTimePickerDate.Format = System.Windows.Forms.DateTimePickerFormat.Short;
+			this.DateTimePickerDate.Dock = System.Windows.Forms.DockStyle.Top;
+			this.DateTimePickerTime.Name = "DateTimePickerTime";
+			this.DateTimePickerTime.AccessibleName = "Time";
+			this.DateTimePickerTime.Format = System.Windows.Forms.DateTimePickerFormat.Time;
+			this.DateTimePickerTime.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonArchiveOnlyOlderRange.Name = "RadioButtonArchiveOnlyOlderRange";
+			this.RadioButtonArchiveOnlyOlderRange.Text = "relative to today";
+			this.RadioButtonArchiveOnlyOlderRange.AutoSize = true;
+			this.RadioButtonArchiveOnlyOlderRange.Checked = true;
+			this.RadioButtonArchiveOnlyOlderRange.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonArchiveOnlyOlderDate.Name = "RadioButtonArchiveOnlyOlderDate";
+			this.RadioButtonArchiveOnlyOlderDate.Text = "before";
+			this.RadioButtonArchiveOnlyOlderDate.AutoSize = true;
+			this.RadioButtonArchiveOnlyOlderDate.Dock = System.Windows.Forms.DockStyle.Top;
+			this.CheckBoxArchiveOnlyOlder.Name = "CheckBoxArchiveOnlyOlder";
+			this.CheckBoxArchiveOnlyOlder.Text = "Archive only item that are older than...";
+			this.CheckBoxArchiveOnlyOlder.AutoSize = true;
+			this.CheckBoxArchiveOnlyOlder.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label31.Name = "Label31";
+			this.Label31.Text = "old";
+			this.Label31.AutoSize = true;
+			this.Label31.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label35.Name = "Label35";
+			this.Label35.Text = "To spare database storage, only messages that are older than the specified date a" +
+"re archived. \r\n\r\nPlease make sure...";
+			this.Label35.AutoSize = true;
+			this.Label35.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label36.Name = "Label36";
+			this.Label36.AutoSize = true;
+			this.Label36.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label39.Name = "Label39";
+			this.Label39.AutoSize = true;
+			this.Label39.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label38.Name = "Label38";
+			this.Label38.AutoSize = true;
+			this.Label38.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label37.Name = "Label37";
+			this.Label37.AutoSize = true;
+			this.Label37.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label40.Name = "Label40";
+			this.Label40.Text = "Account:";
+			this.Label40.AutoSize = true;
+			this.Label40.Dock = System.Windows.Forms.DockStyle.Top;
+			this.ComboBoxAccountEmail.Name = "ComboBoxAccountEmail";
+			this.ComboBoxAccountEmail.AccessibleName = "Account";
+			this.ComboBoxAccountEmail.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList;
+			this.ComboBoxAccountEmail.Dock = System.Windows.Forms.DockStyle.Top;
+			this.TabPage5.Name = "TabPage5";
+			this.ListViewUsers.Name = "ListViewUsers";
+			this.ListViewUsers.Columns.AddRange(new System.Windows.Forms.ColumnHeader[] { this.ColumnHeader1, this.ColumnHeader2, this.ColumnHeader3 });
+			this.ListViewUsers.View = System.Windows.Forms.View.Details;
+			this.ListViewUsers.FullRowSelect = true;
+			this.ListViewUsers.Dock = System.Windows.Forms.DockStyle.Fill;
+			this.ColumnHeader1.Text = "Sender Address";
+			this.ColumnHeader2.Text = "Archive messages";
+			this.Label2.Name = "Label2";
+			this.Label2.AutoSize = true;
+			this.Label2.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Circle_64x641.Name = "Circle_64x641";
+			this.Circle_64x641.Visible = false;
+			this.Circle_64x641.Dock = System.Windows.Forms.DockStyle.Top;
+			this.TableLayoutPanel1.Name = "TableLayoutPanel1";
+			this.TableLayoutPanel1.AutoSize = true;
+			this.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Panel1.Name = "Panel1";
+			this.Panel1.Dock = System.Windows.Forms.DockStyle.Fill;
+			this.Panel2.Name = "Panel2";
+			this.Panel2.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label3.Name = "Label3";
+			this.Label3.AutoSize = true;
+			this.Label3.Dock = System.Windows.Forms.DockStyle.Top;
+			this.CheckBoxAllowDuplicates.Name = "CheckBoxAllowDuplicates";
+			this.CheckBoxAllowDuplicates.Text = "Allow duplicate messages";
+			this.CheckBoxAllowDuplicates.AutoSize = true;
+			this.CheckBoxAllowDuplicates.Dock = System.Windows.Forms.DockStyle.Top;
+			this.TabPage1.Text = "Profile Setup";
+			this.TabPage2.Text = "Folders";
+			this.TabPage3.Text = "Deletion";
+			this.TabPage4.Text = "Archiving Type";
+			this.TabPage7.Text = "Account";
+			this.TabPage5.Text = "Profile Setup";
+			this.Controls.Add(this.TabControl1);
+			this.Controls.Add(this.Label27);
+			this.Controls.Add(this.Label28);
+			this.Controls.Add(this.Button2);
+			this.Controls.Add(this.Label21);
+			this.Controls.Add(this.Label20);
+			this.Controls.Add(this.LabelHeader);
+			this.Controls.Add(this.PictureBox1);
+			this.Controls.Add(this.Label18);
+			this.Controls.Add(this.Button1);
+			this.TabControl1.Controls.Add(this.TabPage5);
+			this.TabControl1.Controls.Add(this.TabPage7);
+			this.TabControl1.Controls.Add(this.TabPage4);
+			this.TabControl1.Controls.Add(this.TabPage3);
+			this.TabControl1.Controls.Add(this.TabPage2);
+			this.TabControl1.Controls.Add(this.TabPage1);
+			this.TabPage2.Controls.Add(this.TextBoxIncludedFolders);
+			this.TabPage2.Controls.Add(this.TextBoxExcludedFolders);
+			this.TabPage2.Controls.Add(this.RadioButtonAllFolders);
+			this.TabPage2.Controls.Add(this.RadioButtonSpecificFolders);
+			this.TabPage2.Controls.Add(this.Label4);
+			this.TabPage3.Controls.Add(this.RadioButtonDeleteNever);
+			this.TabPage3.Controls.Add(this.RadioButtonDeleteAfterArchiving);
+			this.TabPage3.Controls.Add(this.RadioButtonDeleteSpecificAfterArchiving);
+			this.TabPage3.Controls.Add(this.NumericUpDownDeleteSpecificAfterArchivingValue);
+			this.TabPage3.Controls.Add(this.ComboBoxDeleteSpecificAfterArchivingInterval);
+			this.TabPage3.Controls.Add(this.Label1);
+			this.TabPage3.Controls.Add(this.RadioButtonDeleteMessageOlderThan);
+			this.TabPage3.Controls.Add(this.NumericUpDownDeleteMessageOlderValue);
+			this.TabPage3.Controls.Add(this.ComboBoxDeleteMessageOlderInterval);
+			this.TabPage4.Controls.Add(this.LinkLabelAddIncluded);
+			this.TabPage4.Controls.Add(this.Label24);
+			this.TabPage4.Controls.Add(this.Label26);
+			this.TabPage4.Controls.Add(this.Label23);
+			this.TabPage4.Controls.Add(this.Circle_20x202);
+			this.TabPage4.Controls.Add(this.Label33);
+			this.TabPage4.Controls.Add(this.Label32);
+			this.TabPage4.Controls.Add(this.Label25);
+			this.TabPage4.Controls.Add(this.RadioButtonDynamicArchiving);
+			this.TabPage4.Controls.Add(this.RadioButtonStaticArchiving);
+			this.TabPage7.Controls.Add(this.ComboBoxAccountEmail);
+			this.TabPage7.Controls.Add(this.Label40);
+			this.TabPage7.Controls.Add(this.Label37);
+			this.TabPage7.Controls.Add(this.Label38);
+			this.TabPage7.Controls.Add(this.Label39);
+			this.TabPage7.Controls.Add(this.Label36);
+			this.TabPage7.Controls.Add(this.Label35);
+			this.TabPage7.Controls.Add(this.Label31);
+			this.TabPage7.Controls.Add(this.CheckBoxArchiveOnlyOlder);
+			this.TabPage7.Controls.Add(this.RadioButtonArchiveOnlyOlderDate);
+			this.TabPage7.Controls.Add(this.RadioButtonArchiveOnlyOlderRange);
+			this.TabPage7.Controls.Add(this.DateTimePickerTime);
+			this.TabPage7.Controls.Add(this.DateTimePickerDate);
+			this.TabPage7.Controls.Add(this.NumericUpDownRangeInterval);
+			this.TabPage7.Controls.Add(this.ComboBoxRangeUnit);
+			this.TabPage7.Controls.Add(this.CheckBoxExcludeSpam);
+			this.TabPage7.Controls.Add(this.CheckBoxExcludeBlacklist);
+			this.TabPage7.Controls.Add(this.Label30);
+			this.TabPage7.Controls.Add(this.Label29);
+			this.TabPage5.Controls.Add(this.Panel1);
+			this.TabPage5.Controls.Add(this.CheckBoxAllowDuplicates);
+			this.TabPage5.Controls.Add(this.Label3);
+			this.TabPage5.Controls.Add(this.TableLayoutPanel1);
+			this.TabPage5.Controls.Add(this.Circle_64x641);
+			this.TabPage5.Controls.Add(this.Label2);
+			this.TableLayoutPanel1.Controls.Add(this.Panel2);
+			this.Panel1.Controls.Add(this.ListViewUsers);
+			this.AcceptButton = this.Button1;
+			this.CancelButton = this.Button2;
+			this.ClientSize = new System.Drawing.Size(515, 640);
+			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
+			this.Text = "Create/Edit Profile";
+			this.ResumeLayout(false);
+			this.PerformLayout();
+		}
+	}
+}

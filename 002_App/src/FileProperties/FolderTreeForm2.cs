@@ -1,0 +1,191 @@
+using System;
+using System.Collections.Generic;
+using System.Diagnostics;
+using System.Runtime.CompilerServices;
+using System.Windows.Forms;
+using Utilities;
+
+namespace FileProperties
+{
+	internal partial class FolderTreeForm2
+	{
+		/// <summary>
+		/// Lists the user's documents, and every folder below it.
+		/// </summary>
+		private void Form_Load(object sender, EventArgs e)
+		{
+			TreeView1.Nodes.Clear();
+			folderList.Clear();
+			LicenseValidator.AddFolderTree(TreeView1.Nodes, Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), folderList);
+		}
+
+		private void Form_Shown(object sender, EventArgs e)
+		{
+			TreeView1.Nodes[0].Expand();
+			TreeView1.Focus();
+		}
+
+		private void Form_FormClosing(object sender, FormClosingEventArgs e)
+		{
+			if (DialogResult == DialogResult.OK && !LicenseValidator.RequiredFieldsFilled(TreeView1))
+			{
+				e.Cancel = true;
+			}
+		}
+
+		private void Form_FormClosed(object sender, FormClosedEventArgs e)
+		{
+			if (DialogResult != DialogResult.OK)
+			{
+				TreeView1.SelectedNode = null;
+			}
+		}
+
+		internal virtual System.Windows.Forms.TreeView TreeView1 {
+			get { return this._TreeView1; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._TreeView1 = value; }
+		}
+
+		internal virtual System.Windows.Forms.ImageList ImageList1 {
+			get { return this._ImageList1; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._ImageList1 = value; }
+		}
+
+		internal virtual System.Windows.Forms.PictureBox PictureBox1 {
+			get { return this._PictureBox1; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._PictureBox1 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label LabelHeader {
+			get { return this._LabelHeader; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._LabelHeader = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label21 {
+			get { return this._Label21; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label21 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Label Label20 {
+			get { return this._Label20; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Label20 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Button Button2 {
+			get { return this._Button2; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Button2 = value; }
+		}
+
+		internal virtual System.Windows.Forms.Button Button1 {
+			get { return this._Button1; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Button1 = value; }
+		}
+
+		internal virtual System.ComponentModel.BackgroundWorker BackgroundWorker1 {
+			get { return this._BackgroundWorker1; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._BackgroundWorker1 = value; }
+		}
+
+		internal virtual MetroCircle.Circle_64x64 Circle_64x641 {
+			get { return this._Circle_64x641; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._Circle_64x641 = value; }
+		}
+
+		internal virtual System.Windows.Forms.ContextMenuStrip ContextMenuStrip1 {
+			get { return this._ContextMenuStrip1; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._ContextMenuStrip1 = value; }
+		}
+
+		internal virtual System.Windows.Forms.ToolStripMenuItem CollapseAllToolStripMenuItem {
+			get { return this._CollapseAllToolStripMenuItem; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._CollapseAllToolStripMenuItem = value; }
+		}
+
+		internal virtual System.Windows.Forms.ToolStripMenuItem ExpandAllToolStripMenuItem {
+			get { return this._ExpandAllToolStripMenuItem; }
+			[MethodImpl(MethodImplOptions.Synchronized)]
+			set { this._ExpandAllToolStripMenuItem = value; }
+		}
+
+		[DebuggerStepThrough]
+		private void InitializeComponent()
+		{
+			this.components = new System.ComponentModel.Container();
+			this.TreeView1 = new System.Windows.Forms.TreeView();
+			this.ImageList1 = new System.Windows.Forms.ImageList(this.components);
+			this.PictureBox1 = new System.Windows.Forms.PictureBox();
+			this.LabelHeader = new System.Windows.Forms.Label();
+			this.Label21 = new System.Windows.Forms.Label();
+			this.Label20 = new System.Windows.Forms.Label();
+			this.Button2 = new System.Windows.Forms.Button();
+			this.Button1 = new System.Windows.Forms.Button();
+			this.BackgroundWorker1 = new System.ComponentModel.BackgroundWorker();
+			this.Circle_64x641 = new MetroCircle.Circle_64x64();
+			this.ContextMenuStrip1 = new System.Windows.Forms.ContextMenuStrip(this.components);
+			this.CollapseAllToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
+			this.ExpandAllToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
+			this.SuspendLayout();
+			this.TreeView1.Name = "TreeView1";
+			this.TreeView1.AccessibleName = "Folder";
+			this.TreeView1.ContextMenuStrip = this.ContextMenuStrip1;
+			this.TreeView1.Dock = System.Windows.Forms.DockStyle.Fill;
+			this.PictureBox1.Name = "PictureBox1";
+			this.PictureBox1.Size = new System.Drawing.Size(35, 35);
+			this.PictureBox1.Dock = System.Windows.Forms.DockStyle.Top;
+			this.LabelHeader.Name = "LabelHeader";
+			this.LabelHeader.Text = "Select Folder";
+			this.LabelHeader.AutoSize = true;
+			this.LabelHeader.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label21.Name = "Label21";
+			this.Label21.Text = "Next, _please select _a folder where our _application should _start archive your" +
+" emails.";
+			this.Label21.AutoSize = true;
+			this.Label21.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label20.Name = "Label20";
+			this.Label20.Text = "Email Account Profile ";
+			this.Label20.AutoSize = true;
+			this.Label20.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Button2.Name = "Button2";
+			this.Button2.Text = "Cancel";
+			this.Button2.DialogResult = System.Windows.Forms.DialogResult.Cancel;
+			this.Button2.Dock = System.Windows.Forms.DockStyle.Bottom;
+			this.Button1.Name = "Button1";
+			this.Button1.Text = "OK";
+			this.Button1.DialogResult = System.Windows.Forms.DialogResult.OK;
+			this.Button1.Dock = System.Windows.Forms.DockStyle.Bottom;
+			this.Circle_64x641.Name = "Circle_64x641";
+			this.Circle_64x641.Visible = false;
+			this.Circle_64x641.Dock = System.Windows.Forms.DockStyle.Top;
+			this.ContextMenuStrip1.Items.AddRange(new System.Windows.Forms.ToolStripItem[] { this.CollapseAllToolStripMenuItem, this.ExpandAllToolStripMenuItem });
+			this.CollapseAllToolStripMenuItem.Text = "Collapse all";
+			this.ExpandAllToolStripMenuItem.Text = "Expand all";
+			this.Controls.Add(this.TreeView1);
+			this.Controls.Add(this.Circle_64x641);
+			this.Controls.Add(this.Button1);
+			this.Controls.Add(this.Button2);
+			this.Controls.Add(this.Label20);
+			this.Controls.Add(this.Label21);
+			this.Controls.Add(this.LabelHeader);
+			this.Controls.Add(this.PictureBox1);
+			this.AcceptButton = this.Button1;
+			this.CancelButton = this.Button2;
+			this.ClientSize = new System.Drawing.Size(400, 450);
+			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
+			this.Text = "Select Folder";
+			this.ResumeLayout(false);
+			this.PerformLayout();
+		}
+	}
+}

@@ -1,0 +1,254 @@
+using System;
+using System.IO;
+using System.Linq;
+using System.Windows.Forms;
+using Dialogs3;
+using Utilities;
+using Xunit;
+
+[assembly: CollectionBehavior(DisableTestParallelization = true)]
+
+/// <summary>
+/// The profile dialogs, created as the main window's accessors create them and shown modally;
+/// timers do what the user would.
+/// </summary>
+public class ProfileDialogTests : IDisposable
+{
+	private readonly string folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName());
+
+	public ProfileDialogTests()
+	{
+		Directory.CreateDirectory(folder);
+		string ini = Path.Combine(folder, "settings.ini");
+		File.WriteAllLines(ini, new[] { "[#2906]", "#13199=" + Path.Combine(folder, "db") });
+		LicenseValidator.InitializeGlobalState(ini);
+	}
+
+	public void Dispose()
+	{
+		Directory.Delete(folder, true);
+	}
+
+	/// <summary>
+	/// Shows the dialog and, once it is up and ready, acts on it; message boxes that open on the
+	/// way are answered and counted. A failed assertion closes the dialog and fails the test.
+	/// </summary>
+	private static DialogResult Show(Form form, Func<bool> ready, Action act, out int messages)
+	{
+		int shown = 0;
+		Exception failure = null;
+		Timer answer = new Timer { Interval = 20 };
+		answer.Tick += (sender, e) =>
+		{
+			Form box = Application.OpenForms.Cast<Form>().FirstOrDefault(open => open != form);
+			if (box != null)
+			{
+				shown++;
+				box.Close();
+			}
+		};
+		Timer user = new Timer { Interval = 20 };
+		user.Tick += (sender, e) =>
+		{
+			if (form.Visible && ready())
+			{
+				user.Stop();
+				try
+				{
+					act();
+				}
+				catch (Exception error)
+				{
+					failure = error;
+					form.DialogResult = DialogResult.Abort;
+				}
+			}
+		};
+		answer.Start();
+		user.Start();
+		DialogResult result = form.ShowDialog();
+		answer.Dispose();
+		user.Dispose();
+		messages = shown;
+		if (failure != null)
+		{
+			System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw();
+		}
+		return result;
+	}
+
+	private static DialogResult Show(Form form, Action act)
+	{
+		int messages;
+		DialogResult result = Show(form, () => true, act, out messages);
+		Assert.Equal(0, messages);
+		return result;
+	}
+
+	[Fact]
+	public void ServerAccountProfileIsStoredAndEditedAgain()
+	{
+		App.Dialogs.AccountSettingsForm imap = new App.Dialogs.AccountSettingsForm();
+		Assert.Equal(DialogResult.OK, Show(imap, () =>
+		{
+			Assert.Equal(993, imap.NumericUpDownAccountPort.Value);
+			imap.TextBoxAccountEmail.Text = "ann@example.com";
+			imap.TextBoxAccountHost.Text = "127.0.0.1";
+			imap.TextBoxAccountUser.Text = "ann";
+			imap.TextBoxAccountPassword.Text = "s3cret";
+			imap.CheckBoxAccountSsl.Checked = true;
+			imap.RadioButtonDeleteAfterArchiving.Checked = true;
+			imap.Button1.PerformClick();
+		}));
+		Assert.Equal("#5131", LicenseValidator.GetEmailClientTypeOfProfile("ann@example.com"));
+		Assert.NotNull(LicenseValidator.GetImapSettings().ExportProfile("ann@example.com"));
+		Assert.Null(LicenseValidator.GetPop3Settings().ExportProfile("ann@example.com"));
+
+		App.Dialogs.AccountSettingsForm edit = new App.Dialogs.AccountSettingsForm();
+		edit.isCreatingNewProfileFile = true;
+		edit.ProfileName = "ann@example.com";
+		Assert.Equal(DialogResult.OK, Show(edit, () =>
+		{
+			Assert.Equal("127.0.0.1", edit.TextBoxAccountHost.Text);
+			Assert.Equal("s3cret", edit.TextBoxAccountPassword.Text);
+			Assert.True(edit.CheckBoxAccountSsl.Checked);
+			Assert.True(edit.RadioButtonDeleteAfterArchiving.Checked);
+			Assert.False(edit.RadioButtonDeleteNever.Checked);
+			edit.TextBoxAccountHost.Text = "localhost";
+			edit.Button1.PerformClick();
+		}));
+		Assert.Null(edit.ProfileName);
+		Assert.Equal("localhost", LicenseValidator.LoadProfile("ann@example.com")["TextBoxAccountHost"]);
+	}
+
+	[Fact]
+	public void AnEmptyRequiredFieldKeepsTheDialogOpenAndStoresNothing()
+	{
+		App.Archive.MboxProfileForm mbox = new App.Archive.MboxProfileForm();
+		bool stayedOpen = false;
+		int messages;
+		DialogResult result = Show(mbox, () => true, () =>
+		{
+			mbox.TextBoxProfileName.Text = "Old mail";
+			mbox.Button1.PerformClick();
+			stayedOpen = mbox.Visible;
+			mbox.Button2.PerformClick();
+		}, out messages);
+		Assert.True(stayedOpen);
+		Assert.Equal(1, messages);
+		Assert.Equal(DialogResult.Cancel, result);
+		Assert.Null(LicenseValidator.GetEmailClientTypeOfProfile("Old mail"));
+	}
+
+	[Fact]
+	public void FileSourceProfileIsStoredAndEditedAgain()
+	{
+		App.Archive.MboxProfileForm mbox = new App.Archive.MboxProfileForm();
+		Show(mbox, () =>
+		{
+			mbox.TextBoxProfileName.Text = "Old mail";
+			mbox.TextBoxMboxPath.Text = Path.Combine(folder, "Inbox.mbox");
+			mbox.Button1.PerformClick();
+		});
+		Assert.Equal(Path.Combine(folder, "Inbox.mbox"), mbox.selectedMboxPath);
+		Assert.Equal("#5251", LicenseValidator.GetEmailClientTypeOfProfile("Old mail"));
+		Assert.NotNull(LicenseValidator.GetMboxSettings().ExportProfile("Old mail"));
+
+		App.Archive.MboxProfileForm edit = new App.Archive.MboxProfileForm();
+		edit.ProfileName = "Old mail";
+		Assert.Equal(DialogResult.Cancel, Show(edit, () =>
+		{
+			Assert.Equal(Path.Combine(folder, "Inbox.mbox"), edit.TextBoxMboxPath.Text);
+			edit.Button2.PerformClick();
+		}));
+	}
+
+	[Fact]
+	public void MailClientAccountProfileChoosesAnAccountOfTheClient()
+	{
+		string store = Path.Combine(folder, "data");
+		Directory.CreateDirectory(Path.Combine(store, "Microsoft", "Windows Mail", "Local Folders"));
+		File.WriteAllText(Path.Combine(store, "Microsoft", "Windows Mail", "Local Folders", "account{1}.oeaccount"),
+			"<MessageAccount><Account_Name type=\"SZ\">Work</Account_Name><SMTP_Email_Address type=\"SZ\">work@example.com</SMTP_Email_Address></MessageAccount>");
+		string data = Environment.GetEnvironmentVariable("XDG_DATA_HOME");
+		Environment.SetEnvironmentVariable("XDG_DATA_HOME", store);
+		try
+		{
+			App.Dialogs.WindowsMail.WindowsMailOptionsForm windowsMail = new App.Dialogs.WindowsMail.WindowsMailOptionsForm();
+			int messages;
+			Assert.Equal(DialogResult.OK, Show(windowsMail, () => !windowsMail.BackgroundWorker1.IsBusy && windowsMail.ComboBoxAccountEmail.Items.Count > 0, () =>
+			{
+				Assert.Equal("work@example.com", windowsMail.ComboBoxAccountEmail.Text);
+				windowsMail.CheckBoxExcludeSpam.Checked = true;
+				windowsMail.Button1.PerformClick();
+			}, out messages));
+			Assert.Equal("Work", windowsMail.selectedAccountName);
+			Assert.Equal("#5213", LicenseValidator.GetEmailClientTypeOfProfile("work@example.com"));
+			Assert.NotNull(LicenseValidator.GetWindowsMailSettings().ExportProfile("work@example.com"));
+
+			App.Dialogs.WindowsMail.WindowsMailOptionsForm edit = new App.Dialogs.WindowsMail.WindowsMailOptionsForm();
+			edit.ProfileName = "work@example.com";
+			Show(edit, () => !edit.BackgroundWorker1.IsBusy && edit.ComboBoxAccountEmail.SelectedIndex >= 0, () =>
+			{
+				Assert.True(edit.CheckBoxExcludeSpam.Checked);
+				edit.Button2.PerformClick();
+			}, out messages);
+		}
+		finally
+		{
+			Environment.SetEnvironmentVariable("XDG_DATA_HOME", data);
+		}
+	}
+
+	[Fact]
+	public void MozillaProfileListsTheClientsProfilesAndKeepsTheClient()
+	{
+		string portable = Path.Combine(folder, "portable");
+		Directory.CreateDirectory(portable);
+		File.WriteAllLines(Path.Combine(portable, "profiles.ini"), new[] { "[General]", "StartWithLastProfile=1", "", "[Profile0]", "Name=default", "IsRelative=1", "Path=Profiles/abc.default", "", "[Profile1]", "Name=other", "IsRelative=0", "Path=" + Path.Combine(folder, "other") });
+		ArchiveRuleForms.ProfileSettingsForm mozilla = new ArchiveRuleForms.ProfileSettingsForm();
+		mozilla.targetFolder = "Thunderbird";
+		mozilla.archiveOnStart = true;
+		mozilla.archiveFolder = portable;
+		Show(mozilla, () =>
+		{
+			Assert.Equal(new[] { "default", "other" }, mozilla.ComboBoxProfile.Items.Cast<object>().Select(item => item.ToString()));
+			mozilla.ComboBoxProfile.SelectedIndex = 1;
+			mozilla.TextBoxProfileName.Text = "Thunderbird at work";
+			mozilla.Button1.PerformClick();
+		});
+		Assert.Equal("#5175", LicenseValidator.GetEmailClientTypeOfProfile("Thunderbird at work"));
+		Assert.Equal("Thunderbird", LicenseValidator.GetMozillaSettings().GetClientName("Thunderbird at work"));
+		Assert.Equal(Path.Combine(folder, "other"), LicenseValidator.LoadProfile("Thunderbird at work")["ProfileFolder"]);
+		Assert.NotNull(LicenseValidator.GetMozillaSettings().ExportProfile("Thunderbird at work"));
+
+		ArchiveRuleForms.ProfileSettingsForm edit = new ArchiveRuleForms.ProfileSettingsForm();
+		edit.isCreatingNewProfileFile = true;
+		edit.ProfileName = "Thunderbird at work";
+		edit.MozillaLikeClient = "Thunderbird";
+		edit.archiveOnStart = true;
+		edit.archiveFolder = portable;
+		Show(edit, () =>
+		{
+			Assert.Equal("other", edit.ComboBoxProfile.Text);
+			edit.Button2.PerformClick();
+		});
+	}
+
+	[Fact]
+	public void FolderPickerListsTheFoldersBelowAndReturnsTheChosenOne()
+	{
+		Directory.CreateDirectory(Path.Combine(folder, "mail", "2025"));
+		Directory.CreateDirectory(Path.Combine(folder, "mail", "2026"));
+		Utilities.FolderSelectForm picker = new Utilities.FolderSelectForm();
+		picker.SelectedFolder = Path.Combine(folder, "mail");
+		Assert.Equal(DialogResult.OK, Show(picker, () =>
+		{
+			TreeNode root = picker.TreeView1.Nodes.Cast<TreeNode>().Single();
+			Assert.Equal(new[] { "2025", "2026" }, root.Nodes.Cast<TreeNode>().Select(node => node.Text));
+			picker.TreeView1.SelectedNode = root.Nodes[1];
+			picker.Button1.PerformClick();
+		}));
+		Assert.Equal(Path.Combine(folder, "mail", "2026"), picker.SelectedFolder);
+	}
+}
