@@ -789,11 +789,11 @@ namespace AccountSettings
 			this.Controls.Add(this.PictureBox1);
 			this.Controls.Add(this.Label18);
 			this.Controls.Add(this.Button1);
-			this.TabControl1.Controls.Add(this.TabPage5);
-			this.TabControl1.Controls.Add(this.TabPage7);
-			this.TabControl1.Controls.Add(this.TabPage4);
-			this.TabControl1.Controls.Add(this.TabPage3);
 			this.TabControl1.Controls.Add(this.TabPage1);
+			this.TabControl1.Controls.Add(this.TabPage3);
+			this.TabControl1.Controls.Add(this.TabPage4);
+			this.TabControl1.Controls.Add(this.TabPage7);
+			this.TabControl1.Controls.Add(this.TabPage5);
 			this.TabPage1.Controls.Add(this.ButtonConnectionTest);
 			this.TabPage1.Controls.Add(this.NumericUpDownAccountPort);
 			this.TabPage1.Controls.Add(this.Label4);

@@ -896,12 +896,11 @@ namespace App.AccountSettings
 			this.Controls.Add(this.PictureBox1);
 			this.Controls.Add(this.Label18);
 			this.Controls.Add(this.Button1);
-			this.TabControl1.Controls.Add(this.TabPage5);
-			this.TabControl1.Controls.Add(this.TabPage7);
-			this.TabControl1.Controls.Add(this.TabPage4);
-			this.TabControl1.Controls.Add(this.TabPage3);
 			this.TabControl1.Controls.Add(this.TabPage2);
-			this.TabControl1.Controls.Add(this.TabPage1);
+			this.TabControl1.Controls.Add(this.TabPage3);
+			this.TabControl1.Controls.Add(this.TabPage4);
+			this.TabControl1.Controls.Add(this.TabPage7);
+			this.TabControl1.Controls.Add(this.TabPage5);
 			this.TabPage2.Controls.Add(this.TextBoxIncludedFolders);
 			this.TabPage2.Controls.Add(this.TextBoxExcludedFolders);
 			this.TabPage2.Controls.Add(this.RadioButtonAllFolders);

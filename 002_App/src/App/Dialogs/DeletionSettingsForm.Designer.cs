@@ -701,11 +701,11 @@ namespace App.Dialogs
 			this.Controls.Add(this.PictureBox1);
 			this.Controls.Add(this.Label18);
 			this.Controls.Add(this.Button1);
-			this.TabControl1.Controls.Add(this.TabPage5);
-			this.TabControl1.Controls.Add(this.TabPage2);
-			this.TabControl1.Controls.Add(this.TabPage4);
-			this.TabControl1.Controls.Add(this.TabPage3);
 			this.TabControl1.Controls.Add(this.TabPage1);
+			this.TabControl1.Controls.Add(this.TabPage3);
+			this.TabControl1.Controls.Add(this.TabPage4);
+			this.TabControl1.Controls.Add(this.TabPage2);
+			this.TabControl1.Controls.Add(this.TabPage5);
 			this.TabPage1.Controls.Add(this.Label4);
 			this.TabPage1.Controls.Add(this.TextBoxMsgFolder);
 			this.TabPage3.Controls.Add(this.RadioButtonDeleteNever);
