@@ -1,5 +1,7 @@
 using System;
 using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
 using System.Diagnostics;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
@@ -40,133 +42,133 @@ namespace Dialogs2
 			isCreatingNewProfileFile = false;
 		}
 
-		internal virtual System.Windows.Forms.Button Button1 {
+		internal virtual Button Button1 {
 			get { return this._Button1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Button1 = value; }
 		}
 
-		internal virtual System.Windows.Forms.TabControl TabControl1 {
+		internal virtual TabControl TabControl1 {
 			get { return this._TabControl1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._TabControl1 = value; }
 		}
 
-		internal virtual System.Windows.Forms.TabPage TabPage1 {
+		internal virtual TabPage TabPage1 {
 			get { return this._TabPage1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._TabPage1 = value; }
 		}
 
-		internal virtual System.Windows.Forms.TabPage TabPage2 {
+		internal virtual TabPage TabPage2 {
 			get { return this._TabPage2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._TabPage2 = value; }
 		}
 
-		internal virtual System.Windows.Forms.RadioButton RadioButtonSpecificFolders {
+		internal virtual RadioButton RadioButtonSpecificFolders {
 			get { return this._RadioButtonSpecificFolders; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._RadioButtonSpecificFolders = value; }
 		}
 
-		internal virtual System.Windows.Forms.RadioButton RadioButtonAllFolders {
+		internal virtual RadioButton RadioButtonAllFolders {
 			get { return this._RadioButtonAllFolders; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._RadioButtonAllFolders = value; }
 		}
 
-		internal virtual System.Windows.Forms.TextBox TextBoxExcludedFolders {
+		internal virtual TextBox TextBoxExcludedFolders {
 			get { return this._TextBoxExcludedFolders; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._TextBoxExcludedFolders = value; }
 		}
 
-		internal virtual System.Windows.Forms.TextBox TextBoxIncludedFolders {
+		internal virtual TextBox TextBoxIncludedFolders {
 			get { return this._TextBoxIncludedFolders; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._TextBoxIncludedFolders = value; }
 		}
 
-		internal virtual System.Windows.Forms.TabPage TabPage4 {
+		internal virtual TabPage TabPage4 {
 			get { return this._TabPage4; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._TabPage4 = value; }
 		}
 
-		internal virtual System.Windows.Forms.RadioButton RadioButtonStaticArchiving {
+		internal virtual RadioButton RadioButtonStaticArchiving {
 			get { return this._RadioButtonStaticArchiving; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._RadioButtonStaticArchiving = value; }
 		}
 
-		internal virtual System.Windows.Forms.RadioButton RadioButtonDynamicArchiving {
+		internal virtual RadioButton RadioButtonDynamicArchiving {
 			get { return this._RadioButtonDynamicArchiving; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._RadioButtonDynamicArchiving = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label25 {
+		internal virtual Label Label25 {
 			get { return this._Label25; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label25 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label32 {
+		internal virtual Label Label32 {
 			get { return this._Label32; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label32 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label33 {
+		internal virtual Label Label33 {
 			get { return this._Label33; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label33 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label18 {
+		internal virtual Label Label18 {
 			get { return this._Label18; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label18 = value; }
 		}
 
-		internal virtual System.Windows.Forms.PictureBox PictureBox1 {
+		internal virtual PictureBox PictureBox1 {
 			get { return this._PictureBox1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._PictureBox1 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label LabelHeader {
+		internal virtual Label LabelHeader {
 			get { return this._LabelHeader; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._LabelHeader = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label20 {
+		internal virtual Label Label20 {
 			get { return this._Label20; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label20 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label21 {
+		internal virtual Label Label21 {
 			get { return this._Label21; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label21 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Button Button2 {
+		internal virtual Button Button2 {
 			get { return this._Button2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Button2 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Timer Timer1 {
+		internal virtual Timer Timer1 {
 			get { return this._Timer1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Timer1 = value; }
 		}
 
-		internal virtual System.ComponentModel.BackgroundWorker BackgroundWorker1 {
+		internal virtual BackgroundWorker BackgroundWorker1 {
 			get { return this._BackgroundWorker1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._BackgroundWorker1 = value; }
@@ -178,313 +180,313 @@ namespace Dialogs2
 			set { this._Circle_20x202 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label23 {
+		internal virtual Label Label23 {
 			get { return this._Label23; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label23 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label26 {
+		internal virtual Label Label26 {
 			get { return this._Label26; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label26 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label24 {
+		internal virtual Label Label24 {
 			get { return this._Label24; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label24 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label28 {
+		internal virtual Label Label28 {
 			get { return this._Label28; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label28 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label27 {
+		internal virtual Label Label27 {
 			get { return this._Label27; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label27 = value; }
 		}
 
-		internal virtual System.Windows.Forms.LinkLabel LinkLabelAddIncluded {
+		internal virtual LinkLabel LinkLabelAddIncluded {
 			get { return this._LinkLabelAddIncluded; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._LinkLabelAddIncluded = value; }
 		}
 
-		internal virtual System.Windows.Forms.TabPage TabPage3 {
+		internal virtual TabPage TabPage3 {
 			get { return this._TabPage3; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._TabPage3 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label29 {
+		internal virtual Label Label29 {
 			get { return this._Label29; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label29 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label30 {
+		internal virtual Label Label30 {
 			get { return this._Label30; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label30 = value; }
 		}
 
-		internal virtual System.Windows.Forms.CheckBox CheckBoxExcludeBlacklist {
+		internal virtual CheckBox CheckBoxExcludeBlacklist {
 			get { return this._CheckBoxExcludeBlacklist; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._CheckBoxExcludeBlacklist = value; }
 		}
 
-		internal virtual System.Windows.Forms.CheckBox CheckBoxExcludeSpam {
+		internal virtual CheckBox CheckBoxExcludeSpam {
 			get { return this._CheckBoxExcludeSpam; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._CheckBoxExcludeSpam = value; }
 		}
 
-		internal virtual System.Windows.Forms.ComboBox ComboBoxRangeUnit {
+		internal virtual ComboBox ComboBoxRangeUnit {
 			get { return this._ComboBoxRangeUnit; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._ComboBoxRangeUnit = value; }
 		}
 
-		internal virtual System.Windows.Forms.NumericUpDown NumericUpDownRangeInterval {
+		internal virtual NumericUpDown NumericUpDownRangeInterval {
 			get { return this._NumericUpDownRangeInterval; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._NumericUpDownRangeInterval = value; }
 		}
 
-		internal virtual System.Windows.Forms.DateTimePicker DateTimePickerDate {
+		internal virtual DateTimePicker DateTimePickerDate {
 			get { return this._DateTimePickerDate; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._DateTimePickerDate = value; }
 		}
 
-		internal virtual System.Windows.Forms.DateTimePicker DateTimePickerTime {
+		internal virtual DateTimePicker DateTimePickerTime {
 			get { return this._DateTimePickerTime; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._DateTimePickerTime = value; }
 		}
 
-		internal virtual System.Windows.Forms.RadioButton RadioButtonArchiveOnlyOlderRange {
+		internal virtual RadioButton RadioButtonArchiveOnlyOlderRange {
 			get { return this._RadioButtonArchiveOnlyOlderRange; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._RadioButtonArchiveOnlyOlderRange = value; }
 		}
 
-		internal virtual System.Windows.Forms.RadioButton RadioButtonArchiveOnlyOlderDate {
+		internal virtual RadioButton RadioButtonArchiveOnlyOlderDate {
 			get { return this._RadioButtonArchiveOnlyOlderDate; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._RadioButtonArchiveOnlyOlderDate = value; }
 		}
 
-		internal virtual System.Windows.Forms.CheckBox CheckBoxArchiveOnlyOlder {
+		internal virtual CheckBox CheckBoxArchiveOnlyOlder {
 			get { return this._CheckBoxArchiveOnlyOlder; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._CheckBoxArchiveOnlyOlder = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label31 {
+		internal virtual Label Label31 {
 			get { return this._Label31; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label31 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label35 {
+		internal virtual Label Label35 {
 			get { return this._Label35; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label35 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Button ButtonSelectPstFile {
+		internal virtual Button ButtonSelectPstFile {
 			get { return this._ButtonSelectPstFile; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._ButtonSelectPstFile = value; }
 		}
 
-		internal virtual System.Windows.Forms.TextBox TextBoxPstPath {
+		internal virtual TextBox TextBoxPstPath {
 			get { return this._TextBoxPstPath; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._TextBoxPstPath = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label5 {
+		internal virtual Label Label5 {
 			get { return this._Label5; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label5 = value; }
 		}
 
-		internal virtual System.Windows.Forms.TextBox TextBoxProfileName {
+		internal virtual TextBox TextBoxProfileName {
 			get { return this._TextBoxProfileName; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._TextBoxProfileName = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label4 {
+		internal virtual Label Label4 {
 			get { return this._Label4; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label4 = value; }
 		}
 
-		internal virtual System.Windows.Forms.OpenFileDialog OpenFileDialog1 {
+		internal virtual OpenFileDialog OpenFileDialog1 {
 			get { return this._OpenFileDialog1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._OpenFileDialog1 = value; }
 		}
 
-		internal virtual System.Windows.Forms.TabPage TabPage5 {
+		internal virtual TabPage TabPage5 {
 			get { return this._TabPage5; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._TabPage5 = value; }
 		}
 
-		internal virtual System.Windows.Forms.ListView ListViewUsers {
+		internal virtual ListView ListViewUsers {
 			get { return this._ListViewUsers; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._ListViewUsers = value; }
 		}
 
-		internal virtual System.Windows.Forms.ColumnHeader ColumnHeader1 {
+		internal virtual ColumnHeader ColumnHeader1 {
 			get { return this._ColumnHeader1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._ColumnHeader1 = value; }
 		}
 
-		internal virtual System.Windows.Forms.ColumnHeader ColumnHeader2 {
+		internal virtual ColumnHeader ColumnHeader2 {
 			get { return this._ColumnHeader2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._ColumnHeader2 = value; }
 		}
 
-		internal virtual System.Windows.Forms.ColumnHeader ColumnHeader3 {
+		internal virtual ColumnHeader ColumnHeader3 {
 			get { return this._ColumnHeader3; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._ColumnHeader3 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label2 {
+		internal virtual Label Label2 {
 			get { return this._Label2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label2 = value; }
 		}
 
-		internal virtual System.Windows.Forms.TableLayoutPanel TableLayoutPanel1 {
+		internal virtual TableLayoutPanel TableLayoutPanel1 {
 			get { return this._TableLayoutPanel1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._TableLayoutPanel1 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Panel Panel1 {
+		internal virtual Panel Panel1 {
 			get { return this._Panel1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Panel1 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Panel Panel2 {
+		internal virtual Panel Panel2 {
 			get { return this._Panel2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Panel2 = value; }
 		}
 
-		internal virtual System.Windows.Forms.TabPage TabPage6 {
+		internal virtual TabPage TabPage6 {
 			get { return this._TabPage6; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._TabPage6 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label40 {
+		internal virtual Label Label40 {
 			get { return this._Label40; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label40 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label39 {
+		internal virtual Label Label39 {
 			get { return this._Label39; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label39 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label38 {
+		internal virtual Label Label38 {
 			get { return this._Label38; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label38 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label37 {
+		internal virtual Label Label37 {
 			get { return this._Label37; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label37 = value; }
 		}
 
-		internal virtual System.Windows.Forms.ComboBox ComboBoxDeleteMessageOlderInterval {
+		internal virtual ComboBox ComboBoxDeleteMessageOlderInterval {
 			get { return this._ComboBoxDeleteMessageOlderInterval; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._ComboBoxDeleteMessageOlderInterval = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label36 {
+		internal virtual Label Label36 {
 			get { return this._Label36; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label36 = value; }
 		}
 
-		internal virtual System.Windows.Forms.NumericUpDown NumericUpDownDeleteMessageOlderValue {
+		internal virtual NumericUpDown NumericUpDownDeleteMessageOlderValue {
 			get { return this._NumericUpDownDeleteMessageOlderValue; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._NumericUpDownDeleteMessageOlderValue = value; }
 		}
 
-		internal virtual System.Windows.Forms.RadioButton RadioButtonDeleteMessageOlderThan {
+		internal virtual RadioButton RadioButtonDeleteMessageOlderThan {
 			get { return this._RadioButtonDeleteMessageOlderThan; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._RadioButtonDeleteMessageOlderThan = value; }
 		}
 
-		internal virtual System.Windows.Forms.RadioButton RadioButtonDeleteNever {
+		internal virtual RadioButton RadioButtonDeleteNever {
 			get { return this._RadioButtonDeleteNever; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._RadioButtonDeleteNever = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label1 {
+		internal virtual Label Label1 {
 			get { return this._Label1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label1 = value; }
 		}
 
-		internal virtual System.Windows.Forms.RadioButton RadioButtonDeleteAfterArchiving {
+		internal virtual RadioButton RadioButtonDeleteAfterArchiving {
 			get { return this._RadioButtonDeleteAfterArchiving; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._RadioButtonDeleteAfterArchiving = value; }
 		}
 
-		internal virtual System.Windows.Forms.ComboBox ComboBoxDeleteSpecificAfterArchivingInterval {
+		internal virtual ComboBox ComboBoxDeleteSpecificAfterArchivingInterval {
 			get { return this._ComboBoxDeleteSpecificAfterArchivingInterval; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._ComboBoxDeleteSpecificAfterArchivingInterval = value; }
 		}
 
-		internal virtual System.Windows.Forms.RadioButton RadioButtonDeleteSpecificAfterArchiving {
+		internal virtual RadioButton RadioButtonDeleteSpecificAfterArchiving {
 			get { return this._RadioButtonDeleteSpecificAfterArchiving; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._RadioButtonDeleteSpecificAfterArchiving = value; }
 		}
 
-		internal virtual System.Windows.Forms.NumericUpDown NumericUpDownDeleteSpecificAfterArchivingValue {
+		internal virtual NumericUpDown NumericUpDownDeleteSpecificAfterArchivingValue {
 			get { return this._NumericUpDownDeleteSpecificAfterArchivingValue; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._NumericUpDownDeleteSpecificAfterArchivingValue = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label3 {
+		internal virtual Label Label3 {
 			get { return this._Label3; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label3 = value; }
 		}
 
-		internal virtual System.Windows.Forms.CheckBox CheckBoxAllowDuplicates {
+		internal virtual CheckBox CheckBoxAllowDuplicates {
 			get { return this._CheckBoxAllowDuplicates; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._CheckBoxAllowDuplicates = value; }
@@ -499,332 +501,332 @@ namespace Dialogs2
 		[DebuggerStepThrough]
 		private void InitializeComponent()
 		{
-			this.components = new System.ComponentModel.Container();
-			this.Button1 = new System.Windows.Forms.Button();
-			this.TabControl1 = new System.Windows.Forms.TabControl();
-			this.TabPage1 = new System.Windows.Forms.TabPage();
-			this.TabPage2 = new System.Windows.Forms.TabPage();
-			this.RadioButtonSpecificFolders = new System.Windows.Forms.RadioButton();
-			this.RadioButtonAllFolders = new System.Windows.Forms.RadioButton();
-			this.TextBoxExcludedFolders = new System.Windows.Forms.TextBox();
-			this.TextBoxIncludedFolders = new System.Windows.Forms.TextBox();
-			this.TabPage4 = new System.Windows.Forms.TabPage();
-			this.RadioButtonStaticArchiving = new System.Windows.Forms.RadioButton();
-			this.RadioButtonDynamicArchiving = new System.Windows.Forms.RadioButton();
-			this.Label25 = new System.Windows.Forms.Label();
-			this.Label32 = new System.Windows.Forms.Label();
-			this.Label33 = new System.Windows.Forms.Label();
-			this.Label18 = new System.Windows.Forms.Label();
-			this.PictureBox1 = new System.Windows.Forms.PictureBox();
-			this.LabelHeader = new System.Windows.Forms.Label();
-			this.Label20 = new System.Windows.Forms.Label();
-			this.Label21 = new System.Windows.Forms.Label();
-			this.Button2 = new System.Windows.Forms.Button();
-			this.Timer1 = new System.Windows.Forms.Timer(this.components);
-			this.BackgroundWorker1 = new System.ComponentModel.BackgroundWorker();
+			this.components = new Container();
+			this.Button1 = new Button();
+			this.TabControl1 = new TabControl();
+			this.TabPage1 = new TabPage();
+			this.TabPage2 = new TabPage();
+			this.RadioButtonSpecificFolders = new RadioButton();
+			this.RadioButtonAllFolders = new RadioButton();
+			this.TextBoxExcludedFolders = new TextBox();
+			this.TextBoxIncludedFolders = new TextBox();
+			this.TabPage4 = new TabPage();
+			this.RadioButtonStaticArchiving = new RadioButton();
+			this.RadioButtonDynamicArchiving = new RadioButton();
+			this.Label25 = new Label();
+			this.Label32 = new Label();
+			this.Label33 = new Label();
+			this.Label18 = new Label();
+			this.PictureBox1 = new PictureBox();
+			this.LabelHeader = new Label();
+			this.Label20 = new Label();
+			this.Label21 = new Label();
+			this.Button2 = new Button();
+			this.Timer1 = new Timer(this.components);
+			this.BackgroundWorker1 = new BackgroundWorker();
 			this.Circle_20x202 = new MetroCircle.Circle_20x20();
-			this.Label23 = new System.Windows.Forms.Label();
-			this.Label26 = new System.Windows.Forms.Label();
-			this.Label24 = new System.Windows.Forms.Label();
-			this.Label28 = new System.Windows.Forms.Label();
-			this.Label27 = new System.Windows.Forms.Label();
-			this.LinkLabelAddIncluded = new System.Windows.Forms.LinkLabel();
-			this.TabPage3 = new System.Windows.Forms.TabPage();
-			this.Label29 = new System.Windows.Forms.Label();
-			this.Label30 = new System.Windows.Forms.Label();
-			this.CheckBoxExcludeBlacklist = new System.Windows.Forms.CheckBox();
-			this.CheckBoxExcludeSpam = new System.Windows.Forms.CheckBox();
-			this.ComboBoxRangeUnit = new System.Windows.Forms.ComboBox();
-			this.NumericUpDownRangeInterval = new System.Windows.Forms.NumericUpDown();
-			this.DateTimePickerDate = new System.Windows.Forms.DateTimePicker();
-			this.DateTimePickerTime = new System.Windows.Forms.DateTimePicker();
-			this.RadioButtonArchiveOnlyOlderRange = new System.Windows.Forms.RadioButton();
-			this.RadioButtonArchiveOnlyOlderDate = new System.Windows.Forms.RadioButton();
-			this.CheckBoxArchiveOnlyOlder = new System.Windows.Forms.CheckBox();
-			this.Label31 = new System.Windows.Forms.Label();
-			this.Label35 = new System.Windows.Forms.Label();
-			this.ButtonSelectPstFile = new System.Windows.Forms.Button();
-			this.TextBoxPstPath = new System.Windows.Forms.TextBox();
-			this.Label5 = new System.Windows.Forms.Label();
-			this.TextBoxProfileName = new System.Windows.Forms.TextBox();
-			this.Label4 = new System.Windows.Forms.Label();
-			this.OpenFileDialog1 = new System.Windows.Forms.OpenFileDialog();
-			this.TabPage5 = new System.Windows.Forms.TabPage();
-			this.ListViewUsers = new System.Windows.Forms.ListView();
-			this.ColumnHeader1 = new System.Windows.Forms.ColumnHeader();
-			this.ColumnHeader2 = new System.Windows.Forms.ColumnHeader();
-			this.ColumnHeader3 = new System.Windows.Forms.ColumnHeader();
-			this.Label2 = new System.Windows.Forms.Label();
-			this.TableLayoutPanel1 = new System.Windows.Forms.TableLayoutPanel();
-			this.Panel1 = new System.Windows.Forms.Panel();
-			this.Panel2 = new System.Windows.Forms.Panel();
-			this.TabPage6 = new System.Windows.Forms.TabPage();
-			this.Label40 = new System.Windows.Forms.Label();
-			this.Label39 = new System.Windows.Forms.Label();
-			this.Label38 = new System.Windows.Forms.Label();
-			this.Label37 = new System.Windows.Forms.Label();
-			this.ComboBoxDeleteMessageOlderInterval = new System.Windows.Forms.ComboBox();
-			this.Label36 = new System.Windows.Forms.Label();
-			this.NumericUpDownDeleteMessageOlderValue = new System.Windows.Forms.NumericUpDown();
-			this.RadioButtonDeleteMessageOlderThan = new System.Windows.Forms.RadioButton();
-			this.RadioButtonDeleteNever = new System.Windows.Forms.RadioButton();
-			this.Label1 = new System.Windows.Forms.Label();
-			this.RadioButtonDeleteAfterArchiving = new System.Windows.Forms.RadioButton();
-			this.ComboBoxDeleteSpecificAfterArchivingInterval = new System.Windows.Forms.ComboBox();
-			this.RadioButtonDeleteSpecificAfterArchiving = new System.Windows.Forms.RadioButton();
-			this.NumericUpDownDeleteSpecificAfterArchivingValue = new System.Windows.Forms.NumericUpDown();
-			this.Label3 = new System.Windows.Forms.Label();
-			this.CheckBoxAllowDuplicates = new System.Windows.Forms.CheckBox();
+			this.Label23 = new Label();
+			this.Label26 = new Label();
+			this.Label24 = new Label();
+			this.Label28 = new Label();
+			this.Label27 = new Label();
+			this.LinkLabelAddIncluded = new LinkLabel();
+			this.TabPage3 = new TabPage();
+			this.Label29 = new Label();
+			this.Label30 = new Label();
+			this.CheckBoxExcludeBlacklist = new CheckBox();
+			this.CheckBoxExcludeSpam = new CheckBox();
+			this.ComboBoxRangeUnit = new ComboBox();
+			this.NumericUpDownRangeInterval = new NumericUpDown();
+			this.DateTimePickerDate = new DateTimePicker();
+			this.DateTimePickerTime = new DateTimePicker();
+			this.RadioButtonArchiveOnlyOlderRange = new RadioButton();
+			this.RadioButtonArchiveOnlyOlderDate = new RadioButton();
+			this.CheckBoxArchiveOnlyOlder = new CheckBox();
+			this.Label31 = new Label();
+			this.Label35 = new Label();
+			this.ButtonSelectPstFile = new Button();
+			this.TextBoxPstPath = new TextBox();
+			this.Label5 = new Label();
+			this.TextBoxProfileName = new TextBox();
+			this.Label4 = new Label();
+			this.OpenFileDialog1 = new OpenFileDialog();
+			this.TabPage5 = new TabPage();
+			this.ListViewUsers = new ListView();
+			this.ColumnHeader1 = new ColumnHeader();
+			this.ColumnHeader2 = new ColumnHeader();
+			this.ColumnHeader3 = new ColumnHeader();
+			this.Label2 = new Label();
+			this.TableLayoutPanel1 = new TableLayoutPanel();
+			this.Panel1 = new Panel();
+			this.Panel2 = new Panel();
+			this.TabPage6 = new TabPage();
+			this.Label40 = new Label();
+			this.Label39 = new Label();
+			this.Label38 = new Label();
+			this.Label37 = new Label();
+			this.ComboBoxDeleteMessageOlderInterval = new ComboBox();
+			this.Label36 = new Label();
+			this.NumericUpDownDeleteMessageOlderValue = new NumericUpDown();
+			this.RadioButtonDeleteMessageOlderThan = new RadioButton();
+			this.RadioButtonDeleteNever = new RadioButton();
+			this.Label1 = new Label();
+			this.RadioButtonDeleteAfterArchiving = new RadioButton();
+			this.ComboBoxDeleteSpecificAfterArchivingInterval = new ComboBox();
+			this.RadioButtonDeleteSpecificAfterArchiving = new RadioButton();
+			this.NumericUpDownDeleteSpecificAfterArchivingValue = new NumericUpDown();
+			this.Label3 = new Label();
+			this.CheckBoxAllowDuplicates = new CheckBox();
 			this.ServiceController1 = new System.ServiceProcess.ServiceController();
 			this.SuspendLayout();
 			this.Button1.Name = "Button1";
 			this.Button1.Text = "OK";
-			this.Button1.DialogResult = System.Windows.Forms.DialogResult.OK;
-			this.Button1.Dock = System.Windows.Forms.DockStyle.Bottom;
+			this.Button1.DialogResult = DialogResult.OK;
+			this.Button1.Dock = DockStyle.Bottom;
 			this.TabControl1.Name = "TabControl1";
-			this.TabControl1.Dock = System.Windows.Forms.DockStyle.Fill;
+			this.TabControl1.Dock = DockStyle.Fill;
 			this.TabPage1.Name = "TabPage1";
 			this.TabPage2.Name = "TabPage2";
 			this.RadioButtonSpecificFolders.Name = "RadioButtonSpecificFolders";
 			this.RadioButtonSpecificFolders.Text = "Only I want to specify folders which should be archived.";
 			this.RadioButtonSpecificFolders.AutoSize = true;
-			this.RadioButtonSpecificFolders.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonSpecificFolders.Dock = DockStyle.Top;
 			this.RadioButtonAllFolders.Name = "RadioButtonAllFolders";
 			this.RadioButtonAllFolders.Text = "All of my folders should be archived.";
 			this.RadioButtonAllFolders.AutoSize = true;
 			this.RadioButtonAllFolders.Checked = true;
-			this.RadioButtonAllFolders.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonAllFolders.Dock = DockStyle.Top;
 			this.TextBoxExcludedFolders.Name = "TextBoxExcludedFolders";
 			this.TextBoxExcludedFolders.AccessibleName = "Excluded folders";
-			this.TextBoxExcludedFolders.Dock = System.Windows.Forms.DockStyle.Top;
+			this.TextBoxExcludedFolders.Dock = DockStyle.Top;
 			this.TextBoxIncludedFolders.Name = "TextBoxIncludedFolders";
 			this.TextBoxIncludedFolders.AccessibleName = "Included folders";
-			this.TextBoxIncludedFolders.Dock = System.Windows.Forms.DockStyle.Top;
+			this.TextBoxIncludedFolders.Dock = DockStyle.Top;
 			this.TabPage4.Name = "TabPage4";
 			this.RadioButtonStaticArchiving.Name = "RadioButtonStaticArchiving";
 			this.RadioButtonStaticArchiving.Text = "No, I would like to keep the messages in their original folders.";
 			this.RadioButtonStaticArchiving.AutoSize = true;
 			this.RadioButtonStaticArchiving.Checked = true;
-			this.RadioButtonStaticArchiving.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonStaticArchiving.Dock = DockStyle.Top;
 			this.RadioButtonDynamicArchiving.Name = "RadioButtonDynamicArchiving";
 			this.RadioButtonDynamicArchiving.Text = "Yes, I would like to keep the messages in corresponding folders.";
 			this.RadioButtonDynamicArchiving.AutoSize = true;
-			this.RadioButtonDynamicArchiving.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonDynamicArchiving.Dock = DockStyle.Top;
 			this.Label25.Name = "Label25";
 			this.Label25.Text = "Note: If you are using a provider or feature that requires multiple folders, set " +
 "options that allow you to choose which folders to use.";
 			this.Label25.AutoSize = true;
-			this.Label25.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label25.Dock = DockStyle.Top;
 			this.Label32.Name = "Label32";
 			this.Label32.Text = "Select the way in which archived messages should be \r\nstored in your email accou" +
 "nt.";
 			this.Label32.AutoSize = true;
-			this.Label32.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label32.Dock = DockStyle.Top;
 			this.Label33.Name = "Label33";
 			this.Label33.AutoSize = true;
-			this.Label33.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label33.Dock = DockStyle.Top;
 			this.Label18.Name = "Label18";
 			this.Label18.AutoSize = true;
-			this.Label18.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label18.Dock = DockStyle.Top;
 			this.PictureBox1.Name = "PictureBox1";
-			this.PictureBox1.Size = new System.Drawing.Size(35, 35);
-			this.PictureBox1.Dock = System.Windows.Forms.DockStyle.Top;
+			this.PictureBox1.Size = new Size(35, 35);
+			this.PictureBox1.Dock = DockStyle.Top;
 			this.LabelHeader.Name = "LabelHeader";
 			this.LabelHeader.Text = "Create New Profile";
 			this.LabelHeader.AutoSize = true;
-			this.LabelHeader.Dock = System.Windows.Forms.DockStyle.Top;
+			this.LabelHeader.Dock = DockStyle.Top;
 			this.Label20.Name = "Label20";
 			this.Label20.Text = "Email Account Profile ";
 			this.Label20.AutoSize = true;
-			this.Label20.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label20.Dock = DockStyle.Top;
 			this.Label21.Name = "Label21";
 			this.Label21.Text = "Next, _please select _a folder where our _application should _start archive your" +
 " emails.";
 			this.Label21.AutoSize = true;
-			this.Label21.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label21.Dock = DockStyle.Top;
 			this.Button2.Name = "Button2";
 			this.Button2.Text = "Cancel";
-			this.Button2.DialogResult = System.Windows.Forms.DialogResult.Cancel;
-			this.Button2.Dock = System.Windows.Forms.DockStyle.Bottom;
+			this.Button2.DialogResult = DialogResult.Cancel;
+			this.Button2.Dock = DockStyle.Bottom;
 			this.Circle_20x202.Name = "Circle_20x202";
 			this.Circle_20x202.Visible = false;
-			this.Circle_20x202.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Circle_20x202.Dock = DockStyle.Top;
 			this.Label23.Name = "Label23";
 			this.Label23.Text = "Authenticate with the new profile";
 			this.Label23.AutoSize = true;
-			this.Label23.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label23.Dock = DockStyle.Top;
 			this.Label26.Name = "Label26";
 			this.Label26.AutoSize = true;
-			this.Label26.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label26.Dock = DockStyle.Top;
 			this.Label24.Name = "Label24";
 			this.Label24.AutoSize = true;
-			this.Label24.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label24.Dock = DockStyle.Top;
 			this.Label28.Name = "Label28";
 			this.Label28.AutoSize = true;
-			this.Label28.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label28.Dock = DockStyle.Top;
 			this.Label27.Name = "Label27";
 			this.Label27.AutoSize = true;
-			this.Label27.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label27.Dock = DockStyle.Top;
 			this.LinkLabelAddIncluded.Name = "LinkLabelAddIncluded";
 			this.LinkLabelAddIncluded.Text = "Secondary proviso: All of the following folders should \r\nbe archived.";
 			this.LinkLabelAddIncluded.AutoSize = true;
-			this.LinkLabelAddIncluded.Dock = System.Windows.Forms.DockStyle.Top;
+			this.LinkLabelAddIncluded.Dock = DockStyle.Top;
 			this.TabPage3.Name = "TabPage3";
 			this.Label29.Name = "Label29";
 			this.Label29.Text = "Select the Items that should not be included in the Archiving and the validity of" +
 " the searching results.";
 			this.Label29.AutoSize = true;
-			this.Label29.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label29.Dock = DockStyle.Top;
 			this.Label30.Name = "Label30";
 			this.Label30.Text = "Exclude already...";
 			this.Label30.AutoSize = true;
-			this.Label30.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label30.Dock = DockStyle.Top;
 			this.CheckBoxExcludeBlacklist.Name = "CheckBoxExcludeBlacklist";
 			this.CheckBoxExcludeBlacklist.Text = "Blacklisted members";
 			this.CheckBoxExcludeBlacklist.AutoSize = true;
-			this.CheckBoxExcludeBlacklist.Dock = System.Windows.Forms.DockStyle.Top;
+			this.CheckBoxExcludeBlacklist.Dock = DockStyle.Top;
 			this.CheckBoxExcludeSpam.Name = "CheckBoxExcludeSpam";
 			this.CheckBoxExcludeSpam.Text = "SPAM messages";
 			this.CheckBoxExcludeSpam.AutoSize = true;
-			this.CheckBoxExcludeSpam.Dock = System.Windows.Forms.DockStyle.Top;
+			this.CheckBoxExcludeSpam.Dock = DockStyle.Top;
 			this.ComboBoxRangeUnit.Name = "ComboBoxRangeUnit";
 			this.ComboBoxRangeUnit.AccessibleName = "Unit";
-			this.ComboBoxRangeUnit.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList;
+			this.ComboBoxRangeUnit.DropDownStyle = ComboBoxStyle.DropDownList;
 			this.ComboBoxRangeUnit.Items.AddRange(new object[] { "days", "weeks", "months", "years" });
 			this.ComboBoxRangeUnit.SelectedIndex = 0;
-			this.ComboBoxRangeUnit.Dock = System.Windows.Forms.DockStyle.Top;
+			this.ComboBoxRangeUnit.Dock = DockStyle.Top;
 			this.NumericUpDownRangeInterval.Name = "NumericUpDownRangeInterval";
 			this.NumericUpDownRangeInterval.AccessibleName = "Interval";
 			this.NumericUpDownRangeInterval.Minimum = 1;
-			this.NumericUpDownRangeInterval.Dock = System.Windows.Forms.DockStyle.Top;
+			this.NumericUpDownRangeInterval.Dock = DockStyle.Top;
 			this.DateTimePickerDate.Name = "DateTimePickerDate";
 			this.DateTimePickerDate.AccessibleName = "Date";
-			this.DateTimePickerDate.Format = System.Windows.Forms.DateTimePickerFormat.Short;
-			this.DateTimePickerDate.Dock = System.Windows.Forms.DockStyle.Top;
+			this.DateTimePickerDate.Format = DateTimePickerFormat.Short;
+			this.DateTimePickerDate.Dock = DockStyle.Top;
 			this.DateTimePickerTime.Name = "DateTimePickerTime";
 			this.DateTimePickerTime.AccessibleName = "Time";
-			this.DateTimePickerTime.Format = System.Windows.Forms.DateTimePickerFormat.Time;
-			this.DateTimePickerTime.Dock = System.Windows.Forms.DockStyle.Top;
+			this.DateTimePickerTime.Format = DateTimePickerFormat.Time;
+			this.DateTimePickerTime.Dock = DockStyle.Top;
 			this.RadioButtonArchiveOnlyOlderRange.Name = "RadioButtonArchiveOnlyOlderRange";
 			this.RadioButtonArchiveOnlyOlderRange.Text = "relative to today";
 			this.RadioButtonArchiveOnlyOlderRange.AutoSize = true;
 			this.RadioButtonArchiveOnlyOlderRange.Checked = true;
-			this.RadioButtonArchiveOnlyOlderRange.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonArchiveOnlyOlderRange.Dock = DockStyle.Top;
 			this.RadioButtonArchiveOnlyOlderDate.Name = "RadioButtonArchiveOnlyOlderDate";
 			this.RadioButtonArchiveOnlyOlderDate.Text = "before";
 			this.RadioButtonArchiveOnlyOlderDate.AutoSize = true;
-			this.RadioButtonArchiveOnlyOlderDate.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonArchiveOnlyOlderDate.Dock = DockStyle.Top;
 			this.CheckBoxArchiveOnlyOlder.Name = "CheckBoxArchiveOnlyOlder";
 			this.CheckBoxArchiveOnlyOlder.Text = "Archive only item that are older than...";
 			this.CheckBoxArchiveOnlyOlder.AutoSize = true;
-			this.CheckBoxArchiveOnlyOlder.Dock = System.Windows.Forms.DockStyle.Top;
+			this.CheckBoxArchiveOnlyOlder.Dock = DockStyle.Top;
 			this.Label31.Name = "Label31";
 			this.Label31.Text = "old";
 			this.Label31.AutoSize = true;
-			this.Label31.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label31.Dock = DockStyle.Top;
 			this.Label35.Name = "Label35";
 			this.Label35.Text = "To spare database storage, only messages that are older than the specified date a" +
 "re archived. \r\n\r\nPlease make sure...";
 			this.Label35.AutoSize = true;
-			this.Label35.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label35.Dock = DockStyle.Top;
 			this.ButtonSelectPstFile.Name = "ButtonSelectPstFile";
-			this.ButtonSelectPstFile.Dock = System.Windows.Forms.DockStyle.Top;
+			this.ButtonSelectPstFile.Dock = DockStyle.Top;
 			this.TextBoxPstPath.Name = "TextBoxPstPath";
 			this.TextBoxPstPath.AccessibleName = "PST file";
-			this.TextBoxPstPath.Dock = System.Windows.Forms.DockStyle.Top;
+			this.TextBoxPstPath.Dock = DockStyle.Top;
 			this.Label5.Name = "Label5";
 			this.Label5.Text = "Profile name:";
 			this.Label5.AutoSize = true;
-			this.Label5.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label5.Dock = DockStyle.Top;
 			this.TextBoxProfileName.Name = "TextBoxProfileName";
 			this.TextBoxProfileName.AccessibleName = "Profile name";
-			this.TextBoxProfileName.Dock = System.Windows.Forms.DockStyle.Top;
+			this.TextBoxProfileName.Dock = DockStyle.Top;
 			this.Label4.Name = "Label4";
 			this.Label4.AutoSize = true;
-			this.Label4.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label4.Dock = DockStyle.Top;
 			this.TabPage5.Name = "TabPage5";
 			this.ListViewUsers.Name = "ListViewUsers";
-			this.ListViewUsers.Columns.AddRange(new System.Windows.Forms.ColumnHeader[] { this.ColumnHeader1, this.ColumnHeader2, this.ColumnHeader3 });
-			this.ListViewUsers.View = System.Windows.Forms.View.Details;
+			this.ListViewUsers.Columns.AddRange(new ColumnHeader[] { this.ColumnHeader1, this.ColumnHeader2, this.ColumnHeader3 });
+			this.ListViewUsers.View = View.Details;
 			this.ListViewUsers.FullRowSelect = true;
-			this.ListViewUsers.Dock = System.Windows.Forms.DockStyle.Fill;
+			this.ListViewUsers.Dock = DockStyle.Fill;
 			this.ColumnHeader1.Text = "Sender Address";
 			this.ColumnHeader2.Text = "Archive messages";
 			this.Label2.Name = "Label2";
 			this.Label2.AutoSize = true;
-			this.Label2.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label2.Dock = DockStyle.Top;
 			this.TableLayoutPanel1.Name = "TableLayoutPanel1";
 			this.TableLayoutPanel1.AutoSize = true;
-			this.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Top;
+			this.TableLayoutPanel1.Dock = DockStyle.Top;
 			this.Panel1.Name = "Panel1";
-			this.Panel1.Dock = System.Windows.Forms.DockStyle.Fill;
+			this.Panel1.Dock = DockStyle.Fill;
 			this.Panel2.Name = "Panel2";
-			this.Panel2.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Panel2.Dock = DockStyle.Top;
 			this.TabPage6.Name = "TabPage6";
 			this.Label40.Name = "Label40";
 			this.Label40.AutoSize = true;
-			this.Label40.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label40.Dock = DockStyle.Top;
 			this.Label39.Name = "Label39";
 			this.Label39.AutoSize = true;
-			this.Label39.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label39.Dock = DockStyle.Top;
 			this.Label38.Name = "Label38";
 			this.Label38.AutoSize = true;
-			this.Label38.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label38.Dock = DockStyle.Top;
 			this.Label37.Name = "Label37";
 			this.Label37.Text = "Unit:";
 			this.Label37.AutoSize = true;
-			this.Label37.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label37.Dock = DockStyle.Top;
 			this.ComboBoxDeleteMessageOlderInterval.Name = "ComboBoxDeleteMessageOlderInterval";
 			this.ComboBoxDeleteMessageOlderInterval.AccessibleName = "Unit";
-			this.ComboBoxDeleteMessageOlderInterval.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList;
+			this.ComboBoxDeleteMessageOlderInterval.DropDownStyle = ComboBoxStyle.DropDownList;
 			this.ComboBoxDeleteMessageOlderInterval.Items.AddRange(new object[] { "days", "weeks", "months", "years" });
 			this.ComboBoxDeleteMessageOlderInterval.SelectedIndex = 0;
-			this.ComboBoxDeleteMessageOlderInterval.Dock = System.Windows.Forms.DockStyle.Top;
+			this.ComboBoxDeleteMessageOlderInterval.Dock = DockStyle.Top;
 			this.Label36.Name = "Label36";
 			this.Label36.Text = "Interval:";
 			this.Label36.AutoSize = true;
-			this.Label36.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label36.Dock = DockStyle.Top;
 			this.NumericUpDownDeleteMessageOlderValue.Name = "NumericUpDownDeleteMessageOlderValue";
 			this.NumericUpDownDeleteMessageOlderValue.AccessibleName = "Interval";
 			this.NumericUpDownDeleteMessageOlderValue.Minimum = 1;
-			this.NumericUpDownDeleteMessageOlderValue.Dock = System.Windows.Forms.DockStyle.Top;
+			this.NumericUpDownDeleteMessageOlderValue.Dock = DockStyle.Top;
 			this.RadioButtonDeleteMessageOlderThan.Name = "RadioButtonDeleteMessageOlderThan";
 			this.RadioButtonDeleteMessageOlderThan.Text = "Delete messages older than:";
 			this.RadioButtonDeleteMessageOlderThan.AutoSize = true;
-			this.RadioButtonDeleteMessageOlderThan.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonDeleteMessageOlderThan.Dock = DockStyle.Top;
 			this.RadioButtonDeleteNever.Name = "RadioButtonDeleteNever";
 			this.RadioButtonDeleteNever.Text = "Never delete messages from the source";
 			this.RadioButtonDeleteNever.AutoSize = true;
 			this.RadioButtonDeleteNever.Checked = true;
-			this.RadioButtonDeleteNever.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonDeleteNever.Dock = DockStyle.Top;
 			this.Label1.Name = "Label1";
 			this.Label1.AutoSize = true;
-			this.Label1.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label1.Dock = DockStyle.Top;
 			this.RadioButtonDeleteAfterArchiving.Name = "RadioButtonDeleteAfterArchiving";
 			this.RadioButtonDeleteAfterArchiving.Text = "Delete messages after archiving";
 			this.RadioButtonDeleteAfterArchiving.AutoSize = true;
-			this.RadioButtonDeleteAfterArchiving.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonDeleteAfterArchiving.Dock = DockStyle.Top;
 			this.ComboBoxDeleteSpecificAfterArchivingInterval.Name = "ComboBoxDeleteSpecificAfterArchivingInterval";
 			this.ComboBoxDeleteSpecificAfterArchivingInterval.AccessibleName = "Unit";
-			this.ComboBoxDeleteSpecificAfterArchivingInterval.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList;
+			this.ComboBoxDeleteSpecificAfterArchivingInterval.DropDownStyle = ComboBoxStyle.DropDownList;
 			this.ComboBoxDeleteSpecificAfterArchivingInterval.Items.AddRange(new object[] { "days", "weeks", "months", "years" });
 			this.ComboBoxDeleteSpecificAfterArchivingInterval.SelectedIndex = 0;
-			this.ComboBoxDeleteSpecificAfterArchivingInterval.Dock = System.Windows.Forms.DockStyle.Top;
+			this.ComboBoxDeleteSpecificAfterArchivingInterval.Dock = DockStyle.Top;
 			this.RadioButtonDeleteSpecificAfterArchiving.Name = "RadioButtonDeleteSpecificAfterArchiving";
 			this.RadioButtonDeleteSpecificAfterArchiving.Text = "Delete messages this long after archiving:";
 			this.RadioButtonDeleteSpecificAfterArchiving.AutoSize = true;
-			this.RadioButtonDeleteSpecificAfterArchiving.Dock = System.Windows.Forms.DockStyle.Top;
+			this.RadioButtonDeleteSpecificAfterArchiving.Dock = DockStyle.Top;
 			this.NumericUpDownDeleteSpecificAfterArchivingValue.Name = "NumericUpDownDeleteSpecificAfterArchivingValue";
 			this.NumericUpDownDeleteSpecificAfterArchivingValue.AccessibleName = "Interval";
 			this.NumericUpDownDeleteSpecificAfterArchivingValue.Minimum = 1;
-			this.NumericUpDownDeleteSpecificAfterArchivingValue.Dock = System.Windows.Forms.DockStyle.Top;
+			this.NumericUpDownDeleteSpecificAfterArchivingValue.Dock = DockStyle.Top;
 			this.Label3.Name = "Label3";
 			this.Label3.AutoSize = true;
-			this.Label3.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label3.Dock = DockStyle.Top;
 			this.CheckBoxAllowDuplicates.Name = "CheckBoxAllowDuplicates";
 			this.CheckBoxAllowDuplicates.Text = "Allow duplicate messages";
 			this.CheckBoxAllowDuplicates.AutoSize = true;
-			this.CheckBoxAllowDuplicates.Dock = System.Windows.Forms.DockStyle.Top;
+			this.CheckBoxAllowDuplicates.Dock = DockStyle.Top;
 			this.TabPage1.Text = "Profile Setup";
 			this.TabPage2.Text = "Folders";
 			this.TabPage4.Text = "Archiving Type";
@@ -901,8 +903,8 @@ namespace Dialogs2
 			this.TabPage6.Controls.Add(this.Label40);
 			this.AcceptButton = this.Button1;
 			this.CancelButton = this.Button2;
-			this.ClientSize = new System.Drawing.Size(515, 640);
-			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
+			this.ClientSize = new Size(515, 640);
+			this.StartPosition = FormStartPosition.CenterParent;
 			this.Text = "Create/Edit Profile";
 			this.ResumeLayout(false);
 			this.PerformLayout();

@@ -1,5 +1,7 @@
 using System;
 using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
 using System.Diagnostics;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
@@ -41,55 +43,55 @@ namespace FileProperties
 			}
 		}
 
-		internal virtual System.Windows.Forms.TreeView TreeView1 {
+		internal virtual TreeView TreeView1 {
 			get { return this._TreeView1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._TreeView1 = value; }
 		}
 
-		internal virtual System.Windows.Forms.ImageList ImageList1 {
+		internal virtual ImageList ImageList1 {
 			get { return this._ImageList1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._ImageList1 = value; }
 		}
 
-		internal virtual System.Windows.Forms.PictureBox PictureBox1 {
+		internal virtual PictureBox PictureBox1 {
 			get { return this._PictureBox1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._PictureBox1 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label LabelHeader {
+		internal virtual Label LabelHeader {
 			get { return this._LabelHeader; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._LabelHeader = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label21 {
+		internal virtual Label Label21 {
 			get { return this._Label21; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label21 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Label Label20 {
+		internal virtual Label Label20 {
 			get { return this._Label20; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Label20 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Button Button2 {
+		internal virtual Button Button2 {
 			get { return this._Button2; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Button2 = value; }
 		}
 
-		internal virtual System.Windows.Forms.Button Button1 {
+		internal virtual Button Button1 {
 			get { return this._Button1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._Button1 = value; }
 		}
 
-		internal virtual System.ComponentModel.BackgroundWorker BackgroundWorker1 {
+		internal virtual BackgroundWorker BackgroundWorker1 {
 			get { return this._BackgroundWorker1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._BackgroundWorker1 = value; }
@@ -101,19 +103,19 @@ namespace FileProperties
 			set { this._Circle_64x641 = value; }
 		}
 
-		internal virtual System.Windows.Forms.ContextMenuStrip ContextMenuStrip1 {
+		internal virtual ContextMenuStrip ContextMenuStrip1 {
 			get { return this._ContextMenuStrip1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._ContextMenuStrip1 = value; }
 		}
 
-		internal virtual System.Windows.Forms.ToolStripMenuItem CollapseAllToolStripMenuItem {
+		internal virtual ToolStripMenuItem CollapseAllToolStripMenuItem {
 			get { return this._CollapseAllToolStripMenuItem; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._CollapseAllToolStripMenuItem = value; }
 		}
 
-		internal virtual System.Windows.Forms.ToolStripMenuItem ExpandAllToolStripMenuItem {
+		internal virtual ToolStripMenuItem ExpandAllToolStripMenuItem {
 			get { return this._ExpandAllToolStripMenuItem; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set { this._ExpandAllToolStripMenuItem = value; }
@@ -122,53 +124,53 @@ namespace FileProperties
 		[DebuggerStepThrough]
 		private void InitializeComponent()
 		{
-			this.components = new System.ComponentModel.Container();
-			this.TreeView1 = new System.Windows.Forms.TreeView();
-			this.ImageList1 = new System.Windows.Forms.ImageList(this.components);
-			this.PictureBox1 = new System.Windows.Forms.PictureBox();
-			this.LabelHeader = new System.Windows.Forms.Label();
-			this.Label21 = new System.Windows.Forms.Label();
-			this.Label20 = new System.Windows.Forms.Label();
-			this.Button2 = new System.Windows.Forms.Button();
-			this.Button1 = new System.Windows.Forms.Button();
-			this.BackgroundWorker1 = new System.ComponentModel.BackgroundWorker();
+			this.components = new Container();
+			this.TreeView1 = new TreeView();
+			this.ImageList1 = new ImageList(this.components);
+			this.PictureBox1 = new PictureBox();
+			this.LabelHeader = new Label();
+			this.Label21 = new Label();
+			this.Label20 = new Label();
+			this.Button2 = new Button();
+			this.Button1 = new Button();
+			this.BackgroundWorker1 = new BackgroundWorker();
 			this.Circle_64x641 = new MetroCircle.Circle_64x64();
-			this.ContextMenuStrip1 = new System.Windows.Forms.ContextMenuStrip(this.components);
-			this.CollapseAllToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
-			this.ExpandAllToolStripMenuItem = new System.Windows.Forms.ToolStripMenuItem();
+			this.ContextMenuStrip1 = new ContextMenuStrip(this.components);
+			this.CollapseAllToolStripMenuItem = new ToolStripMenuItem();
+			this.ExpandAllToolStripMenuItem = new ToolStripMenuItem();
 			this.SuspendLayout();
 			this.TreeView1.Name = "TreeView1";
 			this.TreeView1.AccessibleName = "Folder";
 			this.TreeView1.ContextMenuStrip = this.ContextMenuStrip1;
-			this.TreeView1.Dock = System.Windows.Forms.DockStyle.Fill;
+			this.TreeView1.Dock = DockStyle.Fill;
 			this.PictureBox1.Name = "PictureBox1";
-			this.PictureBox1.Size = new System.Drawing.Size(35, 35);
-			this.PictureBox1.Dock = System.Windows.Forms.DockStyle.Top;
+			this.PictureBox1.Size = new Size(35, 35);
+			this.PictureBox1.Dock = DockStyle.Top;
 			this.LabelHeader.Name = "LabelHeader";
 			this.LabelHeader.Text = "Select Folder";
 			this.LabelHeader.AutoSize = true;
-			this.LabelHeader.Dock = System.Windows.Forms.DockStyle.Top;
+			this.LabelHeader.Dock = DockStyle.Top;
 			this.Label21.Name = "Label21";
 			this.Label21.Text = "Next, _please select _a folder where our _application should _start archive your" +
 " emails.";
 			this.Label21.AutoSize = true;
-			this.Label21.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label21.Dock = DockStyle.Top;
 			this.Label20.Name = "Label20";
 			this.Label20.Text = "Email Account Profile ";
 			this.Label20.AutoSize = true;
-			this.Label20.Dock = System.Windows.Forms.DockStyle.Top;
+			this.Label20.Dock = DockStyle.Top;
 			this.Button2.Name = "Button2";
 			this.Button2.Text = "Cancel";
-			this.Button2.DialogResult = System.Windows.Forms.DialogResult.Cancel;
-			this.Button2.Dock = System.Windows.Forms.DockStyle.Bottom;
+			this.Button2.DialogResult = DialogResult.Cancel;
+			this.Button2.Dock = DockStyle.Bottom;
 			this.Button1.Name = "Button1";
 			this.Button1.Text = "OK";
-			this.Button1.DialogResult = System.Windows.Forms.DialogResult.OK;
-			this.Button1.Dock = System.Windows.Forms.DockStyle.Bottom;
+			this.Button1.DialogResult = DialogResult.OK;
+			this.Button1.Dock = DockStyle.Bottom;
 			this.Circle_64x641.Name = "Circle_64x641";
 			this.Circle_64x641.Visible = false;
-			this.Circle_64x641.Dock = System.Windows.Forms.DockStyle.Top;
-			this.ContextMenuStrip1.Items.AddRange(new System.Windows.Forms.ToolStripItem[] { this.CollapseAllToolStripMenuItem, this.ExpandAllToolStripMenuItem });
+			this.Circle_64x641.Dock = DockStyle.Top;
+			this.ContextMenuStrip1.Items.AddRange(new ToolStripItem[] { this.CollapseAllToolStripMenuItem, this.ExpandAllToolStripMenuItem });
 			this.CollapseAllToolStripMenuItem.Text = "Collapse all";
 			this.ExpandAllToolStripMenuItem.Text = "Expand all";
 			this.Controls.Add(this.TreeView1);
@@ -181,8 +183,8 @@ namespace FileProperties
 			this.Controls.Add(this.PictureBox1);
 			this.AcceptButton = this.Button1;
 			this.CancelButton = this.Button2;
-			this.ClientSize = new System.Drawing.Size(400, 450);
-			this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
+			this.ClientSize = new Size(400, 450);
+			this.StartPosition = FormStartPosition.CenterParent;
 			this.Text = "Select Folder";
 			this.ResumeLayout(false);
 			this.PerformLayout();
