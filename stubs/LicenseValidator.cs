@@ -1,5 +1,6 @@
 // Stand-in for the licence verification run time, which is not in this repository. Every
-// verification member answers "not verified": it returns false and sets the flag false.
+// verification member answers "not verified": it returns false and sets the flag false; the
+// licence server's key check refuses every key.
 namespace Utilities
 {
 	internal static partial class LicenseValidator
@@ -25,5 +26,14 @@ namespace Utilities
 		internal static bool lsu(string name, bool strict, out bool verified) { return Refuse(out verified); }
 		internal static bool VerifyAssemblyName(string name, bool strict, out bool verified) { return Refuse(out verified); }
 		internal static bool lte(string name, bool strict, out bool verified) { return Refuse(out verified); }
+
+		/// <summary>
+		/// Stand-in for the licence server's key check: it refuses every key.
+		/// </summary>
+		internal static bool CheckLicenseKey(string key, out string answer)
+		{
+			answer = "The licence server refused the key.";
+			return false;
+		}
 	}
 }

@@ -6,85 +6,11 @@ using Dialogs3;
 using Utilities;
 using Xunit;
 
-[assembly: CollectionBehavior(DisableTestParallelization = true)]
-
 /// <summary>
-/// The profile dialogs, created as the main window's accessors create them and shown modally;
-/// timers do what the user would.
+/// The profile dialogs, created as the main window's accessors create them.
 /// </summary>
-public class ProfileDialogTests : IDisposable
+public class ProfileDialogTests : DialogTest
 {
-	private readonly string folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName());
-
-	public ProfileDialogTests()
-	{
-		Directory.CreateDirectory(folder);
-		string ini = Path.Combine(folder, "settings.ini");
-		File.WriteAllLines(ini, new[] { "[#2906]", "#13199=" + Path.Combine(folder, "db") });
-		LicenseValidator.InitializeGlobalState(ini);
-	}
-
-	public void Dispose()
-	{
-		Directory.Delete(folder, true);
-	}
-
-	/// <summary>
-	/// Shows the dialog and, once it is up and ready, acts on it; message boxes that open on the
-	/// way are answered and counted. A failed assertion closes the dialog and fails the test.
-	/// </summary>
-	private static DialogResult Show(Form form, Func<bool> ready, Action act, out int messages)
-	{
-		int shown = 0;
-		Exception failure = null;
-		Timer answer = new Timer { Interval = 20 };
-		answer.Tick += (sender, e) =>
-		{
-			Form box = Application.OpenForms.Cast<Form>().FirstOrDefault(open => open != form);
-			if (box != null)
-			{
-				shown++;
-				box.Close();
-			}
-		};
-		Timer user = new Timer { Interval = 20 };
-		user.Tick += (sender, e) =>
-		{
-			if (form.Visible && ready())
-			{
-				user.Stop();
-				try
-				{
-					act();
-				}
-				catch (Exception error)
-				{
-					failure = error;
-					form.DialogResult = DialogResult.Abort;
-				}
-			}
-		};
-		answer.Start();
-		user.Start();
-		DialogResult result = form.ShowDialog();
-		answer.Dispose();
-		user.Dispose();
-		messages = shown;
-		if (failure != null)
-		{
-			System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw();
-		}
-		return result;
-	}
-
-	private static DialogResult Show(Form form, Action act)
-	{
-		int messages;
-		DialogResult result = Show(form, () => true, act, out messages);
-		Assert.Equal(0, messages);
-		return result;
-	}
-
 	[Fact]
 	public void ServerAccountProfileIsStoredAndEditedAgain()
 	{

@@ -216,6 +216,24 @@ namespace Utilities
 			}
 		}
 
+		/// <summary>
+		/// Stores the tag with its name and its colour as "red,green,blue".
+		/// </summary>
+		internal static void SaveTag(string tag, string name, string color)
+		{
+			Execute("DELETE FROM Tags WHERE Id = @p0", tag);
+			Execute("INSERT INTO Tags (Id, Name, Color) VALUES (@p0, @p1, @p2)", tag, name, color);
+		}
+
+		/// <summary>
+		/// Adds the file extension to the named list of the security settings, once.
+		/// </summary>
+		internal static void AddFileExtension(string list, string extension)
+		{
+			Execute("DELETE FROM FileExtensions WHERE List = @p0 AND Extension = @p1", list, extension);
+			Execute("INSERT INTO FileExtensions (List, Extension) VALUES (@p0, @p1)", list, extension);
+		}
+
 		internal static void DeleteSingleTag(string tag)
 		{
 			Execute("DELETE FROM Tags WHERE Id = @p0", tag);

@@ -1,23 +1,26 @@
 using System;
 using System.Collections.Generic;
+using System.Data.Common;
 using System.Globalization;
 using System.IO;
 using System.Linq;
+using System.Net;
+using System.Threading.Tasks;
 using System.Windows.Forms;
 
 namespace Utilities
 {
 	/// <summary>
-	/// Profiles, one row of the Accounts table each: the kind in ClientType, and in Settings the
-	/// profile dialog's named input controls, one "name=value" line each with the value encoded.
+	/// What the dialogs share. Profiles are one row of the Accounts table each: the kind in
+	/// ClientType, and in Settings the profile dialog's named input controls, one "name=value"
+	/// line each with the value encoded; users are kept the same way.
 	/// </summary>
 	internal static partial class LicenseValidator
 	{
 		internal static void SaveProfile(string profile, string clientType, Dictionary<string, string> values)
 		{
-			string settings = string.Join("\n", values.Select(pair => pair.Key + "=" + EncodeValue(pair.Value)));
 			Execute("DELETE FROM Accounts WHERE Profile = @p0", profile);
-			Execute("INSERT INTO Accounts (Profile, ClientType, Settings) VALUES (@p0, @p1, @p2)", profile, clientType, settings);
+			Execute("INSERT INTO Accounts (Profile, ClientType, Settings) VALUES (@p0, @p1, @p2)", profile, clientType, Settings(values));
 		}
 
 		/// <summary>
@@ -25,9 +28,18 @@ namespace Utilities
 		/// </summary>
 		internal static Dictionary<string, string> LoadProfile(string profile)
 		{
+			return Settings((string)Scalar("SELECT Settings FROM Accounts WHERE Profile = @p0", profile));
+		}
+
+		private static string Settings(Dictionary<string, string> values)
+		{
+			return string.Join("\n", values.Select(pair => pair.Key + "=" + EncodeValue(pair.Value)));
+		}
+
+		private static Dictionary<string, string> Settings(string settings)
+		{
 			Dictionary<string, string> values = new Dictionary<string, string>();
-			string settings = (string)Scalar("SELECT Settings FROM Accounts WHERE Profile = @p0", profile) ?? string.Empty;
-			foreach (string line in settings.Split(new[] { '\n' }, StringSplitOptions.RemoveEmptyEntries))
+			foreach (string line in (settings ?? string.Empty).Split(new[] { '\n' }, StringSplitOptions.RemoveEmptyEntries))
 			{
 				int equals = line.IndexOf('=');
 				values[line.Substring(0, equals)] = DecodeValue(line.Substring(equals + 1));
@@ -43,9 +55,38 @@ namespace Utilities
 			return (string)Scalar("SELECT Settings FROM Accounts WHERE Profile = @p0 AND ClientType = @p1", profile, clientType);
 		}
 
+		internal static IEnumerable<string> GetProfileNames()
+		{
+			using (DbConnection connection = OpenConnection())
+			using (DbCommand command = Command(connection, "SELECT Profile FROM Accounts ORDER BY Profile", new object[0]))
+			using (DbDataReader reader = command.ExecuteReader())
+			{
+				List<string> names = new List<string>();
+				while (reader.Read())
+				{
+					names.Add(reader.GetString(0));
+				}
+				return names;
+			}
+		}
+
+		/// <summary>
+		/// A user of the archive, kept as a profile is: the account dialog's named controls.
+		/// </summary>
+		internal static void SaveUser(string name, Dictionary<string, string> values)
+		{
+			Execute("DELETE FROM Users WHERE Name = @p0", name);
+			Execute("INSERT INTO Users (Name, Settings) VALUES (@p0, @p1)", name, Settings(values));
+		}
+
+		internal static Dictionary<string, string> LoadUser(string name)
+		{
+			return Settings((string)Scalar("SELECT Settings FROM Users WHERE Name = @p0", name));
+		}
+
 		/// <summary>
 		/// Adds the value of each named input control below the parent: its text, check state,
-		/// number, date or rows.
+		/// number, date, rows, or the rows checked in a list with check boxes.
 		/// </summary>
 		internal static Dictionary<string, string> ReadControls(Control parent, Dictionary<string, string> values)
 		{
@@ -57,6 +98,7 @@ namespace Utilities
 					: control is RadioButton ? ((RadioButton)control).Checked.ToString()
 					: control is NumericUpDown ? ((NumericUpDown)control).Value.ToString(CultureInfo.InvariantCulture)
 					: control is DateTimePicker ? ((DateTimePicker)control).Value.ToString("o")
+					: list != null && list.CheckBoxes ? string.Join("\n", list.CheckedItems.Cast<ListViewItem>().Select(item => item.Text))
 					: list != null ? string.Join("\n", list.Items.Cast<ListViewItem>().Select(item => string.Join("\t", item.SubItems.Cast<ListViewItem.ListViewSubItem>().Select(sub => sub.Text))))
 					: null;
 				if (value != null && control.Name.Length > 0)
@@ -80,6 +122,13 @@ namespace Utilities
 					else if (control is RadioButton) ((RadioButton)control).Checked = bool.Parse(value);
 					else if (control is NumericUpDown) ((NumericUpDown)control).Value = decimal.Parse(value, CultureInfo.InvariantCulture);
 					else if (control is DateTimePicker) ((DateTimePicker)control).Value = DateTime.Parse(value, CultureInfo.InvariantCulture, DateTimeStyles.RoundtripKind);
+					else if (control is ListView && ((ListView)control).CheckBoxes)
+					{
+						foreach (ListViewItem item in ((ListView)control).Items)
+						{
+							item.Checked = value.Split('\n').Contains(item.Text);
+						}
+					}
 					else if (control is ListView)
 					{
 						((ListView)control).Items.Clear();
@@ -147,6 +196,63 @@ namespace Utilities
 			{
 			}
 			return node;
+		}
+
+		/// <summary>
+		/// Copies the named files from below one folder to below another in the background, with
+		/// the bar showing the bytes copied, then calls done on the form's thread: true when all
+		/// were copied. When cancelled, or when a copy fails, the copies made are deleted.
+		/// </summary>
+		internal static void CopyFiles(Form form, ProgressBar bar, string sourceRoot, string targetRoot, IList<string> names, Func<bool> cancelled, Action<bool> done)
+		{
+			long total = Math.Max(1L, names.Sum(name => new FileInfo(sourceRoot + name).Length));
+			long copied = 0L;
+			Task<bool> copy = Task.Run(() =>
+			{
+				List<string> made = new List<string>();
+				byte[] buffer = new byte[65536];
+				try
+				{
+					foreach (string name in names)
+					{
+						Directory.CreateDirectory(Path.GetDirectoryName(Path.GetFullPath(targetRoot + name)));
+						made.Add(targetRoot + name);
+						using (Stream source = File.OpenRead(sourceRoot + name))
+						using (Stream target = File.Create(targetRoot + name))
+						{
+							for (int read; (read = source.Read(buffer, 0, buffer.Length)) > 0 && !cancelled();)
+							{
+								target.Write(buffer, 0, read);
+								copied += read;
+								form.BeginInvoke((Action)(() => bar.Value = (int)(100 * copied / total)));
+							}
+						}
+						if (cancelled())
+						{
+							throw new OperationCanceledException();
+						}
+					}
+					return true;
+				}
+				catch (Exception error) when (error is IOException || error is UnauthorizedAccessException || error is OperationCanceledException)
+				{
+					made.ForEach(File.Delete);
+					return false;
+				}
+			});
+			copy.ContinueWith(result => form.BeginInvoke(done, result.Result));
+		}
+
+		/// <summary>
+		/// The current version as the update server gives it. The server's address in the
+		/// program is hidden, so the setting UPDATE_SERVER_HOST (environment) gives it.
+		/// </summary>
+		internal static string GetCurrentVersion()
+		{
+			using (WebClient client = new WebClient())
+			{
+				return client.DownloadString(Environment.GetEnvironmentVariable("UPDATE_SERVER_HOST") + "/version.txt").Trim();
+			}
 		}
 	}
 }
