@@ -102,7 +102,7 @@ public class OtherDialogTests : DialogTest
 		App.Models.ProgressForm move = new App.Models.ProgressForm();
 		move.SourcePath = GlobalState.Suffix;
 		move.DestinationPath = Path.Combine(folder, "shared");
-		move.ShowDialog();
+		Assert.Equal(DialogResult.OK, move.ShowDialog());
 		Assert.False(File.Exists(GlobalState.Suffix + "#13398"));
 		Assert.Equal(300000, new FileInfo(Path.Combine(folder, "shared") + "#13398").Length);
 	}

@@ -23,7 +23,8 @@ namespace App.Models
 
 		/// <summary>
 		/// On Load, moves the database file from the SourcePath folder to the TargetPath folder,
-		/// then closes; closing before the move is done cancels it, and the file stays where it was.
+		/// then closes with OK, or with Cancel after saying that it failed; closing before the move
+		/// is done cancels it, and the file stays where it was.
 		/// </summary>
 		private void __n4bf5122f344554c53bde2ebb(object sender, EventArgs e)
 		{
@@ -45,8 +46,12 @@ namespace App.Models
 					{
 						System.IO.File.Delete(SourcePath + Resolver(13398));
 					}
+					else if (!IsCancelled)
+					{
+						MessageBox.Show("The database could not be moved to " + TargetPath + ".", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Hand);
+					}
 					finished = true;
-					Close();
+					DialogResult = copied ? DialogResult.OK : DialogResult.Cancel;
 				});
 			}
 		}
