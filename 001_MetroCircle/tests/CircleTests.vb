@@ -51,4 +51,21 @@ Public Class CircleTests
             Assert.Equal(New Size(n, n), circle.Size)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ShownTurnsTheCircleAndColourIsBehindItsFrames()
+        Using host As New Form()
+            Dim circle As New Circle_20x20 With {.Circle_Color = Color.LightGreen}
+            host.Controls.Add(circle)
+            host.Show()
+            Application.DoEvents()
+            Assert.Equal(Color.LightGreen, CType(Member(circle, "PictureBox1"), PictureBox).BackColor)
+            circle.shown = True
+            Assert.True(circle.shown)
+            Assert.True(circle.Visible)
+            circle.shown = False
+            Assert.False(circle.shown)
+            Assert.False(circle.Visible)
+        End Using
+    End Sub
 End Class
