@@ -1,12 +1,16 @@
 namespace App.Archive
 {
 	/// <summary>
-	/// The mail client whose folders an export or archive job reads.
+	/// Where an export job writes the archived messages: a mail client's store, a folder of EML
+	/// files, one mbox file or a ZIP file.
 	/// </summary>
 	internal enum ExportKind
 	{
 		WindowsMail,
-		WindowsLiveMail
+		WindowsLiveMail,
+		FileFolder,
+		Mbox,
+		Zip
 	}
 
 	/// <summary>

@@ -176,9 +176,9 @@ namespace App.Settings
 			ProjectModule.Forms.ExportToExchange.azk = text;
 			ProjectModule.Forms.ExportToExchange.azj = StringTable.Invoke(7477);
 			ProjectModule.Forms.ExportToExchange.ShowDialog();
-			// The progress form opens only while its axe field is non-null. If the export dialog
-			// leaves axe null, no progress is shown.
-			if (ProjectModule.Forms.ExportProgress.axe != null)
+			// The progress form opens only while its CurrentJob field is non-null. If the export dialog
+			// leaves CurrentJob null, no progress is shown.
+			if (ProjectModule.Forms.ExportProgress.CurrentJob != null)
 			{
 				ProjectModule.Forms.ExportProgress.ShowDialog();
 			}
@@ -204,7 +204,7 @@ namespace App.Settings
 			ProjectModule.Forms.ExportToImap.bbp = text;
 			ProjectModule.Forms.ExportToImap.bbo = StringTable.Invoke(7477);
 			ProjectModule.Forms.ExportToImap.ShowDialog();
-			if (ProjectModule.Forms.ExportProgress.axe != null)
+			if (ProjectModule.Forms.ExportProgress.CurrentJob != null)
 			{
 				ProjectModule.Forms.ExportProgress.ShowDialog();
 			}
@@ -236,7 +236,7 @@ namespace App.Settings
 				ProjectModule.Forms.ExportToOutlook.bdk = text;
 				ProjectModule.Forms.ExportToOutlook.bdj = StringTable.Invoke(7477);
 				ProjectModule.Forms.ExportToOutlook.ShowDialog();
-				if (ProjectModule.Forms.ExportProgress.axe != null)
+				if (ProjectModule.Forms.ExportProgress.CurrentJob != null)
 				{
 					ProjectModule.Forms.ExportProgress.ShowDialog();
 				}
@@ -290,7 +290,7 @@ namespace App.Settings
 						}
 					}
 					// This carries the export kind, the account object and the de-duplicated keys
-					// to the progress form through axe.
+					// to the progress form through CurrentJob.
 					FolderSelection folderSelection = new FolderSelection();
 					folderSelection.folderInfo = ExportKind.WindowsMail;
 					folderSelection.AccountObject = contactInfo;
@@ -314,11 +314,11 @@ namespace App.Settings
 						text = string.Concat(Holder191.Instance98.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), Holder191.Instance98.Invoke(TreeViewArchive.SelectedNode));
 						ProjectModule.Forms.ExportProgress.axg = StringTable.Invoke(2825);
 					}
-					// The path text is stored before axe, so it is in place when the progress form
+					// The path text is stored before CurrentJob, so it is in place when the progress form
 					// opens.
 					ProjectModule.Forms.ExportProgress.axf = text;
-					ProjectModule.Forms.ExportProgress.axe = folderSelection;
-					if (ProjectModule.Forms.ExportProgress.axe != null)
+					ProjectModule.Forms.ExportProgress.CurrentJob = folderSelection;
+					if (ProjectModule.Forms.ExportProgress.CurrentJob != null)
 					{
 						ProjectModule.Forms.ExportProgress.ShowDialog();
 					}
@@ -388,8 +388,8 @@ namespace App.Settings
 						ProjectModule.Forms.ExportProgress.axg = StringTable.Invoke(2825);
 					}
 					ProjectModule.Forms.ExportProgress.axf = text;
-					ProjectModule.Forms.ExportProgress.axe = folderSelection;
-					if (ProjectModule.Forms.ExportProgress.axe != null)
+					ProjectModule.Forms.ExportProgress.CurrentJob = folderSelection;
+					if (ProjectModule.Forms.ExportProgress.CurrentJob != null)
 					{
 						ProjectModule.Forms.ExportProgress.ShowDialog();
 					}

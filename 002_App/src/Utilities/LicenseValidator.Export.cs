@@ -1,0 +1,120 @@
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.IO;
+using System.Linq;
+using System.Text;
+using System.Windows.Forms;
+using App.Archive;
+using App.Core;
+using Ionic.Zip;
+
+namespace Utilities
+{
+	/// <summary>
+	/// The archive tree and export jobs. An archive node is a top-level node of the archive tree:
+	/// its text is the archive's folder and its tag the archive's name; a folder node's tag is its
+	/// path below the archive's folder. Archived messages are the EML files below a folder.
+	/// </summary>
+	internal static partial class LicenseValidator
+	{
+		internal static TreeNode GetArchiveNode(TreeNode node)
+		{
+			return node.Parent == null ? node : GetArchiveNode(node.Parent);
+		}
+
+		internal static TreeNode gvy(TreeNode node)
+		{
+			return GetArchiveNode(node);
+		}
+
+		/// <summary>
+		/// The archive's name as a folder name in a mail client's store.
+		/// </summary>
+		internal static string ljb(string archiveName)
+		{
+			return string.Concat(archiveName.Where(c => Array.IndexOf(Path.GetInvalidFileNameChars(), c) < 0));
+		}
+
+		/// <summary>
+		/// The messages a job exports: those it lists (each entry ends with the message's file,
+		/// after the separator), else every EML file below the source, in name order.
+		/// </summary>
+		internal static List<string> ArchivedMessages(FolderSelection job, string source)
+		{
+			if (job.selectedFolders != null)
+			{
+				return job.selectedFolders.Select(entry => entry.Substring(entry.IndexOf(Resolver(5437), StringComparison.Ordinal) + Resolver(5437).Length)).ToList();
+			}
+			return Directory.GetFiles(source, "*.eml", SearchOption.AllDirectories).OrderBy(file => file, StringComparer.Ordinal).ToList();
+		}
+
+		/// <summary>
+		/// Writes the job's messages to its target, reporting each one; a cancellation stops it
+		/// between two messages. The folder name is the archive's in a mail client's store.
+		/// </summary>
+		internal static void ExportMessages(FolderSelection job, string source, string folderName, BackgroundWorker worker, DoWorkEventArgs e)
+		{
+			List<string> messages = ArchivedMessages(job, source);
+			ZipFile zip = job.folderInfo == ExportKind.Zip ? new ZipFile() : null;
+			StreamWriter mbox = job.folderInfo == ExportKind.Mbox ? new StreamWriter((string)job.AccountObject, false, new UTF8Encoding(false)) : null;
+			string folder = job.folderInfo == ExportKind.FileFolder ? (string)job.AccountObject
+				: job.folderInfo == ExportKind.WindowsMail ? Path.Combine(((Models.ContactInfo)job.AccountObject).Label, folderName)
+				: job.folderInfo == ExportKind.WindowsLiveMail ? Path.Combine(((App.Models.ProxyInfo)job.AccountObject).Proxy, folderName)
+				: null;
+			try
+			{
+				for (int i = 0; i < messages.Count; i++)
+				{
+					if (worker.CancellationPending)
+					{
+						e.Cancel = true;
+						break;
+					}
+					string name = i.ToString("D5") + "_" + Path.GetFileName(messages[i]);
+					if (folder != null)
+					{
+						Directory.CreateDirectory(folder);
+						File.Copy(messages[i], Path.Combine(folder, name), true);
+					}
+					else if (zip != null)
+					{
+						zip.AddEntry(name, File.ReadAllBytes(messages[i]));
+					}
+					else
+					{
+						mbox.Write("From MAILER-DAEMON " + File.GetLastWriteTimeUtc(messages[i]).ToString("ddd MMM d HH:mm:ss yyyy", System.Globalization.CultureInfo.InvariantCulture) + "\n");
+						foreach (string line in File.ReadAllLines(messages[i]))
+						{
+							mbox.Write((line.TrimStart('>').StartsWith("From ", StringComparison.Ordinal) ? ">" : string.Empty) + line + "\n");
+						}
+						mbox.Write("\n");
+					}
+					worker.ReportProgress(100 * (i + 1) / messages.Count, i + 1);
+				}
+				if (zip != null && !e.Cancel)
+				{
+					App.Dialogs.WindowsMail.ArchiveOptions options = (App.Dialogs.WindowsMail.ArchiveOptions)job.AccountObject;
+					zip.CompressionLevel = options.Level;
+					zip.Comment = options.Comment;
+					if (options.UseEncryption)
+					{
+						zip.Encryption = options.Algorithm == EncryptionAlgorithm.None ? EncryptionAlgorithm.PkzipWeak : options.Algorithm;
+						foreach (ZipEntry entry in zip.Entries)
+						{
+							entry.Password = options.ArchivePassword;
+							entry.Encryption = zip.Encryption;
+						}
+					}
+					zip.Save(options.FileName);
+				}
+			}
+			finally
+			{
+				zip?.Dispose();
+				mbox?.Dispose();
+			}
+			e.Result = messages.Count;
+		}
+	}
+}

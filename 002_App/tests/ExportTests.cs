@@ -1,0 +1,78 @@
+using System;
+using System.IO;
+using System.Linq;
+using System.Windows.Forms;
+using App.Archive;
+using App.Core;
+using Ionic.Zip;
+using Xunit;
+
+/// <summary>
+/// Export jobs run by the progress form, handed over as the export dialogs hand them over.
+/// </summary>
+public class ExportTests : DialogTest
+{
+	private string Archive()
+	{
+		string archive = Path.Combine(folder, "archive");
+		Directory.CreateDirectory(Path.Combine(archive, "Inbox"));
+		File.WriteAllText(Path.Combine(archive, "Inbox", "1.eml"), "Subject: first\r\n\r\nFrom here on\r\n");
+		File.WriteAllText(Path.Combine(archive, "Inbox", "2.eml"), "Subject: second\r\n\r\nbody\r\n");
+		File.WriteAllText(Path.Combine(archive, "3.eml"), "Subject: third\r\n\r\n>From there\r\n");
+		return archive;
+	}
+
+	private static string Run(ExportKind kind, object target, string source)
+	{
+		App.Export.ExportProgress progress = new App.Export.ExportProgress();
+		progress.CurrentJob = new FolderSelection { folderInfo = kind, AccountObject = target };
+		progress.axf = source;
+		progress.axg = "Work";
+		string status = null;
+		Show(progress, () => progress.ButtonCancel.Text == "Close", () =>
+		{
+			status = progress.LabelStatus.Text;
+			progress.ButtonCancel.PerformClick();
+		}, out int messages);
+		Assert.Null(progress.CurrentJob);
+		return status;
+	}
+
+	[Fact]
+	public void ZipExportHoldsOneEntryPerMessageBehindThePassword()
+	{
+		string zip = Path.Combine(folder, "work.zip");
+		App.Dialogs.WindowsMail.ArchiveOptions options = new App.Dialogs.WindowsMail.ArchiveOptions { FileName = zip, UseEncryption = true, ArchivePassword = "s3cret", Algorithm = EncryptionAlgorithm.WinZipAes256, Comment = "Work" };
+		Assert.Equal("3 messages exported.", Run(ExportKind.Zip, options, Archive()));
+		using (ZipFile archive = ZipFile.Read(zip))
+		{
+			Assert.Equal(3, archive.Count);
+			Assert.Equal("Work", archive.Comment);
+			Assert.All(archive.Entries, entry => Assert.True(entry.UsesEncryption));
+			Assert.Throws<BadPasswordException>(() => archive.Entries.First().Extract(new MemoryStream()));
+			MemoryStream text = new MemoryStream();
+			archive.Entries.First(entry => entry.FileName.EndsWith("3.eml")).ExtractWithPassword(text, "s3cret");
+			Assert.Contains("third", System.Text.Encoding.UTF8.GetString(text.ToArray()));
+		}
+	}
+
+	[Fact]
+	public void MboxExportHoldsEveryMessageInOrder()
+	{
+		string mbox = Path.Combine(folder, "work.mbox");
+		Run(ExportKind.Mbox, mbox, Archive());
+		string[] lines = File.ReadAllLines(mbox);
+		Assert.Equal(3, lines.Count(line => line.StartsWith("From ")));
+		Assert.Equal(new[] { "Subject: third", "Subject: first", "Subject: second" }, lines.Where(line => line.StartsWith("Subject:")));
+		Assert.Contains(">>From there", lines);
+		Assert.Contains(">From here on", lines);
+	}
+
+	[Fact]
+	public void FolderExportWritesOneFilePerMessage()
+	{
+		string target = Path.Combine(folder, "out");
+		Run(ExportKind.FileFolder, target, Archive());
+		Assert.Equal(3, Directory.GetFiles(target, "*.eml").Length);
+	}
+}
