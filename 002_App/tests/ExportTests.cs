@@ -24,10 +24,15 @@ public class ExportTests : DialogTest
 
 	private static string Run(ExportKind kind, object target, string source)
 	{
+		return Run(kind, target, source, "Work");
+	}
+
+	private static string Run(ExportKind kind, object target, string source, string archiveName)
+	{
 		App.Export.ExportProgress progress = new App.Export.ExportProgress();
 		progress.CurrentJob = new FolderSelection { folderInfo = kind, AccountObject = target };
 		progress.axf = source;
-		progress.axg = "Work";
+		progress.axg = archiveName;
 		string status = null;
 		Show(progress, () => progress.ButtonCancel.Text == "Close", () =>
 		{
@@ -74,5 +79,18 @@ public class ExportTests : DialogTest
 		string target = Path.Combine(folder, "out");
 		Run(ExportKind.FileFolder, target, Archive());
 		Assert.Equal(3, Directory.GetFiles(target, "*.eml").Length);
+	}
+
+	[Fact]
+	public void ImapExportAppendsEveryMessageToTheArchivesFolderOfTheMailbox()
+	{
+		using (ImapServer server = new ImapServer("ann", "s3cret", "INBOX"))
+		{
+			Configuration2.ConnectionInfo account = new Configuration2.ConnectionInfo { HostName = "127.0.0.1:" + server.Port, UserNameValue = "ann", PasswordValue = "s3cret" };
+			Assert.Equal("3 messages exported.", Run(ExportKind.Imap, account, Archive(), "Work: 2026"));
+			Assert.Equal(new[] { "Subject: third", "Subject: first", "Subject: second" }, server.Folders["Work 2026"].Select(message => message.Split('\r')[0]));
+			account.PasswordValue = "wrong";
+			Assert.StartsWith("The export failed", Run(ExportKind.Imap, account, Archive(), "Work"));
+		}
 	}
 }

@@ -8,6 +8,10 @@ using System.Windows.Forms;
 using App.Archive;
 using App.Core;
 using Ionic.Zip;
+using MailKit;
+using MailKit.Net.Imap;
+using MailKit.Security;
+using MimeKit;
 
 namespace Utilities
 {
@@ -29,11 +33,12 @@ namespace Utilities
 		}
 
 		/// <summary>
-		/// The archive's name as a folder name in a mail client's store.
+		/// The archive's name as a folder name in a mail client's store: without the characters
+		/// that Windows does not allow in one.
 		/// </summary>
 		internal static string ljb(string archiveName)
 		{
-			return string.Concat(archiveName.Where(c => Array.IndexOf(Path.GetInvalidFileNameChars(), c) < 0));
+			return string.Concat(archiveName.Where(c => "\\/:*?\"<>|".IndexOf(c) < 0 && !char.IsControl(c)));
 		}
 
 		/// <summary>
@@ -51,7 +56,8 @@ namespace Utilities
 
 		/// <summary>
 		/// Writes the job's messages to its target, reporting each one; a cancellation stops it
-		/// between two messages. The folder name is the archive's in a mail client's store.
+		/// between two messages. The folder name is the archive's in a mail client's store or a
+		/// mailbox.
 		/// </summary>
 		internal static void ExportMessages(FolderSelection job, string source, string folderName, BackgroundWorker worker, DoWorkEventArgs e)
 		{
@@ -62,8 +68,10 @@ namespace Utilities
 				: job.folderInfo == ExportKind.WindowsMail ? Path.Combine(((Models.ContactInfo)job.AccountObject).Label, folderName)
 				: job.folderInfo == ExportKind.WindowsLiveMail ? Path.Combine(((App.Models.ProxyInfo)job.AccountObject).Proxy, folderName)
 				: null;
+			ImapClient imap = job.folderInfo == ExportKind.Imap || job.folderInfo == ExportKind.Exchange ? new ImapClient() : null;
 			try
 			{
+				IMailFolder mailbox = imap != null ? MailboxFolder(imap, (Configuration2.ConnectionInfo)job.AccountObject, folderName) : null;
 				for (int i = 0; i < messages.Count; i++)
 				{
 					if (worker.CancellationPending)
@@ -80,6 +88,10 @@ namespace Utilities
 					else if (zip != null)
 					{
 						zip.AddEntry(name, File.ReadAllBytes(messages[i]));
+					}
+					else if (mailbox != null)
+					{
+						mailbox.Append(MimeMessage.Load(messages[i]));
 					}
 					else
 					{
@@ -113,8 +125,26 @@ namespace Utilities
 			{
 				zip?.Dispose();
 				mbox?.Dispose();
+				if (imap != null && imap.IsConnected)
+				{
+					imap.Disconnect(true);
+				}
+				imap?.Dispose();
 			}
 			e.Result = messages.Count;
+		}
+
+		/// <summary>
+		/// Signs in to the mailbox at the account's host (a port may follow the host name; 993 is
+		/// SSL) and gives its folder of that name, made when it is missing.
+		/// </summary>
+		private static IMailFolder MailboxFolder(ImapClient imap, Configuration2.ConnectionInfo account, string name)
+		{
+			Uri server = new Uri("imap://" + account.HostName);
+			imap.Connect(server.Host, server.IsDefaultPort ? 143 : server.Port, SecureSocketOptions.Auto);
+			imap.Authenticate(account.UserNameValue, account.PasswordValue);
+			IMailFolder personal = imap.GetFolder(imap.PersonalNamespaces[0]);
+			return personal.GetSubfolders(false).FirstOrDefault(folder => folder.Name == name) ?? personal.Create(name, true);
 		}
 	}
 }

@@ -2,7 +2,7 @@ namespace App.Archive
 {
 	/// <summary>
 	/// Where an export job writes the archived messages: a mail client's store, a folder of EML
-	/// files, one mbox file or a ZIP file.
+	/// files, one mbox file, a ZIP file, or a folder of an IMAP or Exchange mailbox.
 	/// </summary>
 	internal enum ExportKind
 	{
@@ -10,7 +10,9 @@ namespace App.Archive
 		WindowsLiveMail,
 		FileFolder,
 		Mbox,
-		Zip
+		Zip,
+		Imap,
+		Exchange
 	}
 
 	/// <summary>
