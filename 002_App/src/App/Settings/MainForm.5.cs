@@ -176,8 +176,8 @@ namespace App.Settings
 			ProjectModule.Forms.ExportToExchange.azk = text;
 			ProjectModule.Forms.ExportToExchange.azj = StringTable.Invoke(7477);
 			ProjectModule.Forms.ExportToExchange.ShowDialog();
-			// The progress form opens only while its CurrentJob field is non-null. If the export dialog
-			// leaves CurrentJob null, no progress is shown.
+			// The progress form opens only while its CurrentJob field is non-null. If the export
+			// dialog leaves CurrentJob null, no progress is shown.
 			if (ProjectModule.Forms.ExportProgress.CurrentJob != null)
 			{
 				ProjectModule.Forms.ExportProgress.ShowDialog();
@@ -314,8 +314,8 @@ namespace App.Settings
 						text = string.Concat(Holder191.Instance98.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), Holder191.Instance98.Invoke(TreeViewArchive.SelectedNode));
 						ProjectModule.Forms.ExportProgress.axg = StringTable.Invoke(2825);
 					}
-					// The path text is stored before CurrentJob, so it is in place when the progress form
-					// opens.
+					// The path text is stored before CurrentJob, so it is in place when the progress
+					// form opens.
 					ProjectModule.Forms.ExportProgress.axf = text;
 					ProjectModule.Forms.ExportProgress.CurrentJob = folderSelection;
 					if (ProjectModule.Forms.ExportProgress.CurrentJob != null)
