@@ -5,6 +5,7 @@ namespace Dialogs2
 	/// </summary>
 	internal enum ConnectionChannel
 	{
-		SharedFolder
+		SharedFolder,
+		MsSqlServer
 	}
 }

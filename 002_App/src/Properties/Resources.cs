@@ -17,5 +17,10 @@ namespace App.Properties
 		{
 			get { return new Bitmap(35, 35); }
 		}
+
+		internal static Bitmap Secure_Lock_icon__1_38x38
+		{
+			get { return new Bitmap(38, 38); }
+		}
 	}
 }

@@ -67,6 +67,7 @@ namespace Utilities
 			string folder = job.folderInfo == ExportKind.FileFolder ? (string)job.AccountObject
 				: job.folderInfo == ExportKind.WindowsMail ? Path.Combine(((Models.ContactInfo)job.AccountObject).Label, folderName)
 				: job.folderInfo == ExportKind.WindowsLiveMail ? Path.Combine(((App.Models.ProxyInfo)job.AccountObject).Proxy, folderName)
+				: job.folderInfo == ExportKind.Pst || job.folderInfo == ExportKind.Outlook ? Outlook.PstFile.FolderOf((string)job.AccountObject, folderName)
 				: null;
 			ImapClient imap = job.folderInfo == ExportKind.Imap || job.folderInfo == ExportKind.Exchange ? new ImapClient() : null;
 			try
@@ -145,6 +146,53 @@ namespace Utilities
 			imap.Authenticate(account.UserNameValue, account.PasswordValue);
 			IMailFolder personal = imap.GetFolder(imap.PersonalNamespaces[0]);
 			return personal.GetSubfolders(false).FirstOrDefault(folder => folder.Name == name) ?? personal.Create(name, true);
+		}
+
+		/// <summary>
+		/// Signs in to the IMAP account and adds its folders to the tree, each below its parent and
+		/// tagged with its full name, and lists the names; an account that cannot be reached is
+		/// reported and adds nothing. A timeout of 0 keeps the client's own.
+		/// </summary>
+		internal static void AddMailFolderTree(TreeNodeCollection nodes, List<string> folders, string host, int port, bool ssl, string user, string password, int timeout)
+		{
+			try
+			{
+				using (ImapClient imap = new ImapClient())
+				{
+					if (timeout > 0)
+					{
+						imap.Timeout = timeout;
+					}
+					imap.Connect(host, port, ssl ? SecureSocketOptions.SslOnConnect : SecureSocketOptions.Auto);
+					imap.Authenticate(user, password);
+					foreach (IMailFolder folder in imap.GetFolders(imap.PersonalNamespaces[0]).OrderBy(folder => folder.FullName))
+					{
+						folders.Add(folder.FullName);
+						TreeNodeCollection level = nodes;
+						string[] parts = folder.FullName.Split(folder.DirectorySeparator);
+						for (int i = 0; i < parts.Length; i++)
+						{
+							string path = string.Join(folder.DirectorySeparator.ToString(), parts, 0, i + 1);
+							TreeNode node = level.Cast<TreeNode>().FirstOrDefault(child => (string)child.Tag == path) ?? level.Add(parts[i]);
+							node.Tag = path;
+							level = node.Nodes;
+						}
+					}
+					imap.Disconnect(true);
+				}
+			}
+			catch (Exception error) when (error is IOException || error is System.Net.Sockets.SocketException || error is MailKit.ProtocolException || error is MailKit.CommandException || error is AuthenticationException || error is TimeoutException)
+			{
+				MessageBox.Show("The folders could not be listed: " + error.Message, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Hand);
+			}
+		}
+
+		/// <summary>
+		/// Adds the line to the end of the text box's lines.
+		/// </summary>
+		internal static void AddLine(TextBox box, string line)
+		{
+			box.Text = box.Text.Length == 0 ? line : box.Text + Environment.NewLine + line;
 		}
 	}
 }

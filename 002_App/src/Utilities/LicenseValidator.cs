@@ -268,12 +268,13 @@ namespace Utilities
 		}
 
 		/// <summary>
-		/// Keeps the database mode of the channel in the INI's database section; a shared folder
-		/// holds a SQLite archive.
+		/// Keeps the database mode of the channel in the INI's database section, and the channel as
+		/// the database in use; a shared folder holds a SQLite archive.
 		/// </summary>
 		internal static void SetDatabaseMode(ConnectionChannel channel, string mode)
 		{
 			new IniFile(GlobalState.Separator).SetValue(Resolver(4928), channel.ToString(), mode);
+			new IniFile(GlobalState.Separator).SetValue(Resolver(4928), Resolver(4941), channel == ConnectionChannel.SharedFolder ? Resolver(4954) : channel.ToString());
 			GlobalState.IsLocked = channel == ConnectionChannel.SharedFolder;
 		}
 

@@ -2,7 +2,8 @@ namespace App.Archive
 {
 	/// <summary>
 	/// Where an export job writes the archived messages: a mail client's store, a folder of EML
-	/// files, one mbox file, a ZIP file, or a folder of an IMAP or Exchange mailbox.
+	/// files, one mbox file, a ZIP file, a folder of an IMAP or Exchange mailbox, or an Outlook data
+	/// file.
 	/// </summary>
 	internal enum ExportKind
 	{
@@ -12,7 +13,9 @@ namespace App.Archive
 		Mbox,
 		Zip,
 		Imap,
-		Exchange
+		Exchange,
+		Pst,
+		Outlook
 	}
 
 	/// <summary>

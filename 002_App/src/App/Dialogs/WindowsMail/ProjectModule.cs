@@ -3,7 +3,10 @@ using System.CodeDom.Compiler;
 using System.Collections;
 using System.ComponentModel;
 using System.Diagnostics;
+using System.Reflection;
+using System.Runtime.ExceptionServices;
 using System.Runtime.InteropServices;
+using System.Windows.Forms;
 using Microsoft.VisualBasic;
 using Microsoft.VisualBasic.ApplicationServices;
 using Microsoft.VisualBasic.CompilerServices;
@@ -13,7 +16,7 @@ namespace App.Dialogs.WindowsMail
 	[GeneratedCode("MyTemplate", "10.0.0.0")]
 	[HideModuleName]
 	[StandardModule]
-	internal static class ProjectModule
+	internal static partial class ProjectModule
 	{
 		private static readonly ThreadStaticHolder<global::Models.MyComputer> ComputerHolder;
 
@@ -60,7 +63,7 @@ namespace App.Dialogs.WindowsMail
 
 		[MyGroupCollection("System.Windows.Forms.Form", "Create__Instance__", "Dispose__Instance__", "My.MyProject.Forms")]
 		[EditorBrowsable(EditorBrowsableState.Never)]
-		internal sealed class FormsCollection
+		internal sealed partial class FormsCollection
 		{
 			public global::Dialogs2.UpdateCheckForm UpdateCheck;
 			public global::App.Dialogs.NumericInputForm NumericInput;
@@ -72,27 +75,9 @@ namespace App.Dialogs.WindowsMail
 			public global::Permissions.PrivilegeEditorForm SharedForm08;
 			public global::Configuration.ConfigurationForm SharedForm09;
 			public global::Utilities.WaitForm SharedForm10;
-			public global::Mail.HostedForm11 SharedForm11;
-			public global::App.Export.HostedForm12 SharedForm12;
-			public global::ColumnSorting.HostedForm13 SharedForm13;
-			public global::ah.HostedForm14 SharedForm14;
-			public global::App.Accounts.AccountSettingsForm SharedForm15;
 			public global::App.Export.ExportForm SharedForm16;
-			public global::Models.AccountPickerForm SharedForm17;
-			public global::App.Core.ImportForm SharedForm18;
-			public global::App.Archive.ArchiveForm SharedForm19;
 			public global::App.Dialogs.DatabaseSetupForm SharedForm20;
-			public global::App.Export.ScanForm SharedForm21;
-			public global::Configuration2.NameCheckForm SharedForm22;
-			public global::ArchiveRuleForms.HostedForm23 SharedForm23;
-			public global::Dialogs.FileWatchForm SharedForm24;
-			public global::AccountSettings.ProgressForm SharedForm25;
-			public global::Mail.AboutForm SharedForm26;
-			public global::Base.LoadingForm SharedForm27;
-			public global::App.Settings.MainForm SharedForm28;
-			public global::Dialogs2.HelpForm SharedForm29;
 			public global::AccountSettings.AboutForm SharedForm30;
-			public global::FileProperties.HostedForm31 SharedForm31;
 			public global::App.Export.ProfileForm SharedForm32;
 			public global::Dialogs2.ImportSettingsForm SharedForm33;
 			public global::App.AccountSettings.AccountSettingsForm SharedForm34;
@@ -111,7 +96,6 @@ namespace App.Dialogs.WindowsMail
 			public global::Dialogs2.PstImportForm SharedForm47;
 			public global::App.Core.FolderTreeForm3 SharedForm48;
 			public global::App.Dialogs.LiveMail.LiveMailOptionsForm SharedForm49;
-			public global::Base.HostedForm50 SharedForm50;
 			public global::App.Dialogs.WindowsMail.WindowsMailOptionsForm SharedForm51;
 			public global::App.Dialogs.Tree.FolderTreeForm SharedForm52;
 			public global::App.Models.ProgressForm SharedForm53;
@@ -121,15 +105,243 @@ namespace App.Dialogs.WindowsMail
 			public global::AccountSettings.EditorForm SharedForm57;
 			public global::Mail.PasswordEntryForm SharedForm58;
 			public global::Models.PasswordShowForm SharedForm59;
-			public global::App.Accounts.HostedForm60 SharedForm60;
-			public global::App.Settings.HostedForm61 SharedForm61;
-			public global::ArchiveRuleForms.HostedForm62 SharedForm62;
-			public global::ah.HostedForm63 SharedForm63;
-			public global::App.Dialogs.Tree.HostedForm64 SharedForm64;
-			public global::Configuration.HostedForm65 SharedForm65;
+			public global::App.Export.ExportProgress m_ExportProgress;
+			public global::App.Export.ExportToMbox m_ExportToMbox;
+			public global::App.Export.ExportToZipFile m_ExportToZipFile;
+			public global::App.Export.ExportToPstFile m_ExportToPstFile;
+			public global::App.Export.ExportToOutlook m_ExportToOutlook;
+			public global::App.Export.ExportToExchange m_ExportToExchange;
+			public global::App.Export.ExportToImap m_ExportToImap;
+			public global::App.Export.MoveToFolder m_MoveToFolder;
 
 			[ThreadStatic]
 			private static Hashtable formsBeingCreated;
+
+			internal global::App.Export.ExportProgress ExportProgress
+			{
+				get { return m_ExportProgress = Create__Instance__(m_ExportProgress); }
+				set { Dispose__Instance__(ref m_ExportProgress, value); }
+			}
+
+			internal global::App.Export.ExportForm ExportToFileFolder
+			{
+				get { return SharedForm16 = Create__Instance__(SharedForm16); }
+				set { Dispose__Instance__(ref SharedForm16, value); }
+			}
+
+			internal global::App.Export.ExportToMbox ExportToMbox
+			{
+				get { return m_ExportToMbox = Create__Instance__(m_ExportToMbox); }
+				set { Dispose__Instance__(ref m_ExportToMbox, value); }
+			}
+
+			internal global::App.Export.ExportToZipFile ExportToZipFile
+			{
+				get { return m_ExportToZipFile = Create__Instance__(m_ExportToZipFile); }
+				set { Dispose__Instance__(ref m_ExportToZipFile, value); }
+			}
+
+			internal global::App.Export.ExportToPstFile ExportToPstFile
+			{
+				get { return m_ExportToPstFile = Create__Instance__(m_ExportToPstFile); }
+				set { Dispose__Instance__(ref m_ExportToPstFile, value); }
+			}
+
+			internal global::App.Export.ExportToOutlook ExportToOutlook
+			{
+				get { return m_ExportToOutlook = Create__Instance__(m_ExportToOutlook); }
+				set { Dispose__Instance__(ref m_ExportToOutlook, value); }
+			}
+
+			internal global::App.Export.ExportToExchange ExportToExchange
+			{
+				get { return m_ExportToExchange = Create__Instance__(m_ExportToExchange); }
+				set { Dispose__Instance__(ref m_ExportToExchange, value); }
+			}
+
+			internal global::App.Export.ExportToImap ExportToImap
+			{
+				get { return m_ExportToImap = Create__Instance__(m_ExportToImap); }
+				set { Dispose__Instance__(ref m_ExportToImap, value); }
+			}
+
+			internal global::App.Export.MoveToFolder MoveToFolder
+			{
+				get { return m_MoveToFolder = Create__Instance__(m_MoveToFolder); }
+				set { Dispose__Instance__(ref m_MoveToFolder, value); }
+			}
+
+			internal global::Dialogs2.UpdateCheckForm About
+			{
+				get { return UpdateCheck = Create__Instance__(UpdateCheck); }
+				set { Dispose__Instance__(ref UpdateCheck, value); }
+			}
+
+			internal global::Base.ColorChooserForm AddOrEditTag
+			{
+				get { return ColorChooser = Create__Instance__(ColorChooser); }
+				set { Dispose__Instance__(ref ColorChooser, value); }
+			}
+
+			internal global::App.Export.UserAccountForm AddOrEditUser
+			{
+				get { return SharedForm04 = Create__Instance__(SharedForm04); }
+				set { Dispose__Instance__(ref SharedForm04, value); }
+			}
+
+			internal global::App.Models.ProgressForm LoadingMoveDatabase
+			{
+				get { return SharedForm53 = Create__Instance__(SharedForm53); }
+				set { Dispose__Instance__(ref SharedForm53, value); }
+			}
+
+			internal global::App.Export.ProfileForm NewProfileDbxFile
+			{
+				get { return SharedForm32 = Create__Instance__(SharedForm32); }
+				set { Dispose__Instance__(ref SharedForm32, value); }
+			}
+
+			internal global::Dialogs2.ImportSettingsForm NewProfileEmlFiles
+			{
+				get { return SharedForm33 = Create__Instance__(SharedForm33); }
+				set { Dispose__Instance__(ref SharedForm33, value); }
+			}
+
+			internal global::App.AccountSettings.AccountSettingsForm NewProfileExchange
+			{
+				get { return SharedForm34 = Create__Instance__(SharedForm34); }
+				set { Dispose__Instance__(ref SharedForm34, value); }
+			}
+
+			internal global::App.Dialogs.AccountSettingsForm NewProfileImap
+			{
+				get { return SharedForm36 = Create__Instance__(SharedForm36); }
+				set { Dispose__Instance__(ref SharedForm36, value); }
+			}
+
+			internal global::App.Archive.MboxProfileForm NewProfileMboxFile
+			{
+				get { return SharedForm38 = Create__Instance__(SharedForm38); }
+				set { Dispose__Instance__(ref SharedForm38, value); }
+			}
+
+			internal global::ArchiveRuleForms.ProfileSettingsForm NewProfileMozillaBased
+			{
+				get { return SharedForm39 = Create__Instance__(SharedForm39); }
+				set { Dispose__Instance__(ref SharedForm39, value); }
+			}
+
+			internal global::App.Dialogs.DeletionSettingsForm NewProfileMsgFiles
+			{
+				get { return SharedForm41 = Create__Instance__(SharedForm41); }
+				set { Dispose__Instance__(ref SharedForm41, value); }
+			}
+
+			internal global::App.Core.ArchiveSettingsForm NewProfileOutlook
+			{
+				get { return SharedForm42 = Create__Instance__(SharedForm42); }
+				set { Dispose__Instance__(ref SharedForm42, value); }
+			}
+
+			internal global::ArchiveRuleForms.ArchiveRuleForm NewProfileOutlookExpress
+			{
+				get { return SharedForm43 = Create__Instance__(SharedForm43); }
+				set { Dispose__Instance__(ref SharedForm43, value); }
+			}
+
+			internal global::AccountSettings.AccountSettingsForm NewProfilePop3
+			{
+				get { return SharedForm46 = Create__Instance__(SharedForm46); }
+				set { Dispose__Instance__(ref SharedForm46, value); }
+			}
+
+			internal global::Dialogs2.PstImportForm NewProfilePstFile
+			{
+				get { return SharedForm47 = Create__Instance__(SharedForm47); }
+				set { Dispose__Instance__(ref SharedForm47, value); }
+			}
+
+			internal global::App.Dialogs.LiveMail.LiveMailOptionsForm NewProfileWindowsLiveMail
+			{
+				get { return SharedForm49 = Create__Instance__(SharedForm49); }
+				set { Dispose__Instance__(ref SharedForm49, value); }
+			}
+
+			internal global::App.Dialogs.WindowsMail.WindowsMailOptionsForm NewProfileWindowsMail
+			{
+				get { return SharedForm51 = Create__Instance__(SharedForm51); }
+				set { Dispose__Instance__(ref SharedForm51, value); }
+			}
+
+			internal global::Dialogs.AboutForm Registration
+			{
+				get { return SharedForm54 = Create__Instance__(SharedForm54); }
+				set { Dispose__Instance__(ref SharedForm54, value); }
+			}
+
+			internal global::App.Dialogs.LiveMail.ScheduleForm ScheduleSettings
+			{
+				get { return SharedForm55 = Create__Instance__(SharedForm55); }
+				set { Dispose__Instance__(ref SharedForm55, value); }
+			}
+
+			internal global::Mail.PasswordEntryForm SettingsSecurityAddFileExtensions
+			{
+				get { return SharedForm58 = Create__Instance__(SharedForm58); }
+				set { Dispose__Instance__(ref SharedForm58, value); }
+			}
+
+			/// <summary>
+			/// Gives the form, made anew when there is none yet or it has been disposed.
+			/// </summary>
+			[DebuggerHidden]
+			private static T Create__Instance__<T>(T instance) where T : Form, new()
+			{
+				if (instance != null && !instance.IsDisposed)
+				{
+					return instance;
+				}
+				if (formsBeingCreated == null)
+				{
+					formsBeingCreated = new Hashtable();
+				}
+				else if (formsBeingCreated.ContainsKey(typeof(T)))
+				{
+					throw new InvalidOperationException("The form " + typeof(T).Name + " refers to itself while it is being created.");
+				}
+				formsBeingCreated.Add(typeof(T), null);
+				try
+				{
+					return new T();
+				}
+				catch (TargetInvocationException ex) when (ex.InnerException != null)
+				{
+					ExceptionDispatchInfo.Capture(ex.InnerException).Throw();
+					throw;
+				}
+				finally
+				{
+					formsBeingCreated.Remove(typeof(T));
+				}
+			}
+
+			/// <summary>
+			/// Setting a form to null disposes it; no other value can be set.
+			/// </summary>
+			[DebuggerHidden]
+			private static void Dispose__Instance__<T>(ref T instance, T value) where T : Form
+			{
+				if (value == instance)
+				{
+					return;
+				}
+				if (value != null)
+				{
+					throw new ArgumentException("Property can only be set to null");
+				}
+				instance.Dispose();
+				instance = null;
+			}
 
 			[EditorBrowsable(EditorBrowsableState.Never)]
 			[DebuggerHidden]

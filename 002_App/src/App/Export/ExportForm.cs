@@ -1,0 +1,208 @@
+using System;
+using System.Collections.Generic;
+using System.IO;
+using System.Windows.Forms;
+using App.Archive;
+using App.Core;
+using App.Dialogs.WindowsMail;
+using Utilities;
+
+namespace App.Export
+{
+	/// <summary>
+	/// An export dialog (the accessor ExportToFileFolder; its subclasses are the other ExportTo*
+	/// accessors): it asks for the target of the archive below SourcePath, refuses an empty or
+	/// missing one, and hands the job to ExportProgress. Cancel hands on nothing.
+	/// </summary>
+	internal class ExportForm : Form
+	{
+		internal string SourcePath;
+		internal string ArchiveName;
+		internal string Caption;
+
+		private readonly ExportKind kind;
+		internal Label LabelTarget;
+		internal TextBox TextBoxTarget;
+		internal Button ButtonBrowse;
+		internal TextBox TextBoxUser;
+		internal TextBox TextBoxPassword;
+		internal Button ButtonOK;
+		internal Button ButtonCancel;
+
+		public ExportForm() : this(ExportKind.FileFolder, "Folder")
+		{
+		}
+
+		protected ExportForm(ExportKind kind, string target)
+		{
+			this.kind = kind;
+			bool server = kind == ExportKind.Imap || kind == ExportKind.Exchange;
+			LabelTarget = new Label { Name = "LabelTarget", Text = target, AutoSize = true, Dock = DockStyle.Top };
+			TextBoxTarget = new TextBox { Name = "TextBoxTarget", AccessibleName = target, Dock = DockStyle.Top };
+			ButtonBrowse = new Button { Name = "ButtonBrowse", Text = "Browse...", Dock = DockStyle.Top, Visible = !server };
+			TextBoxUser = new TextBox { Name = "TextBoxUser", AccessibleName = "User", Dock = DockStyle.Top, Visible = server };
+			TextBoxPassword = new TextBox { Name = "TextBoxPassword", AccessibleName = "Password", UseSystemPasswordChar = true, Dock = DockStyle.Top, Visible = server || kind == ExportKind.Zip };
+			ButtonOK = new Button { Name = "ButtonOK", Text = "OK", Dock = DockStyle.Bottom };
+			ButtonCancel = new Button { Name = "ButtonCancel", Text = "Cancel", DialogResult = DialogResult.Cancel, Dock = DockStyle.Bottom };
+			ButtonBrowse.Click += ButtonBrowse_Click;
+			ButtonOK.Click += ButtonOK_Click;
+			ButtonCancel.Click += ButtonCancel_Click;
+			Controls.AddRange(new Control[] { ButtonCancel, ButtonOK, TextBoxPassword, TextBoxUser, ButtonBrowse, TextBoxTarget, LabelTarget });
+			Load += ExportForm_Load;
+			AcceptButton = ButtonOK;
+			CancelButton = ButtonCancel;
+			ClientSize = new System.Drawing.Size(420, 200);
+			FormBorderStyle = FormBorderStyle.FixedDialog;
+			StartPosition = FormStartPosition.CenterParent;
+		}
+
+		private void ExportForm_Load(object sender, EventArgs e)
+		{
+			Text = Caption + " " + ArchiveName;
+		}
+
+		/// <summary>
+		/// A folder for the EML files, else a file of the kind's type.
+		/// </summary>
+		private void ButtonBrowse_Click(object sender, EventArgs e)
+		{
+			if (kind == ExportKind.FileFolder)
+			{
+				using (FolderBrowserDialog dialog = new FolderBrowserDialog { SelectedPath = TextBoxTarget.Text })
+				{
+					if (dialog.ShowDialog(this) == DialogResult.OK)
+					{
+						TextBoxTarget.Text = dialog.SelectedPath;
+					}
+				}
+				return;
+			}
+			using (SaveFileDialog dialog = new SaveFileDialog { FileName = LicenseValidator.ljb(ArchiveName ?? string.Empty), DefaultExt = kind == ExportKind.Zip ? "zip" : kind == ExportKind.Mbox ? "mbox" : "pst" })
+			{
+				if (dialog.ShowDialog(this) == DialogResult.OK)
+				{
+					TextBoxTarget.Text = dialog.FileName;
+				}
+			}
+		}
+
+		/// <summary>
+		/// Where the job writes: the folder or file, or the mailbox account.
+		/// </summary>
+		private object Target()
+		{
+			string target = TextBoxTarget.Text.Trim();
+			switch (kind)
+			{
+				case ExportKind.Imap:
+				case ExportKind.Exchange:
+					return new Configuration2.ConnectionInfo { HostName = target, UserNameValue = TextBoxUser.Text, PasswordValue = TextBoxPassword.Text };
+				case ExportKind.Zip:
+					return new ArchiveOptions { FileName = target, UseEncryption = TextBoxPassword.Text.Length > 0, ArchivePassword = TextBoxPassword.Text, Algorithm = Ionic.Zip.EncryptionAlgorithm.WinZipAes256, Level = Ionic.Zlib.CompressionLevel.Default, Comment = ArchiveName };
+				default:
+					return target;
+			}
+		}
+
+		private void ButtonOK_Click(object sender, EventArgs e)
+		{
+			string target = TextBoxTarget.Text.Trim();
+			bool server = kind == ExportKind.Imap || kind == ExportKind.Exchange;
+			if (!LicenseValidator.RequiredFieldsFilled(TextBoxTarget, server ? TextBoxUser : null))
+			{
+				return;
+			}
+			if (!server && !Directory.Exists(kind == ExportKind.FileFolder ? target : Path.GetDirectoryName(Path.GetFullPath(target))))
+			{
+				MessageBox.Show("The folder " + target + " does not exist.", Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				return;
+			}
+			ExportProgress progress = ProjectModule.Forms.ExportProgress;
+			progress.CurrentJob = new FolderSelection { folderInfo = kind, AccountObject = Target() };
+			progress.axf = SourcePath;
+			progress.axg = ArchiveName;
+			progress.axh = null;
+			DialogResult = DialogResult.OK;
+		}
+
+		private void ButtonCancel_Click(object sender, EventArgs e)
+		{
+			ProjectModule.Forms.ExportProgress.CurrentJob = null;
+		}
+	}
+
+	/// <summary>
+	/// The accessor ExportToMbox: one mbox file.
+	/// </summary>
+	internal class ExportToMbox : ExportForm
+	{
+		public ExportToMbox() : base(ExportKind.Mbox, "Mbox file")
+		{
+		}
+	}
+
+	/// <summary>
+	/// The accessor ExportToZipFile: a ZIP file, encrypted with the password when one is given.
+	/// </summary>
+	internal class ExportToZipFile : ExportForm
+	{
+		public ExportToZipFile() : base(ExportKind.Zip, "ZIP file")
+		{
+		}
+	}
+
+	/// <summary>
+	/// The accessor ExportToPstFile: an Outlook data file.
+	/// </summary>
+	internal class ExportToPstFile : ExportForm
+	{
+		public ExportToPstFile() : base(ExportKind.Pst, "PST file")
+		{
+		}
+	}
+
+	/// <summary>
+	/// The accessor ExportToOutlook: the Outlook data file that Outlook opens; bdh, bdk and bdj
+	/// are the archive name, source and caption.
+	/// </summary>
+	internal class ExportToOutlook : ExportForm
+	{
+		public ExportToOutlook() : base(ExportKind.Outlook, "Outlook data file")
+		{
+		}
+
+		internal string bdh { get { return ArchiveName; } set { ArchiveName = value; } }
+		internal string bdk { get { return SourcePath; } set { SourcePath = value; } }
+		internal string bdj { get { return Caption; } set { Caption = value; } }
+	}
+
+	/// <summary>
+	/// The accessor ExportToExchange: a folder of an Exchange mailbox; azh, azk and azj are the
+	/// archive name, source and caption.
+	/// </summary>
+	internal class ExportToExchange : ExportForm
+	{
+		public ExportToExchange() : base(ExportKind.Exchange, "Exchange server")
+		{
+		}
+
+		internal string azh { get { return ArchiveName; } set { ArchiveName = value; } }
+		internal string azk { get { return SourcePath; } set { SourcePath = value; } }
+		internal string azj { get { return Caption; } set { Caption = value; } }
+	}
+
+	/// <summary>
+	/// The accessor ExportToImap: a folder of an IMAP mailbox; bbm, bbp and bbo are the archive
+	/// name, source and caption.
+	/// </summary>
+	internal class ExportToImap : ExportForm
+	{
+		public ExportToImap() : base(ExportKind.Imap, "IMAP server")
+		{
+		}
+
+		internal string bbm { get { return ArchiveName; } set { ArchiveName = value; } }
+		internal string bbp { get { return SourcePath; } set { SourcePath = value; } }
+		internal string bbo { get { return Caption; } set { Caption = value; } }
+	}
+}
