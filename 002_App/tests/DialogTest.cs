@@ -3,6 +3,7 @@ using System.IO;
 using System.Linq;
 using System.Windows.Forms;
 using Utilities;
+using App.Dialogs.WindowsMail;
 using Xunit;
 
 [assembly: CollectionBehavior(DisableTestParallelization = true)]
@@ -23,8 +24,16 @@ public abstract class DialogTest : IDisposable
 		LicenseValidator.InitializeGlobalState(ini);
 	}
 
+	/// <summary>
+	/// The forms the test opened through ProjectModule.Forms are disposed, so the next test gets
+	/// new ones, as the accessors make them.
+	/// </summary>
 	public void Dispose()
 	{
+		foreach (System.Reflection.FieldInfo field in typeof(ProjectModule.FormsCollection).GetFields())
+		{
+			(field.GetValue(ProjectModule.Forms) as Form)?.Dispose();
+		}
 		Directory.Delete(folder, true);
 	}
 

@@ -5,6 +5,7 @@ using System.Windows.Forms;
 using App.Archive;
 using App.Core;
 using Ionic.Zip;
+using App.Dialogs.WindowsMail;
 using Xunit;
 
 /// <summary>
@@ -29,7 +30,7 @@ public class ExportTests : DialogTest
 
 	private static string Run(ExportKind kind, object target, string source, string archiveName)
 	{
-		App.Export.ExportProgress progress = new App.Export.ExportProgress();
+		App.Export.ExportProgress progress = ProjectModule.Forms.ExportProgress;
 		progress.CurrentJob = new FolderSelection { folderInfo = kind, AccountObject = target };
 		progress.axf = source;
 		progress.axg = archiveName;
@@ -92,5 +93,41 @@ public class ExportTests : DialogTest
 			account.PasswordValue = "wrong";
 			Assert.StartsWith("The export failed", Run(ExportKind.Imap, account, Archive(), "Work"));
 		}
+	}
+	[Fact]
+	public void ExportDialogRefusesAMissingTargetThenHandsTheJobToTheProgressForm()
+	{
+		string source = Archive(), target = Path.Combine(folder, "out");
+		App.Export.ExportForm export = ProjectModule.Forms.ExportToFileFolder;
+		export.SourcePath = source;
+		export.ArchiveName = "Work";
+		Show(export, () => true, () =>
+		{
+			export.TextBoxTarget.Text = target;
+			export.ButtonOK.PerformClick();
+			Assert.True(export.Visible);
+			Directory.CreateDirectory(target);
+			export.ButtonOK.PerformClick();
+		}, out int messages);
+		Assert.Equal(1, messages);
+		Assert.Equal(ExportKind.FileFolder, ProjectModule.Forms.ExportProgress.CurrentJob.folderInfo);
+		Assert.Equal(target, ProjectModule.Forms.ExportProgress.CurrentJob.AccountObject);
+		Assert.Equal(source, ProjectModule.Forms.ExportProgress.axf);
+	}
+
+	[Fact]
+	public void MovePutsTheMessageInTheChosenFolder()
+	{
+		string archive = Archive();
+		App.Export.MoveToFolder move = ProjectModule.Forms.MoveToFolder;
+		move.ArchiveFolder = archive;
+		move.SelectedMessages.Add(Path.Combine(archive, "3.eml"));
+		Show(move, () => true, () =>
+		{
+			move.TreeView1.SelectedNode = move.TreeView1.Nodes[0].Nodes[0];
+			move.ButtonOK.PerformClick();
+		}, out int messages);
+		Assert.False(File.Exists(Path.Combine(archive, "3.eml")));
+		Assert.True(File.Exists(Path.Combine(archive, "Inbox", "3.eml")));
 	}
 }

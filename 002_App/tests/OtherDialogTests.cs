@@ -5,6 +5,7 @@ using System.Linq;
 using System.Windows.Forms;
 using Dialogs3;
 using Utilities;
+using App.Dialogs.WindowsMail;
 using Xunit;
 
 /// <summary>
@@ -16,7 +17,7 @@ public class OtherDialogTests : DialogTest
 	[Fact]
 	public void TagIsSavedWithItsNameAndColourAndReadBack()
 	{
-		Base.ColorChooserForm add = new Base.ColorChooserForm();
+		Base.ColorChooserForm add = ProjectModule.Forms.AddOrEditTag;
 		add.Accepted = false;
 		int messages;
 		Assert.Equal(DialogResult.OK, Show(add, () => add.ColorCode != null, () =>
@@ -28,7 +29,7 @@ public class OtherDialogTests : DialogTest
 		Assert.Equal("Invoices", LicenseValidator.GetTagName(add.ColorName));
 		Assert.Equal("70,130,180", LicenseValidator.GetTagColor(add.ColorName));
 
-		Base.ColorChooserForm edit = new Base.ColorChooserForm();
+		Base.ColorChooserForm edit = ProjectModule.Forms.AddOrEditTag;
 		edit.Accepted = true;
 		edit.ColorName = add.ColorName;
 		Show(edit, () => edit.ColorCode != null, () =>
@@ -44,7 +45,7 @@ public class OtherDialogTests : DialogTest
 	[Fact]
 	public void UserIsAddedThenEditedAndMismatchedPasswordsAreRefused()
 	{
-		App.Export.UserAccountForm add = new App.Export.UserAccountForm();
+		App.Export.UserAccountForm add = ProjectModule.Forms.AddOrEditUser;
 		add.SelectedProfile = "#4059";
 		int messages;
 		Show(add, () => true, () =>
@@ -63,7 +64,7 @@ public class OtherDialogTests : DialogTest
 		Assert.Equal(1, messages);
 		Assert.Equal("Ann Smith", LicenseValidator.LoadUser("ann")["TextBoxFullName"]);
 
-		App.Export.UserAccountForm edit = new App.Export.UserAccountForm();
+		App.Export.UserAccountForm edit = ProjectModule.Forms.AddOrEditUser;
 		edit.SelectedProfile = "#4848";
 		edit.SelectedArchive = "ann";
 		Show(edit, () => true, () =>
@@ -80,7 +81,7 @@ public class OtherDialogTests : DialogTest
 	[Fact]
 	public void FileExtensionIsEnteredIntoTheNamedList()
 	{
-		Mail.PasswordEntryForm entry = new Mail.PasswordEntryForm();
+		Mail.PasswordEntryForm entry = ProjectModule.Forms.SettingsSecurityAddFileExtensions;
 		entry.enteredPassword = "#56597";
 		Show(entry, () => true, () =>
 		{
@@ -99,7 +100,7 @@ public class OtherDialogTests : DialogTest
 	public void DatabaseFileIsMovedToTheNewFolder()
 	{
 		File.WriteAllBytes(GlobalState.Suffix + "#13398", Enumerable.Range(0, 300000).Select(i => (byte)i).ToArray());
-		App.Models.ProgressForm move = new App.Models.ProgressForm();
+		App.Models.ProgressForm move = ProjectModule.Forms.LoadingMoveDatabase;
 		move.SourcePath = GlobalState.Suffix;
 		move.DestinationPath = Path.Combine(folder, "shared");
 		Assert.Equal(DialogResult.OK, move.ShowDialog());
@@ -110,7 +111,7 @@ public class OtherDialogTests : DialogTest
 	[Fact]
 	public void RegistrationRefusesAnEmptyKeyBeforeTheCheckAndShowsTheServersRefusal()
 	{
-		Dialogs.AboutForm registration = new Dialogs.AboutForm();
+		Dialogs.AboutForm registration = ProjectModule.Forms.Registration;
 		Control status = registration.Controls.Find("Label21", true)[0];
 		Show(registration, () => true, () =>
 		{
@@ -149,7 +150,7 @@ public class OtherDialogTests : DialogTest
 	[Fact]
 	public void ScheduleFormRefusesAWeeklyScheduleWithoutADayAndAMissingPassword()
 	{
-		App.Dialogs.LiveMail.ScheduleForm schedule = new App.Dialogs.LiveMail.ScheduleForm();
+		App.Dialogs.LiveMail.ScheduleForm schedule = ProjectModule.Forms.ScheduleSettings;
 		schedule.sharedText = "Work";
 		int messages;
 		Show(schedule, () => true, () =>

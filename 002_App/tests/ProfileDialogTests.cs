@@ -4,6 +4,7 @@ using System.Linq;
 using System.Windows.Forms;
 using Dialogs3;
 using Utilities;
+using App.Dialogs.WindowsMail;
 using Xunit;
 
 /// <summary>
@@ -14,7 +15,7 @@ public class ProfileDialogTests : DialogTest
 	[Fact]
 	public void ServerAccountProfileIsStoredAndEditedAgain()
 	{
-		App.Dialogs.AccountSettingsForm imap = new App.Dialogs.AccountSettingsForm();
+		App.Dialogs.AccountSettingsForm imap = ProjectModule.Forms.NewProfileImap;
 		Assert.Equal(DialogResult.OK, Show(imap, () =>
 		{
 			Assert.Equal(993, imap.NumericUpDownAccountPort.Value);
@@ -30,7 +31,7 @@ public class ProfileDialogTests : DialogTest
 		Assert.NotNull(LicenseValidator.GetImapSettings().ExportProfile("ann@example.com"));
 		Assert.Null(LicenseValidator.GetPop3Settings().ExportProfile("ann@example.com"));
 
-		App.Dialogs.AccountSettingsForm edit = new App.Dialogs.AccountSettingsForm();
+		App.Dialogs.AccountSettingsForm edit = ProjectModule.Forms.NewProfileImap;
 		edit.isCreatingNewProfileFile = true;
 		edit.ProfileName = "ann@example.com";
 		Assert.Equal(DialogResult.OK, Show(edit, () =>
@@ -50,7 +51,7 @@ public class ProfileDialogTests : DialogTest
 	[Fact]
 	public void AnEmptyRequiredFieldKeepsTheDialogOpenAndStoresNothing()
 	{
-		App.Archive.MboxProfileForm mbox = new App.Archive.MboxProfileForm();
+		App.Archive.MboxProfileForm mbox = ProjectModule.Forms.NewProfileMboxFile;
 		bool stayedOpen = false;
 		int messages;
 		DialogResult result = Show(mbox, () => true, () =>
@@ -69,7 +70,7 @@ public class ProfileDialogTests : DialogTest
 	[Fact]
 	public void FileSourceProfileIsStoredAndEditedAgain()
 	{
-		App.Archive.MboxProfileForm mbox = new App.Archive.MboxProfileForm();
+		App.Archive.MboxProfileForm mbox = ProjectModule.Forms.NewProfileMboxFile;
 		Show(mbox, () =>
 		{
 			mbox.TextBoxProfileName.Text = "Old mail";
@@ -80,7 +81,7 @@ public class ProfileDialogTests : DialogTest
 		Assert.Equal("#5251", LicenseValidator.GetEmailClientTypeOfProfile("Old mail"));
 		Assert.NotNull(LicenseValidator.GetMboxSettings().ExportProfile("Old mail"));
 
-		App.Archive.MboxProfileForm edit = new App.Archive.MboxProfileForm();
+		App.Archive.MboxProfileForm edit = ProjectModule.Forms.NewProfileMboxFile;
 		edit.ProfileName = "Old mail";
 		Assert.Equal(DialogResult.Cancel, Show(edit, () =>
 		{
@@ -100,7 +101,7 @@ public class ProfileDialogTests : DialogTest
 		Environment.SetEnvironmentVariable("XDG_DATA_HOME", store);
 		try
 		{
-			App.Dialogs.WindowsMail.WindowsMailOptionsForm windowsMail = new App.Dialogs.WindowsMail.WindowsMailOptionsForm();
+			App.Dialogs.WindowsMail.WindowsMailOptionsForm windowsMail = ProjectModule.Forms.NewProfileWindowsMail;
 			int messages;
 			Assert.Equal(DialogResult.OK, Show(windowsMail, () => !windowsMail.BackgroundWorker1.IsBusy && windowsMail.ComboBoxAccountEmail.Items.Count > 0, () =>
 			{
@@ -112,7 +113,7 @@ public class ProfileDialogTests : DialogTest
 			Assert.Equal("#5213", LicenseValidator.GetEmailClientTypeOfProfile("work@example.com"));
 			Assert.NotNull(LicenseValidator.GetWindowsMailSettings().ExportProfile("work@example.com"));
 
-			App.Dialogs.WindowsMail.WindowsMailOptionsForm edit = new App.Dialogs.WindowsMail.WindowsMailOptionsForm();
+			App.Dialogs.WindowsMail.WindowsMailOptionsForm edit = ProjectModule.Forms.NewProfileWindowsMail;
 			edit.ProfileName = "work@example.com";
 			Show(edit, () => !edit.BackgroundWorker1.IsBusy && edit.ComboBoxAccountEmail.SelectedIndex >= 0, () =>
 			{
@@ -132,7 +133,7 @@ public class ProfileDialogTests : DialogTest
 		string portable = Path.Combine(folder, "portable");
 		Directory.CreateDirectory(portable);
 		File.WriteAllLines(Path.Combine(portable, "profiles.ini"), new[] { "[General]", "StartWithLastProfile=1", "", "[Profile0]", "Name=default", "IsRelative=1", "Path=Profiles/abc.default", "", "[Profile1]", "Name=other", "IsRelative=0", "Path=" + Path.Combine(folder, "other") });
-		ArchiveRuleForms.ProfileSettingsForm mozilla = new ArchiveRuleForms.ProfileSettingsForm();
+		ArchiveRuleForms.ProfileSettingsForm mozilla = ProjectModule.Forms.NewProfileMozillaBased;
 		mozilla.targetFolder = "Thunderbird";
 		mozilla.archiveOnStart = true;
 		mozilla.archiveFolder = portable;
@@ -148,7 +149,7 @@ public class ProfileDialogTests : DialogTest
 		Assert.Equal(Path.Combine(folder, "other"), LicenseValidator.LoadProfile("Thunderbird at work")["ProfileFolder"]);
 		Assert.NotNull(LicenseValidator.GetMozillaSettings().ExportProfile("Thunderbird at work"));
 
-		ArchiveRuleForms.ProfileSettingsForm edit = new ArchiveRuleForms.ProfileSettingsForm();
+		ArchiveRuleForms.ProfileSettingsForm edit = ProjectModule.Forms.NewProfileMozillaBased;
 		edit.isCreatingNewProfileFile = true;
 		edit.ProfileName = "Thunderbird at work";
 		edit.MozillaLikeClient = "Thunderbird";

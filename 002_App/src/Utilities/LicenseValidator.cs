@@ -40,7 +40,7 @@ namespace Utilities
 		{
 			GlobalState.Separator = iniPath;
 			IniFile ini = new IniFile(iniPath);
-			string defaultFolder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonDocuments), Application.ProductName);
+			string defaultFolder = Path.Combine(CommonDocumentsFolder(), Application.ProductName);
 			GlobalState.Suffix = ini.GetValue(Resolver(2906), Resolver(13199), defaultFolder);
 			GlobalState.Checksum = GlobalState.Suffix + Resolver(13398);
 			GlobalState.IsLocked = ini.GetValue(Resolver(4928), Resolver(4941), Resolver(4954)) == Resolver(4954);
@@ -53,6 +53,16 @@ namespace Utilities
 					Execute(reader.ReadToEnd());
 				}
 			}
+		}
+
+		/// <summary>
+		/// The documents folder shared by all users; Mono has none, and there the shared data
+		/// folder takes its place.
+		/// </summary>
+		internal static string CommonDocumentsFolder()
+		{
+			string folder = Environment.GetFolderPath(Environment.SpecialFolder.CommonDocuments);
+			return folder.Length > 0 ? folder : Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData);
 		}
 
 		/// <summary>

@@ -610,14 +610,12 @@ namespace App.Dialogs
 		}
 
 		/// <summary>
-		/// Leaving before the last page asks first; No keeps the wizard open.
+		/// The folder browsers of the shared-folder pages are let go with the wizard.
 		/// </summary>
 		private void Form11_FormClosing(object sender, FormClosingEventArgs e)
 		{
-			if (TabControl1.SelectedTab != TabPage7 && e.CloseReason == CloseReason.UserClosing)
-			{
-				e.Cancel = MessageBox.Show("Leave the database set-up?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) != DialogResult.Yes;
-			}
+			FolderBrowserDialog1.Dispose();
+			FolderBrowserDialog2.Dispose();
 		}
 
 		/// <summary>

@@ -1,4 +1,4 @@
-using Alphaleonis.Win32.Filesystem;
+using System.IO;
 using App.Dialogs.WindowsMail;
 using Dialogs;
 using Dialogs2;
@@ -888,7 +888,7 @@ namespace App.Dialogs
             // Documents is C:\Users\Public\Documents, the parent is C:\Users\Public and the
             // product name is joined to it by string 13654. This runs on every entry and
             // overwrites any path chosen earlier.
-            DirectoryInfo documents = new DirectoryInfo(Environment.GetFolderPath(Environment.SpecialFolder.CommonDocuments));
+            DirectoryInfo documents = new DirectoryInfo(LicenseValidator.CommonDocumentsFolder());
             TextBox1.Text = documents.Parent.FullName + resourceStrings.Invoke(13654) + Application.ProductName;
         }
 
@@ -907,7 +907,7 @@ namespace App.Dialogs
 
         private void Button1_Click(Object sender, EventArgs e)
         {
-            DirectoryInfo documents = new DirectoryInfo(Environment.GetFolderPath(Environment.SpecialFolder.CommonDocuments));
+            DirectoryInfo documents = new DirectoryInfo(LicenseValidator.CommonDocumentsFolder());
             // The browser opens at the default location, not at the path currently in TextBox1.
             FolderBrowserDialog1.SelectedPath = documents.Parent.FullName + resourceStrings.Invoke(13654) + Application.ProductName;
             if (FolderBrowserDialog1.ShowDialog() == DialogResult.OK)
