@@ -283,8 +283,9 @@ namespace Utilities
 		/// </summary>
 		internal static void SetDatabaseMode(ConnectionChannel channel, string mode)
 		{
-			new IniFile(GlobalState.Separator).SetValue(Resolver(4928), channel.ToString(), mode);
-			new IniFile(GlobalState.Separator).SetValue(Resolver(4928), Resolver(4941), channel == ConnectionChannel.SharedFolder ? Resolver(4954) : channel.ToString());
+			IniFile ini = new IniFile(GlobalState.Separator);
+			ini.SetValue(Resolver(4928), channel.ToString(), mode);
+			ini.SetValue(Resolver(4928), Resolver(4941), channel == ConnectionChannel.SharedFolder ? Resolver(4954) : channel.ToString());
 			GlobalState.IsLocked = channel == ConnectionChannel.SharedFolder;
 		}
 

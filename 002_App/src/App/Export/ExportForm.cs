@@ -21,6 +21,7 @@ namespace App.Export
 		internal string Caption;
 
 		private readonly ExportKind kind;
+		private readonly bool server;
 		internal Label LabelTarget;
 		internal TextBox TextBoxTarget;
 		internal Button ButtonBrowse;
@@ -36,24 +37,61 @@ namespace App.Export
 		protected ExportForm(ExportKind kind, string target)
 		{
 			this.kind = kind;
-			bool server = kind == ExportKind.Imap || kind == ExportKind.Exchange;
-			LabelTarget = new Label { Name = "LabelTarget", Text = target, AutoSize = true, Dock = DockStyle.Top };
-			TextBoxTarget = new TextBox { Name = "TextBoxTarget", AccessibleName = target, Dock = DockStyle.Top };
-			ButtonBrowse = new Button { Name = "ButtonBrowse", Text = "Browse...", Dock = DockStyle.Top, Visible = !server };
-			TextBoxUser = new TextBox { Name = "TextBoxUser", AccessibleName = "User", Dock = DockStyle.Top, Visible = server };
-			TextBoxPassword = new TextBox { Name = "TextBoxPassword", AccessibleName = "Password", UseSystemPasswordChar = true, Dock = DockStyle.Top, Visible = server || kind == ExportKind.Zip };
-			ButtonOK = new Button { Name = "ButtonOK", Text = "OK", Dock = DockStyle.Bottom };
-			ButtonCancel = new Button { Name = "ButtonCancel", Text = "Cancel", DialogResult = DialogResult.Cancel, Dock = DockStyle.Bottom };
+			server = kind == ExportKind.Imap || kind == ExportKind.Exchange;
+			InitializeComponent(target);
+		}
+
+		/// <summary>
+		/// A server takes a user and a password instead of Browse; a ZIP file takes a password.
+		/// </summary>
+		private void InitializeComponent(string target)
+		{
+			LabelTarget = new Label();
+			TextBoxTarget = new TextBox();
+			ButtonBrowse = new Button();
+			TextBoxUser = new TextBox();
+			TextBoxPassword = new TextBox();
+			ButtonOK = new Button();
+			ButtonCancel = new Button();
+			SuspendLayout();
+			LabelTarget.Text = target;
+			LabelTarget.AutoSize = true;
+			LabelTarget.Dock = DockStyle.Top;
+			TextBoxTarget.AccessibleName = target;
+			TextBoxTarget.Dock = DockStyle.Top;
+			ButtonBrowse.Text = "Browse...";
+			ButtonBrowse.Dock = DockStyle.Top;
+			ButtonBrowse.Visible = !server;
 			ButtonBrowse.Click += ButtonBrowse_Click;
+			TextBoxUser.AccessibleName = "User";
+			TextBoxUser.Dock = DockStyle.Top;
+			TextBoxUser.Visible = server;
+			TextBoxPassword.AccessibleName = "Password";
+			TextBoxPassword.UseSystemPasswordChar = true;
+			TextBoxPassword.Dock = DockStyle.Top;
+			TextBoxPassword.Visible = server || kind == ExportKind.Zip;
+			ButtonOK.Text = "OK";
+			ButtonOK.Dock = DockStyle.Bottom;
 			ButtonOK.Click += ButtonOK_Click;
+			ButtonCancel.Text = "Cancel";
+			ButtonCancel.DialogResult = DialogResult.Cancel;
+			ButtonCancel.Dock = DockStyle.Bottom;
 			ButtonCancel.Click += ButtonCancel_Click;
-			Controls.AddRange(new Control[] { ButtonCancel, ButtonOK, TextBoxPassword, TextBoxUser, ButtonBrowse, TextBoxTarget, LabelTarget });
-			Load += ExportForm_Load;
+			Controls.Add(ButtonCancel);
+			Controls.Add(ButtonOK);
+			Controls.Add(TextBoxPassword);
+			Controls.Add(TextBoxUser);
+			Controls.Add(ButtonBrowse);
+			Controls.Add(TextBoxTarget);
+			Controls.Add(LabelTarget);
 			AcceptButton = ButtonOK;
 			CancelButton = ButtonCancel;
 			ClientSize = new System.Drawing.Size(420, 200);
 			FormBorderStyle = FormBorderStyle.FixedDialog;
 			StartPosition = FormStartPosition.CenterParent;
+			Load += ExportForm_Load;
+			ResumeLayout(false);
+			PerformLayout();
 		}
 
 		private void ExportForm_Load(object sender, EventArgs e)
@@ -107,7 +145,6 @@ namespace App.Export
 		private void ButtonOK_Click(object sender, EventArgs e)
 		{
 			string target = TextBoxTarget.Text.Trim();
-			bool server = kind == ExportKind.Imap || kind == ExportKind.Exchange;
 			if (!LicenseValidator.RequiredFieldsFilled(TextBoxTarget, server ? TextBoxUser : null))
 			{
 				return;

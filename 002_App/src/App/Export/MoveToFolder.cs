@@ -23,16 +23,33 @@ namespace App.Export
 
 		public MoveToFolder()
 		{
-			TreeView1 = new TreeView { Name = "TreeView1", AccessibleName = "Folder", HideSelection = false, Dock = DockStyle.Fill };
-			ButtonOK = new Button { Name = "ButtonOK", Text = "Move", Dock = DockStyle.Bottom };
-			ButtonCancel = new Button { Name = "ButtonCancel", Text = "Cancel", DialogResult = DialogResult.Cancel, Dock = DockStyle.Bottom };
+			InitializeComponent();
+		}
+
+		private void InitializeComponent()
+		{
+			TreeView1 = new TreeView();
+			ButtonOK = new Button();
+			ButtonCancel = new Button();
+			SuspendLayout();
+			TreeView1.AccessibleName = "Folder";
+			TreeView1.HideSelection = false;
+			TreeView1.Dock = DockStyle.Fill;
+			ButtonOK.Text = "Move";
+			ButtonOK.Dock = DockStyle.Bottom;
 			ButtonOK.Click += ButtonOK_Click;
-			Controls.AddRange(new Control[] { TreeView1, ButtonOK, ButtonCancel });
-			Load += MoveToFolder_Load;
+			ButtonCancel.Text = "Cancel";
+			ButtonCancel.DialogResult = DialogResult.Cancel;
+			ButtonCancel.Dock = DockStyle.Bottom;
+			Controls.Add(TreeView1);
+			Controls.Add(ButtonOK);
+			Controls.Add(ButtonCancel);
 			AcceptButton = ButtonOK;
 			CancelButton = ButtonCancel;
 			ClientSize = new System.Drawing.Size(360, 420);
 			StartPosition = FormStartPosition.CenterParent;
+			Load += MoveToFolder_Load;
+			ResumeLayout(false);
 		}
 
 		private void MoveToFolder_Load(object sender, EventArgs e)
