@@ -35,5 +35,12 @@ namespace Utilities
 			answer = "The licence server refused the key.";
 			return false;
 		}
+
+		/// <summary>
+		/// The trial's limit on saving an archived message: the message's file, as lii hands it
+		/// on, and whether this copy, with no licence, is restricted. It always is.
+		/// </summary>
+		internal static string lii(string message) { return message; }
+		internal static bool lxq(string message) { return true; }
 	}
 }

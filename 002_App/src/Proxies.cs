@@ -103,7 +103,7 @@ internal static class Holder143
 internal static class Holder186
 {
 	internal static readonly Func<string, string, bool> Instance6 = (text, part) => text.Contains(part);
-	internal static readonly Func<string, string, bool> Instance4 = string.Equals;
+	internal static readonly Func<object, string, bool> Instance4 = (text, suffix) => Conversions.ToString(text).EndsWith(suffix, StringComparison.Ordinal);
 }
 
 internal static class Holder187
@@ -133,6 +133,9 @@ internal static class Holder191
 	internal static readonly Func<object, string> Instance94 = node => Conversions.ToString(((TreeNode)node).Tag);
 	internal static readonly Func<object, string> Instance96 = node => ((TreeNode)node).Name;
 	internal static readonly Func<object, string> Instance98 = node => ((TreeNode)node).Text;
+	internal static readonly Func<Microsoft.VisualBasic.Devices.ComputerInfo, string> Instance78 = info => info.OSFullName;
+	internal static readonly Func<Microsoft.VisualBasic.ApplicationServices.User, string> Instance80 = user => user.Name;
+	internal static readonly Func<ulong, string> Instance110 = bytes => bytes.ToString();
 }
 
 internal static class Holder192
@@ -365,4 +368,27 @@ internal static class StyleColorSetter
 internal static class TabSelector
 {
 	internal static readonly Action<object, TabPage> Select = (tabControl, page) => ((TabControl)tabControl).SelectedTab = page;
+}
+
+internal static class EventHandlerRegistry
+{
+	internal static readonly Action<ToolStripItem, EventHandler> HandlerRemover = (item, handler) => item.Click -= handler;
+	internal static readonly Action<ToolStripItem, EventHandler> AddClickHandler = (item, handler) => item.Click += handler;
+	internal static readonly Action<CheckBox, EventHandler> CheckedChangedRemover = (box, handler) => box.CheckedChanged -= handler;
+	internal static readonly Action<CheckBox, EventHandler> AddCheckedChangedHandler = (box, handler) => box.CheckedChanged += handler;
+}
+
+internal static class Holder092
+{
+	internal static readonly Func<Microsoft.VisualBasic.Devices.ComputerInfo, ulong> Instance2 = info => info.TotalPhysicalMemory;
+}
+
+internal static class Holder182
+{
+	internal static readonly Func<bool> Instance2 = () => Environment.Is64BitOperatingSystem;
+}
+
+internal static class FileDialogResultSetter
+{
+	internal static readonly Action<FileDialog, int> SetFilterIndex = (dialog, index) => dialog.FilterIndex = index;
 }

@@ -7,7 +7,7 @@ namespace AccountSettings {
     /// members without naming the class. All state sits in static fields of the nested types below.
     /// </summary>
     [global::Microsoft.VisualBasic.CompilerServices.StandardModule]
-    internal sealed class StringDecryptors {
+    internal sealed partial class StringDecryptors {
         /// <summary>
         /// Every member below turns a numeric key into text through Decryptor. Many keys are shared
         /// across methods. Key 3507 is the fallback of every text reader, and 4771, 4772 and 4773

@@ -11,7 +11,7 @@ namespace Dialogs3
     /// a value set by one form is seen by all others. Nothing here guards concurrent access.
     /// </summary>
     [Microsoft.VisualBasic.CompilerServices.StandardModule]
-    internal sealed class GlobalState
+    internal sealed partial class GlobalState
     {
         /// <summary>
         /// Until assigned, strings and objects here are null, numbers zero and flags false.

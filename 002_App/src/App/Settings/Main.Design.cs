@@ -10,6 +10,7 @@ using Dialogs;
 using Dialogs2;
 using Dialogs3;
 using Utilities;
+using norroRo.Class;
 
 namespace App.Settings
 {

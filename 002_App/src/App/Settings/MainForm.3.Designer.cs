@@ -109,6 +109,9 @@ namespace App.Settings
         private void MoveToFolderClick(object a, EventArgs b)
         {
             ProjectModule.Forms.MoveToFolder.editionText = StringTable.Invoke(7477);
+            ProjectModule.Forms.MoveToFolder.ArchiveFolder = TreeViewArchive.SelectedNode == null ? null : LicenseValidator.GetArchiveNode(TreeViewArchive.SelectedNode).Text;
+            ProjectModule.Forms.MoveToFolder.SelectedMessages.Clear();
+            ProjectModule.Forms.MoveToFolder.SelectedMessages.AddRange(SelectedMessageFiles());
             ComponentLauncher.ShowDialog.Invoke((object)ProjectModule.Forms.MoveToFolder);
         }
         private void DeleteMessageClick(object a, System.EventArgs b)

@@ -90,7 +90,7 @@ namespace App.Settings
                 // compares target and method, so this delegate matches one created earlier for the
                 // same method on this form.
                 EventHandler handler = RemoveSearchResultsToolStripMenuItem_Click;
-                EventHandlerRegistry remover = EventHandlerRegistry.HandlerRemover;
+                var remover = EventHandlerRegistry.HandlerRemover;
                 // The outgoing item has to be detached before the field is overwritten, because
                 // after the assignment the form no longer holds a reference to it. The check skips
                 // this step on the first assignment, when the field is still null.
@@ -103,7 +103,7 @@ namespace App.Settings
                 // nothing. Reassigning the same item still runs the remover before the adder, so
                 // repeated assignment passes through a detach each time.
                 removeSearchResultsToolStripMenuItem = value;
-                EventHandlerRegistry adder = EventHandlerRegistry.AddClickHandler;
+                var adder = EventHandlerRegistry.AddClickHandler;
                 if (removeSearchResultsToolStripMenuItem != null)
                 {
                     adder.Invoke(removeSearchResultsToolStripMenuItem, handler);
@@ -123,14 +123,14 @@ namespace App.Settings
                 // variant below and the Third variant after it. Exchanging the handler names
                 // exchanges which item starts which browse.
                 EventHandler handler = BrowseMozillaPortableLocation;
-                EventHandlerRegistry remover = EventHandlerRegistry.HandlerRemover;
+                var remover = EventHandlerRegistry.HandlerRemover;
                 if (mozillaThunderbirdPortableToolStripMenuItem != null)
                 {
                     remover.Invoke(mozillaThunderbirdPortableToolStripMenuItem, handler);
                 }
 
                 mozillaThunderbirdPortableToolStripMenuItem = value;
-                EventHandlerRegistry adder = EventHandlerRegistry.AddClickHandler;
+                var adder = EventHandlerRegistry.AddClickHandler;
                 if (mozillaThunderbirdPortableToolStripMenuItem != null)
                 {
                     adder.Invoke(mozillaThunderbirdPortableToolStripMenuItem, handler);
@@ -149,14 +149,14 @@ namespace App.Settings
                 // This is the second of the three portable browse handlers and is tied only to
                 // this item.
                 EventHandler handler = BrowseMozillaPortableLocationSecond;
-                EventHandlerRegistry remover = EventHandlerRegistry.HandlerRemover;
+                var remover = EventHandlerRegistry.HandlerRemover;
                 if (mozillaSeaMonkeyPortableToolStripMenuItem != null)
                 {
                     remover.Invoke(mozillaSeaMonkeyPortableToolStripMenuItem, handler);
                 }
 
                 mozillaSeaMonkeyPortableToolStripMenuItem = value;
-                EventHandlerRegistry adder = EventHandlerRegistry.AddClickHandler;
+                var adder = EventHandlerRegistry.AddClickHandler;
                 if (mozillaSeaMonkeyPortableToolStripMenuItem != null)
                 {
                     adder.Invoke(mozillaSeaMonkeyPortableToolStripMenuItem, handler);
@@ -175,14 +175,14 @@ namespace App.Settings
                 // This is the third of the three portable browse handlers and is tied only to this
                 // item.
                 EventHandler handler = BrowseMozillaPortableLocationThird;
-                EventHandlerRegistry remover = EventHandlerRegistry.HandlerRemover;
+                var remover = EventHandlerRegistry.HandlerRemover;
                 if (postboxPortableToolStripMenuItem != null)
                 {
                     remover.Invoke(postboxPortableToolStripMenuItem, handler);
                 }
 
                 postboxPortableToolStripMenuItem = value;
-                EventHandlerRegistry adder = EventHandlerRegistry.AddClickHandler;
+                var adder = EventHandlerRegistry.AddClickHandler;
                 if (postboxPortableToolStripMenuItem != null)
                 {
                     adder.Invoke(postboxPortableToolStripMenuItem, handler);
@@ -203,14 +203,14 @@ namespace App.Settings
             set
             {
                 EventHandler handler = LockRetentionPolicyToolStripMenuItem_Click;
-                EventHandlerRegistry remover = EventHandlerRegistry.HandlerRemover;
+                var remover = EventHandlerRegistry.HandlerRemover;
                 if (lockRetentionPolicyToolStripMenuItem != null)
                 {
                     remover.Invoke(lockRetentionPolicyToolStripMenuItem, handler);
                 }
 
                 lockRetentionPolicyToolStripMenuItem = value;
-                EventHandlerRegistry adder = EventHandlerRegistry.AddClickHandler;
+                var adder = EventHandlerRegistry.AddClickHandler;
                 if (lockRetentionPolicyToolStripMenuItem != null)
                 {
                     adder.Invoke(lockRetentionPolicyToolStripMenuItem, handler);
@@ -425,14 +425,14 @@ namespace App.Settings
                 // CheckedChanged is raised whenever Checked changes, including when code sets it.
                 // Once attached, the handler therefore also runs for values loaded into this check
                 // box.
-                EventHandlerRegistry remover = EventHandlerRegistry.CheckedChangedRemover;
+                var remover = EventHandlerRegistry.CheckedChangedRemover;
                 if (checkBoxSpamFilterSpamAssassin != null)
                 {
                     remover.Invoke(checkBoxSpamFilterSpamAssassin, handler);
                 }
 
                 checkBoxSpamFilterSpamAssassin = value;
-                EventHandlerRegistry adder = EventHandlerRegistry.AddCheckedChangedHandler;
+                var adder = EventHandlerRegistry.AddCheckedChangedHandler;
                 if (checkBoxSpamFilterSpamAssassin != null)
                 {
                     adder.Invoke(checkBoxSpamFilterSpamAssassin, handler);
@@ -465,14 +465,14 @@ namespace App.Settings
             set
             {
                 EventHandler handler = CheckBoxSpamFilterDnsbl_CheckedChanged;
-                EventHandlerRegistry remover = EventHandlerRegistry.CheckedChangedRemover;
+                var remover = EventHandlerRegistry.CheckedChangedRemover;
                 if (checkBoxSpamFilterDnsbl != null)
                 {
                     remover.Invoke(checkBoxSpamFilterDnsbl, handler);
                 }
 
                 checkBoxSpamFilterDnsbl = value;
-                EventHandlerRegistry adder = EventHandlerRegistry.AddCheckedChangedHandler;
+                var adder = EventHandlerRegistry.AddCheckedChangedHandler;
                 if (checkBoxSpamFilterDnsbl != null)
                 {
                     adder.Invoke(checkBoxSpamFilterDnsbl, handler);
@@ -517,14 +517,14 @@ namespace App.Settings
             set
             {
                 EventHandler handler = SelectAllToolStripMenuItem1_Click;
-                EventHandlerRegistry remover = EventHandlerRegistry.HandlerRemover;
+                var remover = EventHandlerRegistry.HandlerRemover;
                 if (selectAllToolStripMenuItem1 != null)
                 {
                     remover.Invoke(selectAllToolStripMenuItem1, handler);
                 }
 
                 selectAllToolStripMenuItem1 = value;
-                EventHandlerRegistry adder = EventHandlerRegistry.AddClickHandler;
+                var adder = EventHandlerRegistry.AddClickHandler;
                 if (selectAllToolStripMenuItem1 != null)
                 {
                     adder.Invoke(selectAllToolStripMenuItem1, handler);
@@ -545,14 +545,14 @@ namespace App.Settings
             set
             {
                 EventHandler handler = ClearAllToolStripMenuItem1_Click;
-                EventHandlerRegistry remover = EventHandlerRegistry.HandlerRemover;
+                var remover = EventHandlerRegistry.HandlerRemover;
                 if (clearAllToolStripMenuItem1 != null)
                 {
                     remover.Invoke(clearAllToolStripMenuItem1, handler);
                 }
 
                 clearAllToolStripMenuItem1 = value;
-                EventHandlerRegistry adder = EventHandlerRegistry.AddClickHandler;
+                var adder = EventHandlerRegistry.AddClickHandler;
                 if (clearAllToolStripMenuItem1 != null)
                 {
                     adder.Invoke(clearAllToolStripMenuItem1, handler);
@@ -573,14 +573,14 @@ namespace App.Settings
             set
             {
                 EventHandler handler = AddToolStripMenuItem2_Click;
-                EventHandlerRegistry remover = EventHandlerRegistry.HandlerRemover;
+                var remover = EventHandlerRegistry.HandlerRemover;
                 if (addToolStripMenuItem2 != null)
                 {
                     remover.Invoke(addToolStripMenuItem2, handler);
                 }
 
                 addToolStripMenuItem2 = value;
-                EventHandlerRegistry adder = EventHandlerRegistry.AddClickHandler;
+                var adder = EventHandlerRegistry.AddClickHandler;
                 if (addToolStripMenuItem2 != null)
                 {
                     adder.Invoke(addToolStripMenuItem2, handler);

@@ -45,7 +45,7 @@ namespace App.Settings {
             if (ListViewSpamFilterDNSBL.SelectedItems.Count > 0) {
                 // The prompt wording follows the selection count. One item gets the singular
                 // question, two or more get the plural.
-                string question = (ListViewSpamFilterDNSBL.SelectedItems.Count > 1) ? Dialogs.StringResources.AskForDnsblsDeletion : Dialogs.StringResources.AskForDnsblDeletion;
+                string question = (ListViewSpamFilterDNSBL.SelectedItems.Count > 1) ? global::Dialogs.StringResources.AskForDnsblsDeletion : global::Dialogs.StringResources.AskForDnsblDeletion;
                 DialogResult answer = MessageBoxPresenter.MessageBoxService(question, ResourceFormatter.LocalizedText(StringTable(2874), ApplicationContext.UserInfo()), MessageBoxButtons.YesNo, MessageBoxIcon.Question);
                 if (answer == DialogResult.Yes) {
                     try {
@@ -57,7 +57,7 @@ namespace App.Settings {
                                 // A log entry is written per removed entry, and only when logging
                                 // of spam filter management is switched on.
                                 if (Utilities.LicenseValidator.IsActionLogged(MailShelf.UserAction.ManageSpamFilter)) {
-                                    AccountSettings.StringDecryptors.LogUserAction(MailShelf.UserAction.ManageSpamFilter, ItemTextGetter.AsString(Holder009.Instance1(Holder009.Instance1(StringTable(4183), EnumeratorCurrentReader.TextOf(item)), StringTable(7838))));
+                                    global::AccountSettings.StringDecryptors.LogUserAction(MailShelf.UserAction.ManageSpamFilter, ItemTextGetter.AsString(Holder009.Instance1(Holder009.Instance1(StringTable(4183), EnumeratorCurrentReader.TextOf(item)), StringTable(7838))));
                                 }
                             }
                         }
@@ -100,7 +100,7 @@ namespace App.Settings {
             if (ListViewSelector.SelectedItemsOf(ListViewSettingsUsers).Count > 0) {
                 // Same confirmation pattern as for spam filter entries: nothing changes unless the
                 // user answers Yes.
-                string question = (ListViewSettingsUsers.SelectedItems.Count > 1) ? Dialogs.StringResources.AskForUsersRemoval : Dialogs.StringResources.AskForUserRemoval;
+                string question = (ListViewSettingsUsers.SelectedItems.Count > 1) ? global::Dialogs.StringResources.AskForUsersRemoval : global::Dialogs.StringResources.AskForUserRemoval;
                 DialogResult answer = MessageBoxPresenter.MessageBoxService(question, ResourceFormatter.LocalizedText(StringTable(2874), ApplicationContext.UserInfo()), MessageBoxButtons.YesNo, MessageBoxIcon.Question);
                 if (answer == DialogResult.Yes) {
                     try {
@@ -114,7 +114,7 @@ namespace App.Settings {
                                 if (ExtensionChecker.AreEqual(EnumeratorCurrentReader.TextOf(item), Dialogs3.GlobalState.Query, false)) {
                                     // This warning appears once for each matching item, and the
                                     // loop carries on.
-                                    MessageBoxPresenter.MessageBoxService(Dialogs.StringResources.CurrentlyLoggedOnUserNotDeleted, ResourceFormatter.LocalizedText(StringTable(2874), ApplicationContext.UserInfo()), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+                                    MessageBoxPresenter.MessageBoxService(global::Dialogs.StringResources.CurrentlyLoggedOnUserNotDeleted, ResourceFormatter.LocalizedText(StringTable(2874), ApplicationContext.UserInfo()), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                                 }
                                 else {
                                     Utilities.LicenseValidator.RemoveUser(ItemTextGetter.AsString(EnumeratorCurrentReader.TextOf(item)));
@@ -140,7 +140,7 @@ namespace App.Settings {
         }
         private void EnableSelectedUsers(object sender, System.EventArgs e) {
             if (ListViewSelector.SelectedItemsOf(ListViewSettingsUsers).Count > 0) {
-                string question = (ListViewSettingsUsers.SelectedItems.Count > 1) ? Dialogs.StringResources.AskForUsersEnable : Dialogs.StringResources.AskForUserEnable;
+                string question = (ListViewSettingsUsers.SelectedItems.Count > 1) ? global::Dialogs.StringResources.AskForUsersEnable : global::Dialogs.StringResources.AskForUserEnable;
                 DialogResult answer = MessageBoxPresenter.MessageBoxService(question, ResourceFormatter.LocalizedText(StringTable(2874), ApplicationContext.UserInfo()), MessageBoxButtons.YesNo, MessageBoxIcon.Question);
                 if (answer == DialogResult.Yes) {
                     try {
@@ -152,7 +152,7 @@ namespace App.Settings {
                                 // user value. Unlike removal and disabling, items that fail the
                                 // check get no message.
                                 if (Holder056.Instance1(Holder192.Instance2(AccountLookup.CompareNotEqual(EnumeratorCurrentReader.TextOf(item), Dialogs3.GlobalState.Query, false)))) {
-                                    AccountSettings.StringDecryptors.SetUserEnabled(ItemTextGetter.AsString(EnumeratorCurrentReader.TextOf(item)), true);
+                                    global::AccountSettings.StringDecryptors.SetUserEnabled(ItemTextGetter.AsString(EnumeratorCurrentReader.TextOf(item)), true);
                                 }
                             }
                         }
@@ -175,7 +175,7 @@ namespace App.Settings {
         }
         private void DisableSelectedUsers(object sender, System.EventArgs e) {
             if (ListViewSelector.SelectedItemsOf(ListViewSettingsUsers).Count > 0) {
-                string question = (ListViewSettingsUsers.SelectedItems.Count > 1) ? Dialogs.StringResources.AskForUsersDisable : Dialogs.StringResources.AskForUserDisable;
+                string question = (ListViewSettingsUsers.SelectedItems.Count > 1) ? global::Dialogs.StringResources.AskForUsersDisable : global::Dialogs.StringResources.AskForUserDisable;
                 DialogResult answer = MessageBoxPresenter.MessageBoxService(question, ResourceFormatter.LocalizedText(StringTable(2874), ApplicationContext.UserInfo()), MessageBoxButtons.YesNo, MessageBoxIcon.Question);
                 if (answer == DialogResult.Yes) {
                     try {
@@ -187,10 +187,10 @@ namespace App.Settings {
                                 // user is disabled, and the list is reloaded afterwards.
                                 bool isCurrentUser = ExtensionChecker.AreEqual(EnumeratorCurrentReader.TextOf(item), Dialogs3.GlobalState.Query, false);
                                 if (isCurrentUser) {
-                                    MessageBoxPresenter.MessageBoxService(Dialogs.StringResources.CurrentlyLoggedOnUserNoDisable, ResourceFormatter.LocalizedText(StringTable(2874), ApplicationContext.UserInfo()), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+                                    MessageBoxPresenter.MessageBoxService(global::Dialogs.StringResources.CurrentlyLoggedOnUserNoDisable, ResourceFormatter.LocalizedText(StringTable(2874), ApplicationContext.UserInfo()), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                                 }
                                 else {
-                                    AccountSettings.StringDecryptors.SetUserEnabled(ItemTextGetter.AsString(EnumeratorCurrentReader.TextOf(item)), false);
+                                    global::AccountSettings.StringDecryptors.SetUserEnabled(ItemTextGetter.AsString(EnumeratorCurrentReader.TextOf(item)), false);
                                 }
                             }
                         }

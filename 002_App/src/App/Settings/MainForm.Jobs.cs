@@ -1,0 +1,538 @@
+namespace App.Settings
+{
+    using System;
+    using System.Collections.Generic;
+    using System.ComponentModel;
+    using System.Diagnostics;
+    using System.IO;
+    using System.Windows.Forms;
+    using Microsoft.VisualBasic;
+    using Microsoft.VisualBasic.ApplicationServices;
+    using Microsoft.VisualBasic.Devices;
+    using App.Dialogs.WindowsMail;
+    using Dialogs3;
+    using Utilities;
+
+    /// <summary>
+    /// The main window's jobs whose bodies the handlers and members call: the window's start and
+    /// end, the tabs, the tray, the archive tree and grid, the settings that save to the INI file,
+    /// the lists of the settings pages and the spam filter test.
+    /// </summary>
+    internal partial class MainForm
+    {
+        /// <summary>
+        /// Set while the settings are being read into the controls, so that their handlers do not
+        /// write them back.
+        /// </summary>
+        private bool col;
+
+        private static readonly Func<string, Process> ProcessLauncher = Process.Start;
+        private static readonly Func<string[], string> MailBodyBuilder = string.Concat;
+        private static readonly Func<string, string, string> LocalizedText = string.Concat;
+        private static readonly Func<string> ComputerInfo = () => new Microsoft.VisualBasic.Devices.ComputerInfo().OSFullName;
+        private static readonly Func<Computer, Microsoft.VisualBasic.Devices.ComputerInfo> ComputerResolver = computer => computer.Info;
+        private static readonly Func<User> UserResolver = () => ProjectModule.User;
+        private static readonly Func<string> UserInfo = () => Application.ProductName;
+        private static readonly Func<string, string, string, string> PathBuilder = string.Concat;
+        private static readonly Func<string, string, MessageBoxButtons, MessageBoxIcon, DialogResult> MessageBoxService = MessageBox.Show;
+        private static readonly Func<Form, FormWindowState> WindowStateRules = form => form.WindowState;
+        private static readonly Func<norroRo.Class.IniFile, string, string, string, string> ColorPalette = (ini, section, key, defaultValue) => ini.GetValue(section, key, defaultValue);
+        private static readonly Action ApplicationExit = Application.Exit;
+
+        private void MainFormLoad(object sender, EventArgs e)
+        {
+            isLoading = true;
+            col = true;
+            string search = StringTable.Invoke(52271);
+            CheckBoxSearchFrom.Checked = IniSettings.GetValue(search, StringTable.Invoke(52376), bool.TrueString) == bool.TrueString;
+            CheckBoxSearchTo.Checked = IniSettings.GetValue(search, StringTable.Invoke(52393), bool.TrueString) == bool.TrueString;
+            CheckBoxSearchReplyTo.Checked = IniSettings.GetValue(search, StringTable.Invoke(52406), bool.FalseString) == bool.TrueString;
+            CheckBoxSearchCc.Checked = IniSettings.GetValue(search, StringTable.Invoke(52427), bool.FalseString) == bool.TrueString;
+            CheckBoxSearchBcc.Checked = IniSettings.GetValue(search, StringTable.Invoke(52440), bool.FalseString) == bool.TrueString;
+            TextBoxSearchSize.Text = IniSettings.GetValue(search, StringTable.Invoke(52583), string.Empty);
+            TextBoxSearchMaxSize.Text = IniSettings.GetValue(search, StringTable.Invoke(52600), string.Empty);
+            RadioButtonViewHorizontal.Checked = IniSettings.GetValue(StringTable.Invoke(51499), StringTable.Invoke(51554), StringTable.Invoke(2997)) == StringTable.Invoke(3632);
+            RadioButtonViewVertical.Checked = !RadioButtonViewHorizontal.Checked;
+            foreach (System.Drawing.FontFamily family in System.Drawing.FontFamily.Families)
+            {
+                ComboBoxFontName.Items.Add(family.Name);
+            }
+            ComboBoxFontSize.Items.AddRange(new object[] { "8", "9", "10", "11", "12", "14", "16" });
+            ComboBoxFontName.SelectedItem = IniSettings.GetValue(StringTable.Invoke(7240), StringTable.Invoke(7283), Font.FontFamily.Name);
+            ComboBoxFontSize.SelectedItem = IniSettings.GetValue(StringTable.Invoke(7240), StringTable.Invoke(7296), "9");
+            CheckBoxAllowAutoLogin.Checked = ReadFlag("AllowAutoLogin");
+            CheckBoxAllowPasswordRembering.Checked = ReadFlag("AllowPasswordRemembering");
+            CheckBoxEnumerateUserNames.Checked = ReadFlag("EnumerateUserNames");
+            CheckBoxEnableLog.Checked = ReadFlag("EnableLog");
+            CheckBoxErrorHandlingReattempt.Checked = ReadFlag("ErrorHandlingReattempt");
+            CheckBoxEmailAlertsAddLogToNotification.Checked = ReadFlag("AddLogToNotification");
+            CheckBoxEmailAlertsNotifyOnInteraction.Checked = ReadFlag("NotifyOnInteraction");
+            CheckBoxEmailAlertsNotifyOnFailure.Checked = ReadFlag("NotifyOnFailure");
+            CheckBoxEmailAlertsNotifyOnCompletion.Checked = ReadFlag("NotifyOnCompletion");
+            CheckBoxEmailAlertsNotifyOnUpdates.Checked = ReadFlag("NotifyOnUpdates");
+            CheckBoxSpamFilterSpamAssassin.Checked = ReadFlag("SpamAssassin");
+            CheckBoxSpamFilterDnsbl.Checked = ReadFlag("Dnsbl");
+            TextBoxSpamFilterSpamAssassinHost.Text = IniSettings.GetValue("SpamFilter", "Host", "localhost");
+            NumericUpDownSpamFilterSpamAssassinPort.Value = decimal.Parse(IniSettings.GetValue("SpamFilter", "Port", "783"));
+            LockRetentionPolicyToolStripMenuItem.Checked = ReadFlag("RetentionPolicyLocked");
+            TrackBarRetentionPolicy.Enabled = !LockRetentionPolicyToolStripMenuItem.Checked;
+            ComboBoxHistoryActions.Items.AddRange(Enum.GetNames(typeof(MailShelf.UserAction)));
+            int action;
+            if (int.TryParse(IniSettings.GetValue(StringTable.Invoke(51580), StringTable.Invoke(55108), "-1"), out action) && action < ComboBoxHistoryActions.Items.Count)
+            {
+                ComboBoxHistoryActions.SelectedIndex = action;
+            }
+            LatestProfilesRefresh();
+            LicenseValidator.ReloadTags(this);
+            LicenseValidator.LoadUsers(this);
+            LoadFileExceptions();
+            LoadFileRestrictions();
+            LoadSpamDnsbls();
+            LoadArchiveTree();
+            LicenseValidator.ApplyMailFont(this);
+            LicenseValidator.RefreshSearch(this);
+            col = false;
+            EmailAlertsLocked = false;
+            isLoading = false;
+        }
+
+        private bool ReadFlag(string key)
+        {
+            return IniSettings.GetValue("Settings", key, bool.FalseString) == bool.TrueString;
+        }
+
+        private void SaveFlag(string key, CheckBox box)
+        {
+            if (!col)
+            {
+                IniSettings.SetValue("Settings", key, box.Checked.ToString());
+            }
+        }
+
+        private void MainFormShown(object sender, EventArgs e)
+        {
+            LabelHomeComputerName.Text = Environment.MachineName;
+            LabelHomeOperatingSystem.Text = ComputerInfo.Invoke();
+            LabelHomeTotalProfilesCount.Text = ListViewProfiles.Items.Count.ToString();
+            LabelHomeTotalArchivesCount.Text = TreeViewArchive.Nodes.Count.ToString();
+        }
+
+        /// <summary>
+        /// Closing only hides the window while the settings say to minimise to the tray instead.
+        /// </summary>
+        private void MainFormClosing(object sender, FormClosingEventArgs e)
+        {
+            if (!isClosing && e.CloseReason == CloseReason.UserClosing && RadioButtonMinimizeToTrayInsteadOfClosing.Checked)
+            {
+                e.Cancel = true;
+                LicenseValidator.MinimizeToTray(this);
+            }
+        }
+
+        private void MainFormClosed(object sender, FormClosedEventArgs e)
+        {
+            OnFormClosed(sender, e);
+        }
+
+        private void ShowTab(TabPage page)
+        {
+            TabControl1.SelectedTab = page;
+        }
+
+        private void PictureBoxHomeArchive_Click(object sender, EventArgs e) { ShowTab(TabPage2); }
+        private void OnHomeSearchClick(object sender, EventArgs e) { ShowTab(TabPage3); }
+        private void OnHomeProfilesClick(object sender, EventArgs e) { ShowTab(TabPage4); }
+        private void OnHomeHistoryClick(object sender, EventArgs e) { ShowTab(TabPage5); }
+        private void OnHomeSettingsClick(object sender, EventArgs e) { ShowTab(TabPage6); }
+
+        /// <summary>
+        /// The tray menu brings the window back on the tab it names.
+        /// </summary>
+        private void RestoreFromTray(TabPage page)
+        {
+            Show();
+            WindowState = FormWindowState.Normal;
+            NotifyIconMinimizeToTray.Visible = false;
+            Activate();
+            if (page != null)
+            {
+                ShowTab(page);
+            }
+        }
+
+        private void ArchiveToolStripMenuItem_Click(object sender, EventArgs e) { RestoreFromTray(TabPage2); }
+        private void SearchToolStripMenuItem_Click(object sender, EventArgs e) { RestoreFromTray(TabPage3); }
+        private void ProfilesToolStripMenuItem_Click(object sender, EventArgs e) { RestoreFromTray(TabPage4); }
+        private void HistoryToolStripMenuItem_Click(object sender, EventArgs e) { RestoreFromTray(TabPage5); }
+        private void SettingsToolStripMenuItem_Click(object sender, EventArgs e) { RestoreFromTray(TabPage6); }
+        private void RestoreToolStripMenuItem_Click(object sender, EventArgs e) { RestoreFromTray(null); }
+
+        private void ExitToolStripMenuItem_Click(object sender, EventArgs e)
+        {
+            isClosing = true;
+            Close();
+        }
+
+        /// <summary>
+        /// Lists the archives, the folders below the archives folder, each with its folders.
+        /// </summary>
+        private void LoadArchiveTree()
+        {
+            TreeViewArchive.Nodes.Clear();
+            if (!Directory.Exists(GlobalState.Suffix))
+            {
+                return;
+            }
+            foreach (string folder in Directory.GetDirectories(GlobalState.Suffix))
+            {
+                TreeNode archive = TreeViewArchive.Nodes.Add(StringTable.Invoke(51825), folder + Path.DirectorySeparatorChar);
+                archive.Tag = Path.GetFileName(folder);
+                AddFolderNodes(archive, folder, string.Empty);
+            }
+        }
+
+        private void AddFolderNodes(TreeNode parent, string folder, string below)
+        {
+            foreach (string sub in Directory.GetDirectories(folder))
+            {
+                string path = Path.Combine(below, Path.GetFileName(sub));
+                TreeNode node = parent.Nodes.Add(StringTable.Invoke(51838), Path.GetFileName(sub));
+                node.Tag = path;
+                AddFolderNodes(node, sub, path);
+            }
+        }
+
+        /// <summary>
+        /// The folder on disk that the archive tree's node stands for.
+        /// </summary>
+        private string FolderOf(TreeNode node)
+        {
+            TreeNode archive = LicenseValidator.GetArchiveNode(node);
+            return archive == node ? archive.Text : Path.Combine(archive.Text, Convert.ToString(node.Tag));
+        }
+
+        /// <summary>
+        /// Lists the messages of the chosen folder: subject, sender, recipient, date, size, file
+        /// and tag.
+        /// </summary>
+        private void LoadMessages()
+        {
+            DataGridView grid = DataGridViewArchives;
+            grid.Rows.Clear();
+            while (grid.Columns.Count < 10)
+            {
+                grid.Columns.Add("column" + grid.Columns.Count, string.Empty);
+            }
+            if (TreeViewArchive.SelectedNode == null)
+            {
+                return;
+            }
+            foreach (string file in Directory.GetFiles(FolderOf(TreeViewArchive.SelectedNode), "*.eml"))
+            {
+                MimeKit.HeaderList headers;
+                using (FileStream stream = File.OpenRead(file))
+                {
+                    headers = MimeKit.HeaderList.Load(stream);
+                }
+                grid.Rows.Add(null, headers[MimeKit.HeaderId.Subject], headers[MimeKit.HeaderId.From], headers[MimeKit.HeaderId.To], null, headers[MimeKit.HeaderId.Date], new FileInfo(file).Length, null, file, null);
+            }
+        }
+
+        /// <summary>
+        /// The viewer shows the message while one alone is chosen.
+        /// </summary>
+        private void ShowSelectedMessage(object sender, EventArgs e)
+        {
+            if (DataGridViewArchives.SelectedRows.Count == 1)
+            {
+                EmailViewer1.ShowMessage(Convert.ToString(DataGridViewArchives.SelectedRows[0].Cells[8].Value));
+                Holder197.Instance46.Invoke(EmailViewer1, true);
+            }
+        }
+
+        private void RefreshToolStripMenuItem_Click(object sender, EventArgs e) { LoadArchiveTree(); }
+        private void RefreshToolStripMenuItem1_Click(object sender, EventArgs e) { LoadMessages(); }
+
+        private void GoToParentFolder()
+        {
+            if (TreeViewArchive.SelectedNode != null && TreeViewArchive.SelectedNode.Parent != null)
+            {
+                TreeViewArchive.SelectedNode = TreeViewArchive.SelectedNode.Parent;
+                LoadMessages();
+            }
+        }
+
+        private void NewArchiveToolStripMenuItem_Click(object sender, EventArgs e)
+        {
+            string name = Interaction.InputBox(NewArchiveToolStripMenuItem.Text, Text, string.Empty).Trim();
+            if (name.Length > 0)
+            {
+                Directory.CreateDirectory(Path.Combine(GlobalState.Suffix, GlobalState.RemoveIllegalCharactersForFileName(name)));
+                LoadArchiveTree();
+            }
+        }
+
+        private void NewFolderClick(object sender, EventArgs e)
+        {
+            TreeNode node = TreeViewArchive.SelectedNode;
+            string name = node == null ? string.Empty : Interaction.InputBox(NewFolderToolStripMenuItem.Text, Text, string.Empty).Trim();
+            if (name.Length > 0)
+            {
+                Directory.CreateDirectory(Path.Combine(FolderOf(node), GlobalState.RemoveIllegalCharactersForFileName(name)));
+                LoadArchiveTree();
+            }
+        }
+
+        private void ExportExchangeClick(object sender, EventArgs e) { ConfigureExchangeExport(sender, e); }
+        private void ExportImapClick(object sender, EventArgs e) { ConfigureImapExport(sender, e); }
+
+        /// <summary>
+        /// The messages chosen in the grid, by their files.
+        /// </summary>
+        private List<string> SelectedMessageFiles()
+        {
+            List<string> files = new List<string>();
+            foreach (DataGridViewRow row in DataGridViewArchives.SelectedRows)
+            {
+                files.Add(Convert.ToString(row.Cells[8].Value));
+            }
+            return files;
+        }
+
+        private void DeleteSelectedMessages()
+        {
+            foreach (string file in SelectedMessageFiles())
+            {
+                File.Delete(file);
+                LicenseValidator.SetMessageTag(file, string.Empty);
+            }
+            LoadMessages();
+        }
+
+        /// <summary>
+        /// The Mark menu offers a new tag, the tag settings, no tag, then each tag.
+        /// </summary>
+        private void MarkToolStripMenuItem_Click(object sender, EventArgs e)
+        {
+            ToolStripItemCollection items = MarkToolStripMenuItem.DropDownItems;
+            items.Clear();
+            items.Add(new ToolStripMenuItem(StringTable.Invoke(7684), null, TagSelectedMessages) { Name = StringTable.Invoke(7684) });
+            items.Add(new ToolStripMenuItem(StringTable.Invoke(7693), null, TagSelectedMessages) { Name = StringTable.Invoke(7693) });
+            items.Add(new ToolStripMenuItem(StringTable.Invoke(7710), null, TagSelectedMessages) { Name = StringTable.Invoke(7710) });
+            foreach (ListViewItem tag in ListViewTags.Items)
+            {
+                items.Add(new ToolStripMenuItem(tag.Text, null, TagSelectedMessages) { Name = StringTable.Invoke(7807), Tag = tag.Tag });
+            }
+        }
+
+        /// <summary>
+        /// Takes the search results' nodes out of the archive tree.
+        /// </summary>
+        private void RemoveSearchResultsToolStripMenuItem_Click(object sender, EventArgs e)
+        {
+            foreach (TreeNode node in TreeViewArchive.Nodes.Find(StringTable.Invoke(51791), true))
+            {
+                node.Remove();
+            }
+        }
+
+        /// <summary>
+        /// Once locked, the retention policy can no longer be changed.
+        /// </summary>
+        private void LockRetentionPolicyToolStripMenuItem_Click(object sender, EventArgs e)
+        {
+            LockRetentionPolicyToolStripMenuItem.Checked = true;
+            TrackBarRetentionPolicy.Enabled = false;
+            IniSettings.SetValue("Settings", "RetentionPolicyLocked", bool.TrueString);
+            IniSettings.SetValue("Settings", "RetentionPolicy", TrackBarRetentionPolicy.Value.ToString());
+        }
+
+        private void SaveAllowAutoLogin(object sender, EventArgs e) { SaveFlag("AllowAutoLogin", CheckBoxAllowAutoLogin); }
+        private void SaveAllowPasswordRemembering(object sender, EventArgs e) { SaveFlag("AllowPasswordRemembering", CheckBoxAllowPasswordRembering); }
+        private void SaveEnumerateUserNames(object sender, EventArgs e) { SaveFlag("EnumerateUserNames", CheckBoxEnumerateUserNames); }
+        private void SaveEnableLog(object sender, EventArgs e) { SaveFlag("EnableLog", CheckBoxEnableLog); }
+        private void SaveErrorHandlingReattempt(object sender, EventArgs e) { SaveFlag("ErrorHandlingReattempt", CheckBoxErrorHandlingReattempt); }
+        private void SaveAddLogToNotification(object sender, EventArgs e) { SaveFlag("AddLogToNotification", CheckBoxEmailAlertsAddLogToNotification); }
+        private void SaveNotifyOnInteraction(object sender, EventArgs e) { SaveFlag("NotifyOnInteraction", CheckBoxEmailAlertsNotifyOnInteraction); UpdateEmailAlertsGroupEnabled(sender, e); }
+        private void SaveNotifyOnFailure(object sender, EventArgs e) { SaveFlag("NotifyOnFailure", CheckBoxEmailAlertsNotifyOnFailure); UpdateEmailAlertsGroupEnabled(sender, e); }
+        private void SaveNotifyOnCompletion(object sender, EventArgs e) { SaveFlag("NotifyOnCompletion", CheckBoxEmailAlertsNotifyOnCompletion); UpdateEmailAlertsGroupEnabled(sender, e); }
+        private void SaveNotifyOnUpdates(object sender, EventArgs e) { SaveFlag("NotifyOnUpdates", CheckBoxEmailAlertsNotifyOnUpdates); UpdateEmailAlertsGroupEnabled(sender, e); }
+
+        /// <summary>
+        /// SMTP takes port 465 over SSL and 25 without.
+        /// </summary>
+        private void ApplySslPortDefault(object sender, EventArgs e)
+        {
+            NumericUpDownEmailAlertsPort.Value = CheckBoxEmailAlertsSsl.Checked ? 465 : 25;
+        }
+
+        private void RefreshSettingsPanel(object sender, EventArgs e)
+        {
+            ApplyEmailAlertsState(sender, e);
+        }
+
+        private void CheckBoxSpamFilterSpamAssassin_CheckedChanged(object sender, EventArgs e)
+        {
+            SaveFlag("SpamAssassin", CheckBoxSpamFilterSpamAssassin);
+            TextBoxSpamFilterSpamAssassinHost.Enabled = CheckBoxSpamFilterSpamAssassin.Checked;
+            NumericUpDownSpamFilterSpamAssassinPort.Enabled = CheckBoxSpamFilterSpamAssassin.Checked;
+            ButtonSpamFilterSpamAssassinTest.Enabled = CheckBoxSpamFilterSpamAssassin.Checked;
+        }
+
+        private void CheckBoxSpamFilterDnsbl_CheckedChanged(object sender, EventArgs e)
+        {
+            SaveFlag("Dnsbl", CheckBoxSpamFilterDnsbl);
+            ListViewSpamFilterDNSBL.Enabled = CheckBoxSpamFilterDnsbl.Checked;
+        }
+
+        private void SelectAllToolStripMenuItem1_Click(object sender, EventArgs e) { CheckAllDnsbls(true); }
+        private void ClearAllToolStripMenuItem1_Click(object sender, EventArgs e) { CheckAllDnsbls(false); }
+
+        private void CheckAllDnsbls(bool check)
+        {
+            foreach (ListViewItem item in ListViewSpamFilterDNSBL.Items)
+            {
+                item.Checked = check;
+            }
+        }
+
+        private void AddToolStripMenuItem2_Click(object sender, EventArgs e)
+        {
+            string name = Interaction.InputBox(AddToolStripMenuItem2.Text, Text, string.Empty).Trim();
+            if (name.Length > 0)
+            {
+                LicenseValidator.RemoveDnsbl(name);
+                LicenseValidator.AddDnsbl(name);
+                LoadSpamDnsbls();
+            }
+        }
+
+        private void LoadSpamDnsbls()
+        {
+            ListViewSpamFilterDNSBL.Items.Clear();
+            foreach (string name in LicenseValidator.GetDnsbls())
+            {
+                ListViewSpamFilterDNSBL.Items.Add(name).Checked = true;
+            }
+        }
+
+        private void LoadFileExceptions() { LoadExtensions(ListViewFileExceptions, StringTable.Invoke(56597)); }
+        private void LoadFileRestrictions() { LoadExtensions(ListViewFileRestrictions, StringTable.Invoke(56619)); }
+
+        private static void LoadExtensions(ListView list, string name)
+        {
+            list.Items.Clear();
+            foreach (string extension in LicenseValidator.GetFileExtensions(name))
+            {
+                list.Items.Add(extension);
+            }
+        }
+
+        /// <summary>
+        /// Lists the profiles with their mail client and whether a scheduled task runs them.
+        /// </summary>
+        private void LatestProfilesRefresh()
+        {
+            ListViewProfiles.Items.Clear();
+            foreach (string profile in LicenseValidator.GetProfileNames())
+            {
+                ListViewItem item = ListViewProfiles.Items.Add(profile);
+                item.Tag = profile;
+                item.SubItems.Add(LicenseValidator.GetEmailClientTypeOfProfile(profile));
+                item.SubItems.Add(string.Empty);
+            }
+            LabelProfilesCount.Text = ListViewProfiles.Items.Count.ToString();
+            RefreshScheduleState();
+        }
+
+        private void RefreshScheduleState()
+        {
+            foreach (ListViewItem item in ListViewProfiles.Items)
+            {
+                string task = StringTable.Invoke(2874) + Environment.UserName + StringTable.Invoke(5304) + item.Tag + StringTable.Invoke(3989);
+                bool scheduled;
+                try
+                {
+                    scheduled = LicenseValidator.TaskExists(task);
+                }
+                catch (Exception)
+                {
+                    scheduled = false;
+                }
+                item.SubItems[2].Text = scheduled.ToString();
+            }
+        }
+
+        private void ChangePassword(object sender, EventArgs e)
+        {
+            EditSelectedUser(sender, e);
+        }
+
+        /// <summary>
+        /// The chosen user signs on by itself at the next start, or no longer does.
+        /// </summary>
+        private void ToggleAutomaticLogon(object sender, EventArgs e)
+        {
+            AutomaticLogonToolStripMenuItem.Checked = !AutomaticLogonToolStripMenuItem.Checked;
+            string user = AutomaticLogonToolStripMenuItem.Checked && ListViewSettingsUsers.SelectedItems.Count > 0 ? ListViewSettingsUsers.SelectedItems[0].Text : string.Empty;
+            IniSettings.SetValue("Settings", "AutomaticLogon", user);
+        }
+
+        private void OpenToolStripMenuItem_Click(object sender, EventArgs e)
+        {
+            foreach (ListViewItem item in ListViewActivityLogResults.SelectedItems)
+            {
+                MessageBox.Show(string.Join(Environment.NewLine, new List<ListViewItem.ListViewSubItem>(EnumerateSubItems(item)).ConvertAll(sub => sub.Text)), Text);
+                break;
+            }
+        }
+
+        private static IEnumerable<ListViewItem.ListViewSubItem> EnumerateSubItems(ListViewItem item)
+        {
+            foreach (ListViewItem.ListViewSubItem sub in item.SubItems)
+            {
+                yield return sub;
+            }
+        }
+
+        private void DeleteToolStripMenuItem3_Click(object sender, EventArgs e)
+        {
+            foreach (ListViewItem item in ListViewActivityLogResults.SelectedItems)
+            {
+                LicenseValidator.DeleteHistory(Convert.ToInt64(item.Tag));
+                item.Remove();
+            }
+        }
+
+        /// <summary>
+        /// Asks spamd, at the host and port of the settings, whether it answers; the answer comes
+        /// when the worker is done.
+        /// </summary>
+        private void ButtonSpamFilterSpamAssassinTest_Click(object sender, EventArgs e)
+        {
+            if (BackgroundWorkerSpamAssassinTest.IsBusy)
+            {
+                return;
+            }
+            IniSettings.SetValue("SpamFilter", "Host", TextBoxSpamFilterSpamAssassinHost.Text);
+            IniSettings.SetValue("SpamFilter", "Port", NumericUpDownSpamFilterSpamAssassinPort.Value.ToString());
+            ButtonSpamFilterSpamAssassinTest.Enabled = false;
+            Circle20x202.Visible = true;
+            BackgroundWorkerSpamAssassinTest.RunWorkerAsync(new object[] { TextBoxSpamFilterSpamAssassinHost.Text, (int)NumericUpDownSpamFilterSpamAssassinPort.Value });
+        }
+
+        private void BackgroundWorkerSpamAssassinTest_DoWork(object sender, DoWorkEventArgs e)
+        {
+            object[] target = (object[])e.Argument;
+            e.Result = norroRo.API.SpamAssassin.Ping((string)target[0], (int)target[1], 5000);
+        }
+
+        private void BackgroundWorkerSpamAssassinTest_RunWorkerCompleted(object sender, RunWorkerCompletedEventArgs e)
+        {
+            Circle20x202.Visible = false;
+            ButtonSpamFilterSpamAssassinTest.Enabled = true;
+            bool answered = e.Error == null && (bool)e.Result;
+            MessageBox.Show(answered ? "SpamAssassin answers." : "SpamAssassin does not answer.", Text, MessageBoxButtons.OK, answered ? MessageBoxIcon.Information : MessageBoxIcon.Exclamation);
+        }
+    }
+}

@@ -1,0 +1,422 @@
+using System;
+using System.Collections.Generic;
+using System.Data.Common;
+using System.Diagnostics;
+using System.Drawing;
+using System.IO;
+using System.Windows.Forms;
+using App.Settings;
+using Dialogs3;
+using norroRo.Class;
+
+namespace Utilities
+{
+	/// <summary>
+	/// The helpers that the main window's jobs call with the window: the search, tray and window
+	/// state, the security, certificate, user, tag and e-mail alert settings.
+	/// </summary>
+	internal static partial class LicenseValidator
+	{
+		/// <summary>
+		/// The rows of the query, each as its column values.
+		/// </summary>
+		internal static List<object[]> Rows(string sql, params object[] values)
+		{
+			List<object[]> rows = new List<object[]>();
+			using (DbConnection connection = OpenConnection())
+			using (DbCommand command = Command(connection, sql, values))
+			using (DbDataReader reader = command.ExecuteReader())
+			{
+				while (reader.Read())
+				{
+					object[] row = new object[reader.FieldCount];
+					reader.GetValues(row);
+					rows.Add(row);
+				}
+			}
+			return rows;
+		}
+
+		/// <summary>
+		/// The Search button can run once there is text to look for and a part of the message to
+		/// look in.
+		/// </summary>
+		internal static void RefreshSearch(MainForm form)
+		{
+			bool anyField = form.CheckBoxSearchFrom.Checked || form.CheckBoxSearchTo.Checked || form.CheckBoxSearchReplyTo.Checked || form.CheckBoxSearchCc.Checked || form.CheckBoxSearchBcc.Checked || form.CheckBoxSearchSubject.Checked || form.CheckBoxSearchBody.Checked || form.CheckBoxSearchHeaders.Checked || form.CheckBoxAttachmentFileNames.Checked;
+			form.ButtonSearch.Enabled = anyField && form.TextBoxSearchString.Text.Trim().Length > 0;
+		}
+
+		internal static void UpdateForm(MainForm form)
+		{
+			RefreshSearch(form);
+		}
+
+		internal static void luj(MainForm form)
+		{
+			UpdateForm(form);
+		}
+
+		/// <summary>
+		/// Opens the file menu under its button.
+		/// </summary>
+		internal static void ShowMainMenu(MainForm form)
+		{
+			form.ContextMenuStripFileMenu.Show(form.PictureBoxFileMenu, new Point(0, form.PictureBoxFileMenu.Height));
+		}
+
+		/// <summary>
+		/// Keeps the archive browser's splitter inside the room the window leaves it.
+		/// </summary>
+		internal static void AdjustLayout(MainForm form)
+		{
+			SplitContainer split = form.SplitContainerArchiveBrowser;
+			if (split == null || form.WindowState == FormWindowState.Minimized)
+			{
+				return;
+			}
+			int room = split.Orientation == Orientation.Vertical ? split.Width : split.Height;
+			int most = room - split.Panel2MinSize - split.SplitterWidth;
+			if (most > split.Panel1MinSize && split.SplitterDistance > most)
+			{
+				split.SplitterDistance = most;
+			}
+		}
+
+		internal static void MinimizeToTray(MainForm form)
+		{
+			form.NotifyIconMinimizeToTray.Visible = true;
+			form.Hide();
+		}
+
+		/// <summary>
+		/// Keeps the window's state, place and size in the INI file for the next start.
+		/// </summary>
+		internal static void StoreWindowState(MainForm form)
+		{
+			Rectangle bounds = form.WindowState == FormWindowState.Normal ? form.Bounds : form.RestoreBounds;
+			form.IniSettings.SetValue(Resolver(3667), "WindowState", form.WindowState == FormWindowState.Maximized ? "2" : "0");
+			form.IniSettings.SetValue(Resolver(3667), "WindowBounds", string.Join(",", bounds.X, bounds.Y, bounds.Width, bounds.Height));
+		}
+
+		/// <summary>
+		/// Takes the tray icons away, so that none stays behind once the window has gone.
+		/// </summary>
+		internal static void CleanupForm(MainForm form)
+		{
+			form.NotifyIconMinimizeToTray.Visible = false;
+			form.NotifyIconUpdate.Visible = false;
+		}
+
+		/// <summary>
+		/// The message viewer takes the font that the settings name.
+		/// </summary>
+		internal static void ApplyMailFont(MainForm form)
+		{
+			string name = form.IniSettings.GetValue(Resolver(7240), Resolver(7283), form.Font.FontFamily.Name);
+			float size;
+			if (!float.TryParse(form.IniSettings.GetValue(Resolver(7240), Resolver(7296), string.Empty), out size) || size <= 0)
+			{
+				size = form.Font.Size;
+			}
+			int style;
+			int.TryParse(form.IniSettings.GetValue(Resolver(7240), Resolver(7270), "0"), out style);
+			form.EmailViewer1.Font = new Font(name, size, (FontStyle)style);
+		}
+
+		/// <summary>
+		/// Lists the tags with their colours.
+		/// </summary>
+		internal static void ReloadTags(MainForm form)
+		{
+			form.ListViewTags.Items.Clear();
+			foreach (object[] row in Rows("SELECT Id, Name, Color FROM Tags ORDER BY Name"))
+			{
+				ListViewItem item = form.ListViewTags.Items.Add(Convert.ToString(row[1]));
+				item.Tag = Convert.ToString(row[0]);
+				string[] rgb = Convert.ToString(row[2]).Split(',');
+				if (rgb.Length == 3)
+				{
+					item.ForeColor = Color.FromArgb(int.Parse(rgb[0]), int.Parse(rgb[1]), int.Parse(rgb[2]));
+				}
+			}
+			form.ButtonTagsEdit.Enabled = false;
+			form.ButtonTagsDelete.Enabled = false;
+		}
+
+		internal static SecuritySettings GetSecuritySettings()
+		{
+			return new SecuritySettings();
+		}
+
+		internal static SecuritySettings GetBlockedImagesOption()
+		{
+			return new SecuritySettings();
+		}
+
+		internal static CertificateSettings GetCertificateSettings()
+		{
+			return new CertificateSettings();
+		}
+
+		internal static string GetOption(string name, string defaultValue)
+		{
+			object value = Scalar("SELECT Value FROM Options WHERE Name = @p0", name);
+			return value == null ? defaultValue : Convert.ToString(value);
+		}
+
+		internal static void SetOption(string name, string value)
+		{
+			Execute("DELETE FROM Options WHERE Name = @p0", name);
+			Execute("INSERT INTO Options (Name, Value) VALUES (@p0, @p1)", name, value);
+		}
+
+		/// <summary>
+		/// The remote content lists can be edited while remote content is blocked.
+		/// </summary>
+		internal static void RefreshBlockedImages(MainForm form)
+		{
+			bool blocked = form.CheckBoxBlockRemoteContent.Checked;
+			form.CheckBoxRemoteContentExceptions.Enabled = blocked;
+			form.CheckBoxRemoteContentRestrictions.Enabled = !blocked;
+			RefreshRemoteContentControls(form);
+		}
+
+		internal static void RefreshRemoteContentControls(MainForm form)
+		{
+			form.TextBoxRemoteContentExceptions.Enabled = form.CheckBoxRemoteContentExceptions.Enabled && form.CheckBoxRemoteContentExceptions.Checked;
+			form.TextBoxRemoteContentRestrictions.Enabled = form.CheckBoxRemoteContentRestrictions.Enabled && form.CheckBoxRemoteContentRestrictions.Checked;
+		}
+
+		internal static void RefreshUrlControls(MainForm form)
+		{
+			bool asking = form.CheckBoxAskToVisitUrl.Checked;
+			form.CheckBoxUrlExceptions.Enabled = asking;
+			form.CheckBoxUrlRestrictions.Enabled = !asking;
+			form.TextBoxUrlExceptions.Enabled = asking && form.CheckBoxUrlExceptions.Checked;
+			form.TextBoxUrlRestrictions.Enabled = !asking && form.CheckBoxUrlRestrictions.Checked;
+		}
+
+		internal static void RefreshAttachmentControls(MainForm form)
+		{
+			bool asking = form.CheckBoxAskToOpenAttachment.Checked;
+			form.CheckBoxFileExceptions.Enabled = asking;
+			form.CheckBoxFileRestrictions.Enabled = !asking;
+			form.ListViewFileExceptions.Enabled = asking && form.CheckBoxFileExceptions.Checked;
+			form.ListViewFileRestrictions.Enabled = !asking && form.CheckBoxFileRestrictions.Checked;
+		}
+
+		/// <summary>
+		/// The certificate list is filled from the user's store while store 2 is chosen.
+		/// </summary>
+		internal static void RefreshCertificateControls(MainForm form)
+		{
+			ListView list = form.ListViewSettingsCertificates;
+			list.Items.Clear();
+			foreach (object[] row in Rows("SELECT Name, Format FROM Certificates ORDER BY Name"))
+			{
+				ListViewItem item = list.Items.Add(Convert.ToString(row[0]));
+				item.SubItems.Add(Convert.ToString(row[1]));
+			}
+		}
+
+		internal static string GetCertificateFormat(string certificateName)
+		{
+			return Convert.ToString(Scalar("SELECT Format FROM Certificates WHERE Name = @p0", certificateName));
+		}
+
+		/// <summary>
+		/// The certificate's name as a file name: characters that a file name cannot hold go.
+		/// </summary>
+		internal static string GetCertificateName(string certificateName)
+		{
+			return GlobalState.RemoveIllegalCharactersForFileName(certificateName);
+		}
+
+		internal static void ClearUrlExceptions() { ClearList("UrlExceptions"); }
+		internal static void AddUrlException(string entry) { AddToList("UrlExceptions", entry); }
+		internal static void ClearUrlRestrictions() { ClearList("UrlRestrictions"); }
+		internal static void AddUrlRestriction(string entry) { AddToList("UrlRestrictions", entry); }
+		internal static void ClearRemoteContentExceptions() { ClearList("RemoteContentExceptions"); }
+		internal static void AddRemoteContentException(string entry) { AddToList("RemoteContentExceptions", entry); }
+		internal static void ClearRemoteContentRestrictions() { ClearList("RemoteContentRestrictions"); }
+		internal static void AddRemoteContentRestriction(string entry) { AddToList("RemoteContentRestrictions", entry); }
+
+		internal static void RemoveFileException(string extension)
+		{
+			Execute("DELETE FROM FileExtensions WHERE List = @p0 AND Extension = @p1", Resolver(56597), extension);
+		}
+
+		internal static void RemoveFileRestriction(string extension)
+		{
+			Execute("DELETE FROM FileExtensions WHERE List = @p0 AND Extension = @p1", Resolver(56619), extension);
+		}
+
+		/// <summary>
+		/// The extensions of the named list of the security settings.
+		/// </summary>
+		internal static List<string> GetFileExtensions(string list)
+		{
+			return Column("SELECT Extension FROM FileExtensions WHERE List = @p0 ORDER BY Extension", list);
+		}
+
+		private static void ClearList(string list)
+		{
+			Execute("DELETE FROM FileExtensions WHERE List = @p0", list);
+		}
+
+		private static void AddToList(string list, string entry)
+		{
+			AddFileExtension(list, entry);
+		}
+
+		private static List<string> Column(string sql, params object[] values)
+		{
+			List<string> column = new List<string>();
+			foreach (object[] row in Rows(sql, values))
+			{
+				column.Add(Convert.ToString(row[0]));
+			}
+			return column;
+		}
+
+		internal static List<string> GetDnsbls()
+		{
+			return Column("SELECT Name FROM Dnsbls ORDER BY Name");
+		}
+
+		internal static void AddDnsbl(string name)
+		{
+			Execute("INSERT INTO Dnsbls (Name) VALUES (@p0)", name);
+		}
+
+		internal static void RemoveDnsbl(string name)
+		{
+			Execute("DELETE FROM Dnsbls WHERE Name = @p0", name);
+		}
+
+		/// <summary>
+		/// Lists the users of the archive, each with its state.
+		/// </summary>
+		internal static void LoadUsers(MainForm form)
+		{
+			form.ListViewSettingsUsers.Items.Clear();
+			foreach (object[] row in Rows("SELECT Users.Name, UserStates.Enabled FROM Users LEFT JOIN UserStates ON UserStates.Name = Users.Name ORDER BY Users.Name"))
+			{
+				ListViewItem item = form.ListViewSettingsUsers.Items.Add(Convert.ToString(row[0]));
+				item.Checked = row[1] == null || row[1] == DBNull.Value || Convert.ToInt32(row[1]) != 0;
+				item.SubItems.Add(item.Checked ? bool.TrueString : bool.FalseString);
+			}
+		}
+
+		internal static void SetUserEnabled(string name, bool enabled)
+		{
+			Execute("DELETE FROM UserStates WHERE Name = @p0", name);
+			Execute("INSERT INTO UserStates (Name, Enabled) VALUES (@p0, @p1)", name, enabled ? 1 : 0);
+		}
+
+		/// <summary>
+		/// Writes the entry into the history, with the time it happened.
+		/// </summary>
+		internal static void AddHistory(MailShelf.UserAction action, string text)
+		{
+			Execute("INSERT INTO History (Action, Text, Date) VALUES (@p0, @p1, @p2)", (int)action, text, DateTime.Now.Ticks);
+		}
+
+		internal static void DeleteHistory(long entry)
+		{
+			Execute("DELETE FROM History WHERE rowid = @p0", entry);
+		}
+
+		/// <summary>
+		/// A test mail can be sent once the sender, the recipient and the SMTP server are given.
+		/// </summary>
+		internal static bool CanTestEmailAlerts(MainForm form)
+		{
+			return form.TextBoxEmailAlertsEmailFrom.Text.Trim().Length > 0 && form.TextBoxEmailAlertsEmailTo.Text.Trim().Length > 0 && form.TextBoxEmailAlertsSmtp.Text.Trim().Length > 0;
+		}
+
+		/// <summary>
+		/// The SMTP settings matter while any alert is asked for.
+		/// </summary>
+		internal static bool IsEmailAlertsConfigurable(MainForm form)
+		{
+			return form.CheckBoxEmailAlertsNotifyOnCompletion.Checked || form.CheckBoxEmailAlertsNotifyOnFailure.Checked || form.CheckBoxEmailAlertsNotifyOnInteraction.Checked || form.CheckBoxEmailAlertsNotifyOnUpdates.Checked;
+		}
+
+		/// <summary>
+		/// Keeps the SMTP settings of the e-mail alerts in the INI file.
+		/// </summary>
+		internal static void UpdateEmailAlertsSidebar(MainForm form)
+		{
+			IniFile ini = form.IniSettings;
+			string section = "EmailAlerts";
+			ini.SetValue(section, "From", form.TextBoxEmailAlertsEmailFrom.Text);
+			ini.SetValue(section, "To", form.TextBoxEmailAlertsEmailTo.Text);
+			ini.SetValue(section, "Smtp", form.TextBoxEmailAlertsSmtp.Text);
+			ini.SetValue(section, "Port", form.NumericUpDownEmailAlertsPort.Value.ToString());
+			ini.SetValue(section, "UserName", form.TextBoxEmailAlertsUserName.Text);
+			ini.SetValue(section, "Password", EncodeValue(form.TextBoxEmailAlertsPassword.Text));
+			ini.SetValue(section, "Timeout", form.NumericUpDownEmailAlertsTimeout.Value.ToString());
+		}
+
+		/// <summary>
+		/// With several messages chosen, the viewer shows none of them.
+		/// </summary>
+		internal static void lvx(EmailViewer viewer)
+		{
+			viewer.ShowMessage(null);
+		}
+
+		/// <summary>
+		/// Whether the task's file lies in the Windows task folder (a task of the old scheduler).
+		/// </summary>
+		internal static bool IsFileSystem(string taskPath)
+		{
+			return File.Exists(Path.Combine(Environment.SystemDirectory, "Tasks", taskPath));
+		}
+
+		internal static bool IsSchedulerX64()
+		{
+			return Environment.Is64BitProcess;
+		}
+
+		/// <summary>
+		/// The version of the 64-bit scheduler's command, 0.0 where there is none.
+		/// </summary>
+		internal static string GetX64MachineExe()
+		{
+			string tool = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Windows), "Sysnative", "schtasks.exe");
+			if (!File.Exists(tool))
+			{
+				return "0.0";
+			}
+			FileVersionInfo info = FileVersionInfo.GetVersionInfo(tool);
+			return new Version(info.FileMajorPart, info.FileMinorPart, info.FileBuildPart, info.FilePrivatePart).ToString();
+		}
+	}
+
+	/// <summary>
+	/// The security settings of the message viewer, kept in the archive's options.
+	/// </summary>
+	internal sealed class SecuritySettings
+	{
+		internal void SetBlockImages(bool value) { LicenseValidator.SetOption("BlockRemoteContent", value.ToString()); }
+		internal void SetRemoteContentExceptionsEnabled(bool value) { LicenseValidator.SetOption("RemoteContentExceptions", value.ToString()); }
+		internal void SetRemoteContentRestrictionsEnabled(bool value) { LicenseValidator.SetOption("RemoteContentRestrictions", value.ToString()); }
+		internal void SetAskToVisitUrl(bool value) { LicenseValidator.SetOption("AskToVisitUrl", value.ToString()); }
+		internal void SetUrlExceptionsEnabled(bool value) { LicenseValidator.SetOption("UrlExceptions", value.ToString()); }
+		internal void SetUrlRestrictionsEnabled(bool value) { LicenseValidator.SetOption("UrlRestrictions", value.ToString()); }
+		internal void SetAskToOpenAttachment(bool value) { LicenseValidator.SetOption("AskToOpenAttachment", value.ToString()); }
+		internal void SetFileExceptionsEnabled(bool value) { LicenseValidator.SetOption("FileExceptions", value.ToString()); }
+		internal void SetFileRestrictionsEnabled(bool value) { LicenseValidator.SetOption("FileRestrictions", value.ToString()); }
+	}
+
+	/// <summary>
+	/// Which certificate store S/MIME takes its certificates from.
+	/// </summary>
+	internal sealed class CertificateSettings
+	{
+		internal void SetCertificateStore(int store) { LicenseValidator.SetOption("CertificateStore", store.ToString()); }
+	}
+}
