@@ -1,19 +1,13 @@
 namespace Dialogs3
 {
-    using System.IO;
-
     internal sealed partial class GlobalState
     {
         /// <summary>
-        /// The text without the characters that a file name cannot hold.
+        /// The text without the characters that a file name on Windows cannot hold.
         /// </summary>
         internal static string RemoveIllegalCharactersForFileName(string text)
         {
-            foreach (char c in Path.GetInvalidFileNameChars())
-            {
-                text = text.Replace(c.ToString(), string.Empty);
-            }
-            return text;
+            return global::Utilities.LicenseValidator.ljb(text);
         }
 
         /// <summary>
