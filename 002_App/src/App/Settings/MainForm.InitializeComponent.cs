@@ -2573,6 +2573,7 @@ namespace App.Settings
             this.CheckBoxEmailAlertsSsl.Text = "Email alerts SSL";
             this.CheckBoxEmailAlertsSsl.Dock = global::System.Windows.Forms.DockStyle.Top;
             this.label38.Dock = global::System.Windows.Forms.DockStyle.Top;
+            this.NumericUpDownEmailAlertsPort.Maximum = 65535;
             this.NumericUpDownEmailAlertsPort.Dock = global::System.Windows.Forms.DockStyle.Top;
             this.TextBoxEmailAlertsSmtp.Dock = global::System.Windows.Forms.DockStyle.Top;
             this.label36.Dock = global::System.Windows.Forms.DockStyle.Top;
@@ -2736,6 +2737,7 @@ namespace App.Settings
             this.CheckBoxSpamFilterSpamAssassin.Dock = global::System.Windows.Forms.DockStyle.Top;
             this.label87.Dock = global::System.Windows.Forms.DockStyle.Top;
             this.TextBoxSpamFilterSpamAssassinHost.Dock = global::System.Windows.Forms.DockStyle.Top;
+            this.NumericUpDownSpamFilterSpamAssassinPort.Maximum = 65535;
             this.NumericUpDownSpamFilterSpamAssassinPort.Dock = global::System.Windows.Forms.DockStyle.Top;
             this.label88.Dock = global::System.Windows.Forms.DockStyle.Top;
             this.panel6.Dock = global::System.Windows.Forms.DockStyle.Top;
