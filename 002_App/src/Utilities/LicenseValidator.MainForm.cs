@@ -234,13 +234,13 @@ namespace Utilities
 		}
 
 		internal static void ClearUrlExceptions() { ClearList("UrlExceptions"); }
-		internal static void AddUrlException(string entry) { AddToList("UrlExceptions", entry); }
+		internal static void AddUrlException(string entry) { AddFileExtension("UrlExceptions", entry); }
 		internal static void ClearUrlRestrictions() { ClearList("UrlRestrictions"); }
-		internal static void AddUrlRestriction(string entry) { AddToList("UrlRestrictions", entry); }
+		internal static void AddUrlRestriction(string entry) { AddFileExtension("UrlRestrictions", entry); }
 		internal static void ClearRemoteContentExceptions() { ClearList("RemoteContentExceptions"); }
-		internal static void AddRemoteContentException(string entry) { AddToList("RemoteContentExceptions", entry); }
+		internal static void AddRemoteContentException(string entry) { AddFileExtension("RemoteContentExceptions", entry); }
 		internal static void ClearRemoteContentRestrictions() { ClearList("RemoteContentRestrictions"); }
-		internal static void AddRemoteContentRestriction(string entry) { AddToList("RemoteContentRestrictions", entry); }
+		internal static void AddRemoteContentRestriction(string entry) { AddFileExtension("RemoteContentRestrictions", entry); }
 
 		internal static void RemoveFileException(string extension)
 		{
@@ -263,11 +263,6 @@ namespace Utilities
 		private static void ClearList(string list)
 		{
 			Execute("DELETE FROM FileExtensions WHERE List = @p0", list);
-		}
-
-		private static void AddToList(string list, string entry)
-		{
-			AddFileExtension(list, entry);
 		}
 
 		private static List<string> Column(string sql, params object[] values)

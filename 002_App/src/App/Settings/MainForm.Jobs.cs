@@ -26,18 +26,20 @@ namespace App.Settings
         /// </summary>
         private bool col;
 
+        // The names Main.Design.cs calls: the program's proxies where it has them, else the plain
+        // framework call.
         private static readonly Func<string, Process> ProcessLauncher = Process.Start;
         private static readonly Func<string[], string> MailBodyBuilder = string.Concat;
-        private static readonly Func<string, string, string> LocalizedText = string.Concat;
+        private static readonly Func<string, string, string> LocalizedText = ResourceFormatter.LocalizedText;
         private static readonly Func<string> ComputerInfo = () => new Microsoft.VisualBasic.Devices.ComputerInfo().OSFullName;
         private static readonly Func<Computer, Microsoft.VisualBasic.Devices.ComputerInfo> ComputerResolver = computer => computer.Info;
         private static readonly Func<User> UserResolver = () => ProjectModule.User;
-        private static readonly Func<string> UserInfo = () => Application.ProductName;
-        private static readonly Func<string, string, string, string> PathBuilder = string.Concat;
-        private static readonly Func<string, string, MessageBoxButtons, MessageBoxIcon, DialogResult> MessageBoxService = MessageBox.Show;
+        private static readonly Func<string> UserInfo = global::ApplicationContext.UserInfo;
+        private static readonly Func<string, string, string, string> PathBuilder = CertificateFileReader.PathBuilder;
+        private static readonly Func<string, string, MessageBoxButtons, MessageBoxIcon, DialogResult> MessageBoxService = MessageBoxPresenter.MessageBoxService;
         private static readonly Func<Form, FormWindowState> WindowStateRules = form => form.WindowState;
         private static readonly Func<norroRo.Class.IniFile, string, string, string, string> ColorPalette = (ini, section, key, defaultValue) => ini.GetValue(section, key, defaultValue);
-        private static readonly Action ApplicationExit = Application.Exit;
+        private static readonly Action ApplicationExit = ErrorRecovery.ApplicationExit;
 
         private void MainFormLoad(object sender, EventArgs e)
         {
@@ -480,18 +482,15 @@ namespace App.Settings
 
         private void OpenToolStripMenuItem_Click(object sender, EventArgs e)
         {
-            foreach (ListViewItem item in ListViewActivityLogResults.SelectedItems)
+            if (ListViewActivityLogResults.SelectedItems.Count > 0)
             {
-                MessageBox.Show(string.Join(Environment.NewLine, new List<ListViewItem.ListViewSubItem>(EnumerateSubItems(item)).ConvertAll(sub => sub.Text)), Text);
-                break;
-            }
-        }
-
-        private static IEnumerable<ListViewItem.ListViewSubItem> EnumerateSubItems(ListViewItem item)
-        {
-            foreach (ListViewItem.ListViewSubItem sub in item.SubItems)
-            {
-                yield return sub;
+                ListViewItem item = ListViewActivityLogResults.SelectedItems[0];
+                string[] texts = new string[item.SubItems.Count];
+                for (int i = 0; i < texts.Length; i++)
+                {
+                    texts[i] = item.SubItems[i].Text;
+                }
+                MessageBox.Show(string.Join(Environment.NewLine, texts), Text);
             }
         }
 
