@@ -39,7 +39,7 @@ public abstract class DialogTest : IDisposable
 
 	/// <summary>
 	/// Shows the dialog and, once it is up and ready, acts on it; message boxes that open on the
-	/// way are answered and counted. A failed assertion closes the dialog and fails the test.
+	/// way, the newest first, are answered and counted. A failed assertion closes the dialog and fails the test.
 	/// </summary>
 	protected static DialogResult Show(Form form, Func<bool> ready, Action act, out int messages)
 	{
@@ -48,7 +48,7 @@ public abstract class DialogTest : IDisposable
 		Timer answer = new Timer { Interval = 20 };
 		answer.Tick += (sender, e) =>
 		{
-			Form box = Application.OpenForms.Cast<Form>().FirstOrDefault(open => open != form);
+			Form box = Application.OpenForms.Cast<Form>().LastOrDefault(open => open != form);
 			if (box != null)
 			{
 				shown++;

@@ -1,4 +1,5 @@
 using System;
+using System.Diagnostics;
 using System.IO;
 using System.Linq;
 using System.Windows.Forms;
@@ -177,5 +178,46 @@ public class ProfileDialogTests : DialogTest
 			picker.Button1.PerformClick();
 		}));
 		Assert.Equal(Path.Combine(folder, "mail", "2026"), picker.SelectedFolder);
+	}
+
+	/// <summary>
+	/// The test host swallows a finalizer's exception, so a process of the program's own kind
+	/// opens the form through its accessor, collects, and must live on.
+	/// </summary>
+	[Fact]
+	public void PstProfileIsRefusedByItsCheckAndTheProcessSurvivesACollection()
+	{
+		string driver = Path.Combine(folder, "driver.exe");
+		System.CodeDom.Compiler.CompilerResults compiled = new Microsoft.CSharp.CSharpCodeProvider().CompileAssemblyFromSource(
+			new System.CodeDom.Compiler.CompilerParameters(new[] { "System.dll" }, driver) { GenerateExecutable = true }, @"
+			using System; using System.Reflection;
+			static class Driver { static void Main(string[] args) {
+				BindingFlags all = BindingFlags.Public | BindingFlags.NonPublic | BindingFlags.Static | BindingFlags.Instance;
+				object forms = Assembly.LoadFrom(args[0]).GetType(""App.Dialogs.WindowsMail.ProjectModule"").GetProperty(""Forms"", all).GetValue(null, null);
+				try { forms.GetType().GetProperty(""NewProfilePstFile"", all).GetValue(forms, null); }
+				catch (TargetInvocationException refused) { Console.WriteLine(refused.InnerException.GetType().Name); }
+				for (int i = 0; i < 3; i++) { GC.Collect(); GC.WaitForPendingFinalizers(); }
+				Console.WriteLine(""survived"");
+			} }");
+		Assert.Empty(compiled.Errors);
+		ProcessStartInfo start = new ProcessStartInfo("mono", "\"" + driver + "\" \"" + typeof(ProjectModule).Assembly.Location + "\"") { UseShellExecute = false, RedirectStandardOutput = true, RedirectStandardError = true };
+		using (Process process = Process.Start(start))
+		{
+			string output = process.StandardOutput.ReadToEnd() + process.StandardError.ReadToEnd();
+			Assert.True(process.WaitForExit(60000));
+			Assert.Equal("TypeInitializationException" + Environment.NewLine + "survived" + Environment.NewLine, output);
+			Assert.Equal(0, process.ExitCode);
+		}
+	}
+
+	[Fact]
+	public void DeletingAStoredProfileOffWindowsRemovesItsRow()
+	{
+		LicenseValidator.SaveProfile("Old mail", "#5251", new System.Collections.Generic.Dictionary<string, string> { { "TextBoxMboxPath", "x" } });
+		Assert.False(LicenseValidator.IsScheduledTaskExisting("#2874" + Application.ProductName + "#5304Old mail#3989"));
+		GC.Collect();
+		GC.WaitForPendingFinalizers();
+		LicenseValidator.DeleteAccountEntry("Old mail");
+		Assert.Null(LicenseValidator.GetEmailClientTypeOfProfile("Old mail"));
 	}
 }

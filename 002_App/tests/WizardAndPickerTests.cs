@@ -87,4 +87,29 @@ public class WizardAndPickerTests : DialogTest
 			Assert.Equal("Archive/2024", imap.TextBoxIncludedFolders.Text);
 		}
 	}
+
+	[Fact]
+	public void ImapFolderPickerReportsAHostWithAPortAndLeavesTheProfileOpen()
+	{
+		App.Dialogs.AccountSettingsForm imap = ProjectModule.Forms.NewProfileImap;
+		imap.Show();
+		imap.TextBoxAccountHost.Text = "127.0.0.1:1143";
+		App.Core.FolderTreeForm2 picker = new App.Core.FolderTreeForm2();
+		Show(picker, () => true, picker.Close, out int messages);
+		Assert.Equal(1, messages);
+		Assert.True(imap.Visible);
+	}
+
+	[Fact]
+	public void SqlServerPageOpensWithNoServerSaved()
+	{
+		App.Dialogs.DatabaseSetupForm wizard = new App.Dialogs.DatabaseSetupForm();
+		Show(wizard, () => true, () =>
+		{
+			wizard.TabControl1.SelectedTab = wizard.TabPage5;
+			Assert.Equal("", wizard.ComboBoxMsSqlServer.Text);
+			wizard.Close();
+		}, out int messages);
+		Assert.False(wizard.Visible);
+	}
 }

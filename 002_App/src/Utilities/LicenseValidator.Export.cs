@@ -181,7 +181,7 @@ namespace Utilities
 					imap.Disconnect(true);
 				}
 			}
-			catch (Exception error) when (error is IOException || error is System.Net.Sockets.SocketException || error is MailKit.ProtocolException || error is MailKit.CommandException || error is AuthenticationException || error is TimeoutException)
+			catch (Exception error) when (error is IOException || error is System.Net.Sockets.SocketException || error is MailKit.ProtocolException || error is MailKit.CommandException || error is AuthenticationException || error is TimeoutException || error is UriFormatException)
 			{
 				MessageBox.Show("The folders could not be listed: " + error.Message, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Hand);
 			}

@@ -364,8 +364,17 @@ namespace Utilities
 			return GetInstalledClients();
 		}
 
+		/// <summary>
+		/// The Windows Task Scheduler is there only on Windows; elsewhere no TaskService is made.
+		/// </summary>
+		internal static bool TaskSchedulerAvailable => Environment.OSVersion.Platform == PlatformID.Win32NT;
+
 		internal static bool TaskExists(string taskPath)
 		{
+			if (!TaskSchedulerAvailable)
+			{
+				return false;
+			}
 			using (TaskService service = new TaskService())
 			{
 				return service.GetTask(taskPath) != null;

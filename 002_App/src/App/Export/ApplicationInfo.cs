@@ -13,6 +13,7 @@ namespace App.Export
 	{
 		protected override void OnCreateMainForm()
 		{
+			System.Runtime.CompilerServices.RuntimeHelpers.RunClassConstructor(typeof(global::App.Settings.MainForm).TypeHandle);
 			MainForm = new global::App.Settings.MainForm();
 		}
 

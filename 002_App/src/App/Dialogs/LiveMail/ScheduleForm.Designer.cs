@@ -58,6 +58,11 @@ namespace App.Dialogs.LiveMail
 			{
 				return;
 			}
+			if (!LicenseValidator.TaskSchedulerAvailable)
+			{
+				MessageBox.Show("The Task Scheduler needs Windows: the schedule was not registered.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Hand);
+				return;
+			}
 			try
 			{
 				using (TaskService service = new TaskService())

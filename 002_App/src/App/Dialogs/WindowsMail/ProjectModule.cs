@@ -4,6 +4,7 @@ using System.Collections;
 using System.ComponentModel;
 using System.Diagnostics;
 using System.Reflection;
+using System.Runtime.CompilerServices;
 using System.Runtime.ExceptionServices;
 using System.Runtime.InteropServices;
 using System.Windows.Forms;
@@ -312,6 +313,8 @@ namespace App.Dialogs.WindowsMail
 				formsBeingCreated.Add(typeof(T), null);
 				try
 				{
+					// A check in the form's class constructor refuses before the form exists.
+					RuntimeHelpers.RunClassConstructor(typeof(T).TypeHandle);
 					return new T();
 				}
 				catch (TargetInvocationException ex) when (ex.InnerException != null)
