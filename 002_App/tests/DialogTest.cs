@@ -39,7 +39,7 @@ public abstract class DialogTest : IDisposable
 
 	/// <summary>
 	/// Shows the dialog and, once it is up and ready, acts on it; message boxes that open on the
-	/// way, the newest first, are answered and counted. A failed assertion closes the dialog and fails the test.
+	/// way are answered and counted. A failed assertion closes the dialog and fails the test.
 	/// </summary>
 	protected static DialogResult Show(Form form, Func<bool> ready, Action act, out int messages)
 	{
@@ -48,7 +48,7 @@ public abstract class DialogTest : IDisposable
 		Timer answer = new Timer { Interval = 20 };
 		answer.Tick += (sender, e) =>
 		{
-			Form box = Application.OpenForms.Cast<Form>().LastOrDefault(open => open != form);
+			Form box = Application.OpenForms.Cast<Form>().FirstOrDefault(open => open != form && open.GetType().Assembly == typeof(Form).Assembly);
 			if (box != null)
 			{
 				shown++;
@@ -98,5 +98,24 @@ public abstract class DialogTest : IDisposable
 		DialogResult result = Show(form, () => true, act, out messages);
 		Assert.Equal(0, messages);
 		return result;
+	}
+
+	/// <summary>
+	/// Once a dialog of the type is shown, for instance by a click in the dialog under test,
+	/// acts on it.
+	/// </summary>
+	protected static void WhenShown<T>(Action<T> act) where T : Form
+	{
+		Timer wait = new Timer { Interval = 20 };
+		wait.Tick += (sender, e) =>
+		{
+			T shown = Application.OpenForms.OfType<T>().FirstOrDefault(open => open.Visible);
+			if (shown != null)
+			{
+				wait.Dispose();
+				act(shown);
+			}
+		};
+		wait.Start();
 	}
 }

@@ -63,6 +63,38 @@ public class ExportTests : DialogTest
 	}
 
 	[Fact]
+	public void ZipExportCancelledWhileItSavesWritesNoFile()
+	{
+		string archive = Archive();
+		for (int i = 0; i < 600; i++)
+		{
+			File.WriteAllText(Path.Combine(archive, "Inbox", "m" + i + ".eml"), "Subject: " + i + "\r\n\r\n" + new string('x', 4000) + "\r\n");
+		}
+		string zip = Path.Combine(folder, "work.zip");
+		App.Export.ExportProgress progress = ProjectModule.Forms.ExportProgress;
+		progress.CurrentJob = new FolderSelection { folderInfo = ExportKind.Zip, AccountObject = new App.Dialogs.WindowsMail.ArchiveOptions { FileName = zip, UseEncryption = true, ArchivePassword = "s3cret", Algorithm = EncryptionAlgorithm.WinZipAes256 } };
+		progress.axf = archive;
+		string status = null;
+		Show(progress, () => progress.ProgressBar1.Value == 100, () =>
+		{
+			progress.ButtonCancel.PerformClick();
+			Timer done = new Timer { Interval = 20 };
+			done.Tick += (sender, e) =>
+			{
+				if (progress.ButtonCancel.Text == "Close")
+				{
+					done.Dispose();
+					status = progress.LabelStatus.Text;
+					progress.Close();
+				}
+			};
+			done.Start();
+		}, out int messages);
+		Assert.Equal("The export was cancelled.", status);
+		Assert.False(File.Exists(zip));
+	}
+
+	[Fact]
 	public void MboxExportHoldsEveryMessageInOrder()
 	{
 		string mbox = Path.Combine(folder, "work.mbox");

@@ -64,6 +64,15 @@ public class OtherDialogTests : DialogTest
 		Assert.Equal(1, messages);
 		Assert.Equal("Ann Smith", LicenseValidator.LoadUser("ann")["TextBoxFullName"]);
 
+		App.Export.UserAccountForm next = ProjectModule.Forms.AddOrEditUser;
+		next.SelectedProfile = "#4059";
+		Show(next, () =>
+		{
+			Assert.All(new[] { "TextBoxUserName", "TextBoxFullName", "TextBoxPassword", "TextBoxConfirmPassword" }, name => Assert.Empty(next.Controls.Find(name, true)[0].Text));
+			Assert.False(((CheckBox)next.Controls.Find("CheckBoxUserIsAdmin", true)[0]).Checked);
+			next.DialogResult = DialogResult.Cancel;
+		});
+
 		App.Export.UserAccountForm edit = ProjectModule.Forms.AddOrEditUser;
 		edit.SelectedProfile = "#4848";
 		edit.SelectedArchive = "ann";
@@ -134,16 +143,18 @@ public class OtherDialogTests : DialogTest
 		using (UpdateServer server = new UpdateServer(folder))
 		{
 			Environment.SetEnvironmentVariable("UPDATE_SERVER_HOST", server.Host);
-			Dialogs2.UpdateCheckForm about = new Dialogs2.UpdateCheckForm();
-			Show(about, () => !about.CheckingUpdates, () =>
+			Dialogs2.UpdateCheckForm about = ProjectModule.Forms.About;
+			Assert.Equal(DialogResult.OK, Show(about, () => !about.CheckingUpdates, () =>
 			{
 				Assert.True(about.UpdateAvailable);
 				Assert.False(about.LicenseValid);
 				Assert.Equal("Unlicensed", about.LabelSubscriptionStatus.Text);
-				Assert.Equal("Version 99.0.0 is available.", about.Controls.Find("LabelUpdateInfo", true)[0].Text);
+				Control info = about.Controls.Find("LabelUpdateInfo", true)[0];
+				Assert.Equal("Version 99.0.0 is available.", info.Text);
+				Assert.True(info.Parent.ClientRectangle.Contains(info.Bounds));
 				Assert.Empty(about.UpdateItems);
-				about.Close();
-			}, out int messages);
+				((Button)about.Controls.Find("Button1", true)[0]).PerformClick();
+			}, out int messages));
 		}
 	}
 

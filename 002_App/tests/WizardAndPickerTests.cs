@@ -70,21 +70,24 @@ public class WizardAndPickerTests : DialogTest
 		using (ImapServer server = new ImapServer("anna", "pw", "INBOX", "Archive", "Archive/2024"))
 		{
 			App.Dialogs.AccountSettingsForm imap = ProjectModule.Forms.NewProfileImap;
-			imap.TextBoxAccountHost.Text = "127.0.0.1";
-			imap.NumericUpDownAccountPort.Value = server.Port;
-			imap.CheckBoxAccountSsl.Checked = false;
-			imap.TextBoxAccountUser.Text = "anna";
-			imap.TextBoxAccountPassword.Text = "pw";
-			imap.NumericUpDownAccountTimeout.Value = 30;
-			App.Core.FolderTreeForm2 picker = new App.Core.FolderTreeForm2();
-			Show(picker, () => true, () =>
+			Show(imap, () =>
 			{
-				Assert.Equal(new[] { "Archive", "INBOX" }, picker.TreeView1.Nodes.Cast<TreeNode>().Select(node => node.Text));
-				picker.TreeView1.SelectedNode = picker.TreeView1.Nodes[0].Nodes[0];
-				picker.Button1.PerformClick();
-			}, out int messages);
-			Assert.Equal(0, messages);
-			Assert.Equal("Archive/2024", imap.TextBoxIncludedFolders.Text);
+				imap.TextBoxAccountHost.Text = "127.0.0.1";
+				imap.NumericUpDownAccountPort.Value = server.Port;
+				imap.CheckBoxAccountSsl.Checked = false;
+				imap.TextBoxAccountUser.Text = "anna";
+				imap.TextBoxAccountPassword.Text = "pw";
+				imap.NumericUpDownAccountTimeout.Value = 30;
+				WhenShown<App.Core.FolderTreeForm2>(picker =>
+				{
+					Assert.Equal(new[] { "Archive", "INBOX" }, picker.TreeView1.Nodes.Cast<TreeNode>().Select(node => node.Text));
+					picker.TreeView1.SelectedNode = picker.TreeView1.Nodes[0].Nodes[0];
+					picker.Button1.PerformClick();
+				});
+				ClickFolderLink(imap);
+				Assert.Equal("Archive/2024", imap.TextBoxIncludedFolders.Text);
+				imap.Button2.PerformClick();
+			});
 		}
 	}
 
@@ -92,24 +95,51 @@ public class WizardAndPickerTests : DialogTest
 	public void ImapFolderPickerReportsAHostWithAPortAndLeavesTheProfileOpen()
 	{
 		App.Dialogs.AccountSettingsForm imap = ProjectModule.Forms.NewProfileImap;
-		imap.Show();
-		imap.TextBoxAccountHost.Text = "127.0.0.1:1143";
-		App.Core.FolderTreeForm2 picker = new App.Core.FolderTreeForm2();
-		Show(picker, () => true, picker.Close, out int messages);
+		int messages;
+		Show(imap, () => true, () =>
+		{
+			imap.TextBoxAccountHost.Text = "127.0.0.1:1143";
+			WhenShown<App.Core.FolderTreeForm2>(picker => picker.Close());
+			ClickFolderLink(imap);
+			Assert.True(imap.Visible);
+			imap.Button2.PerformClick();
+		}, out messages);
 		Assert.Equal(1, messages);
-		Assert.True(imap.Visible);
+	}
+
+	private static void ClickFolderLink(App.Dialogs.AccountSettingsForm imap)
+	{
+		typeof(LinkLabel).GetMethod("OnLinkClicked", System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic).Invoke(imap.LinkLabelAddIncluded, new object[] { new LinkLabelLinkClickedEventArgs(imap.LinkLabelAddIncluded.Links[0]) });
+	}
+
+	[Fact]
+	public void WizardNextAndBackFollowThePath()
+	{
+		App.Dialogs.DatabaseSetupForm wizard = new App.Dialogs.DatabaseSetupForm();
+		Show(wizard, () =>
+		{
+			wizard.ButtonTabPage1Next.PerformClick();
+			Assert.Same(wizard.TabPage2, wizard.TabControl1.SelectedTab);
+			wizard.RadioButton2.Checked = true;
+			wizard.ButtonTabPage2Next.PerformClick();
+			Assert.Same(wizard.TabPage3, wizard.TabControl1.SelectedTab);
+			wizard.ButtonTabPage3Back.PerformClick();
+			Assert.Same(wizard.TabPage2, wizard.TabControl1.SelectedTab);
+			wizard.ButtonTabPage2Cancel.PerformClick();
+		});
+		Assert.False(wizard.Visible);
 	}
 
 	[Fact]
 	public void SqlServerPageOpensWithNoServerSaved()
 	{
 		App.Dialogs.DatabaseSetupForm wizard = new App.Dialogs.DatabaseSetupForm();
-		Show(wizard, () => true, () =>
+		Show(wizard, () =>
 		{
 			wizard.TabControl1.SelectedTab = wizard.TabPage5;
 			Assert.Equal("", wizard.ComboBoxMsSqlServer.Text);
 			wizard.Close();
-		}, out int messages);
+		});
 		Assert.False(wizard.Visible);
 	}
 }

@@ -43,6 +43,21 @@ namespace Dialogs2
 			isCreatingNewProfileFile = false;
 		}
 
+		/// <summary>
+		/// Browse chooses the folder through a folder picker; the chosen path goes into the box.
+		/// </summary>
+		private void ButtonBrowseEmlFolder_Click(object sender, EventArgs e)
+		{
+			using (global::App.Core.FolderTreeForm3 picker = new global::App.Core.FolderTreeForm3())
+			{
+				picker.SelectedFolder = System.IO.Directory.Exists(TextBoxEmlFolder.Text) ? TextBoxEmlFolder.Text : null;
+				if (picker.ShowDialog(this) == DialogResult.OK)
+				{
+					TextBoxEmlFolder.Text = picker.SelectedFolder;
+				}
+			}
+		}
+
 		internal virtual Button Button1 {
 			get { return this._Button1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
@@ -493,6 +508,7 @@ namespace Dialogs2
 			this.TextBoxEmlFolder.AccessibleName = "EML folder";
 			this.TextBoxEmlFolder.Dock = DockStyle.Top;
 			this.Label4.Name = "Label4";
+			this.Label4.Text = "EML folder:";
 			this.Label4.AutoSize = true;
 			this.Label4.Dock = DockStyle.Top;
 			this.TabPage3.Name = "TabPage3";
@@ -660,6 +676,8 @@ namespace Dialogs2
 			this.Label40.AutoSize = true;
 			this.Label40.Dock = DockStyle.Top;
 			this.ButtonBrowseEmlFolder.Name = "ButtonBrowseEmlFolder";
+			this.ButtonBrowseEmlFolder.Text = "Browse...";
+			this.ButtonBrowseEmlFolder.Click += new EventHandler(this.ButtonBrowseEmlFolder_Click);
 			this.ButtonBrowseEmlFolder.Dock = DockStyle.Top;
 			this.Label5.Name = "Label5";
 			this.Label5.Text = "Profile name:";
@@ -706,10 +724,13 @@ namespace Dialogs2
 			this.TabControl1.Controls.Add(this.TabPage1);
 			this.TabControl1.Controls.Add(this.TabPage3);
 			this.TabControl1.Controls.Add(this.TabPage4);
+			this.TabPage1.Controls.Add(this.ButtonBrowseEmlFolder);
+			this.TabPage1.Controls.Add(this.TextBoxEmlFolder);
+			this.TabPage1.Controls.Add(this.Label4);
+			this.TabPage1.Controls.Add(this.TextBoxProfileName);
+			this.TabPage1.Controls.Add(this.Label5);
 			this.TabControl1.Controls.Add(this.TabPage2);
 			this.TabControl1.Controls.Add(this.TabPage5);
-			this.TabPage1.Controls.Add(this.Label4);
-			this.TabPage1.Controls.Add(this.TextBoxEmlFolder);
 			this.TabPage3.Controls.Add(this.RadioButtonDeleteNever);
 			this.TabPage3.Controls.Add(this.RadioButtonDeleteAfterArchiving);
 			this.TabPage3.Controls.Add(this.RadioButtonDeleteSpecificAfterArchiving);
@@ -726,9 +747,6 @@ namespace Dialogs2
 			this.TabPage4.Controls.Add(this.RadioButtonDynamicArchiving);
 			this.TabPage4.Controls.Add(this.RadioButtonStaticArchiving);
 			this.TabPage2.Controls.Add(this.CheckBoxIncludeSubfolders);
-			this.TabPage2.Controls.Add(this.TextBoxProfileName);
-			this.TabPage2.Controls.Add(this.Label5);
-			this.TabPage2.Controls.Add(this.ButtonBrowseEmlFolder);
 			this.TabPage2.Controls.Add(this.Label40);
 			this.TabPage2.Controls.Add(this.Label37);
 			this.TabPage2.Controls.Add(this.Label38);

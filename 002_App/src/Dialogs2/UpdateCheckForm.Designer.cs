@@ -739,6 +739,7 @@ namespace Dialogs2
 			this.Button3.Dock = DockStyle.Top;
 			this.Button2.Name = "Button2";
 			this.Button2.Text = "Cancel";
+			this.Button2.DialogResult = DialogResult.Cancel;
 			this.Button2.Dock = DockStyle.Bottom;
 			this.TextBox2.Name = "TextBox2";
 			this.TextBox2.Dock = DockStyle.Top;
@@ -773,10 +774,13 @@ namespace Dialogs2
 			this.CheckBox1.Dock = DockStyle.Top;
 			this.Panel2.Name = "Panel2";
 			this.Panel2.Dock = DockStyle.Top;
+			this.Panel2.Height = 0;
 			this.Panel1.Name = "Panel1";
 			this.Panel1.Dock = DockStyle.Top;
+			this.Panel1.Height = 0;
 			this.Button1.Name = "Button1";
 			this.Button1.Text = "OK";
+			this.Button1.DialogResult = DialogResult.OK;
 			this.Button1.Dock = DockStyle.Bottom;
 			this.ProgressBar1.Name = "ProgressBar1";
 			this.ProgressBar1.Dock = DockStyle.Top;
@@ -882,11 +886,6 @@ namespace Dialogs2
 			this.TabPage4.Text = "Contact";
 			this.TabPage5.Text = "Updates";
 			this.Controls.Add(this.TabControl1);
-			this.Controls.Add(this.Label27);
-			this.Controls.Add(this.Label20);
-			this.Controls.Add(this.Label21);
-			this.Controls.Add(this.LabelHeader);
-			this.Controls.Add(this.Label18);
 			this.Controls.Add(this.Button1);
 			this.Controls.Add(this.Button2);
 			this.Controls.Add(this.PictureBox1);

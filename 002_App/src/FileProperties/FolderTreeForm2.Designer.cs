@@ -34,6 +34,7 @@ namespace FileProperties
 		private System.Windows.Forms.ToolStripMenuItem _ExpandAllToolStripMenuItem;
 		private IniFile iniFile;
 		private System.Collections.Generic.List<string> folderList;
+		internal string SelectedFolder;
 		[System.NonSerialized]
 		internal static Dialogs2.StringResolver Strings;
 

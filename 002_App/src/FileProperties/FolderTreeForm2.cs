@@ -12,13 +12,13 @@ namespace FileProperties
 	internal partial class FolderTreeForm2
 	{
 		/// <summary>
-		/// Lists the user's documents, and every folder below it.
+		/// Lists the folder given in SelectedFolder, or the user's documents, and every folder below it.
 		/// </summary>
 		private void Form_Load(object sender, EventArgs e)
 		{
 			TreeView1.Nodes.Clear();
 			folderList.Clear();
-			LicenseValidator.AddFolderTree(TreeView1.Nodes, Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), folderList);
+			LicenseValidator.AddFolderTree(TreeView1.Nodes, SelectedFolder ?? Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), folderList);
 		}
 
 		private void Form_Shown(object sender, EventArgs e)
@@ -37,9 +37,9 @@ namespace FileProperties
 
 		private void Form_FormClosed(object sender, FormClosedEventArgs e)
 		{
-			if (DialogResult != DialogResult.OK)
+			if (DialogResult == DialogResult.OK)
 			{
-				TreeView1.SelectedNode = null;
+				SelectedFolder = (string)TreeView1.SelectedNode.Tag;
 			}
 		}
 

@@ -5,6 +5,7 @@ using System.Globalization;
 using System.IO;
 using System.Linq;
 using System.Net;
+using System.Runtime.CompilerServices;
 using System.Threading.Tasks;
 using System.Windows.Forms;
 
@@ -143,15 +144,24 @@ namespace Utilities
 		}
 
 		/// <summary>
-		/// Fills the profile dialog from the stored profile when it edits one; a new profile keeps
-		/// the dialog's defaults.
+		/// The values of a dialog's named controls as it first loaded: the accessors keep one form,
+		/// so a dialog opened for a new entry starts from them again.
+		/// </summary>
+		private static readonly ConditionalWeakTable<Form, Dictionary<string, string>> firstValues = new ConditionalWeakTable<Form, Dictionary<string, string>>();
+
+		internal static Dictionary<string, string> FirstValues(Form form)
+		{
+			return firstValues.GetValue(form, first => ReadControls(first, new Dictionary<string, string>()));
+		}
+
+		/// <summary>
+		/// Fills the profile dialog from the stored profile when it edits one; a new profile starts
+		/// from the dialog's defaults.
 		/// </summary>
 		internal static void LoadProfileForm(Form form, string profile)
 		{
-			if (!string.IsNullOrEmpty(profile))
-			{
-				WriteControls(form, LoadProfile(profile));
-			}
+			Dictionary<string, string> defaults = FirstValues(form);
+			WriteControls(form, string.IsNullOrEmpty(profile) ? defaults : LoadProfile(profile));
 		}
 
 		internal static void SaveProfileForm(Form form, string profile, string clientType)

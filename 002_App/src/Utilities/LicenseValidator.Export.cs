@@ -119,6 +119,8 @@ namespace Utilities
 							entry.Encryption = zip.Encryption;
 						}
 					}
+					// Cancel stops the save too: DotNetZip then writes no file.
+					zip.SaveProgress += (sender, progress) => progress.Cancel = e.Cancel = worker.CancellationPending;
 					zip.Save(options.FileName);
 				}
 			}

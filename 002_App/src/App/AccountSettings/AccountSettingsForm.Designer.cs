@@ -42,6 +42,27 @@ namespace App.AccountSettings
 			isCreatingNewProfile = false;
 		}
 
+		/// <summary>
+		/// The link opens the Exchange folder picker, which adds the chosen folder to the included
+		/// or excluded folders; its own check refuses before it is made.
+		/// </summary>
+		private void LinkLabelAddIncluded_LinkClicked(object sender, LinkLabelLinkClickedEventArgs e)
+		{
+			try
+			{
+				RuntimeHelpers.RunClassConstructor(typeof(global::App.Core.FolderTreeForm).TypeHandle);
+			}
+			catch (TypeInitializationException refused)
+			{
+				MessageBox.Show(refused.InnerException.Message, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Hand);
+				return;
+			}
+			using (global::App.Core.FolderTreeForm picker = new global::App.Core.FolderTreeForm())
+			{
+				picker.ShowDialog(this);
+			}
+		}
+
 		internal virtual Button Button1 {
 			get { return this._Button1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
@@ -773,6 +794,7 @@ namespace App.AccountSettings
 			this.LinkLabelAddIncluded.Text = "Secondary proviso: All of the following folders should \r\nbe archived.";
 			this.LinkLabelAddIncluded.AutoSize = true;
 			this.LinkLabelAddIncluded.Dock = DockStyle.Top;
+			this.LinkLabelAddIncluded.LinkClicked += new LinkLabelLinkClickedEventHandler(this.LinkLabelAddIncluded_LinkClicked);
 			this.TabPage7.Name = "TabPage7";
 			this.Label29.Name = "Label29";
 			this.Label29.Text = "Select the Items that should not be included in the Archiving and the validity of" +

@@ -43,6 +43,18 @@ namespace App.Archive
 			isCreatingNewProfileFile = false;
 		}
 
+		/// <summary>
+		/// Browse chooses the file through the form's file dialog; the chosen path goes into the box.
+		/// </summary>
+		private void ButtonSelectMboxFile_Click(object sender, EventArgs e)
+		{
+			OpenFileDialog1.FileName = TextBoxMboxPath.Text;
+			if (OpenFileDialog1.ShowDialog(this) == DialogResult.OK)
+			{
+				TextBoxMboxPath.Text = OpenFileDialog1.FileName;
+			}
+		}
+
 		internal virtual Button Button1 {
 			get { return this._Button1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
@@ -364,6 +376,7 @@ namespace App.Archive
 			this.TabControl1.Dock = DockStyle.Fill;
 			this.TabPage1.Name = "TabPage1";
 			this.Label4.Name = "Label4";
+			this.Label4.Text = "Profile name:";
 			this.Label4.AutoSize = true;
 			this.Label4.Dock = DockStyle.Top;
 			this.TabPage3.Name = "TabPage3";
@@ -484,6 +497,8 @@ namespace App.Archive
 			this.TextBoxMboxPath.AccessibleName = "Mbox file";
 			this.TextBoxMboxPath.Dock = DockStyle.Top;
 			this.ButtonSelectMboxFile.Name = "ButtonSelectMboxFile";
+			this.ButtonSelectMboxFile.Text = "Browse...";
+			this.ButtonSelectMboxFile.Click += new EventHandler(this.ButtonSelectMboxFile_Click);
 			this.ButtonSelectMboxFile.Dock = DockStyle.Top;
 			this.TabPage4.Name = "TabPage4";
 			this.ListViewUsers.Name = "ListViewUsers";
@@ -512,6 +527,10 @@ namespace App.Archive
 			this.TabControl1.Controls.Add(this.TabPage3);
 			this.TabControl1.Controls.Add(this.TabPage2);
 			this.TabControl1.Controls.Add(this.TabPage4);
+			this.TabPage1.Controls.Add(this.ButtonSelectMboxFile);
+			this.TabPage1.Controls.Add(this.TextBoxMboxPath);
+			this.TabPage1.Controls.Add(this.Label5);
+			this.TabPage1.Controls.Add(this.TextBoxProfileName);
 			this.TabPage1.Controls.Add(this.Label4);
 			this.TabPage3.Controls.Add(this.Circle_20x202);
 			this.TabPage3.Controls.Add(this.Label33);
@@ -519,10 +538,6 @@ namespace App.Archive
 			this.TabPage3.Controls.Add(this.Label25);
 			this.TabPage3.Controls.Add(this.RadioButtonDynamicArchiving);
 			this.TabPage3.Controls.Add(this.RadioButtonStaticArchiving);
-			this.TabPage2.Controls.Add(this.ButtonSelectMboxFile);
-			this.TabPage2.Controls.Add(this.TextBoxMboxPath);
-			this.TabPage2.Controls.Add(this.Label5);
-			this.TabPage2.Controls.Add(this.TextBoxProfileName);
 			this.TabPage2.Controls.Add(this.Label35);
 			this.TabPage2.Controls.Add(this.Label31);
 			this.TabPage2.Controls.Add(this.CheckBoxArchiveOnlyOlder);

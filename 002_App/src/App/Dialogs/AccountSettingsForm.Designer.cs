@@ -42,6 +42,18 @@ namespace App.Dialogs
 			isCreatingNewProfileFile = false;
 		}
 
+		/// <summary>
+		/// The link opens the IMAP folder picker, which adds the chosen folder to the included or
+		/// excluded folders.
+		/// </summary>
+		private void LinkLabelAddIncluded_LinkClicked(object sender, LinkLabelLinkClickedEventArgs e)
+		{
+			using (global::App.Core.FolderTreeForm2 picker = new global::App.Core.FolderTreeForm2())
+			{
+				picker.ShowDialog(this);
+			}
+		}
+
 		internal virtual Button Button1 {
 			get { return this._Button1; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
@@ -662,6 +674,7 @@ namespace App.Dialogs
 			this.TextBoxAccountUser.AccessibleName = "User name";
 			this.TextBoxAccountUser.Dock = DockStyle.Top;
 			this.Label7.Name = "Label7";
+			this.Label7.Text = "Timeout (seconds):";
 			this.Label7.AutoSize = true;
 			this.Label7.Dock = DockStyle.Top;
 			this.CheckBoxAccountSsl.Name = "CheckBoxAccountSsl";
@@ -817,15 +830,18 @@ namespace App.Dialogs
 			this.Label24.AutoSize = true;
 			this.Label24.Dock = DockStyle.Top;
 			this.Label28.Name = "Label28";
+			this.Label28.Text = "Excluded folders:";
 			this.Label28.AutoSize = true;
 			this.Label28.Dock = DockStyle.Top;
 			this.Label27.Name = "Label27";
+			this.Label27.Text = "Included folders:";
 			this.Label27.AutoSize = true;
 			this.Label27.Dock = DockStyle.Top;
 			this.LinkLabelAddIncluded.Name = "LinkLabelAddIncluded";
 			this.LinkLabelAddIncluded.Text = "Secondary proviso: All of the following folders should \r\nbe archived.";
 			this.LinkLabelAddIncluded.AutoSize = true;
 			this.LinkLabelAddIncluded.Dock = DockStyle.Top;
+			this.LinkLabelAddIncluded.LinkClicked += new LinkLabelLinkClickedEventHandler(this.LinkLabelAddIncluded_LinkClicked);
 			this.TabPage7.Name = "TabPage7";
 			this.Label29.Name = "Label29";
 			this.Label29.Text = "Select the Items that should not be included in the Archiving and the validity of" +
@@ -938,8 +954,6 @@ namespace App.Dialogs
 			this.TabPage7.Text = "Additional Settings";
 			this.TabPage5.Text = "Profile Setup";
 			this.Controls.Add(this.TabControl1);
-			this.Controls.Add(this.Label27);
-			this.Controls.Add(this.Label28);
 			this.Controls.Add(this.Button2);
 			this.Controls.Add(this.Label21);
 			this.Controls.Add(this.Label20);
@@ -952,24 +966,26 @@ namespace App.Dialogs
 			this.TabControl1.Controls.Add(this.TabPage4);
 			this.TabControl1.Controls.Add(this.TabPage7);
 			this.TabControl1.Controls.Add(this.TabPage5);
-			this.TabPage2.Controls.Add(this.TextBoxIncludedFolders);
 			this.TabPage2.Controls.Add(this.TextBoxExcludedFolders);
-			this.TabPage2.Controls.Add(this.RadioButtonAllFolders);
+			this.TabPage2.Controls.Add(this.Label28);
+			this.TabPage2.Controls.Add(this.TextBoxIncludedFolders);
+			this.TabPage2.Controls.Add(this.Label27);
 			this.TabPage2.Controls.Add(this.RadioButtonSpecificFolders);
+			this.TabPage2.Controls.Add(this.RadioButtonAllFolders);
 			this.TabPage2.Controls.Add(this.ButtonConnectionTest);
-			this.TabPage2.Controls.Add(this.NumericUpDownAccountPort);
-			this.TabPage2.Controls.Add(this.Label4);
-			this.TabPage2.Controls.Add(this.TextBoxAccountEmail);
-			this.TabPage2.Controls.Add(this.Label5);
-			this.TabPage2.Controls.Add(this.TextBoxAccountHost);
-			this.TabPage2.Controls.Add(this.Label6);
-			this.TabPage2.Controls.Add(this.CheckBoxAccountSsl);
+			this.TabPage2.Controls.Add(this.NumericUpDownAccountTimeout);
 			this.TabPage2.Controls.Add(this.Label7);
-			this.TabPage2.Controls.Add(this.TextBoxAccountUser);
-			this.TabPage2.Controls.Add(this.Label8);
 			this.TabPage2.Controls.Add(this.TextBoxAccountPassword);
 			this.TabPage2.Controls.Add(this.Label9);
-			this.TabPage2.Controls.Add(this.NumericUpDownAccountTimeout);
+			this.TabPage2.Controls.Add(this.TextBoxAccountUser);
+			this.TabPage2.Controls.Add(this.Label8);
+			this.TabPage2.Controls.Add(this.CheckBoxAccountSsl);
+			this.TabPage2.Controls.Add(this.NumericUpDownAccountPort);
+			this.TabPage2.Controls.Add(this.Label4);
+			this.TabPage2.Controls.Add(this.TextBoxAccountHost);
+			this.TabPage2.Controls.Add(this.Label6);
+			this.TabPage2.Controls.Add(this.TextBoxAccountEmail);
+			this.TabPage2.Controls.Add(this.Label5);
 			this.TabPage3.Controls.Add(this.RadioButtonDeleteNever);
 			this.TabPage3.Controls.Add(this.RadioButtonDeleteAfterArchiving);
 			this.TabPage3.Controls.Add(this.RadioButtonDeleteSpecificAfterArchiving);

@@ -604,9 +604,67 @@ namespace App.Dialogs
 		{
 			setupMode = System.IO.File.Exists(GlobalState.Checksum) ? 0 : 1;
 			page5BackTarget = TabPage6;
-			page6BackTarget = TabPage4;
+			page6BackTarget = TabPage3;
 			page8BackTarget = TabPage6;
+			(setupMode == 0 ? RadioButton3 : RadioButton4).Checked = true;
 			TabControl1.SelectedTab = TabPage1;
+		}
+
+		/// <summary>
+		/// Welcome, then the users: one user chooses the database, several users where the shared
+		/// archive is kept.
+		/// </summary>
+		private void ButtonTabPage1Next_Click(object sender, EventArgs e)
+		{
+			TabControl1.SelectedTab = TabPage2;
+		}
+
+		private void ButtonTabPage2Back_Click(object sender, EventArgs e)
+		{
+			TabControl1.SelectedTab = TabPage1;
+		}
+
+		private void ButtonTabPage2Next_Click(object sender, EventArgs e)
+		{
+			TabControl1.SelectedTab = RadioButton2.Checked ? TabPage3 : TabPage4;
+		}
+
+		private void ButtonTabPage3Back_Click(object sender, EventArgs e)
+		{
+			TabControl1.SelectedTab = TabPage2;
+		}
+
+		/// <summary>
+		/// The location decides what the shared-folder page does: this computer's database moves
+		/// to a new folder (setupMode 0), or a folder that holds one is joined (setupMode 1).
+		/// </summary>
+		private void ButtonTabPage3Next_Click(object sender, EventArgs e)
+		{
+			setupMode = RadioButton3.Checked ? 0 : 1;
+			page6BackTarget = TabPage3;
+			TabControl1.SelectedTab = TabPage6;
+		}
+
+		private void ButtonTabPage4Back_Click(object sender, EventArgs e)
+		{
+			TabControl1.SelectedTab = TabPage2;
+		}
+
+		/// <summary>
+		/// SQL Server goes on to its page; SQLite makes the archive's own database the one in use.
+		/// </summary>
+		private void ButtonTabPage4Next_Click(object sender, EventArgs e)
+		{
+			if (RadioButton6.Checked)
+			{
+				page5BackTarget = TabPage4;
+				TabControl1.SelectedTab = TabPage5;
+			}
+			else
+			{
+				iniSettings.SetValue(resourceStrings.Invoke(4928), resourceStrings.Invoke(4941), resourceStrings.Invoke(4954));
+				TabControl1.SelectedTab = TabPage7;
+			}
 		}
 
 		/// <summary>
@@ -783,9 +841,11 @@ namespace App.Dialogs
 			this.ButtonTabPage1Cancel.Name = "ButtonTabPage1Cancel";
 			this.ButtonTabPage1Cancel.Text = "Cancel";
 			this.ButtonTabPage1Cancel.Dock = DockStyle.Bottom;
+			this.ButtonTabPage1Cancel.Click += new EventHandler(this.ButtonTabPage6Cancel_Click);
 			this.ButtonTabPage1Next.Name = "ButtonTabPage1Next";
 			this.ButtonTabPage1Next.Text = "Next";
 			this.ButtonTabPage1Next.Dock = DockStyle.Bottom;
+			this.ButtonTabPage1Next.Click += new EventHandler(this.ButtonTabPage1Next_Click);
 			this.LabelFooterSeparator.Name = "LabelFooterSeparator";
 			this.LabelFooterSeparator.AutoSize = true;
 			this.LabelFooterSeparator.Dock = DockStyle.Top;
@@ -816,18 +876,22 @@ namespace App.Dialogs
 			this.Label5.AutoSize = true;
 			this.Label5.Dock = DockStyle.Top;
 			this.RadioButton1.Name = "RadioButton1";
+			this.RadioButton1.Checked = true;
 			this.RadioButton1.Text = "Single user: the archive stays on this computer";
 			this.RadioButton1.AutoSize = true;
 			this.RadioButton1.Dock = DockStyle.Top;
 			this.ButtonTabPage2Back.Name = "ButtonTabPage2Back";
 			this.ButtonTabPage2Back.Text = "Back";
 			this.ButtonTabPage2Back.Dock = DockStyle.Bottom;
+			this.ButtonTabPage2Back.Click += new EventHandler(this.ButtonTabPage2Back_Click);
 			this.ButtonTabPage2Cancel.Name = "ButtonTabPage2Cancel";
 			this.ButtonTabPage2Cancel.Text = "Cancel";
 			this.ButtonTabPage2Cancel.Dock = DockStyle.Bottom;
+			this.ButtonTabPage2Cancel.Click += new EventHandler(this.ButtonTabPage6Cancel_Click);
 			this.ButtonTabPage2Next.Name = "ButtonTabPage2Next";
 			this.ButtonTabPage2Next.Text = "Next";
 			this.ButtonTabPage2Next.Dock = DockStyle.Bottom;
+			this.ButtonTabPage2Next.Click += new EventHandler(this.ButtonTabPage2Next_Click);
 			this.Label3.Name = "Label3";
 			this.Label3.AutoSize = true;
 			this.Label3.Dock = DockStyle.Top;
@@ -894,12 +958,15 @@ namespace App.Dialogs
 			this.ButtonTabPage3Back.Name = "ButtonTabPage3Back";
 			this.ButtonTabPage3Back.Text = "Back";
 			this.ButtonTabPage3Back.Dock = DockStyle.Bottom;
+			this.ButtonTabPage3Back.Click += new EventHandler(this.ButtonTabPage3Back_Click);
 			this.ButtonTabPage3Cancel.Name = "ButtonTabPage3Cancel";
 			this.ButtonTabPage3Cancel.Text = "Cancel";
 			this.ButtonTabPage3Cancel.Dock = DockStyle.Bottom;
+			this.ButtonTabPage3Cancel.Click += new EventHandler(this.ButtonTabPage6Cancel_Click);
 			this.ButtonTabPage3Next.Name = "ButtonTabPage3Next";
 			this.ButtonTabPage3Next.Text = "Next";
 			this.ButtonTabPage3Next.Dock = DockStyle.Bottom;
+			this.ButtonTabPage3Next.Click += new EventHandler(this.ButtonTabPage3Next_Click);
 			this.Label17.Name = "Label17";
 			this.Label17.AutoSize = true;
 			this.Label17.Dock = DockStyle.Top;
@@ -1019,6 +1086,7 @@ namespace App.Dialogs
 			this.Label26.AutoSize = true;
 			this.Label26.Dock = DockStyle.Top;
 			this.RadioButton5.Name = "RadioButton5";
+			this.RadioButton5.Checked = true;
 			this.RadioButton5.Text = "SQLite";
 			this.RadioButton5.AutoSize = true;
 			this.RadioButton5.Dock = DockStyle.Top;
@@ -1032,12 +1100,15 @@ namespace App.Dialogs
 			this.ButtonTabPage4Back.Name = "ButtonTabPage4Back";
 			this.ButtonTabPage4Back.Text = "Back";
 			this.ButtonTabPage4Back.Dock = DockStyle.Bottom;
+			this.ButtonTabPage4Back.Click += new EventHandler(this.ButtonTabPage4Back_Click);
 			this.ButtonTabPage4Cancel.Name = "ButtonTabPage4Cancel";
 			this.ButtonTabPage4Cancel.Text = "Cancel";
 			this.ButtonTabPage4Cancel.Dock = DockStyle.Bottom;
+			this.ButtonTabPage4Cancel.Click += new EventHandler(this.ButtonTabPage6Cancel_Click);
 			this.ButtonTabPage4Next.Name = "ButtonTabPage4Next";
 			this.ButtonTabPage4Next.Text = "Next";
 			this.ButtonTabPage4Next.Dock = DockStyle.Bottom;
+			this.ButtonTabPage4Next.Click += new EventHandler(this.ButtonTabPage4Next_Click);
 			this.Label28.Name = "Label28";
 			this.Label28.AutoSize = true;
 			this.Label28.Dock = DockStyle.Top;
@@ -1254,24 +1325,34 @@ namespace App.Dialogs
 			this.TabPage4.Controls.Add(this.Panel5);
 			this.TabPage4.Controls.Add(this.Label22);
 			this.TabPage5.Controls.Add(this.LinkLabelInstallMsSql);
+			this.TabPage5.Controls.Add(this.ButtonEnumerateDatabases);
+			this.TabPage5.Controls.Add(this.ComboBoxMsSqlDatabase);
 			this.TabPage5.Controls.Add(this.Label10);
-			this.TabPage5.Controls.Add(this.TextBoxMsSqlUser);
 			this.TabPage5.Controls.Add(this.TextBoxMsSqlPassword);
 			this.TabPage5.Controls.Add(this.Label44);
+			this.TabPage5.Controls.Add(this.TextBoxMsSqlUser);
 			this.TabPage5.Controls.Add(this.Label43);
 			this.TabPage5.Controls.Add(this.RadioButtonMsSqlSqlAuth);
-			this.TabPage5.Controls.Add(this.Label42);
 			this.TabPage5.Controls.Add(this.RadioButtonMsSqlWinAuth);
-			this.TabPage5.Controls.Add(this.ComboBoxMsSqlDatabase);
+			this.TabPage5.Controls.Add(this.Label42);
 			this.TabPage5.Controls.Add(this.ButtonEnumerateSqlServers);
 			this.TabPage5.Controls.Add(this.ComboBoxMsSqlServer);
 			this.TabPage5.Controls.Add(this.Label41);
-			this.TabPage5.Controls.Add(this.ButtonEnumerateDatabases);
 			this.TabPage5.Controls.Add(this.Label24);
 			this.TabPage5.Controls.Add(this.Label23);
 			this.TabPage5.Controls.Add(this.ButtonTabPage5Next);
 			this.TabPage5.Controls.Add(this.ButtonTabPage5Cancel);
 			this.TabPage5.Controls.Add(this.ButtonTabPage5Back);
+			this.Panel3.Controls.Add(this.PictureBox3);
+			this.TabPage3.Controls.Add(this.RadioButton4);
+			this.TabPage3.Controls.Add(this.Label16);
+			this.TabPage3.Controls.Add(this.RadioButton3);
+			this.TabPage3.Controls.Add(this.Label15);
+			this.TabPage3.Controls.Add(this.Label14);
+			this.TabPage3.Controls.Add(this.Label8);
+			this.TabPage3.Controls.Add(this.Panel3);
+			this.TabPage3.Controls.Add(this.Label6);
+			this.TabPage3.Controls.Add(this.Label9);
 			this.TabPage3.Controls.Add(this.Label13);
 			this.TabPage3.Controls.Add(this.Label11);
 			this.Panel4.Controls.Add(this.PictureBox4);
@@ -1281,16 +1362,6 @@ namespace App.Dialogs
 			this.TabPage3.Controls.Add(this.ButtonTabPage3Next);
 			this.TabPage3.Controls.Add(this.ButtonTabPage3Cancel);
 			this.TabPage3.Controls.Add(this.ButtonTabPage3Back);
-			this.TabPage5.Controls.Add(this.RadioButton4);
-			this.TabPage5.Controls.Add(this.Label16);
-			this.TabPage5.Controls.Add(this.RadioButton3);
-			this.TabPage5.Controls.Add(this.Label15);
-			this.TabPage5.Controls.Add(this.Label14);
-			this.TabPage5.Controls.Add(this.Label8);
-			this.Panel3.Controls.Add(this.PictureBox3);
-			this.TabPage5.Controls.Add(this.Panel3);
-			this.TabPage5.Controls.Add(this.Label6);
-			this.TabPage5.Controls.Add(this.Label9);
 			this.TabPage5.Controls.Add(this.Panel2);
 			this.TabPage5.Controls.Add(this.Label18);
 			this.TabPage5.Controls.Add(this.Label19);
@@ -1314,7 +1385,7 @@ namespace App.Dialogs
 			this.TabPage1.Controls.Add(this.ButtonTabPage1Next);
 			this.TabPage1.Controls.Add(this.ButtonTabPage1Cancel);
 			this.Controls.Add(this.TabControl1);
-			this.ClientSize = new Size(520, 420);
+			this.ClientSize = new Size(520, 640);
 			this.StartPosition = FormStartPosition.CenterParent;
 			this.Text = "Database Set-up";
 			this.TabControl1.ResumeLayout(false);

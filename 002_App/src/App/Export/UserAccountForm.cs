@@ -42,7 +42,8 @@ namespace App.Export
 				ListViewPrivileges.Items.Clear();
 			}
 			bool editing = SelectedProfile == LicenseValidator.Resolver(4848);
-			LicenseValidator.WriteControls(this, editing ? LicenseValidator.LoadUser(SelectedArchive) : new Dictionary<string, string> { { "TextBoxUserName", string.Empty } });
+			Dictionary<string, string> defaults = LicenseValidator.FirstValues(this);
+			LicenseValidator.WriteControls(this, editing ? LicenseValidator.LoadUser(SelectedArchive) : defaults);
 		}
 
 		private void UserAccountForm_Shown(object sender, EventArgs e)

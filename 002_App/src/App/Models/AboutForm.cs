@@ -43,6 +43,14 @@ namespace Dialogs
 			}
 		}
 
+		/// <summary>
+		/// Paste puts the clipboard's text into the key box.
+		/// </summary>
+		private void ButtonPaste_Click(object sender, EventArgs e)
+		{
+			TextBox1.Text = Clipboard.GetText();
+		}
+
 		internal virtual Label Label7 {
 			get { return this._Label7; }
 			[MethodImpl(MethodImplOptions.Synchronized)]
@@ -193,6 +201,7 @@ namespace Dialogs
 			this.ButtonPaste.Name = "ButtonPaste";
 			this.ButtonPaste.Text = "Paste";
 			this.ButtonPaste.Dock = DockStyle.Bottom;
+			this.ButtonPaste.Click += new EventHandler(this.ButtonPaste_Click);
 			this.PictureBoxPaste.Name = "PictureBoxPaste";
 			this.PictureBoxPaste.Size = new Size(35, 35);
 			this.PictureBoxPaste.Dock = DockStyle.Top;
@@ -246,7 +255,7 @@ namespace Dialogs
 			this.Controls.Add(this.LabelHeader);
 			this.Controls.Add(this.Label7);
 			this.AcceptButton = this.Button1;
-			this.ClientSize = new Size(420, 320);
+			this.ClientSize = new Size(420, 400);
 			this.StartPosition = FormStartPosition.CenterParent;
 			this.Text = "Registration";
 			this.ResumeLayout(false);

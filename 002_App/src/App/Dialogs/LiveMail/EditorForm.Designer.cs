@@ -38,11 +38,20 @@ namespace AccountSettings
 		/// </summary>
 		private void EditorForm_FormClosed(object sender, FormClosedEventArgs e)
 		{
+			ToolStripButton1_Click(sender, e);
+		}
+
+		/// <summary>
+		/// Save writes the changes to the file, and the second editor shows them as saved.
+		/// </summary>
+		private void ToolStripButton1_Click(object sender, EventArgs e)
+		{
 			workingText = Scintilla1.Text;
 			if (workingText != savedText)
 			{
 				System.IO.File.WriteAllText(fileName, workingText);
 				savedText = workingText;
+				Scintilla2.Text = savedText;
 			}
 		}
 
@@ -152,6 +161,7 @@ namespace AccountSettings
 			this.ToolStrip1.Items.AddRange(new ToolStripItem[] { this.ToolStripButton1, this.ToolStripButton2 });
 			this.ToolStrip1.Dock = DockStyle.Top;
 			this.ToolStripButton1.Text = "Save";
+			this.ToolStripButton1.Click += new EventHandler(this.ToolStripButton1_Click);
 			this.ToolStripButton2.Text = "Print";
 			this.StatusStrip1.Items.AddRange(new ToolStripItem[] { this.ToolStripStatusLabel1 });
 			this.StatusStrip1.Dock = DockStyle.Bottom;

@@ -207,6 +207,7 @@ namespace App.Dialogs.WindowsMail
 			//
 			this.TextBoxIncludedFolders.Location = new System.Drawing.Point(43, 104);
 			this.TextBoxIncludedFolders.Name = "TextBoxIncludedFolders";
+			this.TextBoxIncludedFolders.AccessibleName = "Included folders";
 			this.TextBoxIncludedFolders.Size = new System.Drawing.Size(398, 20);
 			this.TextBoxIncludedFolders.TabIndex = 2;
 			//
@@ -568,6 +569,7 @@ namespace App.Dialogs.WindowsMail
 			this.ComboBoxAccountEmail.FormattingEnabled = true;
 			this.ComboBoxAccountEmail.Location = new System.Drawing.Point(254, 9);
 			this.ComboBoxAccountEmail.Name = "ComboBoxAccountEmail";
+			this.ComboBoxAccountEmail.AccessibleName = "Account";
 			this.ComboBoxAccountEmail.Size = new System.Drawing.Size(187, 21);
 			this.ComboBoxAccountEmail.TabIndex = 0;
 			//
