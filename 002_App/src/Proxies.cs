@@ -130,7 +130,7 @@ internal static class Holder191
 	internal static readonly Func<Exception, string> Instance8 = error => error.Message;
 	internal static readonly Func<TextBox, string> Instance12 = textBox => textBox.Text;
 	internal static readonly Func<string, string> Instance32 = text => text.Trim();
-	internal static readonly Func<object, string> Instance94 = node => Conversions.ToString(((TreeNode)node).Tag);
+	internal static readonly Func<object, string> Instance94 = node => ((TreeNode)node).ToolTipText;
 	internal static readonly Func<object, string> Instance96 = node => ((TreeNode)node).Name;
 	internal static readonly Func<object, string> Instance98 = node => ((TreeNode)node).Text;
 	internal static readonly Func<Microsoft.VisualBasic.Devices.ComputerInfo, string> Instance78 = info => info.OSFullName;

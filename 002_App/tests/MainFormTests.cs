@@ -81,4 +81,58 @@ public class MainFormTests : DialogTest
 		}
 		Assert.Equal("Re ab.eml", GlobalState.kyj("Re: a/b"));
 	}
+
+	/// <summary>
+	/// The export handlers' own expression: the archive node's text with the chosen node's tag.
+	/// </summary>
+	[Fact]
+	public void ArchiveTreeNodesGiveTheFolderThatTheExportHandlersBuild()
+	{
+		Directory.CreateDirectory(Path.Combine(GlobalState.Suffix, "Work", "Inbox", "2026"));
+		System.Windows.Forms.TreeView tree = new System.Windows.Forms.TreeView();
+		LicenseValidator.LoadArchiveTree(tree.Nodes);
+		System.Windows.Forms.TreeNode archive = tree.Nodes[0];
+		foreach (System.Windows.Forms.TreeNode chosen in new[] { archive, archive.Nodes[0].Nodes[0] })
+		{
+			string folder = ItemTextGetter.ToText.Invoke(Holder009.Instance1.Invoke(Holder191.Instance98.Invoke(LicenseValidator.GetArchiveNode(chosen)), EnumeratorCurrentReader.NodeText.Invoke(chosen)));
+			Assert.True(Directory.Exists(folder));
+			Assert.Equal(Path.GetFullPath(Path.Combine(GlobalState.Suffix, "Work", chosen == archive ? "" : Path.Combine("Inbox", "2026"))).TrimEnd('/'), Path.GetFullPath(folder).TrimEnd('/'));
+		}
+		Assert.Equal("Work", Holder191.Instance94.Invoke(archive));
+	}
+
+	[Fact]
+	public void ProfileExportedToAFileIsImportedWithItsKindAndSettings()
+	{
+		LicenseValidator.SaveProfile("ann@example.com", "#5131", new System.Collections.Generic.Dictionary<string, string> { { "TextBoxAccountHost", "127.0.0.1" } });
+		string file = Path.Combine(folder, GlobalState.RemoveIllegalCharactersForFileName(LicenseValidator.GetImapSettings().ExportProfile("ann@example.com")) + ".profile");
+		LicenseValidator.WriteProfileFile("ann@example.com", file);
+		LicenseValidator.DeleteAccountEntry("ann@example.com");
+		LicenseValidator.ReadProfileFile(file);
+		Assert.Equal("#5131", LicenseValidator.GetEmailClientTypeOfProfile("ann@example.com"));
+		Assert.Equal("127.0.0.1", LicenseValidator.LoadProfile("ann@example.com")["TextBoxAccountHost"]);
+	}
+
+	/// <summary>
+	/// The name the schedule dialog registers, and that refreshing looks for, is the one that
+	/// ending, enabling, disabling and removing a schedule build.
+	/// </summary>
+	[Fact]
+	public void ScheduledTaskIsNamedAfterTheProgramAndTheProfile()
+	{
+		Assert.Equal("#2874" + System.Windows.Forms.Application.ProductName + "#5304" + "Old mail" + "#3989", LicenseValidator.ProfileTaskName("Old mail"));
+	}
+
+	[Fact]
+	public void TrayModeWrittenByTheRadiosIsTheOneOnResizeReads()
+	{
+		System.Windows.Forms.RadioButton[] radios = { new System.Windows.Forms.RadioButton(), new System.Windows.Forms.RadioButton(), new System.Windows.Forms.RadioButton() };
+		radios[2].Checked = true;
+		norroRo.Class.IniFile ini = new norroRo.Class.IniFile(GlobalState.Separator);
+		LicenseValidator.SaveTrayMode(ini, radios);
+		Assert.Equal(2d, Holder052.Instance1.Invoke(ini.GetValue("#3667", "#51739", null)));
+		radios[2].Checked = false;
+		LicenseValidator.LoadTrayMode(ini, radios);
+		Assert.True(radios[2].Checked);
+	}
 }

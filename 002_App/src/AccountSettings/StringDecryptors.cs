@@ -50,7 +50,7 @@ namespace AccountSettings {
             }
 
             /// <summary>
-            /// The stored settings of the profile, when it is a profile of this kind.
+            /// The name to export the profile under, when it is a profile of this kind.
             /// </summary>
             internal string ExportProfile(string profileName) {
                 return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5131));
@@ -65,7 +65,7 @@ namespace AccountSettings {
             }
 
             /// <summary>
-            /// The stored settings of the profile, when it is a profile of this kind.
+            /// The name to export the profile under, when it is a profile of this kind.
             /// </summary>
             internal string ExportProfile(string profileName) {
                 return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5140));
@@ -80,7 +80,7 @@ namespace AccountSettings {
             }
 
             /// <summary>
-            /// The stored settings of the profile, when it is a profile of this kind.
+            /// The name to export the profile under, when it is a profile of this kind.
             /// </summary>
             internal string ExportProfile(string profileName) {
                 return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5149));
@@ -95,7 +95,7 @@ namespace AccountSettings {
             }
 
             /// <summary>
-            /// The stored settings of the profile, when it is a profile of this kind.
+            /// The name to export the profile under, when it is a profile of this kind.
             /// </summary>
             internal string ExportProfile(string profileName) {
                 return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5162));
@@ -110,7 +110,7 @@ namespace AccountSettings {
             }
 
             /// <summary>
-            /// The stored settings of the profile, when it is a profile of this kind.
+            /// The name to export the profile under, when it is a profile of this kind.
             /// </summary>
             internal string ExportProfile(string profileName) {
                 return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5175));
@@ -134,7 +134,7 @@ namespace AccountSettings {
             }
 
             /// <summary>
-            /// The stored settings of the profile, when it is a profile of this kind.
+            /// The name to export the profile under, when it is a profile of this kind.
             /// </summary>
             internal string ExportProfile(string profileName) {
                 return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5192));
@@ -149,7 +149,7 @@ namespace AccountSettings {
             }
 
             /// <summary>
-            /// The stored settings of the profile, when it is a profile of this kind.
+            /// The name to export the profile under, when it is a profile of this kind.
             /// </summary>
             internal string ExportProfile(string profileName) {
                 return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5213));
@@ -164,7 +164,7 @@ namespace AccountSettings {
             }
 
             /// <summary>
-            /// The stored settings of the profile, when it is a profile of this kind.
+            /// The name to export the profile under, when it is a profile of this kind.
             /// </summary>
             internal string ExportProfile(string profileName) {
                 return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5230));
@@ -179,7 +179,7 @@ namespace AccountSettings {
             }
 
             /// <summary>
-            /// The stored settings of the profile, when it is a profile of this kind.
+            /// The name to export the profile under, when it is a profile of this kind.
             /// </summary>
             internal string ExportProfile(string profileName) {
                 return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5251));
@@ -194,7 +194,7 @@ namespace AccountSettings {
             }
 
             /// <summary>
-            /// The stored settings of the profile, when it is a profile of this kind.
+            /// The name to export the profile under, when it is a profile of this kind.
             /// </summary>
             internal string ExportProfile(string profileName) {
                 return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5260));
@@ -209,7 +209,7 @@ namespace AccountSettings {
             }
 
             /// <summary>
-            /// The stored settings of the profile, when it is a profile of this kind.
+            /// The name to export the profile under, when it is a profile of this kind.
             /// </summary>
             internal string ExportProfile(string profileName) {
                 return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5265));
@@ -224,7 +224,7 @@ namespace AccountSettings {
             }
 
             /// <summary>
-            /// The stored settings of the profile, when it is a profile of this kind.
+            /// The name to export the profile under, when it is a profile of this kind.
             /// </summary>
             internal string ExportProfile(string profileName) {
                 return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5278));
@@ -239,7 +239,7 @@ namespace AccountSettings {
             }
 
             /// <summary>
-            /// The stored settings of the profile, when it is a profile of this kind.
+            /// The name to export the profile under, when it is a profile of this kind.
             /// </summary>
             internal string ExportProfile(string profileName) {
                 return Utilities.LicenseValidator.ExportProfile(profileName, Decryptor.Invoke(5291));

@@ -18,10 +18,39 @@ namespace Utilities
 	/// </summary>
 	internal static partial class LicenseValidator
 	{
+		/// <summary>
+		/// Raised once a profile is stored, so that the main window lists it.
+		/// </summary>
+		internal static event Action ProfilesChanged;
+
 		internal static void SaveProfile(string profile, string clientType, Dictionary<string, string> values)
 		{
+			StoreProfile(profile, clientType, Settings(values));
+		}
+
+		private static void StoreProfile(string profile, string clientType, string settings)
+		{
 			Execute("DELETE FROM Accounts WHERE Profile = @p0", profile);
-			Execute("INSERT INTO Accounts (Profile, ClientType, Settings) VALUES (@p0, @p1, @p2)", profile, clientType, Settings(values));
+			Execute("INSERT INTO Accounts (Profile, ClientType, Settings) VALUES (@p0, @p1, @p2)", profile, clientType, settings);
+			ProfilesChanged?.Invoke();
+		}
+
+		/// <summary>
+		/// Writes the profile to the file: its name, its kind, then its settings as stored.
+		/// </summary>
+		internal static void WriteProfileFile(string profile, string path)
+		{
+			object[] row = Rows("SELECT Profile, ClientType, Settings FROM Accounts WHERE Profile = @p0", profile)[0];
+			File.WriteAllText(path, row[0] + "\n" + row[1] + "\n" + row[2]);
+		}
+
+		/// <summary>
+		/// Stores the profile that the file holds, as WriteProfileFile wrote it.
+		/// </summary>
+		internal static void ReadProfileFile(string path)
+		{
+			string[] lines = File.ReadAllText(path).Split(new[] { '\n' }, 3);
+			StoreProfile(lines[0].Trim(), lines[1].Trim(), lines.Length > 2 ? lines[2] : string.Empty);
 		}
 
 		/// <summary>
@@ -49,11 +78,11 @@ namespace Utilities
 		}
 
 		/// <summary>
-		/// The profile's settings as stored, when it is a profile of that kind; else null.
+		/// The name to export the profile under, when it is a profile of that kind; else null.
 		/// </summary>
 		internal static string ExportProfile(string profile, string clientType)
 		{
-			return (string)Scalar("SELECT Settings FROM Accounts WHERE Profile = @p0 AND ClientType = @p1", profile, clientType);
+			return (string)Scalar("SELECT Profile FROM Accounts WHERE Profile = @p0 AND ClientType = @p1", profile, clientType);
 		}
 
 		internal static IEnumerable<string> GetProfileNames()

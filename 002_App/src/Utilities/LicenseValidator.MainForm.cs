@@ -100,12 +100,96 @@ namespace Utilities
 		}
 
 		/// <summary>
-		/// Takes the tray icons away, so that none stays behind once the window has gone.
+		/// Takes the tray icons away, so that none stays behind once the window has gone. The
+		/// tray's Dashboard comes this way too: a window that is hidden in the tray, and not
+		/// closing, comes back on its Home tab.
 		/// </summary>
 		internal static void CleanupForm(MainForm form)
 		{
 			form.NotifyIconMinimizeToTray.Visible = false;
 			form.NotifyIconUpdate.Visible = false;
+			if (!form.Visible && !form.IsClosing)
+			{
+				form.Show();
+				form.WindowState = FormWindowState.Normal;
+				form.Activate();
+				form.TabControl1.SelectedTab = form.HomeTab;
+			}
+		}
+
+		/// <summary>
+		/// The tray radios in the order of the number the INI file keeps for the chosen one: 2,
+		/// minimising to the tray when the window is minimised, is the one OnResize reads.
+		/// </summary>
+		internal static void SaveTrayMode(IniFile ini, params RadioButton[] radios)
+		{
+			ini.SetValue(Resolver(3667), Resolver(51739), Array.FindIndex(radios, radio => radio.Checked).ToString());
+		}
+
+		internal static void LoadTrayMode(IniFile ini, params RadioButton[] radios)
+		{
+			int mode;
+			if (int.TryParse(ini.GetValue(Resolver(3667), Resolver(51739), string.Empty), out mode) && mode >= 0 && mode < radios.Length)
+			{
+				radios[mode].Checked = true;
+			}
+		}
+
+		/// <summary>
+		/// Lists the archives, the folders below the archives folder, each with its folders. The
+		/// export handlers take an archive node's text with the chosen node's tag as the folder:
+		/// an archive's text is its folder with a separator and its tag empty, a folder's tag its
+		/// path below the archive; an archive's name is its tool tip.
+		/// </summary>
+		internal static void LoadArchiveTree(TreeNodeCollection nodes)
+		{
+			nodes.Clear();
+			if (!Directory.Exists(GlobalState.Suffix))
+			{
+				return;
+			}
+			foreach (string folder in Directory.GetDirectories(GlobalState.Suffix))
+			{
+				TreeNode archive = nodes.Add(Resolver(51825), folder + Path.DirectorySeparatorChar);
+				archive.Tag = string.Empty;
+				archive.ToolTipText = Path.GetFileName(folder);
+				AddFolderNodes(archive, folder, string.Empty);
+			}
+		}
+
+		private static void AddFolderNodes(TreeNode parent, string folder, string below)
+		{
+			foreach (string sub in Directory.GetDirectories(folder))
+			{
+				string path = Path.Combine(below, Path.GetFileName(sub));
+				TreeNode node = parent.Nodes.Add(Resolver(51838), Path.GetFileName(sub));
+				node.Tag = path;
+				AddFolderNodes(node, sub, path);
+			}
+		}
+
+		/// <summary>
+		/// The name of the profile's task in the Windows Task Scheduler.
+		/// </summary>
+		internal static string ProfileTaskName(string profile)
+		{
+			return Resolver(2874) + Application.ProductName + Resolver(5304) + profile + Resolver(3989);
+		}
+
+		/// <summary>
+		/// The tag of the message; null when it has none.
+		/// </summary>
+		internal static string GetMessageTag(string message)
+		{
+			return (string)Scalar("SELECT TagId FROM EmailTags WHERE MessageId = @p0", message);
+		}
+
+		/// <summary>
+		/// A moved message keeps its tag.
+		/// </summary>
+		internal static void MoveMessageTag(string message, string movedTo)
+		{
+			Execute("UPDATE EmailTags SET MessageId = @p1 WHERE MessageId = @p0", message, movedTo);
 		}
 
 		/// <summary>

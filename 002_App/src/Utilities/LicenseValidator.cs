@@ -44,6 +44,8 @@ namespace Utilities
 			GlobalState.Suffix = ini.GetValue(Resolver(2906), Resolver(13199), defaultFolder);
 			GlobalState.Checksum = GlobalState.Suffix + Resolver(13398);
 			GlobalState.IsLocked = ini.GetValue(Resolver(4928), Resolver(4941), Resolver(4954)) == Resolver(4954);
+			GlobalState.Signature = norroRo.API.WindowsMail.WindowsMailAccount.StoreFolder;
+			GlobalState.Code = norroRo.API.WindowsLiveMail.WindowsLiveMailAccount.StoreFolder;
 			if (GlobalState.IsLocked)
 			{
 				Directory.CreateDirectory(Path.GetDirectoryName(Path.GetFullPath(GlobalState.Checksum)));

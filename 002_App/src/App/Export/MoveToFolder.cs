@@ -75,6 +75,7 @@ namespace App.Export
 				try
 				{
 					File.Move(message, Path.Combine(folder, Path.GetFileName(message)));
+					LicenseValidator.MoveMessageTag(message, Path.Combine(folder, Path.GetFileName(message)));
 				}
 				catch (Exception error) when (error is IOException || error is UnauthorizedAccessException)
 				{

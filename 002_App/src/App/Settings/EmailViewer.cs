@@ -25,6 +25,11 @@ namespace App.Settings
         /// </summary>
         internal string MessageFile { get; private set; }
 
+        /// <summary>
+        /// The file that Save as copies: the chosen row's whose name the save dialog was given.
+        /// </summary>
+        internal string FileToSave;
+
         public EmailViewer()
         {
             SaveFileDialog1 = new SaveFileDialog();
@@ -56,7 +61,7 @@ namespace App.Settings
 
         private void SaveFileDialog1_FileOk(object sender, CancelEventArgs e)
         {
-            File.Copy(MessageFile, SaveFileDialog1.FileName, true);
+            File.Copy(FileToSave, SaveFileDialog1.FileName, true);
         }
     }
 }

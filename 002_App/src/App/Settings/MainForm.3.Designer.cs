@@ -113,6 +113,7 @@ namespace App.Settings
             ProjectModule.Forms.MoveToFolder.SelectedMessages.Clear();
             ProjectModule.Forms.MoveToFolder.SelectedMessages.AddRange(SelectedMessageFiles());
             ComponentLauncher.ShowDialog.Invoke((object)ProjectModule.Forms.MoveToFolder);
+            LoadMessages();
         }
         private void DeleteMessageClick(object a, System.EventArgs b)
         {

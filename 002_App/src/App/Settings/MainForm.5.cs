@@ -134,11 +134,9 @@ namespace App.Settings
 						// Column 1 of the row, passed through GlobalState.kyj, seeds the viewer's
 						// save dialog before it is launched.
 						CertificateWriter.ijf.Invoke(EmailViewer1.SaveFileDialog1, GlobalState.kyj(Conversions.ToString(DataGridViewArchives.Rows[dataGridViewRow.Index].Cells[1].Value)));
+						EmailViewer1.FileToSave = Conversions.ToString(DataGridViewArchives.Rows[dataGridViewRow.Index].Cells[8].Value);
 						ComponentLauncher.jam.Invoke(EmailViewer1.SaveFileDialog1);
 					}
-					// This unconditional break means only the first row the enumeration yields is
-					// ever handled, whichever branch it takes.
-					break;
 				}
 			}
 			finally

@@ -64,7 +64,7 @@ namespace App.Settings
         private void RemoveProfileSchedule(object a, System.EventArgs b)
         {
             var selectedProfiles = ListViewProfiles.SelectedItems;
-            string taskPrefix = StringTable.Invoke(2874) + Environment.UserName + StringTable.Invoke(5304);
+            string taskPrefix = StringTable.Invoke(2874) + Application.ProductName + StringTable.Invoke(5304);
             string taskPath = Conversions.ToString(Operators.ConcatenateObject(Operators.ConcatenateObject(taskPrefix, selectedProfiles[0].Tag), StringTable.Invoke(3989)));
 
             DialogResult d = default(DialogResult);

@@ -26,6 +26,15 @@ namespace App.Settings
         /// </summary>
         private bool col;
 
+        /// <summary>
+        /// Set once the window closes for good, not only to the tray.
+        /// </summary>
+        internal bool IsClosing => isClosing;
+
+        internal TabPage HomeTab => tabPage1;
+
+        private RadioButton[] TrayRadios => new[] { radioButtonMinimizeToTrayNever, RadioButtonMinimizeToTrayInsteadOfClosing, radioButtonMinimizeToTrayWhenMinimizing };
+
         // The names Main.Design.cs calls: the program's proxies where it has them, else the plain
         // framework call.
         private static readonly Func<string, Process> ProcessLauncher = Process.Start;
@@ -84,7 +93,9 @@ namespace App.Settings
             {
                 ComboBoxHistoryActions.SelectedIndex = action;
             }
+            LicenseValidator.LoadTrayMode(IniSettings, TrayRadios);
             LatestProfilesRefresh();
+            LicenseValidator.ProfilesChanged += LatestProfilesRefresh;
             LicenseValidator.ReloadTags(this);
             LicenseValidator.LoadUsers(this);
             LoadFileExceptions();
@@ -133,7 +144,16 @@ namespace App.Settings
 
         private void MainFormClosed(object sender, FormClosedEventArgs e)
         {
+            LicenseValidator.ProfilesChanged -= LatestProfilesRefresh;
             OnFormClosed(sender, e);
+        }
+
+        private void SaveTrayMode(object sender, EventArgs e)
+        {
+            if (!col && ((RadioButton)sender).Checked)
+            {
+                LicenseValidator.SaveTrayMode(IniSettings, TrayRadios);
+            }
         }
 
         private void ShowTab(TabPage page)
@@ -175,33 +195,9 @@ namespace App.Settings
             Close();
         }
 
-        /// <summary>
-        /// Lists the archives, the folders below the archives folder, each with its folders.
-        /// </summary>
         private void LoadArchiveTree()
         {
-            TreeViewArchive.Nodes.Clear();
-            if (!Directory.Exists(GlobalState.Suffix))
-            {
-                return;
-            }
-            foreach (string folder in Directory.GetDirectories(GlobalState.Suffix))
-            {
-                TreeNode archive = TreeViewArchive.Nodes.Add(StringTable.Invoke(51825), folder + Path.DirectorySeparatorChar);
-                archive.Tag = Path.GetFileName(folder);
-                AddFolderNodes(archive, folder, string.Empty);
-            }
-        }
-
-        private void AddFolderNodes(TreeNode parent, string folder, string below)
-        {
-            foreach (string sub in Directory.GetDirectories(folder))
-            {
-                string path = Path.Combine(below, Path.GetFileName(sub));
-                TreeNode node = parent.Nodes.Add(StringTable.Invoke(51838), Path.GetFileName(sub));
-                node.Tag = path;
-                AddFolderNodes(node, sub, path);
-            }
+            LicenseValidator.LoadArchiveTree(TreeViewArchive.Nodes);
         }
 
         /// <summary>
@@ -209,8 +205,7 @@ namespace App.Settings
         /// </summary>
         private string FolderOf(TreeNode node)
         {
-            TreeNode archive = LicenseValidator.GetArchiveNode(node);
-            return archive == node ? archive.Text : Path.Combine(archive.Text, Convert.ToString(node.Tag));
+            return LicenseValidator.GetArchiveNode(node).Text + node.Tag;
         }
 
         /// <summary>
@@ -221,9 +216,11 @@ namespace App.Settings
         {
             DataGridView grid = DataGridViewArchives;
             grid.Rows.Clear();
-            while (grid.Columns.Count < 10)
+            string[] columns = { string.Empty, "Subject", "From", "To", string.Empty, "Date", "Size", string.Empty, "File", "Tag" };
+            while (grid.Columns.Count < columns.Length)
             {
-                grid.Columns.Add("column" + grid.Columns.Count, string.Empty);
+                grid.Columns.Add("column" + grid.Columns.Count, columns[grid.Columns.Count]);
+                grid.Columns[grid.Columns.Count - 1].Visible = columns[grid.Columns.Count - 1].Length > 0;
             }
             if (TreeViewArchive.SelectedNode == null)
             {
@@ -236,8 +233,22 @@ namespace App.Settings
                 {
                     headers = MimeKit.HeaderList.Load(stream);
                 }
-                grid.Rows.Add(null, headers[MimeKit.HeaderId.Subject], headers[MimeKit.HeaderId.From], headers[MimeKit.HeaderId.To], null, headers[MimeKit.HeaderId.Date], new FileInfo(file).Length, null, file, null);
+                string tag = LicenseValidator.GetMessageTag(file);
+                DataGridViewRow row = grid.Rows[grid.Rows.Add(null, headers[MimeKit.HeaderId.Subject], headers[MimeKit.HeaderId.From], headers[MimeKit.HeaderId.To], null, headers[MimeKit.HeaderId.Date], new FileInfo(file).Length, null, file, tag)];
+                string[] rgb = tag == null ? new string[0] : Convert.ToString(LicenseValidator.GetTagColor(tag)).Split(',');
+                if (rgb.Length == 3)
+                {
+                    foreach (int cell in new[] { 1, 2, 3, 5 })
+                    {
+                        row.Cells[cell].Style.BackColor = System.Drawing.Color.FromArgb(int.Parse(rgb[0]), int.Parse(rgb[1]), int.Parse(rgb[2]));
+                    }
+                }
             }
+        }
+
+        private void TreeViewArchive_AfterSelect(object sender, TreeViewEventArgs e)
+        {
+            LoadMessages();
         }
 
         /// <summary>
@@ -444,6 +455,7 @@ namespace App.Settings
                 item.SubItems.Add(string.Empty);
             }
             LabelProfilesCount.Text = ListViewProfiles.Items.Count.ToString();
+            LabelHomeTotalProfilesCount.Text = LabelProfilesCount.Text;
             RefreshScheduleState();
         }
 
@@ -451,7 +463,7 @@ namespace App.Settings
         {
             foreach (ListViewItem item in ListViewProfiles.Items)
             {
-                string task = StringTable.Invoke(2874) + Environment.UserName + StringTable.Invoke(5304) + item.Tag + StringTable.Invoke(3989);
+                string task = LicenseValidator.ProfileTaskName(Convert.ToString(item.Tag));
                 bool scheduled;
                 try
                 {
@@ -462,6 +474,48 @@ namespace App.Settings
                     scheduled = false;
                 }
                 item.SubItems[2].Text = scheduled.ToString();
+            }
+        }
+
+        /// <summary>
+        /// The Servers, Clients and Files buttons show their menus of profile kinds.
+        /// </summary>
+        private void ShowProfileKinds(object sender, EventArgs e)
+        {
+            Button button = (Button)sender;
+            (button == buttonProfilesServers ? contextMenuStripProfilesServers : button == buttonProfilesClients ? contextMenuStripProfilesClients : contextMenuStripProfilesFiles).Show(button, 0, button.Height);
+        }
+
+        private void NewImapProfile(object sender, EventArgs e) { ComponentLauncher.FormLauncher.Invoke(ProjectModule.Forms.NewProfileImap); }
+        private void NewPop3Profile(object sender, EventArgs e) { ComponentLauncher.FormLauncher.Invoke(ProjectModule.Forms.NewProfilePop3); }
+        private void NewExchangeProfile(object sender, EventArgs e) { ComponentLauncher.FormLauncher.Invoke(ProjectModule.Forms.NewProfileExchange); }
+        private void NewOutlookProfile(object sender, EventArgs e) { ComponentLauncher.FormLauncher.Invoke(ProjectModule.Forms.NewProfileOutlook); }
+        private void NewOutlookExpressProfile(object sender, EventArgs e) { ComponentLauncher.FormLauncher.Invoke(ProjectModule.Forms.NewProfileOutlookExpress); }
+        private void NewWindowsMailProfile(object sender, EventArgs e) { ComponentLauncher.FormLauncher.Invoke(ProjectModule.Forms.NewProfileWindowsMail); }
+
+        /// <summary>
+        /// Confirming the export dialog writes the chosen profile to the file; confirming the
+        /// import dialog stores the profile of the file.
+        /// </summary>
+        private void SaveFileDialogExportProfile_FileOk(object sender, CancelEventArgs e)
+        {
+            TransferProfile(() => LicenseValidator.WriteProfileFile(Convert.ToString(ListViewProfiles.SelectedItems[0].Tag), SaveFileDialogExportProfile.FileName));
+        }
+
+        private void OpenFileDialogImportProfile_FileOk(object sender, CancelEventArgs e)
+        {
+            TransferProfile(() => LicenseValidator.ReadProfileFile(OpenFileDialogImportProfile.FileName));
+        }
+
+        private void TransferProfile(Action transfer)
+        {
+            try
+            {
+                transfer();
+            }
+            catch (Exception error)
+            {
+                MessageBox.Show(error.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Hand);
             }
         }
 

@@ -72,7 +72,7 @@ namespace App.Dialogs.LiveMail
 					task.Actions.Add(new ExecAction(Application.ExecutablePath, "\"" + sharedText + "\"", null));
 					task.Settings.StartWhenAvailable = CheckBoxRunMissed.Checked;
 					task.Settings.RunOnlyIfIdle = CheckBoxRunIdle.Checked;
-					service.RootFolder.RegisterTaskDefinition(Lookup(2874) + Application.ProductName + Lookup(5304) + sharedText + Lookup(3989), task, TaskCreation.CreateOrUpdate, TextBox1.Text, CheckBoxNoPassword.Checked ? null : TextBox2.Text, CheckBoxNoPassword.Checked ? TaskLogonType.S4U : TaskLogonType.Password);
+					service.RootFolder.RegisterTaskDefinition(LicenseValidator.ProfileTaskName(sharedText), task, TaskCreation.CreateOrUpdate, TextBox1.Text, CheckBoxNoPassword.Checked ? null : TextBox2.Text, CheckBoxNoPassword.Checked ? TaskLogonType.S4U : TaskLogonType.Password);
 				}
 			}
 			catch (Exception error)
