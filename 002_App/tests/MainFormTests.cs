@@ -135,4 +135,63 @@ public class MainFormTests : DialogTest
 		LicenseValidator.LoadTrayMode(ini, radios);
 		Assert.True(radios[2].Checked);
 	}
+
+	[Fact]
+	public void SearchFindsTheMessagesWhoseSubjectHoldsTheTextAndTheExportsFindTheirFolder()
+	{
+		string inbox = Path.Combine(GlobalState.Suffix, "Work", "Inbox");
+		Directory.CreateDirectory(inbox);
+		File.WriteAllText(Path.Combine(inbox, "1.eml"), "From: a@example.com\r\nSubject: Invoice 12\r\n\r\nbody\r\n");
+		File.WriteAllText(Path.Combine(inbox, "2.eml"), "From: b@example.com\r\nSubject: Re: invoice 13\r\n\r\nbody\r\n");
+		File.WriteAllText(Path.Combine(inbox, "3.eml"), "From: invoice@example.com\r\nSubject: Hello\r\n\r\ninvoice\r\n");
+		System.Windows.Forms.TreeView tree = new System.Windows.Forms.TreeView();
+		LicenseValidator.LoadArchiveTree(tree.Nodes);
+		System.Collections.Generic.List<string> hits = LicenseValidator.SearchMessages(tree.Nodes[0].Text, "invoice", 0, 0, new[] { "Subject" });
+		Assert.Equal(new[] { "1.eml", "2.eml" }, hits.Select(Path.GetFileName).OrderBy(name => name));
+		System.Windows.Forms.TreeNode results = LicenseValidator.AddSearchResults(tree.Nodes[0], "invoice", hits);
+		Assert.True(ExtensionChecker.Equal.Invoke(EnumeratorCurrentReader.NodeText.Invoke(results), "#51804", false));
+		string folder = CertificateFileReader.PathBuilder.Invoke(Holder191.Instance98.Invoke(LicenseValidator.GetArchiveNode(results)), "#52266", Holder191.Instance98.Invoke(results));
+		Assert.Equal(2, Directory.GetFiles(folder, "*.eml").Length);
+		Assert.Empty(LicenseValidator.SearchMessages(tree.Nodes[0].Text, "invoice", 0, 0, new[] { "Subject" }).Except(hits));
+	}
+
+	[Fact]
+	public void HistoryListsALoggedActionUnderItsFilterOnly()
+	{
+		LicenseValidator.SetActionsLogged(true);
+		if (LicenseValidator.IsActionLogged(MailShelf.UserAction.TagMessage))
+		{
+			StringDecryptors.LogAction(MailShelf.UserAction.TagMessage, "tagged");
+		}
+		System.Windows.Forms.ListView list = new System.Windows.Forms.ListView();
+		LicenseValidator.ListHistory(list, 1, DateTime.Today, DateTime.Today, (int)MailShelf.UserAction.TagMessage);
+		Assert.Equal("tagged", list.Items.Cast<System.Windows.Forms.ListViewItem>().Single().SubItems[2].Text);
+		LicenseValidator.ListHistory(list, 1, DateTime.Today, DateTime.Today, (int)MailShelf.UserAction.ProfileDelete);
+		Assert.Empty(list.Items);
+	}
+
+	[Fact]
+	public void EmailAlertSettingsAreReadBackAsSaved()
+	{
+		norroRo.Class.IniFile ini = new norroRo.Class.IniFile(GlobalState.Separator);
+		System.Windows.Forms.Control[] saved = { new System.Windows.Forms.TextBox { Name = "Smtp", Text = "127.0.0.1" }, new System.Windows.Forms.CheckBox { Name = "Ssl", Checked = true }, new System.Windows.Forms.NumericUpDown { Name = "Port", Maximum = 65535, Value = 2525 }, new System.Windows.Forms.TextBox { Name = "Password", Text = "s3cret" } };
+		LicenseValidator.SaveEmailAlerts(ini, saved);
+		System.Windows.Forms.Control[] read = { new System.Windows.Forms.TextBox { Name = "Smtp" }, new System.Windows.Forms.CheckBox { Name = "Ssl" }, new System.Windows.Forms.NumericUpDown { Name = "Port", Maximum = 65535 }, new System.Windows.Forms.TextBox { Name = "Password" } };
+		LicenseValidator.LoadEmailAlerts(ini, read);
+		Assert.Equal(saved.Select(LicenseValidator.ValueOf), read.Select(LicenseValidator.ValueOf));
+		Assert.DoesNotContain("s3cret", File.ReadAllText(GlobalState.Separator));
+	}
+
+	[Fact]
+	public void CertificateStoredFromAFileIsListedAndWrittenBackUnchanged()
+	{
+		string file = Path.Combine(folder, "Ann Smith.pfx");
+		byte[] data = { 0x30, 0x82, 0x00, 0xff, 0x10 };
+		File.WriteAllBytes(file, data);
+		LicenseValidator.StoreCertificate(file);
+		Assert.Equal("pfx", LicenseValidator.GetCertificateFormat("Ann Smith"));
+		string copy = Path.Combine(folder, "copy.pfx");
+		LicenseValidator.WriteCertificate("Ann Smith", copy);
+		Assert.Equal(data, File.ReadAllBytes(copy));
+	}
 }

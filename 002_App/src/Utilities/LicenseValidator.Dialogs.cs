@@ -115,22 +115,13 @@ namespace Utilities
 		}
 
 		/// <summary>
-		/// Adds the value of each named input control below the parent: its text, check state,
-		/// number, date, rows, or the rows checked in a list with check boxes.
+		/// Adds the value of each named input control below the parent.
 		/// </summary>
 		internal static Dictionary<string, string> ReadControls(Control parent, Dictionary<string, string> values)
 		{
 			foreach (Control control in parent.Controls)
 			{
-				ListView list = control as ListView;
-				string value = control is TextBox || control is ComboBox ? control.Text
-					: control is CheckBox ? ((CheckBox)control).Checked.ToString()
-					: control is RadioButton ? ((RadioButton)control).Checked.ToString()
-					: control is NumericUpDown ? ((NumericUpDown)control).Value.ToString(CultureInfo.InvariantCulture)
-					: control is DateTimePicker ? ((DateTimePicker)control).Value.ToString("o")
-					: list != null && list.CheckBoxes ? string.Join("\n", list.CheckedItems.Cast<ListViewItem>().Select(item => item.Text))
-					: list != null ? string.Join("\n", list.Items.Cast<ListViewItem>().Select(item => string.Join("\t", item.SubItems.Cast<ListViewItem.ListViewSubItem>().Select(sub => sub.Text))))
-					: null;
+				string value = ValueOf(control);
 				if (value != null && control.Name.Length > 0)
 				{
 					values[control.Name] = value;
@@ -140,6 +131,23 @@ namespace Utilities
 			return values;
 		}
 
+		/// <summary>
+		/// The value of an input control: its text, check state, number, date, rows, or the rows
+		/// checked in a list with check boxes; null for any other control.
+		/// </summary>
+		internal static string ValueOf(Control control)
+		{
+			ListView list = control as ListView;
+			return control is TextBox || control is ComboBox ? control.Text
+				: control is CheckBox ? ((CheckBox)control).Checked.ToString()
+				: control is RadioButton ? ((RadioButton)control).Checked.ToString()
+				: control is NumericUpDown ? ((NumericUpDown)control).Value.ToString(CultureInfo.InvariantCulture)
+				: control is DateTimePicker ? ((DateTimePicker)control).Value.ToString("o")
+				: list != null && list.CheckBoxes ? string.Join("\n", list.CheckedItems.Cast<ListViewItem>().Select(item => item.Text))
+				: list != null ? string.Join("\n", list.Items.Cast<ListViewItem>().Select(item => string.Join("\t", item.SubItems.Cast<ListViewItem.ListViewSubItem>().Select(sub => sub.Text))))
+				: null;
+		}
+
 		internal static void WriteControls(Control parent, Dictionary<string, string> values)
 		{
 			foreach (Control control in parent.Controls)
@@ -147,28 +155,33 @@ namespace Utilities
 				string value;
 				if (values.TryGetValue(control.Name, out value))
 				{
-					if (control is TextBox || control is ComboBox) control.Text = value;
-					else if (control is CheckBox) ((CheckBox)control).Checked = bool.Parse(value);
-					else if (control is RadioButton) ((RadioButton)control).Checked = bool.Parse(value);
-					else if (control is NumericUpDown) ((NumericUpDown)control).Value = decimal.Parse(value, CultureInfo.InvariantCulture);
-					else if (control is DateTimePicker) ((DateTimePicker)control).Value = DateTime.Parse(value, CultureInfo.InvariantCulture, DateTimeStyles.RoundtripKind);
-					else if (control is ListView && ((ListView)control).CheckBoxes)
-					{
-						foreach (ListViewItem item in ((ListView)control).Items)
-						{
-							item.Checked = value.Split('\n').Contains(item.Text);
-						}
-					}
-					else if (control is ListView)
-					{
-						((ListView)control).Items.Clear();
-						foreach (string row in value.Split(new[] { '\n' }, StringSplitOptions.RemoveEmptyEntries))
-						{
-							((ListView)control).Items.Add(new ListViewItem(row.Split('\t')));
-						}
-					}
+					WriteControl(control, value);
 				}
 				WriteControls(control, values);
+			}
+		}
+
+		internal static void WriteControl(Control control, string value)
+		{
+			if (control is TextBox || control is ComboBox) control.Text = value;
+			else if (control is CheckBox) ((CheckBox)control).Checked = bool.Parse(value);
+			else if (control is RadioButton) ((RadioButton)control).Checked = bool.Parse(value);
+			else if (control is NumericUpDown) ((NumericUpDown)control).Value = decimal.Parse(value, CultureInfo.InvariantCulture);
+			else if (control is DateTimePicker) ((DateTimePicker)control).Value = DateTime.Parse(value, CultureInfo.InvariantCulture, DateTimeStyles.RoundtripKind);
+			else if (control is ListView && ((ListView)control).CheckBoxes)
+			{
+				foreach (ListViewItem item in ((ListView)control).Items)
+				{
+					item.Checked = value.Split('\n').Contains(item.Text);
+				}
+			}
+			else if (control is ListView)
+			{
+				((ListView)control).Items.Clear();
+				foreach (string row in value.Split(new[] { '\n' }, StringSplitOptions.RemoveEmptyEntries))
+				{
+					((ListView)control).Items.Add(new ListViewItem(row.Split('\t')));
+				}
 			}
 		}
 

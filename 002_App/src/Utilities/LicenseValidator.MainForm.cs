@@ -4,6 +4,7 @@ using System.Data.Common;
 using System.Diagnostics;
 using System.Drawing;
 using System.IO;
+using System.Linq;
 using System.Windows.Forms;
 using App.Settings;
 using Dialogs3;
@@ -364,6 +365,19 @@ namespace Utilities
 			return Column("SELECT Name FROM Dnsbls ORDER BY Name");
 		}
 
+		/// <summary>
+		/// Whether the blocklist is ticked, that is used.
+		/// </summary>
+		internal static bool IsDnsblEnabled(string name)
+		{
+			return Convert.ToInt32(Scalar("SELECT Enabled FROM Dnsbls WHERE Name = @p0", name) ?? 1) != 0;
+		}
+
+		internal static void SetDnsblEnabled(string name, bool enabled)
+		{
+			Execute("UPDATE Dnsbls SET Enabled = @p1 WHERE Name = @p0", name, enabled ? 1 : 0);
+		}
+
 		internal static void AddDnsbl(string name)
 		{
 			Execute("INSERT INTO Dnsbls (Name) VALUES (@p0)", name);
@@ -428,15 +442,153 @@ namespace Utilities
 		/// </summary>
 		internal static void UpdateEmailAlertsSidebar(MainForm form)
 		{
-			IniFile ini = form.IniSettings;
-			string section = "EmailAlerts";
-			ini.SetValue(section, "From", form.TextBoxEmailAlertsEmailFrom.Text);
-			ini.SetValue(section, "To", form.TextBoxEmailAlertsEmailTo.Text);
-			ini.SetValue(section, "Smtp", form.TextBoxEmailAlertsSmtp.Text);
-			ini.SetValue(section, "Port", form.NumericUpDownEmailAlertsPort.Value.ToString());
-			ini.SetValue(section, "UserName", form.TextBoxEmailAlertsUserName.Text);
-			ini.SetValue(section, "Password", EncodeValue(form.TextBoxEmailAlertsPassword.Text));
-			ini.SetValue(section, "Timeout", form.NumericUpDownEmailAlertsTimeout.Value.ToString());
+			if (!form.EmailAlertsLocked)
+			{
+				SaveEmailAlerts(form.IniSettings, form.EmailAlertControls);
+			}
+		}
+
+		/// <summary>
+		/// Each control's value, encoded, under its name in the INI's e-mail alerts section; and
+		/// the values read back into the controls.
+		/// </summary>
+		internal static void SaveEmailAlerts(IniFile ini, params Control[] controls)
+		{
+			foreach (Control control in controls)
+			{
+				ini.SetValue("EmailAlerts", control.Name, EncodeValue(ValueOf(control)));
+			}
+		}
+
+		internal static void LoadEmailAlerts(IniFile ini, params Control[] controls)
+		{
+			foreach (Control control in controls)
+			{
+				string value = ini.GetValue("EmailAlerts", control.Name, null);
+				if (value != null)
+				{
+					WriteControl(control, DecodeValue(value));
+				}
+			}
+		}
+
+		/// <summary>
+		/// "Enable log" logs every kind of action in the history, or none.
+		/// </summary>
+		internal static void SetActionsLogged(bool logged)
+		{
+			Execute("DELETE FROM LoggedActions");
+			foreach (MailShelf.UserAction action in logged ? Enum.GetValues(typeof(MailShelf.UserAction)) : new MailShelf.UserAction[0])
+			{
+				Execute("INSERT INTO LoggedActions (Action) VALUES (@p0)", (int)action);
+			}
+		}
+
+		/// <summary>
+		/// The choices of the history's date filters; the last, 9, is the range of the two date
+		/// pickers.
+		/// </summary>
+		internal static readonly object[] HistoryDates = { "All dates", "Today", "Yesterday", "Last 7 days", "Last 30 days", "This month", "Last month", "This year", "Last year", "From ... to ..." };
+
+		/// <summary>
+		/// Lists the history entries of the date choice and the action (all for -1), newest first.
+		/// </summary>
+		internal static void ListHistory(ListView list, int dateChoice, DateTime from, DateTime to, int action)
+		{
+			DateTime today = DateTime.Today;
+			DateTime month = new DateTime(today.Year, today.Month, 1);
+			DateTime year = new DateTime(today.Year, 1, 1);
+			DateTime[][] ranges =
+			{
+				new[] { DateTime.MinValue, DateTime.MaxValue }, new[] { today, today.AddDays(1) }, new[] { today.AddDays(-1), today },
+				new[] { today.AddDays(-6), today.AddDays(1) }, new[] { today.AddDays(-29), today.AddDays(1) }, new[] { month, month.AddMonths(1) },
+				new[] { month.AddMonths(-1), month }, new[] { year, year.AddYears(1) }, new[] { year.AddYears(-1), year }, new[] { from.Date, to.Date.AddDays(1) },
+			};
+			DateTime[] range = ranges[Math.Max(0, dateChoice)];
+			list.Items.Clear();
+			foreach (object[] row in Rows("SELECT rowid, Action, Text, Date FROM History WHERE Date >= @p0 AND Date < @p1 AND (@p2 < 0 OR Action = @p2) ORDER BY Date DESC", range[0].Ticks, range[1].Ticks, action))
+			{
+				ListViewItem item = list.Items.Add(new DateTime(Convert.ToInt64(row[3])).ToString("g"));
+				item.SubItems.Add(((MailShelf.UserAction)Convert.ToInt32(row[1])).ToString());
+				item.SubItems.Add(Convert.ToString(row[2]));
+				item.Tag = row[0];
+			}
+		}
+
+		/// <summary>
+		/// The archived messages below the folder, within the sizes (0 for no limit), that hold
+		/// the text in one of the parts named: a header field ("From", "Subject" …), "Body",
+		/// "Headers" (all of them) or "Attachments" (their file names). The folders of earlier
+		/// search results are left out.
+		/// </summary>
+		internal static List<string> SearchMessages(string folder, string text, long smallest, long largest, ICollection<string> parts)
+		{
+			List<string> hits = new List<string>();
+			foreach (string file in Directory.GetFiles(folder, "*.eml", SearchOption.AllDirectories))
+			{
+				long size = new FileInfo(file).Length;
+				if (size < smallest || (largest > 0 && size > largest) || file.Contains(Resolver(52266)))
+				{
+					continue;
+				}
+				MimeKit.MimeMessage message = MimeKit.MimeMessage.Load(file);
+				IEnumerable<string> texts = parts.SelectMany(part => part == "Body" ? new[] { message.TextBody ?? message.HtmlBody }
+					: part == "Headers" ? message.Headers.Select(header => header.Field + ": " + header.Value)
+					: part == "Attachments" ? message.Attachments.Select(attachment => attachment.ContentDisposition?.FileName ?? attachment.ContentType.Name)
+					: message.Headers.Where(header => header.Field.Equals(part, StringComparison.OrdinalIgnoreCase)).Select(header => header.Value));
+				if (texts.Any(value => value != null && value.IndexOf(text, StringComparison.OrdinalIgnoreCase) >= 0))
+				{
+					hits.Add(file);
+				}
+			}
+			return hits;
+		}
+
+		/// <summary>
+		/// Puts the hits below the archive as a search result node, their copies in the folder
+		/// that the export handlers build for such a node.
+		/// </summary>
+		internal static TreeNode AddSearchResults(TreeNode archive, string name, List<string> hits)
+		{
+			TreeNode node = archive.Nodes.Add(Resolver(51791), name);
+			node.Tag = Resolver(51804);
+			string folder = FolderOfNode(node);
+			if (Directory.Exists(folder))
+			{
+				Directory.Delete(folder, true);
+			}
+			Directory.CreateDirectory(folder);
+			for (int i = 0; i < hits.Count; i++)
+			{
+				File.Copy(hits[i], Path.Combine(folder, i.ToString("D5") + "_" + Path.GetFileName(hits[i])));
+			}
+			return node;
+		}
+
+		/// <summary>
+		/// The folder on disk that the archive tree's node stands for, as the export handlers
+		/// build it.
+		/// </summary>
+		internal static string FolderOfNode(TreeNode node)
+		{
+			TreeNode archive = GetArchiveNode(node);
+			return node.Name == Resolver(51791) ? archive.Text + Resolver(52266) + node.Text : archive.Text + node.Tag;
+		}
+
+		/// <summary>
+		/// Keeps the certificate file, under its name and with its format, in the archive; and
+		/// writes a kept certificate to a file.
+		/// </summary>
+		internal static void StoreCertificate(string file)
+		{
+			string name = Path.GetFileNameWithoutExtension(file);
+			Execute("DELETE FROM Certificates WHERE Name = @p0", name);
+			Execute("INSERT INTO Certificates (Name, Format, Data) VALUES (@p0, @p1, @p2)", name, Path.GetExtension(file).TrimStart('.'), File.ReadAllBytes(file));
+		}
+
+		internal static void WriteCertificate(string name, string file)
+		{
+			File.WriteAllBytes(file, (byte[])Scalar("SELECT Data FROM Certificates WHERE Name = @p0", name));
 		}
 
 		/// <summary>

@@ -259,6 +259,7 @@ namespace Utilities
 		internal static void RemoveUser(string name)
 		{
 			Execute("DELETE FROM Users WHERE Name = @p0", name);
+			Execute("DELETE FROM UserStates WHERE Name = @p0", name);
 		}
 
 		/// <summary>

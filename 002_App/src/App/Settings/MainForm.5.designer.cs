@@ -211,6 +211,7 @@ namespace App.Settings
         {
             ProjectModule.Forms.AddOrEditTag.Accepted = false;
             ProjectModule.Forms.AddOrEditTag.ShowDialog();
+            LicenseValidator.ReloadTags(this);
         }
 
         private void EditTag(object a, System.EventArgs b)
@@ -218,6 +219,7 @@ namespace App.Settings
             ProjectModule.Forms.AddOrEditTag.Accepted = true;
             ProjectModule.Forms.AddOrEditTag.ColorName = Conversions.ToString(this.ListViewTags.SelectedItems[0].Tag);
             ProjectModule.Forms.AddOrEditTag.ShowDialog();
+            LicenseValidator.ReloadTags(this);
         }
 
         private void DeleteSelectedTags(object a, System.EventArgs b)

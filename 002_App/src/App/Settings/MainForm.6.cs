@@ -200,6 +200,7 @@ namespace App.Settings
             // caller.
             ProjectModule.Forms.SettingsSecurityAddFileExtensions.enteredPassword = StringTable.Invoke(56597);
             var result = ComponentLauncher.ShowFormDialog.Invoke(ProjectModule.Forms.SettingsSecurityAddFileExtensions);
+            LoadFileExceptions();
         }
         private void DeleteFileExceptions(object sender, System.EventArgs e)
         {
@@ -263,6 +264,7 @@ namespace App.Settings
             // dialog is shown.
             ProjectModule.Forms.SettingsSecurityAddFileExtensions.enteredPassword = StringTable.Invoke(56619);
             var result = ComponentLauncher.ShowFormDialog.Invoke(ProjectModule.Forms.SettingsSecurityAddFileExtensions);
+            LoadFileRestrictions();
         }
         private void DeleteFileRestrictions(object sender, System.EventArgs e)
         {

@@ -86,6 +86,7 @@ namespace App.Settings {
             // in the add mode that this value selects.
             App.Dialogs.WindowsMail.ProjectModule.Forms.AddOrEditUser.SelectedProfile = StringTable(4059);
             ComponentLauncher.ShowFormDialog(App.Dialogs.WindowsMail.ProjectModule.Forms.AddOrEditUser);
+            Utilities.LicenseValidator.LoadUsers(this);
         }
         private void EditSelectedUser(object sender, System.EventArgs e) {
             // Takes the first selected user only, even when several are selected, and does not
@@ -95,6 +96,7 @@ namespace App.Settings {
             // user named above.
             App.Dialogs.WindowsMail.ProjectModule.Forms.AddOrEditUser.SelectedProfile = StringTable(4848);
             ComponentLauncher.ShowFormDialog(App.Dialogs.WindowsMail.ProjectModule.Forms.AddOrEditUser);
+            Utilities.LicenseValidator.LoadUsers(this);
         }
         private void RemoveSelectedUsers(object sender, System.EventArgs e) {
             if (ListViewSelector.SelectedItemsOf(ListViewSettingsUsers).Count > 0) {

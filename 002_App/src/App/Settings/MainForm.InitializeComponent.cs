@@ -3243,6 +3243,7 @@ namespace App.Settings
             this.ListViewSpamFilterDNSBL.Columns.Add(this.ColumnHeader28);
             this.ListViewSpamFilterDNSBL.Columns.Add(this.ColumnHeader35);
             this.ListViewSpamFilterDNSBL.View = global::System.Windows.Forms.View.Details;
+            this.ListViewSpamFilterDNSBL.CheckBoxes = true;
             this.TreeViewArchive.ContextMenuStrip = this.contextMenuStripArchive;
             this.DataGridViewArchives.ContextMenuStrip = this.contextMenuStripArchives;
             this.ListViewProfiles.ContextMenuStrip = this.contextMenuStripProfiles;
@@ -3298,6 +3299,13 @@ namespace App.Settings
             this.DataGridViewArchives.AllowUserToAddRows = false;
             this.TreeViewArchive.AfterSelect += new global::System.Windows.Forms.TreeViewEventHandler(this.TreeViewArchive_AfterSelect);
             this.TreeViewArchive.ShowNodeToolTips = true;
+            this.ButtonSearch.Click += new global::System.EventHandler(this.ButtonSearch_Click);
+            this.buttonSearchSelectFolder.Click += new global::System.EventHandler(this.ButtonSearchSelectFolder_Click);
+            this.buttonHistoryResults.Click += new global::System.EventHandler(this.ButtonHistoryResults_Click);
+            this.buttonActivityLogResults.Click += new global::System.EventHandler(this.ButtonActivityLogResults_Click);
+            this.OpenFileDialogSmimeCertificate.FileOk += new global::System.ComponentModel.CancelEventHandler(this.OpenFileDialogSmimeCertificate_FileOk);
+            this.SaveFileDialogSmimeCertificate.FileOk += new global::System.ComponentModel.CancelEventHandler(this.SaveFileDialogSmimeCertificate_FileOk);
+            this.ListViewSpamFilterDNSBL.ItemChecked += new global::System.Windows.Forms.ItemCheckedEventHandler(this.ListViewSpamFilterDNSBL_ItemChecked);
             this.buttonProfilesServers.Click += new global::System.EventHandler(this.ShowProfileKinds);
             this.buttonProfilesClients.Click += new global::System.EventHandler(this.ShowProfileKinds);
             this.buttonProfilesFiles.Click += new global::System.EventHandler(this.ShowProfileKinds);

@@ -5,6 +5,7 @@ namespace App.Settings
     using System.ComponentModel;
     using System.Diagnostics;
     using System.IO;
+    using System.Linq;
     using System.Windows.Forms;
     using Microsoft.VisualBasic;
     using Microsoft.VisualBasic.ApplicationServices;
@@ -33,6 +34,11 @@ namespace App.Settings
 
         internal TabPage HomeTab => tabPage1;
 
+        /// <summary>
+        /// The e-mail alerts' SMTP settings, SSL before the port that it sets.
+        /// </summary>
+        internal Control[] EmailAlertControls => new Control[] { TextBoxEmailAlertsEmailFrom, TextBoxEmailAlertsEmailTo, TextBoxEmailAlertsSmtp, CheckBoxEmailAlertsSsl, NumericUpDownEmailAlertsPort, TextBoxEmailAlertsUserName, TextBoxEmailAlertsPassword, NumericUpDownEmailAlertsTimeout };
+
         private RadioButton[] TrayRadios => new[] { radioButtonMinimizeToTrayNever, RadioButtonMinimizeToTrayInsteadOfClosing, radioButtonMinimizeToTrayWhenMinimizing };
 
         // The names Main.Design.cs calls: the program's proxies where it has them, else the plain
@@ -60,6 +66,10 @@ namespace App.Settings
             CheckBoxSearchReplyTo.Checked = IniSettings.GetValue(search, StringTable.Invoke(52406), bool.FalseString) == bool.TrueString;
             CheckBoxSearchCc.Checked = IniSettings.GetValue(search, StringTable.Invoke(52427), bool.FalseString) == bool.TrueString;
             CheckBoxSearchBcc.Checked = IniSettings.GetValue(search, StringTable.Invoke(52440), bool.FalseString) == bool.TrueString;
+            CheckBoxSearchSubject.Checked = IniSettings.GetValue(search, StringTable.Invoke(52280), bool.TrueString) == bool.TrueString;
+            CheckBoxSearchBody.Checked = IniSettings.GetValue(search, StringTable.Invoke(52301), bool.FalseString) == bool.TrueString;
+            CheckBoxSearchHeaders.Checked = IniSettings.GetValue(search, StringTable.Invoke(52318), bool.FalseString) == bool.TrueString;
+            CheckBoxAttachmentFileNames.Checked = IniSettings.GetValue(search, StringTable.Invoke(52339), bool.FalseString) == bool.TrueString;
             TextBoxSearchSize.Text = IniSettings.GetValue(search, StringTable.Invoke(52583), string.Empty);
             TextBoxSearchMaxSize.Text = IniSettings.GetValue(search, StringTable.Invoke(52600), string.Empty);
             RadioButtonViewHorizontal.Checked = IniSettings.GetValue(StringTable.Invoke(51499), StringTable.Invoke(51554), StringTable.Invoke(2997)) == StringTable.Invoke(3632);
@@ -85,6 +95,19 @@ namespace App.Settings
             CheckBoxSpamFilterDnsbl.Checked = ReadFlag("Dnsbl");
             TextBoxSpamFilterSpamAssassinHost.Text = IniSettings.GetValue("SpamFilter", "Host", "localhost");
             NumericUpDownSpamFilterSpamAssassinPort.Value = decimal.Parse(IniSettings.GetValue("SpamFilter", "Port", "783"));
+            int retention;
+            if (int.TryParse(IniSettings.GetValue("Settings", "RetentionPolicy", string.Empty), out retention) && retention >= TrackBarRetentionPolicy.Minimum && retention <= TrackBarRetentionPolicy.Maximum)
+            {
+                TrackBarRetentionPolicy.Value = retention;
+            }
+            AutomaticLogonToolStripMenuItem.Checked = IniSettings.GetValue("Settings", "AutomaticLogon", string.Empty).Length > 0;
+            LicenseValidator.LoadEmailAlerts(IniSettings, EmailAlertControls);
+            LoadSecuritySettings();
+            radioButtonExpandTree1.Checked = IniSettings.GetValue(StringTable.Invoke(51499), StringTable.Invoke(51855), string.Empty) == StringTable.Invoke(2835);
+            ComboBoxHistoryDate.Items.AddRange(LicenseValidator.HistoryDates);
+            comboBoxActivityLogDate.Items.AddRange(LicenseValidator.HistoryDates);
+            comboBoxActivityLogType.Items.AddRange(Enum.GetNames(typeof(MailShelf.UserAction)));
+            RestoreWindowState();
             LockRetentionPolicyToolStripMenuItem.Checked = ReadFlag("RetentionPolicyLocked");
             TrackBarRetentionPolicy.Enabled = !LockRetentionPolicyToolStripMenuItem.Checked;
             ComboBoxHistoryActions.Items.AddRange(Enum.GetNames(typeof(MailShelf.UserAction)));
@@ -109,6 +132,44 @@ namespace App.Settings
             isLoading = false;
         }
 
+        /// <summary>
+        /// The security check boxes from the Options table, and the URL and remote content lists
+        /// into their boxes, one entry a line.
+        /// </summary>
+        private void LoadSecuritySettings()
+        {
+            CheckBox[] boxes = { CheckBoxBlockRemoteContent, CheckBoxRemoteContentExceptions, CheckBoxRemoteContentRestrictions, CheckBoxAskToVisitUrl, CheckBoxUrlExceptions, CheckBoxUrlRestrictions, CheckBoxAskToOpenAttachment, CheckBoxFileExceptions, CheckBoxFileRestrictions };
+            string[] options = { "BlockRemoteContent", "RemoteContentExceptions", "RemoteContentRestrictions", "AskToVisitUrl", "UrlExceptions", "UrlRestrictions", "AskToOpenAttachment", "FileExceptions", "FileRestrictions" };
+            for (int i = 0; i < boxes.Length; i++)
+            {
+                boxes[i].Checked = LicenseValidator.GetOption(options[i], bool.FalseString) == bool.TrueString;
+            }
+            TextBox[] lists = { TextBoxUrlExceptions, TextBoxUrlRestrictions, TextBoxRemoteContentExceptions, TextBoxRemoteContentRestrictions };
+            string[] names = { "UrlExceptions", "UrlRestrictions", "RemoteContentExceptions", "RemoteContentRestrictions" };
+            for (int i = 0; i < lists.Length; i++)
+            {
+                lists[i].Text = string.Join(Environment.NewLine, LicenseValidator.GetFileExtensions(names[i]));
+            }
+            (LicenseValidator.GetOption("CertificateStore", "1") == "2" ? RadioButtonCertStore2 : RadioButtonCertStore1).Checked = true;
+        }
+
+        /// <summary>
+        /// The window takes the state, place and size that StoreWindowState kept.
+        /// </summary>
+        private void RestoreWindowState()
+        {
+            int[] bounds = IniSettings.GetValue(StringTable.Invoke(3667), "WindowBounds", string.Empty).Split(',').Select(part => int.TryParse(part, out int number) ? number : -1).ToArray();
+            if (bounds.Length == 4 && bounds[2] > 0 && bounds[3] > 0)
+            {
+                StartPosition = FormStartPosition.Manual;
+                Bounds = new System.Drawing.Rectangle(bounds[0], bounds[1], bounds[2], bounds[3]);
+            }
+            if (IniSettings.GetValue(StringTable.Invoke(3667), "WindowState", "0") == "2")
+            {
+                WindowState = FormWindowState.Maximized;
+            }
+        }
+
         private bool ReadFlag(string key)
         {
             return IniSettings.GetValue("Settings", key, bool.FalseString) == bool.TrueString;
@@ -128,6 +189,11 @@ namespace App.Settings
             LabelHomeOperatingSystem.Text = ComputerInfo.Invoke();
             LabelHomeTotalProfilesCount.Text = ListViewProfiles.Items.Count.ToString();
             LabelHomeTotalArchivesCount.Text = TreeViewArchive.Nodes.Count.ToString();
+            FileInfo[] messages = Directory.Exists(GlobalState.Suffix) ? new DirectoryInfo(GlobalState.Suffix).GetFiles("*.eml", SearchOption.AllDirectories) : new FileInfo[0];
+            LabelHomeArchivedMessages.Text = messages.Length.ToString();
+            LabelHomeArchivedMessagesSize.Text = (messages.Sum(message => message.Length) / 1024) + " KB";
+            LabelHomeProcessor.Text = Environment.ProcessorCount + " x " + (Environment.GetEnvironmentVariable("PROCESSOR_IDENTIFIER") ?? (Environment.Is64BitOperatingSystem ? "64-bit" : "32-bit"));
+            LabelHomeMemory.Text = (new Microsoft.VisualBasic.Devices.ComputerInfo().TotalPhysicalMemory / (1024 * 1024)) + " MB";
         }
 
         /// <summary>
@@ -205,7 +271,7 @@ namespace App.Settings
         /// </summary>
         private string FolderOf(TreeNode node)
         {
-            return LicenseValidator.GetArchiveNode(node).Text + node.Tag;
+            return LicenseValidator.FolderOfNode(node);
         }
 
         /// <summary>
@@ -345,7 +411,92 @@ namespace App.Settings
         {
             foreach (TreeNode node in TreeViewArchive.Nodes.Find(StringTable.Invoke(51791), true))
             {
+                if (Directory.Exists(FolderOf(node)))
+                {
+                    Directory.Delete(FolderOf(node), true);
+                }
                 node.Remove();
+            }
+        }
+
+        /// <summary>
+        /// The folder button chooses the archive folder to search.
+        /// </summary>
+        private void ButtonSearchSelectFolder_Click(object sender, EventArgs e)
+        {
+            using (Utilities.FolderSelectForm picker = new Utilities.FolderSelectForm { SelectedFolder = GlobalState.Suffix })
+            {
+                if (picker.ShowDialog(this) == DialogResult.OK)
+                {
+                    textBoxSearchArchiveFolder.Text = picker.SelectedFolder;
+                }
+            }
+        }
+
+        /// <summary>
+        /// Looks for the text in the ticked parts of the messages below the archive folder, within
+        /// the sizes in KB, and shows the hits as a search result node of the archive.
+        /// </summary>
+        private void ButtonSearch_Click(object sender, EventArgs e)
+        {
+            string folder = textBoxSearchArchiveFolder.Text.TrimEnd(Path.DirectorySeparatorChar) + Path.DirectorySeparatorChar;
+            TreeNode archive = TreeViewArchive.Nodes.Cast<TreeNode>().FirstOrDefault(node => folder.StartsWith(node.Text, StringComparison.Ordinal));
+            if (archive == null || !Directory.Exists(folder))
+            {
+                MessageBox.Show("Please choose an archive folder to search.", Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+                return;
+            }
+            List<string> parts = new List<string>();
+            CheckBox[] boxes = { CheckBoxSearchFrom, CheckBoxSearchTo, CheckBoxSearchReplyTo, CheckBoxSearchCc, CheckBoxSearchBcc, CheckBoxSearchSubject, CheckBoxSearchBody, CheckBoxSearchHeaders, CheckBoxAttachmentFileNames };
+            string[] names = { "From", "To", "Reply-To", "Cc", "Bcc", "Subject", "Body", "Headers", "Attachments" };
+            for (int i = 0; i < boxes.Length; i++)
+            {
+                if (boxes[i].Checked)
+                {
+                    parts.Add(names[i]);
+                }
+            }
+            long smallest, largest;
+            long.TryParse(TextBoxSearchSize.Text, out smallest);
+            long.TryParse(TextBoxSearchMaxSize.Text, out largest);
+            string text = TextBoxSearchString.Text.Trim();
+            List<string> hits = LicenseValidator.SearchMessages(folder, text, smallest * 1024, largest * 1024, parts);
+            LabelResultsCount.Text = hits.Count.ToString();
+            TreeNode results = LicenseValidator.AddSearchResults(archive, GlobalState.RemoveIllegalCharactersForFileName(text), hits);
+            ShowTab(TabPage2);
+            TreeViewArchive.SelectedNode = results;
+        }
+
+        private void ButtonHistoryResults_Click(object sender, EventArgs e)
+        {
+            LicenseValidator.ListHistory(listViewHistoryResults, ComboBoxHistoryDate.SelectedIndex, DateTimePickerHistoryFrom.Value, DateTimePickerHistoryTo.Value, ComboBoxHistoryActions.SelectedIndex);
+        }
+
+        private void ButtonActivityLogResults_Click(object sender, EventArgs e)
+        {
+            LicenseValidator.ListHistory(ListViewActivityLogResults, comboBoxActivityLogDate.SelectedIndex, dateTimePickerActivityLogFrom.Value, dateTimePickerActivityLogTo.Value, comboBoxActivityLogType.SelectedIndex);
+        }
+
+        /// <summary>
+        /// Confirming the import dialog keeps the certificate file and lists it; confirming the
+        /// export dialog writes the chosen certificate to the file.
+        /// </summary>
+        private void OpenFileDialogSmimeCertificate_FileOk(object sender, CancelEventArgs e)
+        {
+            LicenseValidator.StoreCertificate(OpenFileDialogSmimeCertificate.FileName);
+            LicenseValidator.RefreshCertificateControls(this);
+        }
+
+        private void SaveFileDialogSmimeCertificate_FileOk(object sender, CancelEventArgs e)
+        {
+            LicenseValidator.WriteCertificate(ListViewSettingsCertificates.SelectedItems[0].Text, SaveFileDialogSmimeCertificate.FileName);
+        }
+
+        private void ListViewSpamFilterDNSBL_ItemChecked(object sender, ItemCheckedEventArgs e)
+        {
+            if (!col)
+            {
+                LicenseValidator.SetDnsblEnabled(e.Item.Text, e.Item.Checked);
             }
         }
 
@@ -363,7 +514,14 @@ namespace App.Settings
         private void SaveAllowAutoLogin(object sender, EventArgs e) { SaveFlag("AllowAutoLogin", CheckBoxAllowAutoLogin); }
         private void SaveAllowPasswordRemembering(object sender, EventArgs e) { SaveFlag("AllowPasswordRemembering", CheckBoxAllowPasswordRembering); }
         private void SaveEnumerateUserNames(object sender, EventArgs e) { SaveFlag("EnumerateUserNames", CheckBoxEnumerateUserNames); }
-        private void SaveEnableLog(object sender, EventArgs e) { SaveFlag("EnableLog", CheckBoxEnableLog); }
+        private void SaveEnableLog(object sender, EventArgs e)
+        {
+            SaveFlag("EnableLog", CheckBoxEnableLog);
+            if (!col)
+            {
+                LicenseValidator.SetActionsLogged(CheckBoxEnableLog.Checked);
+            }
+        }
         private void SaveErrorHandlingReattempt(object sender, EventArgs e) { SaveFlag("ErrorHandlingReattempt", CheckBoxErrorHandlingReattempt); }
         private void SaveAddLogToNotification(object sender, EventArgs e) { SaveFlag("AddLogToNotification", CheckBoxEmailAlertsAddLogToNotification); }
         private void SaveNotifyOnInteraction(object sender, EventArgs e) { SaveFlag("NotifyOnInteraction", CheckBoxEmailAlertsNotifyOnInteraction); UpdateEmailAlertsGroupEnabled(sender, e); }
@@ -376,7 +534,11 @@ namespace App.Settings
         /// </summary>
         private void ApplySslPortDefault(object sender, EventArgs e)
         {
-            NumericUpDownEmailAlertsPort.Value = CheckBoxEmailAlertsSsl.Checked ? 465 : 25;
+            if (!col)
+            {
+                NumericUpDownEmailAlertsPort.Value = CheckBoxEmailAlertsSsl.Checked ? 465 : 25;
+                LicenseValidator.UpdateEmailAlertsSidebar(this);
+            }
         }
 
         private void RefreshSettingsPanel(object sender, EventArgs e)
@@ -423,10 +585,13 @@ namespace App.Settings
         private void LoadSpamDnsbls()
         {
             ListViewSpamFilterDNSBL.Items.Clear();
+            bool loading = col;
+            col = true;
             foreach (string name in LicenseValidator.GetDnsbls())
             {
-                ListViewSpamFilterDNSBL.Items.Add(name).Checked = true;
+                ListViewSpamFilterDNSBL.Items.Add(name).Checked = LicenseValidator.IsDnsblEnabled(name);
             }
+            col = loading;
         }
 
         private void LoadFileExceptions() { LoadExtensions(ListViewFileExceptions, StringTable.Invoke(56597)); }
