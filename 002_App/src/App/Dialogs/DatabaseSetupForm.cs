@@ -727,12 +727,12 @@ namespace App.Dialogs
             // After Clear the list holds at most the saved server. The saved server is added only
             // when it differs from the value string 848 resolves to.
             ComboBoxMsSqlServer.Items.Clear();
-            if (Operators.CompareString(iniSettings.GetValue(resourceStrings.Invoke(4963), resourceStrings.Invoke(13362), ""), resourceStrings.Invoke(848), false) != 0 && !ComboBoxMsSqlServer.Items.Contains(iniSettings.GetValue(resourceStrings.Invoke(4963), resourceStrings.Invoke(13362), "")))
+            if (Operators.CompareString(iniSettings.GetValue(resourceStrings.Invoke(4963), resourceStrings.Invoke(13362), (string)null), resourceStrings.Invoke(848), false) != 0 && !ComboBoxMsSqlServer.Items.Contains(iniSettings.GetValue(resourceStrings.Invoke(4963), resourceStrings.Invoke(13362), "")))
             {
                 ComboBoxMsSqlServer.Items.Add(iniSettings.GetValue(resourceStrings.Invoke(4963), resourceStrings.Invoke(13362), ""));
             }
 
-            ComboBoxMsSqlServer.Text = iniSettings.GetValue(resourceStrings.Invoke(4963), resourceStrings.Invoke(13362), "");
+            ComboBoxMsSqlServer.Text = iniSettings.GetValue(resourceStrings.Invoke(4963), resourceStrings.Invoke(13362), (string)null);
             if (Conversions.ToDouble(iniSettings.GetValue(resourceStrings.Invoke(4963), resourceStrings.Invoke(13371), (string)null)) == 1d)
             {
                 RadioButtonMsSqlWinAuth.Checked = true;
