@@ -912,8 +912,6 @@ namespace Dialogs2
 			this.TabPage5.Controls.Add(this.LinkLabel6);
 			this.TabPage5.Controls.Add(this.Label24);
 			this.TabPage5.Controls.Add(this.Label25);
-			this.TabPage5.Controls.Add(this.LabelSubscriptionStatus);
-			this.TabPage5.Controls.Add(this.LabelSubscriptionExpiryDate);
 			this.TabPage5.Controls.Add(this.LinkLabel5);
 			this.TabPage5.Controls.Add(this.Label23);
 			this.TabPage5.Controls.Add(this.Label22);
@@ -939,6 +937,8 @@ namespace Dialogs2
 			this.TabPage5.Controls.Add(this.Panel1);
 			this.TabPage5.Controls.Add(this.Panel2);
 			this.TabPage5.Controls.Add(this.CheckBox1);
+			this.TabPage5.Controls.Add(this.LabelSubscriptionExpiryDate);
+			this.TabPage5.Controls.Add(this.LabelSubscriptionStatus);
 			this.ClientSize = new System.Drawing.Size(480, 420);
 			this.StartPosition = FormStartPosition.CenterParent;
 			this.Text = "About";
