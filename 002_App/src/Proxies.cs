@@ -82,7 +82,7 @@ internal static class Holder078
 
 internal static class Holder103
 {
-	internal static readonly Func<ResourceManager, string, CultureInfo, string> Instance2 = (resources, name, culture) => resources.GetString(name, culture);
+	internal static readonly Func<ResourceManager, string, CultureInfo, string> Instance2 = (resources, name, culture) => resources.GetString(name, culture) ?? name;
 }
 
 internal static class Holder104

@@ -83,6 +83,50 @@ public class MainFormTests : DialogTest
 	}
 
 	/// <summary>
+	/// The grid of the window: under Mono it chooses a row as it is added, and the viewer is
+	/// asked for that row's file then.
+	/// </summary>
+	[Fact]
+	public void ChoosingAFolderListsItsMessagesAndTheViewerShowsTheChosenOne()
+	{
+		string inbox = Path.Combine(folder, "Inbox");
+		Directory.CreateDirectory(inbox);
+		for (int i = 0; i < 3; i++)
+		{
+			File.WriteAllText(Path.Combine(inbox, i + ".eml"), "From: a@example.com\r\nSubject: Message " + i + "\r\n\r\nHello\r\n");
+		}
+		using (System.Windows.Forms.Form form = new System.Windows.Forms.Form())
+		using (EmailViewer viewer = new EmailViewer())
+		{
+			System.Windows.Forms.DataGridView grid = new System.Windows.Forms.DataGridView { SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect, AllowUserToAddRows = false };
+			grid.SelectionChanged += (sender, e) => viewer.ShowMessage(grid.SelectedRows.Count == 1 ? Convert.ToString(grid.SelectedRows[0].Cells[8].Value) : null);
+			form.Controls.Add(grid);
+			form.Show();
+			LicenseValidator.ListMessages(grid, inbox);
+			Assert.Equal(3, grid.Rows.Count);
+			grid.ClearSelection();
+			grid.Rows[1].Selected = true;
+			Assert.Equal(grid.Rows[1].Cells[8].Value, viewer.MessageFile);
+			Assert.StartsWith("Message ", Convert.ToString(grid.Rows[1].Cells[1].Value));
+		}
+	}
+
+	[Fact]
+	public void HiddenStringResourcesGiveTheNameTheyWereAskedFor()
+	{
+		foreach (System.Reflection.PropertyInfo text in typeof(Dialogs.StringResources).GetProperties(System.Reflection.BindingFlags.Static | System.Reflection.BindingFlags.NonPublic).Where(property => property.PropertyType == typeof(string)))
+		{
+			Assert.Matches("^#[0-9]+$", (string)text.GetValue(null));
+		}
+	}
+
+	[Fact]
+	public void ProfileTaskActionsOffWindowsSayThatTheTaskSchedulerNeedsWindows()
+	{
+		Assert.Contains("needs Windows", Assert.Throws<PlatformNotSupportedException>(() => LicenseValidator.FindTask(LicenseValidator.ProfileTaskName("Old mail"))).Message);
+	}
+
+	/// <summary>
 	/// The export handlers' own expression: the archive node's text with the chosen node's tag.
 	/// </summary>
 	[Fact]

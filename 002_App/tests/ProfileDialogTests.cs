@@ -69,7 +69,7 @@ public class ProfileDialogTests : DialogTest
 	}
 
 	[Fact]
-	public void FileSourceProfileIsStoredAndEditedAgain()
+	public void FileSourceProfileIsStoredAndEditedAgainUnderANewName()
 	{
 		App.Archive.MboxProfileForm mbox = ProjectModule.Forms.NewProfileMboxFile;
 		Show(mbox, () =>
@@ -84,11 +84,13 @@ public class ProfileDialogTests : DialogTest
 
 		App.Archive.MboxProfileForm edit = ProjectModule.Forms.NewProfileMboxFile;
 		edit.ProfileName = "Old mail";
-		Assert.Equal(DialogResult.Cancel, Show(edit, () =>
+		Assert.Equal(DialogResult.OK, Show(edit, () =>
 		{
 			Assert.Equal(Path.Combine(folder, "Inbox.mbox"), edit.TextBoxMboxPath.Text);
-			edit.Button2.PerformClick();
+			edit.TextBoxProfileName.Text = "Older mail";
+			edit.Button1.PerformClick();
 		}));
+		Assert.Equal(new[] { "Older mail" }, LicenseValidator.GetProfileNames());
 	}
 
 	[Fact]

@@ -58,7 +58,7 @@ namespace ArchiveRuleForms
 				Dictionary<string, string> values = LicenseValidator.ReadControls(this, new Dictionary<string, string>());
 				values["MozillaLikeClient"] = MozillaLikeClient;
 				values["ProfileFolder"] = (string)profile.Value;
-				LicenseValidator.SaveProfile(ProfileName ?? TextBoxProfileName.Text, LicenseValidator.Resolver(5175), values);
+				LicenseValidator.SaveProfile(TextBoxProfileName.Text, LicenseValidator.Resolver(5175), values, ProfileName);
 			}
 			ProfileName = null;
 			MozillaLikeClient = null;

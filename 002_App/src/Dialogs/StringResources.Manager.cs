@@ -5,8 +5,8 @@ namespace Dialogs
     internal sealed partial class StringResources
     {
         /// <summary>
-        /// The embedded resource set, created on first use. It holds none of the hidden entries,
-        /// so every lookup gives null.
+        /// The embedded resource set, created on first use. It holds none of the hidden entries:
+        /// a string lookup gives the name it was asked for, an object lookup null.
         /// </summary>
         internal static ResourceManager ResourceManager
         {

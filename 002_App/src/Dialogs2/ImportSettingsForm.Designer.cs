@@ -37,7 +37,7 @@ namespace Dialogs2
 			if (DialogResult == DialogResult.OK)
 			{
 				emlFolder = TextBoxEmlFolder.Text;
-				LicenseValidator.SaveProfileForm(this, ProfileName ?? TextBoxProfileName.Text, LicenseValidator.Resolver(5265));
+				LicenseValidator.SaveProfileForm(this, TextBoxProfileName.Text, LicenseValidator.Resolver(5265), ProfileName);
 			}
 			ProfileName = null;
 			isCreatingNewProfileFile = false;

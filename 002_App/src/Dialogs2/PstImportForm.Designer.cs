@@ -36,7 +36,7 @@ namespace Dialogs2
 			if (DialogResult == DialogResult.OK)
 			{
 				SelectedPstPath = TextBoxPstPath.Text;
-				LicenseValidator.SaveProfileForm(this, ProfileName ?? TextBoxProfileName.Text, LicenseValidator.Resolver(5291));
+				LicenseValidator.SaveProfileForm(this, TextBoxProfileName.Text, LicenseValidator.Resolver(5291), ProfileName);
 			}
 			ProfileName = null;
 			isCreatingNewProfileFile = false;

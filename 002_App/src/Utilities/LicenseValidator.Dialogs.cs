@@ -23,8 +23,16 @@ namespace Utilities
 		/// </summary>
 		internal static event Action ProfilesChanged;
 
-		internal static void SaveProfile(string profile, string clientType, Dictionary<string, string> values)
+		/// <summary>
+		/// Stores the profile; one renamed in its dialog (stored as another name) is kept under its
+		/// new name only.
+		/// </summary>
+		internal static void SaveProfile(string profile, string clientType, Dictionary<string, string> values, string storedAs = null)
 		{
+			if (storedAs != null && storedAs != profile)
+			{
+				DeleteAccountEntry(storedAs);
+			}
 			StoreProfile(profile, clientType, Settings(values));
 		}
 
@@ -206,9 +214,9 @@ namespace Utilities
 			WriteControls(form, string.IsNullOrEmpty(profile) ? defaults : LoadProfile(profile));
 		}
 
-		internal static void SaveProfileForm(Form form, string profile, string clientType)
+		internal static void SaveProfileForm(Form form, string profile, string clientType, string storedAs = null)
 		{
-			SaveProfile(profile, clientType, ReadControls(form, new Dictionary<string, string>()));
+			SaveProfile(profile, clientType, ReadControls(form, new Dictionary<string, string>()), storedAs);
 		}
 
 		/// <summary>

@@ -170,6 +170,46 @@ namespace Utilities
 		}
 
 		/// <summary>
+		/// Lists the messages of a folder (none for null) in the archive grid: subject, sender,
+		/// recipient, date, size, file and tag, in the tag's colour. A row holds its values before
+		/// it is added, as the grid may choose it while it is added.
+		/// </summary>
+		internal static void ListMessages(DataGridView grid, string folder)
+		{
+			grid.Rows.Clear();
+			string[] columns = { string.Empty, "Subject", "From", "To", string.Empty, "Date", "Size", string.Empty, "File", "Tag" };
+			while (grid.Columns.Count < columns.Length)
+			{
+				grid.Columns.Add("column" + grid.Columns.Count, columns[grid.Columns.Count]);
+				grid.Columns[grid.Columns.Count - 1].Visible = columns[grid.Columns.Count - 1].Length > 0;
+			}
+			if (folder == null)
+			{
+				return;
+			}
+			foreach (string file in Directory.GetFiles(folder, "*.eml"))
+			{
+				MimeKit.HeaderList headers;
+				using (FileStream stream = File.OpenRead(file))
+				{
+					headers = MimeKit.HeaderList.Load(stream);
+				}
+				string tag = GetMessageTag(file);
+				DataGridViewRow row = new DataGridViewRow();
+				row.CreateCells(grid, null, headers[MimeKit.HeaderId.Subject], headers[MimeKit.HeaderId.From], headers[MimeKit.HeaderId.To], null, headers[MimeKit.HeaderId.Date], new FileInfo(file).Length, null, file, tag);
+				string[] rgb = tag == null ? new string[0] : Convert.ToString(GetTagColor(tag)).Split(',');
+				if (rgb.Length == 3)
+				{
+					foreach (int cell in new[] { 1, 2, 3, 5 })
+					{
+						row.Cells[cell].Style.BackColor = Color.FromArgb(int.Parse(rgb[0]), int.Parse(rgb[1]), int.Parse(rgb[2]));
+					}
+				}
+				grid.Rows.Add(row);
+			}
+		}
+
+		/// <summary>
 		/// The name of the profile's task in the Windows Task Scheduler.
 		/// </summary>
 		internal static string ProfileTaskName(string profile)

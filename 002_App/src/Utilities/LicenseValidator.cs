@@ -384,6 +384,19 @@ namespace Utilities
 			}
 		}
 
+		/// <summary>
+		/// The task of that name in the Windows Task Scheduler. Off Windows no TaskService is made
+		/// and the refusal says that the Task Scheduler needs Windows.
+		/// </summary>
+		internal static Task FindTask(string name)
+		{
+			if (!TaskSchedulerAvailable)
+			{
+				throw new PlatformNotSupportedException("The Task Scheduler needs Windows.");
+			}
+			return new TaskService().FindTask(name);
+		}
+
 		internal static bool IsScheduledTaskExisting(string taskPath)
 		{
 			return TaskExists(taskPath);

@@ -37,7 +37,7 @@ namespace App.Archive
 			if (DialogResult == DialogResult.OK)
 			{
 				selectedMboxPath = TextBoxMboxPath.Text;
-				LicenseValidator.SaveProfileForm(this, ProfileName ?? TextBoxProfileName.Text, LicenseValidator.Resolver(5251));
+				LicenseValidator.SaveProfileForm(this, TextBoxProfileName.Text, LicenseValidator.Resolver(5251), ProfileName);
 			}
 			ProfileName = null;
 			isCreatingNewProfileFile = false;

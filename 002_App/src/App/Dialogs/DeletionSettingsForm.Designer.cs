@@ -37,7 +37,7 @@ namespace App.Dialogs
 			if (DialogResult == DialogResult.OK)
 			{
 				msgFolderPath = TextBoxMsgFolder.Text;
-				LicenseValidator.SaveProfileForm(this, ProfileName ?? TextBoxProfileName.Text, LicenseValidator.Resolver(5278));
+				LicenseValidator.SaveProfileForm(this, TextBoxProfileName.Text, LicenseValidator.Resolver(5278), ProfileName);
 			}
 			ProfileName = null;
 			isCreatingNewProfileFile = false;

@@ -37,7 +37,7 @@ namespace App.Export
 			if (DialogResult == DialogResult.OK)
 			{
 				profilePath = TextBoxDbxPath.Text;
-				LicenseValidator.SaveProfileForm(this, ProfileName ?? TextBoxProfileName.Text, LicenseValidator.Resolver(5260));
+				LicenseValidator.SaveProfileForm(this, TextBoxProfileName.Text, LicenseValidator.Resolver(5260), ProfileName);
 			}
 			ProfileName = null;
 			isCreatingNewProfileFile = false;

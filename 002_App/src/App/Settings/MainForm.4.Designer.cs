@@ -21,8 +21,7 @@ internal partial class MainForm : System.Windows.Forms.Form
 			messageBoxResult = MessageBox.Show(StringResources.ScheduleEndTask, StringTable.Invoke(2874) + System.Windows.Forms.Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question);
 			if (messageBoxResult == System.Windows.Forms.DialogResult.Yes) {
 				try {
-					TaskService ts = new TaskService();
-					Task t = ts.FindTask(profileName);
+					Task t = LicenseValidator.FindTask(profileName);
 					t.Stop();
 					LatestProfilesRefresh();
 				} catch ( System.Exception ex ) {
@@ -40,8 +39,7 @@ internal partial class MainForm : System.Windows.Forms.Form
 				System.Windows.Forms.ListView.SelectedListViewItemCollection d = (default(System.Windows.Forms.ListView.SelectedListViewItemCollection));
 				d = ListViewProfiles.SelectedItems;
 				string profileName = Conversions.ToString(Operators.ConcatenateObject(Operators.ConcatenateObject(StringTable.Invoke(2874) + System.Windows.Forms.Application.ProductName + StringTable.Invoke(5304), d[0].Tag), StringTable.Invoke(3989)));
-				TaskService ts = new TaskService();
-				Task t = ts.FindTask(profileName);
+				Task t = LicenseValidator.FindTask(profileName);
 				t.Enabled = true;
 				LatestProfilesRefresh();
 			} catch ( System.Exception ex ) {
@@ -58,8 +56,7 @@ internal partial class MainForm : System.Windows.Forms.Form
 				System.Windows.Forms.ListView.SelectedListViewItemCollection d = (default(System.Windows.Forms.ListView.SelectedListViewItemCollection));
 				d = ListViewProfiles.SelectedItems;
 				string profileName = Conversions.ToString(Operators.ConcatenateObject(Operators.ConcatenateObject(StringTable.Invoke(2874) + System.Windows.Forms.Application.ProductName + StringTable.Invoke(5304), d[0].Tag), StringTable.Invoke(3989)));
-				TaskService ts = new TaskService();
-				Task t = ts.FindTask(profileName);
+				Task t = LicenseValidator.FindTask(profileName);
 				t.Enabled = false;
 				LatestProfilesRefresh();
 			} catch ( System.Exception ex ) {

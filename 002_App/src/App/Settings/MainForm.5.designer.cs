@@ -15,6 +15,11 @@ namespace App.Settings
     {
         private void CreateProfileShortcuts(object a, System.EventArgs b)
         {
+            if (Environment.OSVersion.Platform != PlatformID.Win32NT)
+            {
+                MessageBox.Show("Shortcuts need Windows: no shortcut was made.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Hand);
+                return;
+            }
             if (FolderBrowserDialogShortcutLocation.ShowDialog() == DialogResult.OK)
             {
                 var selectedProfiles = ListViewProfiles.SelectedItems;

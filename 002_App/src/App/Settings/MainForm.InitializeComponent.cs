@@ -3458,6 +3458,14 @@ namespace App.Settings
             this.ButtonSpamFilterSpamAssassinTest.Click += new global::System.EventHandler(this.ButtonSpamFilterSpamAssassinTest_Click);
             this.BackgroundWorkerSpamAssassinTest.DoWork += new global::System.ComponentModel.DoWorkEventHandler(this.BackgroundWorkerSpamAssassinTest_DoWork);
             this.BackgroundWorkerSpamAssassinTest.RunWorkerCompleted += new global::System.ComponentModel.RunWorkerCompletedEventHandler(this.BackgroundWorkerSpamAssassinTest_RunWorkerCompleted);
+            this.linkLabelHomeArchive.LinkClicked += new global::System.Windows.Forms.LinkLabelLinkClickedEventHandler(this.PictureBoxHomeArchive_Click);
+            this.linkLabelHomeSearch.LinkClicked += new global::System.Windows.Forms.LinkLabelLinkClickedEventHandler(this.OnHomeSearchClick);
+            this.linkLabelHomeProfiles.LinkClicked += new global::System.Windows.Forms.LinkLabelLinkClickedEventHandler(this.OnHomeProfilesClick);
+            this.linkLabelHomeHistory.LinkClicked += new global::System.Windows.Forms.LinkLabelLinkClickedEventHandler(this.OnHomeHistoryClick);
+            this.linkLabelHomeSettings.LinkClicked += new global::System.Windows.Forms.LinkLabelLinkClickedEventHandler(this.OnHomeSettingsClick);
+            this.pictureBoxHelpMenu.Click += new global::System.EventHandler(this.ShowHelpMenu);
+            this.productRegistrationToolStripMenuItem.Click += new global::System.EventHandler(this.ShowRegistration);
+            this.enterLicenseKeyToolStripMenuItem.Click += new global::System.EventHandler(this.ShowRegistration);
             this.Text = global::System.Windows.Forms.Application.ProductName;
             this.ClientSize = new global::System.Drawing.Size(1024, 700);
             this.ResumeLayout(false);

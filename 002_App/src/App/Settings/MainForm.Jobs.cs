@@ -234,6 +234,22 @@ namespace App.Settings
         private void OnHomeSettingsClick(object sender, EventArgs e) { ShowTab(TabPage6); }
 
         /// <summary>
+        /// The Help picture shows the Help menu below it, as the File picture shows the File menu.
+        /// </summary>
+        private void ShowHelpMenu(object sender, EventArgs e)
+        {
+            contextMenuStripHelpMenu.Show(pictureBoxHelpMenu, new System.Drawing.Point(0, pictureBoxHelpMenu.Height));
+        }
+
+        /// <summary>
+        /// Product registration and Enter license key open the Registration dialog.
+        /// </summary>
+        private void ShowRegistration(object sender, EventArgs e)
+        {
+            ProjectModule.Forms.Registration.ShowDialog();
+        }
+
+        /// <summary>
         /// The tray menu brings the window back on the tab it names.
         /// </summary>
         private void RestoreFromTray(TabPage page)
@@ -275,41 +291,11 @@ namespace App.Settings
         }
 
         /// <summary>
-        /// Lists the messages of the chosen folder: subject, sender, recipient, date, size, file
-        /// and tag.
+        /// Lists the messages of the chosen folder.
         /// </summary>
         private void LoadMessages()
         {
-            DataGridView grid = DataGridViewArchives;
-            grid.Rows.Clear();
-            string[] columns = { string.Empty, "Subject", "From", "To", string.Empty, "Date", "Size", string.Empty, "File", "Tag" };
-            while (grid.Columns.Count < columns.Length)
-            {
-                grid.Columns.Add("column" + grid.Columns.Count, columns[grid.Columns.Count]);
-                grid.Columns[grid.Columns.Count - 1].Visible = columns[grid.Columns.Count - 1].Length > 0;
-            }
-            if (TreeViewArchive.SelectedNode == null)
-            {
-                return;
-            }
-            foreach (string file in Directory.GetFiles(FolderOf(TreeViewArchive.SelectedNode), "*.eml"))
-            {
-                MimeKit.HeaderList headers;
-                using (FileStream stream = File.OpenRead(file))
-                {
-                    headers = MimeKit.HeaderList.Load(stream);
-                }
-                string tag = LicenseValidator.GetMessageTag(file);
-                DataGridViewRow row = grid.Rows[grid.Rows.Add(null, headers[MimeKit.HeaderId.Subject], headers[MimeKit.HeaderId.From], headers[MimeKit.HeaderId.To], null, headers[MimeKit.HeaderId.Date], new FileInfo(file).Length, null, file, tag)];
-                string[] rgb = tag == null ? new string[0] : Convert.ToString(LicenseValidator.GetTagColor(tag)).Split(',');
-                if (rgb.Length == 3)
-                {
-                    foreach (int cell in new[] { 1, 2, 3, 5 })
-                    {
-                        row.Cells[cell].Style.BackColor = System.Drawing.Color.FromArgb(int.Parse(rgb[0]), int.Parse(rgb[1]), int.Parse(rgb[2]));
-                    }
-                }
-            }
+            LicenseValidator.ListMessages(DataGridViewArchives, TreeViewArchive.SelectedNode == null ? null : FolderOf(TreeViewArchive.SelectedNode));
         }
 
         private void TreeViewArchive_AfterSelect(object sender, TreeViewEventArgs e)
