@@ -30,10 +30,7 @@ public abstract class DialogTest : IDisposable
 	/// </summary>
 	public void Dispose()
 	{
-		foreach (System.Reflection.FieldInfo field in typeof(ProjectModule.FormsCollection).GetFields())
-		{
-			(field.GetValue(ProjectModule.Forms) as Form)?.Dispose();
-		}
+		ProjectModule.Forms.DisposeForms(null);
 		Directory.Delete(folder, true);
 	}
 

@@ -200,6 +200,29 @@ public class MainFormTests : DialogTest
 	}
 
 	[Fact]
+	public void EachSearchKeepsItsOwnHitsAndComesBackAsAResultNodeOnlyInTheTree()
+	{
+		string inbox = Path.Combine(GlobalState.Suffix, "Work", "Inbox");
+		Directory.CreateDirectory(inbox);
+		File.WriteAllText(Path.Combine(inbox, "1.eml"), "Subject: kickoff\r\n\r\nbody\r\n");
+		File.WriteAllText(Path.Combine(inbox, "2.eml"), "Subject: kickoff 2\r\n\r\nbody\r\n");
+		System.Windows.Forms.TreeView tree = new System.Windows.Forms.TreeView();
+		LicenseValidator.LoadArchiveTree(tree.Nodes);
+		LicenseValidator.AddSearchResults(tree.Nodes[0], "kickoff", new System.Collections.Generic.List<string> { Path.Combine(inbox, "1.eml") });
+		LicenseValidator.AddSearchResults(tree.Nodes[0], "kickoff", Directory.GetFiles(inbox).ToList());
+
+		LicenseValidator.LoadArchiveTree(tree.Nodes);
+		System.Windows.Forms.TreeNode[] results = tree.Nodes.Find("#51791", true).OrderBy(node => node.Text).ToArray();
+		Assert.Equal(new[] { "kickoff", "kickoff (2)" }, results.Select(node => node.Text));
+		Assert.All(results, node => Assert.Equal("#51804", node.Tag));
+		Assert.Equal(new[] { 1, 2 }, results.Select(node => Directory.GetFiles(LicenseValidator.FolderOfNode(node)).Length));
+		Assert.Equal(new[] { "Inbox" }, tree.Nodes[0].Nodes.Cast<System.Windows.Forms.TreeNode>().Except(results).Select(node => node.Text));
+		System.Collections.Generic.List<string> offered = new System.Collections.Generic.List<string>();
+		LicenseValidator.AddFolderTree(new System.Windows.Forms.TreeView().Nodes, GlobalState.Suffix, offered);
+		Assert.Equal(3, offered.Count);
+	}
+
+	[Fact]
 	public void HistoryListsALoggedActionUnderItsFilterOnly()
 	{
 		LicenseValidator.SetActionsLogged(true);
@@ -215,11 +238,30 @@ public class MainFormTests : DialogTest
 	}
 
 	[Fact]
+	public void DeletingHistoryEntriesRemovesTheChosenRowsOnly()
+	{
+		LicenseValidator.AddHistory(MailShelf.UserAction.TagMessage, "tagged");
+		LicenseValidator.AddHistory(MailShelf.UserAction.ProfileDelete, "deleted");
+		System.Windows.Forms.ListView list = new System.Windows.Forms.ListView();
+		list.CreateControl();
+		LicenseValidator.ListHistory(list, 0, DateTime.Today, DateTime.Today, -1);
+		Assert.Equal(2, list.Items.Count);
+		list.Items.Cast<System.Windows.Forms.ListViewItem>().Single(item => item.SubItems[2].Text == "tagged").Selected = true;
+		LicenseValidator.DeleteHistory(list);
+		Assert.Equal("deleted", list.Items.Cast<System.Windows.Forms.ListViewItem>().Single().SubItems[2].Text);
+		LicenseValidator.ListHistory(list, 0, DateTime.Today, DateTime.Today, -1);
+		Assert.Equal("deleted", list.Items.Cast<System.Windows.Forms.ListViewItem>().Single().SubItems[2].Text);
+	}
+
+	[Fact]
 	public void EmailAlertSettingsAreReadBackAsSaved()
 	{
 		norroRo.Class.IniFile ini = new norroRo.Class.IniFile(GlobalState.Separator);
 		System.Windows.Forms.Control[] saved = { new System.Windows.Forms.TextBox { Name = "Smtp", Text = "127.0.0.1" }, new System.Windows.Forms.CheckBox { Name = "Ssl", Checked = true }, new System.Windows.Forms.NumericUpDown { Name = "Port", Maximum = 65535, Value = 2525 }, new System.Windows.Forms.TextBox { Name = "Password", Text = "s3cret" } };
 		LicenseValidator.SaveEmailAlerts(ini, saved);
+		((System.Windows.Forms.TextBox)saved[0]).Text = "localhost";
+		LicenseValidator.SaveEmailAlerts(ini, saved);
+		Assert.Equal(saved.Length, File.ReadAllLines(GlobalState.Separator).SkipWhile(line => line != "[EmailAlerts]").Skip(1).TakeWhile(line => !line.StartsWith("[")).Count());
 		System.Windows.Forms.Control[] read = { new System.Windows.Forms.TextBox { Name = "Smtp" }, new System.Windows.Forms.CheckBox { Name = "Ssl" }, new System.Windows.Forms.NumericUpDown { Name = "Port", Maximum = 65535 }, new System.Windows.Forms.TextBox { Name = "Password" } };
 		LicenseValidator.LoadEmailAlerts(ini, read);
 		Assert.Equal(saved.Select(LicenseValidator.ValueOf), read.Select(LicenseValidator.ValueOf));

@@ -131,13 +131,14 @@ public class WizardAndPickerTests : DialogTest
 	}
 
 	[Fact]
-	public void SqlServerPageOpensWithNoServerSaved()
+	public void SqlServerPageOpensEmptyWithNoServerSaved()
 	{
 		App.Dialogs.DatabaseSetupForm wizard = new App.Dialogs.DatabaseSetupForm();
 		Show(wizard, () =>
 		{
 			wizard.TabControl1.SelectedTab = wizard.TabPage5;
 			Assert.Equal("", wizard.ComboBoxMsSqlServer.Text);
+			Assert.Empty(wizard.ComboBoxMsSqlServer.Items);
 			wizard.Close();
 		});
 		Assert.False(wizard.Visible);

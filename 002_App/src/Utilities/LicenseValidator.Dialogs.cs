@@ -237,7 +237,8 @@ namespace Utilities
 
 		/// <summary>
 		/// Adds the folder and, below it, each folder it holds to the tree, each node tagged with its
-		/// path, and lists the paths. Folders that are missing or cannot be read have no nodes below.
+		/// path, and lists the paths. Folders that are missing or cannot be read have no nodes below;
+		/// the folders of search results are left out.
 		/// </summary>
 		internal static TreeNode AddFolderTree(TreeNodeCollection nodes, string folder, List<string> folders)
 		{
@@ -247,7 +248,7 @@ namespace Utilities
 			folders.Add(folder);
 			try
 			{
-				foreach (string child in Directory.GetDirectories(folder).OrderBy(name => name))
+				foreach (string child in Directory.GetDirectories(folder).Where(child => !child.Contains(Resolver(52266))).OrderBy(name => name))
 				{
 					AddFolderTree(node.Nodes, child, folders);
 				}

@@ -124,15 +124,29 @@ namespace Utilities
 		/// </summary>
 		internal static void SaveTrayMode(IniFile ini, params RadioButton[] radios)
 		{
-			ini.SetValue(Resolver(3667), Resolver(51739), Array.FindIndex(radios, radio => radio.Checked).ToString());
+			SaveChoice(ini, Resolver(3667), Resolver(51739), radios);
 		}
 
 		internal static void LoadTrayMode(IniFile ini, params RadioButton[] radios)
 		{
-			int mode;
-			if (int.TryParse(ini.GetValue(Resolver(3667), Resolver(51739), string.Empty), out mode) && mode >= 0 && mode < radios.Length)
+			LoadChoice(ini, Resolver(3667), Resolver(51739), radios);
+		}
+
+		/// <summary>
+		/// The number of the chosen radio of a group under the INI's section and key; and the radio
+		/// of the number kept ticked again.
+		/// </summary>
+		internal static void SaveChoice(IniFile ini, string section, string key, params RadioButton[] radios)
+		{
+			ini.SetValue(section, key, Array.FindIndex(radios, radio => radio.Checked).ToString());
+		}
+
+		internal static void LoadChoice(IniFile ini, string section, string key, params RadioButton[] radios)
+		{
+			int choice;
+			if (int.TryParse(ini.GetValue(section, key, string.Empty), out choice) && choice >= 0 && choice < radios.Length)
 			{
-				radios[mode].Checked = true;
+				radios[choice].Checked = true;
 			}
 		}
 
@@ -140,7 +154,8 @@ namespace Utilities
 		/// Lists the archives, the folders below the archives folder, each with its folders. The
 		/// export handlers take an archive node's text with the chosen node's tag as the folder:
 		/// an archive's text is its folder with a separator and its tag empty, a folder's tag its
-		/// path below the archive; an archive's name is its tool tip.
+		/// path below the archive; an archive's name is its tool tip. The folders of search results
+		/// come back as search result nodes.
 		/// </summary>
 		internal static void LoadArchiveTree(TreeNodeCollection nodes)
 		{
@@ -160,8 +175,15 @@ namespace Utilities
 
 		private static void AddFolderNodes(TreeNode parent, string folder, string below)
 		{
+			TreeNode archive = GetArchiveNode(parent);
+			string results = archive.Text + Resolver(52266);
 			foreach (string sub in Directory.GetDirectories(folder))
 			{
+				if (sub.StartsWith(results, StringComparison.Ordinal))
+				{
+					SearchResultNode(archive, sub.Substring(results.Length));
+					continue;
+				}
 				string path = Path.Combine(below, Path.GetFileName(sub));
 				TreeNode node = parent.Nodes.Add(Resolver(51838), Path.GetFileName(sub));
 				node.Tag = path;
@@ -462,6 +484,18 @@ namespace Utilities
 		}
 
 		/// <summary>
+		/// Deletes the history entries of the list's chosen rows, and the rows.
+		/// </summary>
+		internal static void DeleteHistory(ListView list)
+		{
+			foreach (ListViewItem item in list.SelectedItems.Cast<ListViewItem>().ToList())
+			{
+				DeleteHistory(Convert.ToInt64(item.Tag));
+				item.Remove();
+			}
+		}
+
+		/// <summary>
 		/// A test mail can be sent once the sender, the recipient and the SMTP server are given.
 		/// </summary>
 		internal static bool CanTestEmailAlerts(MainForm form)
@@ -586,22 +620,30 @@ namespace Utilities
 
 		/// <summary>
 		/// Puts the hits below the archive as a search result node, their copies in the folder
-		/// that the export handlers build for such a node.
+		/// that the export handlers build for such a node; a search whose name is taken gets a
+		/// number after it, and a folder of its own.
 		/// </summary>
 		internal static TreeNode AddSearchResults(TreeNode archive, string name, List<string> hits)
 		{
-			TreeNode node = archive.Nodes.Add(Resolver(51791), name);
-			node.Tag = Resolver(51804);
-			string folder = FolderOfNode(node);
-			if (Directory.Exists(folder))
+			string unique = name;
+			for (int number = 2; Directory.Exists(archive.Text + Resolver(52266) + unique); number++)
 			{
-				Directory.Delete(folder, true);
+				unique = name + " (" + number + ")";
 			}
+			TreeNode node = SearchResultNode(archive, unique);
+			string folder = FolderOfNode(node);
 			Directory.CreateDirectory(folder);
 			for (int i = 0; i < hits.Count; i++)
 			{
 				File.Copy(hits[i], Path.Combine(folder, i.ToString("D5") + "_" + Path.GetFileName(hits[i])));
 			}
+			return node;
+		}
+
+		private static TreeNode SearchResultNode(TreeNode archive, string name)
+		{
+			TreeNode node = archive.Nodes.Add(Resolver(51791), name);
+			node.Tag = Resolver(51804);
 			return node;
 		}
 

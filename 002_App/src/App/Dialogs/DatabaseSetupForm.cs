@@ -725,9 +725,9 @@ namespace App.Dialogs
             }
 
             // After Clear the list holds at most the saved server. The saved server is added only
-            // when it differs from the value string 848 resolves to.
+            // when there is one and it differs from the value string 848 resolves to.
             ComboBoxMsSqlServer.Items.Clear();
-            if (Operators.CompareString(iniSettings.GetValue(resourceStrings.Invoke(4963), resourceStrings.Invoke(13362), (string)null), resourceStrings.Invoke(848), false) != 0 && !ComboBoxMsSqlServer.Items.Contains(iniSettings.GetValue(resourceStrings.Invoke(4963), resourceStrings.Invoke(13362), "")))
+            if (iniSettings.GetValue(resourceStrings.Invoke(4963), resourceStrings.Invoke(13362), "").Length > 0 && Operators.CompareString(iniSettings.GetValue(resourceStrings.Invoke(4963), resourceStrings.Invoke(13362), (string)null), resourceStrings.Invoke(848), false) != 0 && !ComboBoxMsSqlServer.Items.Contains(iniSettings.GetValue(resourceStrings.Invoke(4963), resourceStrings.Invoke(13362), "")))
             {
                 ComboBoxMsSqlServer.Items.Add(iniSettings.GetValue(resourceStrings.Invoke(4963), resourceStrings.Invoke(13362), ""));
             }

@@ -156,7 +156,10 @@ namespace App.Settings
 
         private void SaveMailDisplayOptions(object a, System.EventArgs b)
         {
-            IniSettings.IniWriteString(StringTable.Invoke(51499), StringTable.Invoke(51855), StringTable.Invoke(2835));
+            if (!col && ((RadioButton)a).Checked)
+            {
+                LicenseValidator.SaveChoice(IniSettings, StringTable.Invoke(51499), StringTable.Invoke(51855), MailDisplayRadios);
+            }
         }
 
         private void ViewVerticalChanged(object a, System.EventArgs b)

@@ -39,6 +39,7 @@ namespace App.Settings
         /// </summary>
         internal Control[] EmailAlertControls => new Control[] { TextBoxEmailAlertsEmailFrom, TextBoxEmailAlertsEmailTo, TextBoxEmailAlertsSmtp, CheckBoxEmailAlertsSsl, NumericUpDownEmailAlertsPort, TextBoxEmailAlertsUserName, TextBoxEmailAlertsPassword, NumericUpDownEmailAlertsTimeout };
 
+        private RadioButton[] MailDisplayRadios => new[] { radioButtonExpandTree1, radioButtonExpandTree2, radioButtonExpandTree3 };
         private RadioButton[] TrayRadios => new[] { radioButtonMinimizeToTrayNever, RadioButtonMinimizeToTrayInsteadOfClosing, radioButtonMinimizeToTrayWhenMinimizing };
 
         // The names Main.Design.cs calls: the program's proxies where it has them, else the plain
@@ -103,13 +104,14 @@ namespace App.Settings
             AutomaticLogonToolStripMenuItem.Checked = IniSettings.GetValue("Settings", "AutomaticLogon", string.Empty).Length > 0;
             LicenseValidator.LoadEmailAlerts(IniSettings, EmailAlertControls);
             LoadSecuritySettings();
-            radioButtonExpandTree1.Checked = IniSettings.GetValue(StringTable.Invoke(51499), StringTable.Invoke(51855), string.Empty) == StringTable.Invoke(2835);
+            LicenseValidator.LoadChoice(IniSettings, StringTable.Invoke(51499), StringTable.Invoke(51855), MailDisplayRadios);
             ComboBoxHistoryDate.Items.AddRange(LicenseValidator.HistoryDates);
             comboBoxActivityLogDate.Items.AddRange(LicenseValidator.HistoryDates);
             comboBoxActivityLogType.Items.AddRange(Enum.GetNames(typeof(MailShelf.UserAction)));
             RestoreWindowState();
             LockRetentionPolicyToolStripMenuItem.Checked = ReadFlag("RetentionPolicyLocked");
             TrackBarRetentionPolicy.Enabled = !LockRetentionPolicyToolStripMenuItem.Checked;
+            ComboBoxHistoryActions.Items.Add("All actions");
             ComboBoxHistoryActions.Items.AddRange(Enum.GetNames(typeof(MailShelf.UserAction)));
             int action;
             if (int.TryParse(IniSettings.GetValue(StringTable.Invoke(51580), StringTable.Invoke(55108), "-1"), out action) && action < ComboBoxHistoryActions.Items.Count)
@@ -211,6 +213,7 @@ namespace App.Settings
         private void MainFormClosed(object sender, FormClosedEventArgs e)
         {
             LicenseValidator.ProfilesChanged -= LatestProfilesRefresh;
+            ProjectModule.Forms.DisposeForms(this);
             OnFormClosed(sender, e);
         }
 
@@ -455,7 +458,7 @@ namespace App.Settings
 
         private void ButtonHistoryResults_Click(object sender, EventArgs e)
         {
-            LicenseValidator.ListHistory(listViewHistoryResults, ComboBoxHistoryDate.SelectedIndex, DateTimePickerHistoryFrom.Value, DateTimePickerHistoryTo.Value, ComboBoxHistoryActions.SelectedIndex);
+            LicenseValidator.ListHistory(listViewHistoryResults, ComboBoxHistoryDate.SelectedIndex, DateTimePickerHistoryFrom.Value, DateTimePickerHistoryTo.Value, ComboBoxHistoryActions.SelectedIndex - 1);
         }
 
         private void ButtonActivityLogResults_Click(object sender, EventArgs e)
@@ -489,6 +492,14 @@ namespace App.Settings
         /// <summary>
         /// Once locked, the retention policy can no longer be changed.
         /// </summary>
+        private void SaveRetentionPolicy(object sender, EventArgs e)
+        {
+            if (!col)
+            {
+                IniSettings.SetValue("Settings", "RetentionPolicy", TrackBarRetentionPolicy.Value.ToString());
+            }
+        }
+
         private void LockRetentionPolicyToolStripMenuItem_Click(object sender, EventArgs e)
         {
             LockRetentionPolicyToolStripMenuItem.Checked = true;
@@ -699,14 +710,8 @@ namespace App.Settings
             }
         }
 
-        private void DeleteToolStripMenuItem3_Click(object sender, EventArgs e)
-        {
-            foreach (ListViewItem item in ListViewActivityLogResults.SelectedItems)
-            {
-                LicenseValidator.DeleteHistory(Convert.ToInt64(item.Tag));
-                item.Remove();
-            }
-        }
+        private void DeleteToolStripMenuItem3_Click(object sender, EventArgs e) { LicenseValidator.DeleteHistory(ListViewActivityLogResults); }
+        private void DeleteHistoryEntries(object sender, EventArgs e) { LicenseValidator.DeleteHistory(listViewHistoryResults); }
 
         /// <summary>
         /// Asks spamd, at the host and port of the settings, whether it answers; the answer comes

@@ -346,6 +346,22 @@ namespace App.Dialogs.WindowsMail
 				instance = null;
 			}
 
+			/// <summary>
+			/// Disposes the forms it holds but the one given, so that none is left for a finalizer to
+			/// dispose once its owner has gone.
+			/// </summary>
+			internal void DisposeForms(Form keep)
+			{
+				foreach (FieldInfo field in GetType().GetFields())
+				{
+					Form form = field.GetValue(this) as Form;
+					if (form != null && form != keep)
+					{
+						form.Dispose();
+					}
+				}
+			}
+
 			[EditorBrowsable(EditorBrowsableState.Never)]
 			[DebuggerHidden]
 			public FormsCollection()
