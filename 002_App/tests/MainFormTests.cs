@@ -181,7 +181,7 @@ public class MainFormTests : DialogTest
 	}
 
 	[Fact]
-	public void SearchFindsTheMessagesWhoseSubjectHoldsTheTextAndTheExportsFindTheirFolder()
+	public void SearchPutsItsHitsInAResultNodeOfItsOwnThatTheExportsFindAndTheTreeKeeps()
 	{
 		string inbox = Path.Combine(GlobalState.Suffix, "Work", "Inbox");
 		Directory.CreateDirectory(inbox);
@@ -197,26 +197,14 @@ public class MainFormTests : DialogTest
 		string folder = CertificateFileReader.PathBuilder.Invoke(Holder191.Instance98.Invoke(LicenseValidator.GetArchiveNode(results)), "#52266", Holder191.Instance98.Invoke(results));
 		Assert.Equal(2, Directory.GetFiles(folder, "*.eml").Length);
 		Assert.Empty(LicenseValidator.SearchMessages(tree.Nodes[0].Text, "invoice", 0, 0, new[] { "Subject" }).Except(hits));
-	}
 
-	[Fact]
-	public void EachSearchKeepsItsOwnHitsAndComesBackAsAResultNodeOnlyInTheTree()
-	{
-		string inbox = Path.Combine(GlobalState.Suffix, "Work", "Inbox");
-		Directory.CreateDirectory(inbox);
-		File.WriteAllText(Path.Combine(inbox, "1.eml"), "Subject: kickoff\r\n\r\nbody\r\n");
-		File.WriteAllText(Path.Combine(inbox, "2.eml"), "Subject: kickoff 2\r\n\r\nbody\r\n");
-		System.Windows.Forms.TreeView tree = new System.Windows.Forms.TreeView();
+		LicenseValidator.AddSearchResults(tree.Nodes[0], "invoice", hits.Take(1).ToList());
 		LicenseValidator.LoadArchiveTree(tree.Nodes);
-		LicenseValidator.AddSearchResults(tree.Nodes[0], "kickoff", new System.Collections.Generic.List<string> { Path.Combine(inbox, "1.eml") });
-		LicenseValidator.AddSearchResults(tree.Nodes[0], "kickoff", Directory.GetFiles(inbox).ToList());
-
-		LicenseValidator.LoadArchiveTree(tree.Nodes);
-		System.Windows.Forms.TreeNode[] results = tree.Nodes.Find("#51791", true).OrderBy(node => node.Text).ToArray();
-		Assert.Equal(new[] { "kickoff", "kickoff (2)" }, results.Select(node => node.Text));
-		Assert.All(results, node => Assert.Equal("#51804", node.Tag));
-		Assert.Equal(new[] { 1, 2 }, results.Select(node => Directory.GetFiles(LicenseValidator.FolderOfNode(node)).Length));
-		Assert.Equal(new[] { "Inbox" }, tree.Nodes[0].Nodes.Cast<System.Windows.Forms.TreeNode>().Except(results).Select(node => node.Text));
+		System.Windows.Forms.TreeNode[] kept = tree.Nodes.Find("#51791", true).OrderBy(node => node.Text).ToArray();
+		Assert.Equal(new[] { "invoice", "invoice (2)" }, kept.Select(node => node.Text));
+		Assert.All(kept, node => Assert.Equal("#51804", node.Tag));
+		Assert.Equal(new[] { 2, 1 }, kept.Select(node => Directory.GetFiles(LicenseValidator.FolderOfNode(node)).Length));
+		Assert.Equal(new[] { "Inbox" }, tree.Nodes[0].Nodes.Cast<System.Windows.Forms.TreeNode>().Except(kept).Select(node => node.Text));
 		System.Collections.Generic.List<string> offered = new System.Collections.Generic.List<string>();
 		LicenseValidator.AddFolderTree(new System.Windows.Forms.TreeView().Nodes, GlobalState.Suffix, offered);
 		Assert.Equal(3, offered.Count);

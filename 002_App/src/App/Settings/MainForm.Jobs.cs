@@ -489,9 +489,6 @@ namespace App.Settings
             }
         }
 
-        /// <summary>
-        /// Once locked, the retention policy can no longer be changed.
-        /// </summary>
         private void SaveRetentionPolicy(object sender, EventArgs e)
         {
             if (!col)
@@ -500,6 +497,9 @@ namespace App.Settings
             }
         }
 
+        /// <summary>
+        /// Once locked, the retention policy can no longer be changed.
+        /// </summary>
         private void LockRetentionPolicyToolStripMenuItem_Click(object sender, EventArgs e)
         {
             LockRetentionPolicyToolStripMenuItem.Checked = true;
