@@ -181,6 +181,20 @@ public class MainFormTests : DialogTest
 	}
 
 	[Fact]
+	public void FontStyleSavedByItsListIsChosenAgainAndGivesTheViewersFont()
+	{
+		norroRo.Class.IniFile ini = new norroRo.Class.IniFile(GlobalState.Separator);
+		System.Windows.Forms.ComboBox styles = new System.Windows.Forms.ComboBox();
+		LicenseValidator.LoadFontStyles(ini, styles);
+		styles.SelectedIndex = styles.Items.Cast<object>().Select(item => item.ToString()).ToList().IndexOf("Bold");
+		ini.IniWriteString("#7240", "#7270", Convert.ToString(((App.Models.AccountProfile)styles.SelectedItem).Value));
+		System.Windows.Forms.ComboBox again = new System.Windows.Forms.ComboBox();
+		LicenseValidator.LoadFontStyles(ini, again);
+		Assert.Equal("Bold", again.SelectedItem.ToString());
+		Assert.Equal(System.Drawing.FontStyle.Bold, LicenseValidator.MailFont(ini, System.Drawing.SystemFonts.DefaultFont).Style);
+	}
+
+	[Fact]
 	public void SearchPutsItsHitsInAResultNodeOfItsOwnThatTheExportsFindAndTheTreeKeeps()
 	{
 		string inbox = Path.Combine(GlobalState.Suffix, "Work", "Inbox");

@@ -260,15 +260,38 @@ namespace Utilities
 		/// </summary>
 		internal static void ApplyMailFont(MainForm form)
 		{
-			string name = form.IniSettings.GetValue(Resolver(7240), Resolver(7283), form.Font.FontFamily.Name);
+			form.EmailViewer1.Font = MailFont(form.IniSettings, form.Font);
+		}
+
+		internal static Font MailFont(IniFile ini, Font font)
+		{
+			string name = ini.GetValue(Resolver(7240), Resolver(7283), font.FontFamily.Name);
 			float size;
-			if (!float.TryParse(form.IniSettings.GetValue(Resolver(7240), Resolver(7296), string.Empty), out size) || size <= 0)
+			if (!float.TryParse(ini.GetValue(Resolver(7240), Resolver(7296), string.Empty), out size) || size <= 0)
 			{
-				size = form.Font.Size;
+				size = font.Size;
 			}
 			int style;
-			int.TryParse(form.IniSettings.GetValue(Resolver(7240), Resolver(7270), "0"), out style);
-			form.EmailViewer1.Font = new Font(name, size, (FontStyle)style);
+			int.TryParse(ini.GetValue(Resolver(7240), Resolver(7270), "0"), out style);
+			return new Font(name, size, (FontStyle)style);
+		}
+
+		/// <summary>
+		/// The font styles, each with its number as the value that the style list's handler saves;
+		/// the saved one is chosen.
+		/// </summary>
+		internal static void LoadFontStyles(IniFile ini, ComboBox box)
+		{
+			string saved = ini.GetValue(Resolver(7240), Resolver(7270), "0");
+			foreach (FontStyle style in Enum.GetValues(typeof(FontStyle)))
+			{
+				App.Models.AccountProfile item = new App.Models.AccountProfile { displayName = style.ToString(), Value = (int)style };
+				box.Items.Add(item);
+				if (item.Value.ToString() == saved)
+				{
+					box.SelectedItem = item;
+				}
+			}
 		}
 
 		/// <summary>
@@ -354,7 +377,7 @@ namespace Utilities
 		}
 
 		/// <summary>
-		/// The certificate list is filled from the user's store while store 2 is chosen.
+		/// The certificate list shows the certificates kept in the archive.
 		/// </summary>
 		internal static void RefreshCertificateControls(MainForm form)
 		{

@@ -82,6 +82,7 @@ namespace App.Settings
             ComboBoxFontSize.Items.AddRange(new object[] { "8", "9", "10", "11", "12", "14", "16" });
             ComboBoxFontName.SelectedItem = IniSettings.GetValue(StringTable.Invoke(7240), StringTable.Invoke(7283), Font.FontFamily.Name);
             ComboBoxFontSize.SelectedItem = IniSettings.GetValue(StringTable.Invoke(7240), StringTable.Invoke(7296), "9");
+            LicenseValidator.LoadFontStyles(IniSettings, ComboBoxFontStyle);
             CheckBoxAllowAutoLogin.Checked = ReadFlag("AllowAutoLogin");
             CheckBoxAllowPasswordRembering.Checked = ReadFlag("AllowPasswordRemembering");
             CheckBoxEnumerateUserNames.Checked = ReadFlag("EnumerateUserNames");

@@ -700,6 +700,7 @@ namespace App.Dialogs.LiveMail
 			this.TextBox1.AccessibleName = "User";
 			this.TextBox1.Dock = DockStyle.Top;
 			this.Label11.Name = "Label11";
+			this.Label11.Text = "Password:";
 			this.Label11.AutoSize = true;
 			this.Label11.Dock = DockStyle.Top;
 			this.CheckBoxWeeklyMonday.Name = "CheckBoxWeeklyMonday";
@@ -941,10 +942,10 @@ namespace App.Dialogs.LiveMail
 			this.Controls.Add(this.CheckBoxRunIdle);
 			this.Controls.Add(this.CheckBoxRunMissed);
 			this.Controls.Add(this.GroupBox2);
-			this.GroupBox2.Controls.Add(this.Label11);
 			this.GroupBox2.Controls.Add(this.TextBox1);
 			this.GroupBox2.Controls.Add(this.Label12);
 			this.GroupBox2.Controls.Add(this.TextBox2);
+			this.GroupBox2.Controls.Add(this.Label11);
 			this.GroupBox2.Controls.Add(this.PictureBoxShowPassword);
 			this.GroupBox2.Controls.Add(this.ButtonShowPassword);
 			this.GroupBox2.Controls.Add(this.CheckBoxNoPassword);
