@@ -258,7 +258,11 @@ namespace App.Settings
         /// </summary>
         private void RestoreFromTray(TabPage page)
         {
+            // Show raises Resize while the window still counts as minimised under Mono, and
+            // OnResize would hide it in the tray again.
+            Resize -= OnResize;
             Show();
+            Resize += OnResize;
             WindowState = FormWindowState.Normal;
             NotifyIconMinimizeToTray.Visible = false;
             Activate();
