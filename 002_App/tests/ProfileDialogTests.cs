@@ -109,6 +109,7 @@ public class ProfileDialogTests : DialogTest
 			Assert.Equal(DialogResult.OK, Show(windowsMail, () => !windowsMail.BackgroundWorker1.IsBusy && windowsMail.ComboBoxAccountEmail.Items.Count > 0, () =>
 			{
 				Assert.Equal("work@example.com", windowsMail.ComboBoxAccountEmail.Text);
+				Assert.Same(windowsMail.TabPage1, windowsMail.LinkLabelAddIncluded.Parent);
 				windowsMail.CheckBoxExcludeSpam.Checked = true;
 				windowsMail.Button1.PerformClick();
 			}, out messages));

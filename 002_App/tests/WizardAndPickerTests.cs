@@ -32,6 +32,7 @@ public class WizardAndPickerTests : DialogTest
 		string[] ini = File.ReadAllLines(GlobalState.Separator);
 		Assert.Contains("#13199=" + shared, ini);
 		Assert.Contains("#4941=#4954", ini);
+		Assert.DoesNotContain(ini, line => line.StartsWith("#13715="));
 		Assert.Equal(shared + "#13398", GlobalState.Checksum);
 		Assert.True(GlobalState.IsLocked);
 	}

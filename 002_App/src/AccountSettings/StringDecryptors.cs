@@ -456,12 +456,8 @@ namespace AccountSettings {
                         }
                     }
                     else {
-                        // This connection is created before the try. An exception from the
-                        // constructor itself, such as one raised for a malformed connection
-                        // string, leaves the method without the message and exit below. In the
-                        // other three paths the constructor sits inside the try.
-                        System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                         try {
+                            System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(115917);
                             Holder196.Instance68.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
@@ -552,10 +548,8 @@ namespace AccountSettings {
                         }
                     }
                     else {
-                        // As in SaveRecord, this constructor runs outside the handler, so its
-                        // failure is not reported through the message box.
-                        System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                         try {
+                            System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(116156);
                             Holder196.Instance68.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
@@ -643,10 +637,8 @@ namespace AccountSettings {
                         }
                     }
                     else {
-                        // Constructed outside the try, like the other SqlClient insert paths in
-                        // DataWriter.
-                        System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                         try {
+                            System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(116390);
                             Holder196.Instance68.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);

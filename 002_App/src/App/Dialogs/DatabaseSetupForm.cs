@@ -972,9 +972,9 @@ namespace App.Dialogs
                 }
                 else
                 {
+                    Process process = new Process();
                     try
                     {
-                        Process process = new Process();
                         process.StartInfo.FileName = resourceStrings.Invoke(3353) + Environment.SystemDirectory + resourceStrings.Invoke(13262);
                         string[] arguments = new string[5];
                         arguments[0] = resourceStrings.Invoke(13676);
@@ -990,17 +990,20 @@ namespace App.Dialogs
                         process.Start();
                         // Blocks the UI thread until the started program exits.
                         process.WaitForExit();
-                        if (process.ExitCode == 0)
+                        if (process.ExitCode != 0)
                         {
                             shareSucceeded = false;
                             MessageBox.Show(StringResources.ShareFolderFailed, resourceStrings.Invoke(2113) + Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
                         }
-
-                        process.Dispose();
                     }
                     catch (Exception ex)
                     {
+                        shareSucceeded = false;
                         MessageBox.Show(resourceStrings.Invoke(13706) + ex.Message, resourceStrings.Invoke(2113) + Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Hand);
+                    }
+                    finally
+                    {
+                        process.Dispose();
                     }
                 }
             }

@@ -160,6 +160,7 @@ namespace App.Dialogs.LiveMail
 			this.TabPage1.Controls.Add(this.RadioButtonAllFolders);
 			this.TabPage1.Controls.Add(this.TextBoxExcludedFolders);
 			this.TabPage1.Controls.Add(this.TextBoxIncludedFolders);
+			this.TabPage1.Controls.Add(this.LinkLabelAddIncluded);
 			this.TabPage1.Location = new System.Drawing.Point(32, 4);
 			this.TabPage1.Name = "TabPage1";
 			this.TabPage1.Padding = new System.Windows.Forms.Padding(3);
@@ -176,6 +177,7 @@ namespace App.Dialogs.LiveMail
 			this.Label4.Size = new System.Drawing.Size(221, 13);
 			this.Label4.TabIndex = 106;
 			this.Label4.Text = "Excluded folders (use & to separate multiple values)";
+			this.Label4.UseMnemonic = false;
 			//
 			//RadioButtonSpecificFolders
 			//
@@ -579,6 +581,8 @@ namespace App.Dialogs.LiveMail
 			this.TabPage5.Controls.Add(this.Panel1);
 			this.TabPage5.Controls.Add(this.Panel2);
 			this.TabPage5.Controls.Add(this.Label3);
+			this.TabPage5.Controls.Add(this.ListViewUsers);
+			this.TabPage5.Controls.Add(this.Label2);
 			this.TabPage5.Parent = null;
 			this.TabPage5.Location = new System.Drawing.Point(32, 4);
 			this.TabPage5.Name = "TabPage5";

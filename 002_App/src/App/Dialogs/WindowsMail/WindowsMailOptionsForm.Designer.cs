@@ -159,6 +159,7 @@ namespace App.Dialogs.WindowsMail
 			this.TabPage1.Controls.Add(this.RadioButtonAllFolders);
 			this.TabPage1.Controls.Add(this.TextBoxExcludedFolders);
 			this.TabPage1.Controls.Add(this.TextBoxIncludedFolders);
+			this.TabPage1.Controls.Add(this.LinkLabelAddIncluded);
 			this.TabPage1.Location = new System.Drawing.Point(32, 4);
 			this.TabPage1.Name = "TabPage1";
 			this.TabPage1.Padding = new System.Windows.Forms.Padding(3);
@@ -175,6 +176,7 @@ namespace App.Dialogs.WindowsMail
 			this.Label4.Size = new System.Drawing.Size(221, 13);
 			this.Label4.TabIndex = 106;
 			this.Label4.Text = "Excluded folders (use & to separate multiple values)";
+			this.Label4.UseMnemonic = false;
 			//
 			//RadioButtonSpecificFolders
 			//
@@ -578,6 +580,8 @@ namespace App.Dialogs.WindowsMail
 			this.TabPage5.Controls.Add(this.Panel1);
 			this.TabPage5.Controls.Add(this.Panel2);
 			this.TabPage5.Controls.Add(this.Label3);
+			this.TabPage5.Controls.Add(this.ListViewUsers);
+			this.TabPage5.Controls.Add(this.Label2);
 			this.TabPage5.Parent = null;
 			this.TabPage5.Location = new System.Drawing.Point(32, 4);
 			this.TabPage5.Name = "TabPage5";
