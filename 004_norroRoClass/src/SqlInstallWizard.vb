@@ -175,11 +175,15 @@ Public Class SqlInstallWizard
     End Sub
 
     Private Sub WC_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
-        If Not e.Cancelled Then
+        If Not e.Cancelled AndAlso e.Error Is Nothing Then
             Messages(TextBox1, Startup.AssemblyVerifier.GetLogHeader(Me))
             Messages(TextBox1, Localization.ResourceStrings.SqlServerDownloadCompleted)
             Messages(TextBox1, Nothing)
             Startup.AssemblyVerifier.StartInstallation(Me)
+        ElseIf Not e.Cancelled Then
+            Messages(TextBox1, Startup.AssemblyVerifier.GetLogHeader(Me))
+            Messages(TextBox1, "Erreur du téléchargement, details :" & e.Error.Message)
+            Messages(TextBox1, Nothing)
         End If
 
     End Sub

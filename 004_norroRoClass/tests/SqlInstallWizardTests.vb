@@ -7,8 +7,8 @@ Imports norroRo.Class
 Imports Xunit
 
 Public Class SqlInstallWizardTests
-    ' Serves the stand-in setup program on 127.0.0.1 for any path.
-    Private Shared Function Serve(ByRef host As String) As HttpListener
+    ' Serves the stand-in setup program on 127.0.0.1 for any path, or answers a download with the status given.
+    Private Shared Function Serve(ByRef host As String, status As Integer) As HttpListener
         Dim probe As New TcpListener(IPAddress.Loopback, 0)
         probe.Start()
         Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
@@ -22,8 +22,9 @@ Public Class SqlInstallWizardTests
                                      While server.IsListening
                                          Try
                                              Dim context As HttpListenerContext = server.GetContext()
-                                             context.Response.ContentLength64 = setup.Length
-                                             If context.Request.HttpMethod <> "HEAD" Then context.Response.OutputStream.Write(setup, 0, setup.Length)
+                                             If context.Request.HttpMethod <> "HEAD" Then context.Response.StatusCode = status
+                                             context.Response.ContentLength64 = If(status = 200 OrElse context.Request.HttpMethod = "HEAD", setup.Length, 0)
+                                             If context.Request.HttpMethod <> "HEAD" AndAlso status = 200 Then context.Response.OutputStream.Write(setup, 0, setup.Length)
                                              context.Response.Close()
                                          Catch ex As Exception
                                          End Try
@@ -42,9 +43,9 @@ Public Class SqlInstallWizardTests
     End Function
 
     ' Runs the wizard from its first page through the download and the setup, as a person would.
-    Private Shared Function RunWizard(exitCode As String, finished As Func(Of SqlInstallWizard, Boolean), ByRef logText As String) As SqlInstallWizard
+    Private Shared Function RunWizard(exitCode As String, finished As Func(Of SqlInstallWizard, Boolean), ByRef logText As String, Optional status As Integer = 200) As SqlInstallWizard
         Dim host As String = Nothing
-        Dim server As HttpListener = Serve(host)
+        Dim server As HttpListener = Serve(host, status)
         Environment.SetEnvironmentVariable("SQLSERVER_DOWNLOAD_HOST", host)
         Environment.SetEnvironmentVariable("SQLSERVER_SETUP_EXITCODE", exitCode)
         Dim wizard As New SqlInstallWizard With {.ReqAppName = "Archive"}
@@ -92,5 +93,14 @@ Public Class SqlInstallWizardTests
         Assert.False(wizard.IsInstalled)
         Assert.Contains(failed, logText)
         Assert.Null(wizard.Server)
+    End Sub
+
+    <Fact>
+    Public Sub AFailedDownloadStartsNoSetupAndLogsTheError()
+        Dim logText As String = Nothing
+        Dim wizard As SqlInstallWizard = RunWizard(Nothing, Function(w) Log(w).Text.Contains("(500)"), logText, 500)
+        Assert.Contains("(500)", logText)
+        Assert.DoesNotContain(Localization.ResourceStrings.SqlServerDownloadCompleted, logText)
+        Assert.False(wizard.IsInstalled)
     End Sub
 End Class
