@@ -17,7 +17,7 @@ Public Class Circle_32x32
         Me.PictureBox1.Image = CircleBitmap.Item(AnimateCount)
     End Sub
 
-    Private Sub Circle_24x24_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Circle_32x32_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Define Static Image and preload some images
         Me.PictureBox1.BackgroundImage = ImageResources.Static32
         ' Frames play in the order they are added here.

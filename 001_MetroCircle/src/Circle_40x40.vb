@@ -1,22 +1,22 @@
 Imports Startup
 Public Class Circle_40x40
     Private counter As Integer
-    Private imagenumber As Integer
+    Private imageCount As Integer
     Private fixedSize As New Size(40, 40)
-    Private l As New List(Of Bitmap)
+    Private frames As New List(Of Bitmap)
 
     Private Sub Circle_40x40_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         PictureBox1.BackgroundImage = ImageResources.Static40
-        l.Add(ImageResources.Rotate1_40)
-        l.Add(ImageResources.Rotate2_40)
-        l.Add(ImageResources.Rotate3_40)
-        l.Add(ImageResources.Rotate4_40)
-        l.Add(ImageResources.Rotate5_40)
-        l.Add(ImageResources.Rotate6_40)
-        l.Add(ImageResources.Rotate7_40)
-        l.Add(ImageResources.Rotate8_40)
-        l.Add(ImageResources.Rotate9_40)
-        l.Add(ImageResources.Rotate10_40)
+        frames.Add(ImageResources.Rotate1_40)
+        frames.Add(ImageResources.Rotate2_40)
+        frames.Add(ImageResources.Rotate3_40)
+        frames.Add(ImageResources.Rotate4_40)
+        frames.Add(ImageResources.Rotate5_40)
+        frames.Add(ImageResources.Rotate6_40)
+        frames.Add(ImageResources.Rotate7_40)
+        frames.Add(ImageResources.Rotate8_40)
+        frames.Add(ImageResources.Rotate9_40)
+        frames.Add(ImageResources.Rotate10_40)
     End Sub
 
     Protected Overrides Sub OnResize(e As EventArgs)
@@ -29,8 +29,8 @@ Public Class Circle_40x40
 
         ' From -1 the first tick shows frame 0, and after frame 9 it wraps back to 0. An empty
         ' list makes Mod divide by zero, so Load must run before the timer starts.
-        counter = (counter + 1) Mod imagenumber
-        PictureBox1.Image = l(counter)
+        counter = (counter + 1) Mod imageCount
+        PictureBox1.Image = frames(counter)
 
     End Sub
 
@@ -38,14 +38,14 @@ Public Class Circle_40x40
         Visible = True
         ' Cleared so the still circle does not show behind the rotating frames.
         PictureBox1.BackgroundImage = Nothing
-        imagenumber = l.Count
+        imageCount = frames.Count
         counter = -1
         Timer1.Start()
     End Sub
 
     Public Sub StopCircle()
         Timer1.Stop()
-        imagenumber = l.Count
+        imageCount = frames.Count
         counter = -1
         PictureBox1.Image = Nothing
         PictureBox1.BackgroundImage = ImageResources.Static40

@@ -11,7 +11,7 @@ Public Class Circle_64x64
 
     Private CircleArray As New List(Of Bitmap)
     Private Sub Circle_64x64_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        PictureBox1.BackgroundImage() = Startup.ImageResources.Static64
+        PictureBox1.BackgroundImage = Startup.ImageResources.Static64
         CircleArray.Add(Startup.ImageResources.Rotate1_64)
         CircleArray.Add(Startup.ImageResources.Rotate2_64)
         CircleArray.Add(Startup.ImageResources.Rotate3_64)
@@ -25,14 +25,12 @@ Public Class Circle_64x64
     End Sub
     Public Sub StartCircle()
         Me.Visible = True
-        Dim i As Image = Nothing
         ' Clear the static image so it doesn't show behind the rotation frames.
-        Me.PictureBox1.BackgroundImage() = i
+        Me.PictureBox1.BackgroundImage = Nothing
         Cycle = CircleArray.Count
         ' Starting one below zero makes the first tick show frame 0.
         ViewNum = -1
         Timer1.Start()
-        Exit Sub
     End Sub
     Public Sub StopCircle()
         Timer1.Stop()
@@ -40,9 +38,8 @@ Public Class Circle_64x64
         ViewNum = -1
         ' Clear the frame so the static background image shows again.
         PictureBox1.Image = Nothing
-        PictureBox1.BackgroundImage() = Startup.ImageResources.Static64
+        PictureBox1.BackgroundImage = Startup.ImageResources.Static64
         Me.Visible = False
-        Exit Sub
     End Sub
     ''' <summary>
     ''' The base handler is skipped, so the Resize event is never raised.
