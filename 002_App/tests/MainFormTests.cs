@@ -138,11 +138,11 @@ public class MainFormTests : DialogTest
 		System.Windows.Forms.TreeNode archive = tree.Nodes[0];
 		foreach (System.Windows.Forms.TreeNode chosen in new[] { archive, archive.Nodes[0].Nodes[0] })
 		{
-			string folder = ItemTextGetter.ToText.Invoke(Holder009.Instance1.Invoke(Holder191.Instance98.Invoke(LicenseValidator.GetArchiveNode(chosen)), EnumeratorCurrentReader.NodeText.Invoke(chosen)));
+			string folder = TextGetter.ToText.Invoke(Concatenation.OfObjects.Invoke(TextGetter.NodeText.Invoke(LicenseValidator.GetArchiveNode(chosen)), EnumeratorCurrentReader.NodeTag.Invoke(chosen)));
 			Assert.True(Directory.Exists(folder));
 			Assert.Equal(Path.GetFullPath(Path.Combine(GlobalState.Suffix, "Work", chosen == archive ? "" : Path.Combine("Inbox", "2026"))).TrimEnd('/'), Path.GetFullPath(folder).TrimEnd('/'));
 		}
-		Assert.Equal("Work", Holder191.Instance94.Invoke(archive));
+		Assert.Equal("Work", TextGetter.NodeToolTip.Invoke(archive));
 	}
 
 	[Fact]
@@ -174,7 +174,7 @@ public class MainFormTests : DialogTest
 		radios[2].Checked = true;
 		norroRo.Class.IniFile ini = new norroRo.Class.IniFile(GlobalState.Separator);
 		LicenseValidator.SaveTrayMode(ini, radios);
-		Assert.Equal(2d, Holder052.Instance1.Invoke(ini.GetValue("#3667", "#51739", null)));
+		Assert.Equal(2d, ValueConverter.ToDouble.Invoke(ini.GetValue("#3667", "#51739", null)));
 		radios[2].Checked = false;
 		LicenseValidator.LoadTrayMode(ini, radios);
 		Assert.True(radios[2].Checked);
@@ -207,8 +207,8 @@ public class MainFormTests : DialogTest
 		System.Collections.Generic.List<string> hits = LicenseValidator.SearchMessages(tree.Nodes[0].Text, "invoice", 0, 0, new[] { "Subject" });
 		Assert.Equal(new[] { "1.eml", "2.eml" }, hits.Select(Path.GetFileName).OrderBy(name => name));
 		System.Windows.Forms.TreeNode results = LicenseValidator.AddSearchResults(tree.Nodes[0], "invoice", hits);
-		Assert.True(ExtensionChecker.Equal.Invoke(EnumeratorCurrentReader.NodeText.Invoke(results), "#51804", false));
-		string folder = CertificateFileReader.PathBuilder.Invoke(Holder191.Instance98.Invoke(LicenseValidator.GetArchiveNode(results)), "#52266", Holder191.Instance98.Invoke(results));
+		Assert.True(ObjectComparison.Equal.Invoke(EnumeratorCurrentReader.NodeTag.Invoke(results), "#51804", false));
+		string folder = Concatenation.OfThree.Invoke(TextGetter.NodeText.Invoke(LicenseValidator.GetArchiveNode(results)), "#52266", TextGetter.NodeText.Invoke(results));
 		Assert.Equal(2, Directory.GetFiles(folder, "*.eml").Length);
 		Assert.Empty(LicenseValidator.SearchMessages(tree.Nodes[0].Text, "invoice", 0, 0, new[] { "Subject" }).Except(hits));
 

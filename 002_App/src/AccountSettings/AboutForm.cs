@@ -41,11 +41,11 @@ namespace AccountSettings
 			global::System.RuntimeTypeHandle typeHandle = typeof(global::AccountSettings.AboutForm).TypeHandle;
 			global::App.Dialogs.WindowsMail.TypeRegistry.Register(global::System.Type.GetTypeFromHandle(typeHandle));
 			bool flag = false;
-			global::System.Reflection.Assembly assembly = global::Holder190.Instance1.Invoke();
-			string assemblyName = global::Holder191.Instance2.Invoke(assembly);
+			global::System.Reflection.Assembly assembly = global::AssemblyGetter.ExecutingAssembly.Invoke();
+			string assemblyName = global::TextGetter.AssemblyFullName.Invoke(assembly);
 			// The && chain stops at the first false test: the out flag and the resource comparison
 			// are checked only after VerifyAssembly returns true.
-			if (!(global::Utilities.LicenseValidator.VerifyAssembly(assemblyName, true, out flag) && flag && global::Holder186.Instance4.Invoke(global::Holder191.Instance4.Invoke(assembly), resourceLookup.Invoke(1776))))
+			if (!(global::Utilities.LicenseValidator.VerifyAssembly(assemblyName, true, out flag) && flag && global::TextTester.EndsWith.Invoke(global::TextGetter.AssemblyName.Invoke(assembly), resourceLookup.Invoke(1776))))
 			{
 				throw new global::System.Security.SecurityException(resourceLookup.Invoke(1801));
 			}

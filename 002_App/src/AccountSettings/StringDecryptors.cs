@@ -385,13 +385,13 @@ namespace AccountSettings {
                             // quote, so no escaping is applied. For example, true gives leading +
                             // "True" + closing. DataWriterExtended uses a different closing key
                             // (12594); each closing piece belongs with its own leading texts.
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(115826), value.ToString(), Decryptor.Invoke(12592));
-                            Holder196.Instance56.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(115826), value.ToString(), Decryptor.Invoke(12592));
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             // Stores the exception in Visual Basic's Err object, as VB's own
@@ -401,8 +401,8 @@ namespace AccountSettings {
                             // Each branch passes its own message key (115899 here, 115908 for
                             // SqlClient, and so on), so the four paths of one method can be told
                             // apart in the code. The title comes from key 4771 combined with
-                            // ApplicationContext.UserInfo.
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(115899), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4771), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            // ApplicationContext.ProductName.
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(115899), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4771), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             // Nothing runs after this call in the method. If the call returns, the
                             // write has simply not happened and the method returns normally.
                             ErrorRecovery.ApplicationExit.Invoke();
@@ -414,18 +414,18 @@ namespace AccountSettings {
                             // (115826 + value + 12592). Both providers must accept that statement
                             // unchanged.
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(115826), value.ToString(), Decryptor.Invoke(12592));
-                            Holder196.Instance68.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(115826), value.ToString(), Decryptor.Invoke(12592));
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(115908), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4771), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(115908), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4771), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -437,21 +437,21 @@ namespace AccountSettings {
                             // Insert side: the statement text is fixed and holds no value. The
                             // value arrives only through the parameter added below.
                             string sql = Decryptor.Invoke(115917);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
                             // The parameter name (key 116022) must match the placeholder inside
                             // statement 115917. Change the two keys together. The value is bound
                             // as the text "True" or "False", not as a boolean.
-                            Holder143.Instance2.Invoke(Holder142.Instance2.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(116022)), (value.ToString())));
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            SQLiteParameterBinder.Add.Invoke(SQLiteParameterBinder.GetParameters.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(116022)), (value.ToString())));
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(116043), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4771), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(116043), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4771), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -459,20 +459,20 @@ namespace AccountSettings {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(115917);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
                             // Same parameter name and text form as the SQLite insert above, so
                             // both providers receive identical input.
                             SqlParameterBinder.Add.Invoke(SqlParameterSource.GetParameters.Invoke(command), new System.Data.SqlClient.SqlParameter((Decryptor.Invoke(116022)), (value.ToString())));
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(116052), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4771), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(116052), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4771), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -491,36 +491,36 @@ namespace AccountSettings {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             // Same closing piece 12592 as SaveRecord. Only the leading text
                             // differs between the three DataWriter methods.
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(116061), value.ToString(), Decryptor.Invoke(12592));
-                            Holder196.Instance56.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(116061), value.ToString(), Decryptor.Invoke(12592));
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(116138), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4771), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(116138), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4771), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
                     else {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(116061), value.ToString(), Decryptor.Invoke(12592));
-                            Holder196.Instance68.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(116061), value.ToString(), Decryptor.Invoke(12592));
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(116147), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4771), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(116147), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4771), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -532,18 +532,18 @@ namespace AccountSettings {
                             // Statement 116156 and parameter name 116265 form a pair. Changing one
                             // without the other breaks the binding.
                             string sql = Decryptor.Invoke(116156);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder143.Instance2.Invoke(Holder142.Instance2.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(116265)), (value.ToString())));
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            SQLiteParameterBinder.Add.Invoke(SQLiteParameterBinder.GetParameters.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(116265)), (value.ToString())));
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(116290), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4771), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(116290), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4771), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -551,18 +551,18 @@ namespace AccountSettings {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(116156);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
                             SqlParameterBinder.Add.Invoke(SqlParameterSource.GetParameters.Invoke(command), new System.Data.SqlClient.SqlParameter((Decryptor.Invoke(116265)), (value.ToString())));
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(103204), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4771), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(103204), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4771), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -578,36 +578,36 @@ namespace AccountSettings {
                     if (Dialogs3.GlobalState.IsLocked) {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(116299), value.ToString(), Decryptor.Invoke(12592));
-                            Holder196.Instance56.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(116299), value.ToString(), Decryptor.Invoke(12592));
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(116372), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4771), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(116372), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4771), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
                     else {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(116299), value.ToString(), Decryptor.Invoke(12592));
-                            Holder196.Instance68.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(116299), value.ToString(), Decryptor.Invoke(12592));
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(116381), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4771), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(116381), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4771), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -619,20 +619,20 @@ namespace AccountSettings {
                             // Insert statement for this flag, shared by the SQLite and SqlClient
                             // branches below.
                             string sql = Decryptor.Invoke(116390);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
                             // Parameter name 116495 must match the placeholder in statement
                             // 116390.
-                            Holder143.Instance2.Invoke(Holder142.Instance2.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(116495)), (value.ToString())));
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            SQLiteParameterBinder.Add.Invoke(SQLiteParameterBinder.GetParameters.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(116495)), (value.ToString())));
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(116516), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4771), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(116516), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4771), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -640,18 +640,18 @@ namespace AccountSettings {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(116390);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
                             SqlParameterBinder.Add.Invoke(SqlParameterSource.GetParameters.Invoke(command), new System.Data.SqlClient.SqlParameter((Decryptor.Invoke(116495)), (value.ToString())));
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(116525), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4771), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(116525), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4771), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -698,17 +698,17 @@ namespace AccountSettings {
                         if (Utilities.LicenseValidator.SettingsExist()) {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(116610);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteDataAdapter adapter = new System.Data.SQLite.SQLiteDataAdapter(sql, connection);
-                            Holder022.Instance2.Invoke(adapter, table);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            TableFiller.Fill.Invoke(adapter, table);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                             // The value is taken from index 0 of the filled table and then from
                             // the named column, and turned into a string. Any exception here,
                             // including one caused by an empty result, ends in the catch below.
-                            value = Holder191.Instance6.Invoke(Holder024.Instance2.Invoke(DataRowAccessor.GetItem.Invoke(Holder023.Instance2.Invoke(table), 0), Decryptor.Invoke(116671)));
-                            Holder196.Instance66.Invoke(table);
-                            Holder196.Instance14.Invoke(adapter);
+                            value = TextGetter.ToText.Invoke(RowFieldGetter.Field.Invoke(DataRowAccessor.GetItem.Invoke(TableRowsGetter.Rows.Invoke(table), 0), Decryptor.Invoke(116671)));
+                            ResourceActions.DisposeTable.Invoke(table);
+                            ResourceActions.Dispose.Invoke(adapter);
                             // An empty stored value and a missing store both yield key 3507, so a
                             // caller cannot tell them apart from the result.
                             if (PathValidator.IsEmpty.Invoke(value)) {
@@ -725,7 +725,7 @@ namespace AccountSettings {
                     catch (Exception ex) {
                         global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                         Exception error = ex;
-                        MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(116684), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4772), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                        MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(116684), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4772), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                         // Null is set before the exit call. If ApplicationExit returns, the caller
                         // receives null instead of the 3507 fallback and must handle it.
                         result = null;
@@ -739,15 +739,15 @@ namespace AccountSettings {
                             // provider types and the order in which the table is created.
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(116610);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.DataTable table = new System.Data.DataTable();
                             System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, connection);
-                            Holder022.Instance2.Invoke(adapter, table);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
-                            string value = Holder191.Instance6.Invoke(Holder024.Instance2.Invoke(DataRowAccessor.GetItem.Invoke(Holder023.Instance2.Invoke(table), 0), Decryptor.Invoke(116671)));
-                            Holder196.Instance66.Invoke(table);
-                            Holder196.Instance14.Invoke(adapter);
+                            TableFiller.Fill.Invoke(adapter, table);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
+                            string value = TextGetter.ToText.Invoke(RowFieldGetter.Field.Invoke(DataRowAccessor.GetItem.Invoke(TableRowsGetter.Rows.Invoke(table), 0), Decryptor.Invoke(116671)));
+                            ResourceActions.DisposeTable.Invoke(table);
+                            ResourceActions.Dispose.Invoke(adapter);
                             if (PathValidator.IsEmpty.Invoke(value)) {
                                 result = Decryptor.Invoke(3507);
                             }
@@ -762,7 +762,7 @@ namespace AccountSettings {
                     catch (Exception ex) {
                         global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                         Exception error = ex;
-                        MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(116693), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4772), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                        MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(116693), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4772), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                         result = null;
                         ErrorRecovery.ApplicationExit.Invoke();
                     }
@@ -783,16 +783,16 @@ namespace AccountSettings {
                         if (Utilities.LicenseValidator.SettingsExist()) {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(116702);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteDataAdapter adapter = new System.Data.SQLite.SQLiteDataAdapter(sql, connection);
-                            Holder022.Instance2.Invoke(adapter, table);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            TableFiller.Fill.Invoke(adapter, table);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                             // Column key 116759 must name a column that query 116702 returns.
                             // Otherwise the lookup throws and the program exits.
-                            value = Holder191.Instance6.Invoke(Holder024.Instance2.Invoke(DataRowAccessor.GetItem.Invoke(Holder023.Instance2.Invoke(table), 0), Decryptor.Invoke(116759)));
-                            Holder196.Instance66.Invoke(table);
-                            Holder196.Instance14.Invoke(adapter);
+                            value = TextGetter.ToText.Invoke(RowFieldGetter.Field.Invoke(DataRowAccessor.GetItem.Invoke(TableRowsGetter.Rows.Invoke(table), 0), Decryptor.Invoke(116759)));
+                            ResourceActions.DisposeTable.Invoke(table);
+                            ResourceActions.Dispose.Invoke(adapter);
                             if (PathValidator.IsEmpty.Invoke(value)) {
                                 result = Decryptor.Invoke(3507);
                             }
@@ -807,7 +807,7 @@ namespace AccountSettings {
                     catch (Exception ex) {
                         global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                         Exception error = ex;
-                        MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(116772), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4772), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                        MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(116772), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4772), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                         result = null;
                         ErrorRecovery.ApplicationExit.Invoke();
                     }
@@ -817,15 +817,15 @@ namespace AccountSettings {
                         if (Utilities.LicenseValidator.SettingsExist()) {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(116702);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.DataTable table = new System.Data.DataTable();
                             System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, connection);
-                            Holder022.Instance2.Invoke(adapter, table);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
-                            string value = Holder191.Instance6.Invoke(Holder024.Instance2.Invoke(DataRowAccessor.GetItem.Invoke(Holder023.Instance2.Invoke(table), 0), Decryptor.Invoke(116759)));
-                            Holder196.Instance66.Invoke(table);
-                            Holder196.Instance14.Invoke(adapter);
+                            TableFiller.Fill.Invoke(adapter, table);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
+                            string value = TextGetter.ToText.Invoke(RowFieldGetter.Field.Invoke(DataRowAccessor.GetItem.Invoke(TableRowsGetter.Rows.Invoke(table), 0), Decryptor.Invoke(116759)));
+                            ResourceActions.DisposeTable.Invoke(table);
+                            ResourceActions.Dispose.Invoke(adapter);
                             if (PathValidator.IsEmpty.Invoke(value)) {
                                 result = Decryptor.Invoke(3507);
                             }
@@ -840,7 +840,7 @@ namespace AccountSettings {
                     catch (Exception ex) {
                         global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                         Exception error = ex;
-                        MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(116781), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4772), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                        MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(116781), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4772), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                         result = null;
                         ErrorRecovery.ApplicationExit.Invoke();
                     }
@@ -860,15 +860,15 @@ namespace AccountSettings {
                         if (Utilities.LicenseValidator.SettingsExist()) {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(116790);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteDataAdapter adapter = new System.Data.SQLite.SQLiteDataAdapter(sql, connection);
-                            Holder022.Instance2.Invoke(adapter, table);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            TableFiller.Fill.Invoke(adapter, table);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                             // Column key 116851 pairs with query 116790. Change them together.
-                            value = Holder191.Instance6.Invoke(Holder024.Instance2.Invoke(DataRowAccessor.GetItem.Invoke(Holder023.Instance2.Invoke(table), 0), Decryptor.Invoke(116851)));
-                            Holder196.Instance66.Invoke(table);
-                            Holder196.Instance14.Invoke(adapter);
+                            value = TextGetter.ToText.Invoke(RowFieldGetter.Field.Invoke(DataRowAccessor.GetItem.Invoke(TableRowsGetter.Rows.Invoke(table), 0), Decryptor.Invoke(116851)));
+                            ResourceActions.DisposeTable.Invoke(table);
+                            ResourceActions.Dispose.Invoke(adapter);
                             if (PathValidator.IsEmpty.Invoke(value)) {
                                 result = Decryptor.Invoke(3507);
                             }
@@ -883,7 +883,7 @@ namespace AccountSettings {
                     catch (Exception ex) {
                         global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                         Exception error = ex;
-                        MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(116868), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4772), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                        MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(116868), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4772), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                         result = null;
                         ErrorRecovery.ApplicationExit.Invoke();
                     }
@@ -893,15 +893,15 @@ namespace AccountSettings {
                         if (Utilities.LicenseValidator.SettingsExist()) {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(116790);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.DataTable table = new System.Data.DataTable();
                             System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, connection);
-                            Holder022.Instance2.Invoke(adapter, table);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
-                            string value = Holder191.Instance6.Invoke(Holder024.Instance2.Invoke(DataRowAccessor.GetItem.Invoke(Holder023.Instance2.Invoke(table), 0), Decryptor.Invoke(116851)));
-                            Holder196.Instance66.Invoke(table);
-                            Holder196.Instance14.Invoke(adapter);
+                            TableFiller.Fill.Invoke(adapter, table);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
+                            string value = TextGetter.ToText.Invoke(RowFieldGetter.Field.Invoke(DataRowAccessor.GetItem.Invoke(TableRowsGetter.Rows.Invoke(table), 0), Decryptor.Invoke(116851)));
+                            ResourceActions.DisposeTable.Invoke(table);
+                            ResourceActions.Dispose.Invoke(adapter);
                             if (PathValidator.IsEmpty.Invoke(value)) {
                                 result = Decryptor.Invoke(3507);
                             }
@@ -916,7 +916,7 @@ namespace AccountSettings {
                     catch (Exception ex) {
                         global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                         Exception error = ex;
-                        MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(116877), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4772), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                        MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(116877), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4772), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                         result = null;
                         ErrorRecovery.ApplicationExit.Invoke();
                     }
@@ -939,14 +939,14 @@ namespace AccountSettings {
                         if (Utilities.LicenseValidator.SettingsExist()) {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(116886);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteDataAdapter adapter = new System.Data.SQLite.SQLiteDataAdapter(sql, connection);
-                            Holder022.Instance2.Invoke(adapter, table);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
-                            string value = Holder191.Instance6.Invoke(Holder024.Instance2.Invoke(DataRowAccessor.GetItem.Invoke(Holder023.Instance2.Invoke(table), 0), Decryptor.Invoke(56491)));
-                            Holder196.Instance66.Invoke(table);
-                            Holder196.Instance14.Invoke(adapter);
+                            TableFiller.Fill.Invoke(adapter, table);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
+                            string value = TextGetter.ToText.Invoke(RowFieldGetter.Field.Invoke(DataRowAccessor.GetItem.Invoke(TableRowsGetter.Rows.Invoke(table), 0), Decryptor.Invoke(56491)));
+                            ResourceActions.DisposeTable.Invoke(table);
+                            ResourceActions.Dispose.Invoke(adapter);
                             if (PathValidator.IsEmpty.Invoke(value)) {
                                 result = 25;
                             }
@@ -954,7 +954,7 @@ namespace AccountSettings {
                                 // The stored text becomes the int result here. An exception from
                                 // this conversion, such as one raised for text that is not a
                                 // number, goes to the catch and yields 0, not 25.
-                                result = Holder188.Instance1.Invoke(value);
+                                result = ValueConverter.ToInteger.Invoke(value);
                             }
                         }
                         else {
@@ -964,7 +964,7 @@ namespace AccountSettings {
                     catch (Exception ex) {
                         global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                         Exception error = ex;
-                        MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(116939), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4772), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                        MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(116939), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4772), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                         // The failure result 0 differs from the default 25. A caller seeing 0
                         // cannot tell a stored "0" from the error path.
                         result = 0;
@@ -976,20 +976,20 @@ namespace AccountSettings {
                         if (Utilities.LicenseValidator.SettingsExist()) {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(116886);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.DataTable table = new System.Data.DataTable();
                             System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, connection);
-                            Holder022.Instance2.Invoke(adapter, table);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
-                            string value = Holder191.Instance6.Invoke(Holder024.Instance2.Invoke(DataRowAccessor.GetItem.Invoke(Holder023.Instance2.Invoke(table), 0), Decryptor.Invoke(56491)));
-                            Holder196.Instance66.Invoke(table);
-                            Holder196.Instance14.Invoke(adapter);
+                            TableFiller.Fill.Invoke(adapter, table);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
+                            string value = TextGetter.ToText.Invoke(RowFieldGetter.Field.Invoke(DataRowAccessor.GetItem.Invoke(TableRowsGetter.Rows.Invoke(table), 0), Decryptor.Invoke(56491)));
+                            ResourceActions.DisposeTable.Invoke(table);
+                            ResourceActions.Dispose.Invoke(adapter);
                             if (PathValidator.IsEmpty.Invoke(value)) {
                                 result = 25;
                             }
                             else {
-                                result = Holder188.Instance1.Invoke(value);
+                                result = ValueConverter.ToInteger.Invoke(value);
                             }
                         }
                         else {
@@ -1002,7 +1002,7 @@ namespace AccountSettings {
                     catch (Exception ex) {
                         global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                         Exception error = ex;
-                        MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(116948), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4772), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                        MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(116948), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4772), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                         result = 0;
                         ErrorRecovery.ApplicationExit.Invoke();
                     }
@@ -1022,21 +1022,21 @@ namespace AccountSettings {
                         if (Utilities.LicenseValidator.SettingsExist()) {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(116957);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteDataAdapter adapter = new System.Data.SQLite.SQLiteDataAdapter(sql, connection);
-                            Holder022.Instance2.Invoke(adapter, table);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
-                            string value = Holder191.Instance6.Invoke(Holder024.Instance2.Invoke(DataRowAccessor.GetItem.Invoke(Holder023.Instance2.Invoke(table), 0), Decryptor.Invoke(56513)));
-                            Holder196.Instance66.Invoke(table);
-                            Holder196.Instance14.Invoke(adapter);
+                            TableFiller.Fill.Invoke(adapter, table);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
+                            string value = TextGetter.ToText.Invoke(RowFieldGetter.Field.Invoke(DataRowAccessor.GetItem.Invoke(TableRowsGetter.Rows.Invoke(table), 0), Decryptor.Invoke(56513)));
+                            ResourceActions.DisposeTable.Invoke(table);
+                            ResourceActions.Dispose.Invoke(adapter);
                             if (PathValidator.IsEmpty.Invoke(value)) {
                                 // The default 30 appears four times in this method, twice per
                                 // branch. Change all four together.
                                 result = 30;
                             }
                             else {
-                                result = Holder188.Instance1.Invoke(value);
+                                result = ValueConverter.ToInteger.Invoke(value);
                             }
                         }
                         else {
@@ -1046,7 +1046,7 @@ namespace AccountSettings {
                     catch (Exception ex) {
                         global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                         Exception error = ex;
-                        MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(117014), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4772), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                        MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(117014), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4772), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                         result = 0;
                         ErrorRecovery.ApplicationExit.Invoke();
                     }
@@ -1056,20 +1056,20 @@ namespace AccountSettings {
                         if (Utilities.LicenseValidator.SettingsExist()) {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(116957);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.DataTable table = new System.Data.DataTable();
                             System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, connection);
-                            Holder022.Instance2.Invoke(adapter, table);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
-                            string value = Holder191.Instance6.Invoke(Holder024.Instance2.Invoke(DataRowAccessor.GetItem.Invoke(Holder023.Instance2.Invoke(table), 0), Decryptor.Invoke(56513)));
-                            Holder196.Instance66.Invoke(table);
-                            Holder196.Instance14.Invoke(adapter);
+                            TableFiller.Fill.Invoke(adapter, table);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
+                            string value = TextGetter.ToText.Invoke(RowFieldGetter.Field.Invoke(DataRowAccessor.GetItem.Invoke(TableRowsGetter.Rows.Invoke(table), 0), Decryptor.Invoke(56513)));
+                            ResourceActions.DisposeTable.Invoke(table);
+                            ResourceActions.Dispose.Invoke(adapter);
                             if (PathValidator.IsEmpty.Invoke(value)) {
                                 result = 30;
                             }
                             else {
-                                result = Holder188.Instance1.Invoke(value);
+                                result = ValueConverter.ToInteger.Invoke(value);
                             }
                         }
                         else {
@@ -1079,7 +1079,7 @@ namespace AccountSettings {
                     catch (Exception ex) {
                         global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                         Exception error = ex;
-                        MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(117023), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4772), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                        MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(117023), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4772), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                         result = 0;
                         ErrorRecovery.ApplicationExit.Invoke();
                     }
@@ -1100,14 +1100,14 @@ namespace AccountSettings {
                         if (Utilities.LicenseValidator.SettingsExist()) {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(117108);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteDataAdapter adapter = new System.Data.SQLite.SQLiteDataAdapter(sql, connection);
-                            Holder022.Instance2.Invoke(adapter, table);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
-                            value = Holder191.Instance6.Invoke(Holder024.Instance2.Invoke(DataRowAccessor.GetItem.Invoke(Holder023.Instance2.Invoke(table), 0), Decryptor.Invoke(58293)));
-                            Holder196.Instance66.Invoke(table);
-                            Holder196.Instance14.Invoke(adapter);
+                            TableFiller.Fill.Invoke(adapter, table);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
+                            value = TextGetter.ToText.Invoke(RowFieldGetter.Field.Invoke(DataRowAccessor.GetItem.Invoke(TableRowsGetter.Rows.Invoke(table), 0), Decryptor.Invoke(58293)));
+                            ResourceActions.DisposeTable.Invoke(table);
+                            ResourceActions.Dispose.Invoke(adapter);
                             if (PathValidator.IsEmpty.Invoke(value)) {
                                 result = Decryptor.Invoke(3507);
                             }
@@ -1122,7 +1122,7 @@ namespace AccountSettings {
                     catch (Exception ex) {
                         global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                         Exception error = ex;
-                        MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(117169), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4772), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                        MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(117169), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4772), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                         result = null;
                         ErrorRecovery.ApplicationExit.Invoke();
                     }
@@ -1132,15 +1132,15 @@ namespace AccountSettings {
                         if (Utilities.LicenseValidator.SettingsExist()) {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(117108);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.DataTable table = new System.Data.DataTable();
                             System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, connection);
-                            Holder022.Instance2.Invoke(adapter, table);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
-                            string value = Holder191.Instance6.Invoke(Holder024.Instance2.Invoke(DataRowAccessor.GetItem.Invoke(Holder023.Instance2.Invoke(table), 0), Decryptor.Invoke(58293)));
-                            Holder196.Instance66.Invoke(table);
-                            Holder196.Instance14.Invoke(adapter);
+                            TableFiller.Fill.Invoke(adapter, table);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
+                            string value = TextGetter.ToText.Invoke(RowFieldGetter.Field.Invoke(DataRowAccessor.GetItem.Invoke(TableRowsGetter.Rows.Invoke(table), 0), Decryptor.Invoke(58293)));
+                            ResourceActions.DisposeTable.Invoke(table);
+                            ResourceActions.Dispose.Invoke(adapter);
                             if (PathValidator.IsEmpty.Invoke(value)) {
                                 result = Decryptor.Invoke(3507);
                             }
@@ -1155,7 +1155,7 @@ namespace AccountSettings {
                     catch (Exception ex) {
                         global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                         Exception error = ex;
-                        MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(117178), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4772), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                        MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(117178), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4772), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                         result = null;
                         ErrorRecovery.ApplicationExit.Invoke();
                     }
@@ -1177,14 +1177,14 @@ namespace AccountSettings {
                         if (Utilities.LicenseValidator.SettingsExist()) {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(117187);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteDataAdapter adapter = new System.Data.SQLite.SQLiteDataAdapter(sql, connection);
-                            Holder022.Instance2.Invoke(adapter, table);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
-                            value = Holder191.Instance6.Invoke(Holder024.Instance2.Invoke(DataRowAccessor.GetItem.Invoke(Holder023.Instance2.Invoke(table), 0), Decryptor.Invoke(6902)));
-                            Holder196.Instance66.Invoke(table);
-                            Holder196.Instance14.Invoke(adapter);
+                            TableFiller.Fill.Invoke(adapter, table);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
+                            value = TextGetter.ToText.Invoke(RowFieldGetter.Field.Invoke(DataRowAccessor.GetItem.Invoke(TableRowsGetter.Rows.Invoke(table), 0), Decryptor.Invoke(6902)));
+                            ResourceActions.DisposeTable.Invoke(table);
+                            ResourceActions.Dispose.Invoke(adapter);
                             if (PathValidator.IsEmpty.Invoke(value)) {
                                 // The fallback 3507 is returned as is and never decoded. Only text
                                 // read from the database goes through DecodeValue.
@@ -1203,7 +1203,7 @@ namespace AccountSettings {
                     catch (Exception ex) {
                         global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                         Exception error = ex;
-                        MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(117248), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4772), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                        MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(117248), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4772), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                         result = null;
                         ErrorRecovery.ApplicationExit.Invoke();
                     }
@@ -1213,15 +1213,15 @@ namespace AccountSettings {
                         if (Utilities.LicenseValidator.SettingsExist()) {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(117187);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.DataTable table = new System.Data.DataTable();
                             System.Data.SqlClient.SqlDataAdapter adapter = new System.Data.SqlClient.SqlDataAdapter(sql, connection);
-                            Holder022.Instance2.Invoke(adapter, table);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
-                            string value = Holder191.Instance6.Invoke(Holder024.Instance2.Invoke(DataRowAccessor.GetItem.Invoke(Holder023.Instance2.Invoke(table), 0), Decryptor.Invoke(6902)));
-                            Holder196.Instance66.Invoke(table);
-                            Holder196.Instance14.Invoke(adapter);
+                            TableFiller.Fill.Invoke(adapter, table);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
+                            string value = TextGetter.ToText.Invoke(RowFieldGetter.Field.Invoke(DataRowAccessor.GetItem.Invoke(TableRowsGetter.Rows.Invoke(table), 0), Decryptor.Invoke(6902)));
+                            ResourceActions.DisposeTable.Invoke(table);
+                            ResourceActions.Dispose.Invoke(adapter);
                             if (PathValidator.IsEmpty.Invoke(value)) {
                                 result = Decryptor.Invoke(3507);
                             }
@@ -1236,7 +1236,7 @@ namespace AccountSettings {
                     catch (Exception ex) {
                         global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                         Exception error = ex;
-                        MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(117257), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4772), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                        MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(117257), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4772), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                         result = null;
                         ErrorRecovery.ApplicationExit.Invoke();
                     }
@@ -1284,36 +1284,36 @@ namespace AccountSettings {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             // bool.ToString() never contains a quote, so this joined text needs no
                             // EscapeSqlLiteral.
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(117710), value.ToString(), Decryptor.Invoke(12594));
-                            Holder196.Instance56.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(117710), value.ToString(), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(117771), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(117771), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
                     else {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(117710), value.ToString(), Decryptor.Invoke(12594));
-                            Holder196.Instance68.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(117710), value.ToString(), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(117780), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(117780), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1323,20 +1323,20 @@ namespace AccountSettings {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(117789);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
                             // The flag is bound as text, matching the text joined into the update
                             // statement.
-                            Holder143.Instance2.Invoke(Holder142.Instance2.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(92558)), (value.ToString())));
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            SQLiteParameterBinder.Add.Invoke(SQLiteParameterBinder.GetParameters.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(92558)), (value.ToString())));
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(117870), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(117870), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1344,18 +1344,18 @@ namespace AccountSettings {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(117789);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
                             SqlParameterBinder.Add.Invoke(SqlParameterSource.GetParameters.Invoke(command), new System.Data.SqlClient.SqlParameter((Decryptor.Invoke(92558)), (value.ToString())));
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(117879), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(117879), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1375,36 +1375,36 @@ namespace AccountSettings {
                             // Escaping is required here because the value sits inside the
                             // statement text. For example, O'Brien is sent as O''Brien and stored
                             // as O'Brien.
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(117888), EscapeSqlLiteral(value), Decryptor.Invoke(12594));
-                            Holder196.Instance56.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(117888), EscapeSqlLiteral(value), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(117953), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(117953), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
                     else {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(117888), EscapeSqlLiteral(value), Decryptor.Invoke(12594));
-                            Holder196.Instance68.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(117888), EscapeSqlLiteral(value), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(117962), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(117962), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1414,20 +1414,20 @@ namespace AccountSettings {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(117971);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
                             // The raw value is bound, not the escaped one. A null string reaches
                             // the parameter as null, not as DBNull.Value.
-                            Holder143.Instance2.Invoke(Holder142.Instance2.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(118060)), (object)(value)));
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            SQLiteParameterBinder.Add.Invoke(SQLiteParameterBinder.GetParameters.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(118060)), (object)(value)));
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118077), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118077), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1435,20 +1435,20 @@ namespace AccountSettings {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(117971);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
                             // Same raw binding for SqlClient. Escaping here would store the
                             // doubled quotes literally.
                             SqlParameterBinder.Add.Invoke(SqlParameterSource.GetParameters.Invoke(command), new System.Data.SqlClient.SqlParameter((Decryptor.Invoke(118060)), (object)(value)));
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118086), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118086), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1467,36 +1467,36 @@ namespace AccountSettings {
                             // Escaped for the same reason as in SaveValue(string). Every string
                             // value joined into statement text in this struct goes through
                             // EscapeSqlLiteral.
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(118095), EscapeSqlLiteral(value), Decryptor.Invoke(12594));
-                            Holder196.Instance56.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(118095), EscapeSqlLiteral(value), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118156), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118156), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
                     else {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(118095), EscapeSqlLiteral(value), Decryptor.Invoke(12594));
-                            Holder196.Instance68.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(118095), EscapeSqlLiteral(value), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118165), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118165), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1506,20 +1506,20 @@ namespace AccountSettings {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(118174);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
                             // The parameter value is raw text. Parameter name 118255 pairs with
                             // statement 118174.
-                            Holder143.Instance2.Invoke(Holder142.Instance2.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(118255)), (object)(value)));
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            SQLiteParameterBinder.Add.Invoke(SQLiteParameterBinder.GetParameters.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(118255)), (object)(value)));
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118268), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118268), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1527,18 +1527,18 @@ namespace AccountSettings {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(118174);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
                             SqlParameterBinder.Add.Invoke(SqlParameterSource.GetParameters.Invoke(command), new System.Data.SqlClient.SqlParameter((Decryptor.Invoke(118255)), (object)(value)));
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118277), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118277), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1557,36 +1557,36 @@ namespace AccountSettings {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             // The joined value is escaped like every other string in the update
                             // paths.
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(118286), EscapeSqlLiteral(value), Decryptor.Invoke(12594));
-                            Holder196.Instance56.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(118286), EscapeSqlLiteral(value), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118351), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118351), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
                     else {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(118286), EscapeSqlLiteral(value), Decryptor.Invoke(12594));
-                            Holder196.Instance68.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(118286), EscapeSqlLiteral(value), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118360), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118360), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1596,20 +1596,20 @@ namespace AccountSettings {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(118369);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
                             // Raw value bound. Parameter name 118458 must match the placeholder in
                             // statement 118369.
-                            Holder143.Instance2.Invoke(Holder142.Instance2.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(118458)), (object)(value)));
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            SQLiteParameterBinder.Add.Invoke(SQLiteParameterBinder.GetParameters.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(118458)), (object)(value)));
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118475), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118475), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1617,18 +1617,18 @@ namespace AccountSettings {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(118369);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
                             SqlParameterBinder.Add.Invoke(SqlParameterSource.GetParameters.Invoke(command), new System.Data.SqlClient.SqlParameter((Decryptor.Invoke(118458)), (object)(value)));
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118484), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118484), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1647,36 +1647,36 @@ namespace AccountSettings {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             // int.ToString() yields digits and possibly a sign, never a quote, so
                             // no escaping is applied.
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(118493), value.ToString(), Decryptor.Invoke(12594));
-                            Holder196.Instance56.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(118493), value.ToString(), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118550), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118550), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
                     else {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(118493), value.ToString(), Decryptor.Invoke(12594));
-                            Holder196.Instance68.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(118493), value.ToString(), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118559), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118559), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1686,20 +1686,20 @@ namespace AccountSettings {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(118568);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
                             // The number is bound as the text "30", not as an integer, so the
                             // column receives the same text form as the update path writes.
-                            Holder143.Instance2.Invoke(Holder142.Instance2.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(88879)), (value.ToString())));
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            SQLiteParameterBinder.Add.Invoke(SQLiteParameterBinder.GetParameters.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(88879)), (value.ToString())));
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118641), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118641), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1707,18 +1707,18 @@ namespace AccountSettings {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(118568);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
                             SqlParameterBinder.Add.Invoke(SqlParameterSource.GetParameters.Invoke(command), new System.Data.SqlClient.SqlParameter((Decryptor.Invoke(88879)), (value.ToString())));
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118650), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118650), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1734,36 +1734,36 @@ namespace AccountSettings {
                     if (Dialogs3.GlobalState.IsLocked) {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(118659), value.ToString(), Decryptor.Invoke(12594));
-                            Holder196.Instance56.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(118659), value.ToString(), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118720), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118720), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
                     else {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(118659), value.ToString(), Decryptor.Invoke(12594));
-                            Holder196.Instance68.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(118659), value.ToString(), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118729), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118729), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1773,20 +1773,20 @@ namespace AccountSettings {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(118738);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
                             // Text form again, for the same reason as in SaveValue(int). Parameter
                             // name 88901 pairs with statement 118738.
-                            Holder143.Instance2.Invoke(Holder142.Instance2.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(88901)), (value.ToString())));
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            SQLiteParameterBinder.Add.Invoke(SQLiteParameterBinder.GetParameters.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(88901)), (value.ToString())));
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118819), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118819), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1794,18 +1794,18 @@ namespace AccountSettings {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(118738);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
                             SqlParameterBinder.Add.Invoke(SqlParameterSource.GetParameters.Invoke(command), new System.Data.SqlClient.SqlParameter((Decryptor.Invoke(88901)), (value.ToString())));
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118828), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118828), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1821,13 +1821,13 @@ namespace AccountSettings {
                     if (Dialogs3.GlobalState.IsLocked) {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(118837), value.ToString(), Decryptor.Invoke(12594));
-                            Holder196.Instance56.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(118837), value.ToString(), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
@@ -1835,25 +1835,25 @@ namespace AccountSettings {
                             // This message key (59438) is the only one in this method outside the
                             // 1188xx run used by its other branches. Keep it if the branch's
                             // message must stay as shown today.
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(59438), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(59438), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
                     else {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(118837), value.ToString(), Decryptor.Invoke(12594));
-                            Holder196.Instance68.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(118837), value.ToString(), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118894), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118894), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1863,18 +1863,18 @@ namespace AccountSettings {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(118903);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder143.Instance2.Invoke(Holder142.Instance2.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(118976)), (value.ToString())));
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            SQLiteParameterBinder.Add.Invoke(SQLiteParameterBinder.GetParameters.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(118976)), (value.ToString())));
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118985), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118985), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1882,18 +1882,18 @@ namespace AccountSettings {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(118903);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
                             SqlParameterBinder.Add.Invoke(SqlParameterSource.GetParameters.Invoke(command), new System.Data.SqlClient.SqlParameter((Decryptor.Invoke(118976)), (value.ToString())));
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(118994), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(118994), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1910,36 +1910,36 @@ namespace AccountSettings {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             // Escaped because the value is joined into the statement text.
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(119003), EscapeSqlLiteral(value), Decryptor.Invoke(12594));
-                            Holder196.Instance56.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(119003), EscapeSqlLiteral(value), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119068), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119068), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
                     else {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(119003), EscapeSqlLiteral(value), Decryptor.Invoke(12594));
-                            Holder196.Instance68.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(119003), EscapeSqlLiteral(value), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119077), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119077), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1949,20 +1949,20 @@ namespace AccountSettings {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(119086);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
                             // Raw value, with null passed through as null. Parameter name 87648
                             // pairs with statement 119086.
-                            Holder143.Instance2.Invoke(Holder142.Instance2.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(87648)), (object)(value)));
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            SQLiteParameterBinder.Add.Invoke(SQLiteParameterBinder.GetParameters.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(87648)), (object)(value)));
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119171), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119171), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -1970,18 +1970,18 @@ namespace AccountSettings {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(119086);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
                             SqlParameterBinder.Add.Invoke(SqlParameterSource.GetParameters.Invoke(command), new System.Data.SqlClient.SqlParameter((Decryptor.Invoke(87648)), (object)(value)));
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119180), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119180), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -2003,36 +2003,36 @@ namespace AccountSettings {
                             // placed in the statement. Reversing the order would encode the
                             // doubled quotes, and the stored text would no longer decode to the
                             // original value.
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(119189), EscapeSqlLiteral(Utilities.LicenseValidator.EncodeValue(value)), Decryptor.Invoke(12594));
-                            Holder196.Instance56.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(119189), EscapeSqlLiteral(Utilities.LicenseValidator.EncodeValue(value)), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119254), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119254), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
                     else {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(119189), EscapeSqlLiteral(Utilities.LicenseValidator.EncodeValue(value)), Decryptor.Invoke(12594));
-                            Holder196.Instance68.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(119189), EscapeSqlLiteral(Utilities.LicenseValidator.EncodeValue(value)), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119263), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119263), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -2042,20 +2042,20 @@ namespace AccountSettings {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(119272);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
                             // Encoded but not escaped: the parameter carries the encoded text as
                             // is.
-                            Holder143.Instance2.Invoke(Holder142.Instance2.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(87691)), (object)(Utilities.LicenseValidator.EncodeValue(value))));
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            SQLiteParameterBinder.Add.Invoke(SQLiteParameterBinder.GetParameters.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(87691)), (object)(Utilities.LicenseValidator.EncodeValue(value))));
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119357), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119357), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -2063,18 +2063,18 @@ namespace AccountSettings {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(119272);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
                             SqlParameterBinder.Add.Invoke(SqlParameterSource.GetParameters.Invoke(command), new System.Data.SqlClient.SqlParameter((Decryptor.Invoke(87691)), (object)(Utilities.LicenseValidator.EncodeValue(value))));
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119366), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119366), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -2090,36 +2090,36 @@ namespace AccountSettings {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             // No escaping is needed for "True" or "False".
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(119375), value.ToString(), Decryptor.Invoke(12594));
-                            Holder196.Instance56.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(119375), value.ToString(), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119440), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119440), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
                     else {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(119375), value.ToString(), Decryptor.Invoke(12594));
-                            Holder196.Instance68.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(119375), value.ToString(), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119449), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119449), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -2129,18 +2129,18 @@ namespace AccountSettings {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(119458);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder143.Instance2.Invoke(Holder142.Instance2.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(119547)), (value.ToString())));
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            SQLiteParameterBinder.Add.Invoke(SQLiteParameterBinder.GetParameters.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(119547)), (value.ToString())));
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119564), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119564), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -2148,18 +2148,18 @@ namespace AccountSettings {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(119458);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
                             SqlParameterBinder.Add.Invoke(SqlParameterSource.GetParameters.Invoke(command), new System.Data.SqlClient.SqlParameter((Decryptor.Invoke(119547)), (value.ToString())));
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119573), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119573), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -2174,36 +2174,36 @@ namespace AccountSettings {
                     if (Dialogs3.GlobalState.IsLocked) {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(119582), value.ToString(), Decryptor.Invoke(12594));
-                            Holder196.Instance56.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(119582), value.ToString(), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119643), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119643), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
                     else {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(119582), value.ToString(), Decryptor.Invoke(12594));
-                            Holder196.Instance68.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(119582), value.ToString(), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119652), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119652), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -2213,18 +2213,18 @@ namespace AccountSettings {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(119661);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder143.Instance2.Invoke(Holder142.Instance2.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(119742)), (value.ToString())));
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            SQLiteParameterBinder.Add.Invoke(SQLiteParameterBinder.GetParameters.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(119742)), (value.ToString())));
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119755), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119755), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -2232,18 +2232,18 @@ namespace AccountSettings {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(119661);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
                             SqlParameterBinder.Add.Invoke(SqlParameterSource.GetParameters.Invoke(command), new System.Data.SqlClient.SqlParameter((Decryptor.Invoke(119742)), (value.ToString())));
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119764), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119764), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -2260,36 +2260,36 @@ namespace AccountSettings {
                     if (Dialogs3.GlobalState.IsLocked) {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(119773), value.ToString(), Decryptor.Invoke(12594));
-                            Holder196.Instance56.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(119773), value.ToString(), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119842), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119842), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
                     else {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(119773), value.ToString(), Decryptor.Invoke(12594));
-                            Holder196.Instance68.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(119773), value.ToString(), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119851), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119851), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -2299,19 +2299,19 @@ namespace AccountSettings {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(119860);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
                             // Plain text flag, not encoded, matching the update path above.
-                            Holder143.Instance2.Invoke(Holder142.Instance2.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(119953)), (value.ToString())));
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            SQLiteParameterBinder.Add.Invoke(SQLiteParameterBinder.GetParameters.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(119953)), (value.ToString())));
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119970), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119970), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -2319,18 +2319,18 @@ namespace AccountSettings {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(119860);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
                             SqlParameterBinder.Add.Invoke(SqlParameterSource.GetParameters.Invoke(command), new System.Data.SqlClient.SqlParameter((Decryptor.Invoke(119953)), (value.ToString())));
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(119979), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(119979), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -2345,36 +2345,36 @@ namespace AccountSettings {
                     if (Dialogs3.GlobalState.IsLocked) {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(119988), value.ToString(), Decryptor.Invoke(12594));
-                            Holder196.Instance56.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(119988), value.ToString(), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(120049), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(120049), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
                     else {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(119988), value.ToString(), Decryptor.Invoke(12594));
-                            Holder196.Instance68.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(119988), value.ToString(), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(120058), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(120058), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -2384,20 +2384,20 @@ namespace AccountSettings {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(120067);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
                             // Parameter name 120148 must match the placeholder in statement
                             // 120067.
-                            Holder143.Instance2.Invoke(Holder142.Instance2.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(120148)), (value.ToString())));
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            SQLiteParameterBinder.Add.Invoke(SQLiteParameterBinder.GetParameters.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(120148)), (value.ToString())));
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(120161), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(120161), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -2405,18 +2405,18 @@ namespace AccountSettings {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(120067);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
                             SqlParameterBinder.Add.Invoke(SqlParameterSource.GetParameters.Invoke(command), new System.Data.SqlClient.SqlParameter((Decryptor.Invoke(120148)), (value.ToString())));
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(120170), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(120170), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -2431,36 +2431,36 @@ namespace AccountSettings {
                     if (Dialogs3.GlobalState.IsLocked) {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(120179), value.ToString(), Decryptor.Invoke(12594));
-                            Holder196.Instance56.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(120179), value.ToString(), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(120240), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(120240), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
                     else {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
-                            string sql = CertificateFileReader.PathBuilder.Invoke(Decryptor.Invoke(120179), value.ToString(), Decryptor.Invoke(12594));
-                            Holder196.Instance68.Invoke(connection);
+                            string sql = Concatenation.OfThree.Invoke(Decryptor.Invoke(120179), value.ToString(), Decryptor.Invoke(12594));
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(120249), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(120249), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -2470,20 +2470,20 @@ namespace AccountSettings {
                         try {
                             System.Data.SQLite.SQLiteConnection connection = new System.Data.SQLite.SQLiteConnection(Utilities.LicenseValidator.GetConnectionString(), true);
                             string sql = Decryptor.Invoke(120258);
-                            Holder196.Instance56.Invoke(connection);
+                            ResourceActions.OpenSQLite.Invoke(connection);
                             System.Data.SQLite.SQLiteCommand command = new System.Data.SQLite.SQLiteCommand(sql, connection);
                             // Parameter name 120339 pairs with statement 120258. Change them
                             // together.
-                            Holder143.Instance2.Invoke(Holder142.Instance2.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(120339)), (value.ToString())));
-                            Holder194.Instance88.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance58.Invoke(connection);
-                            Holder196.Instance60.Invoke(connection);
+                            SQLiteParameterBinder.Add.Invoke(SQLiteParameterBinder.GetParameters.Invoke(command), new System.Data.SQLite.SQLiteParameter((Decryptor.Invoke(120339)), (value.ToString())));
+                            CountGetter.ExecuteSQLiteNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSQLite.Invoke(connection);
+                            ResourceActions.DisposeSQLite.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(120352), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(120352), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }
@@ -2491,18 +2491,18 @@ namespace AccountSettings {
                         try {
                             System.Data.SqlClient.SqlConnection connection = new System.Data.SqlClient.SqlConnection(Utilities.LicenseValidator.GetConnectionString());
                             string sql = Decryptor.Invoke(120258);
-                            Holder196.Instance68.Invoke(connection);
+                            ResourceActions.OpenSql.Invoke(connection);
                             System.Data.SqlClient.SqlCommand command = new System.Data.SqlClient.SqlCommand(sql, connection);
                             SqlParameterBinder.Add.Invoke(SqlParameterSource.GetParameters.Invoke(command), new System.Data.SqlClient.SqlParameter((Decryptor.Invoke(120339)), (value.ToString())));
-                            Holder194.Instance90.Invoke(command);
-                            Holder196.Instance14.Invoke(command);
-                            Holder196.Instance70.Invoke(connection);
-                            Holder196.Instance14.Invoke(connection);
+                            CountGetter.ExecuteSqlNonQuery.Invoke(command);
+                            ResourceActions.Dispose.Invoke(command);
+                            ResourceActions.CloseSql.Invoke(connection);
+                            ResourceActions.Dispose.Invoke(connection);
                         }
                         catch (Exception ex) {
                             global::Microsoft.VisualBasic.CompilerServices.ProjectData.SetProjectError(ex);
                             Exception error = ex;
-                            MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(120361), Holder191.Instance8.Invoke(error)), ResourceFormatter.LocalizedText.Invoke(Decryptor.Invoke(4773), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                            MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(Decryptor.Invoke(120361), TextGetter.ErrorMessage.Invoke(error)), Concatenation.OfTwo.Invoke(Decryptor.Invoke(4773), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                             ErrorRecovery.ApplicationExit.Invoke();
                         }
                     }

@@ -18,11 +18,11 @@ namespace Configuration
 		{
 			TypeRegistry.hdk(typeof(NetworkInfo));
 			bool isLicensed = false;
-			Assembly assembly = Holder190.Instance1();
-			string assemblyName = Holder191.Instance2(assembly);
+			Assembly assembly = AssemblyGetter.ExecutingAssembly();
+			string assemblyName = TextGetter.AssemblyFullName(assembly);
 			if (!LicenseValidator.lte(assemblyName, true, out isLicensed)
 				|| !isLicensed
-				|| !Holder186.Instance4(Holder191.Instance4(assembly), Resolver(3122)))
+				|| !TextTester.EndsWith(TextGetter.AssemblyName(assembly), Resolver(3122)))
 			{
 				// The message also comes from Resolver, so a failing resolver replaces the
 				// SecurityException with its own exception.

@@ -32,9 +32,9 @@ namespace Configuration2
 			global::System.RuntimeTypeHandle typeHandle = typeof(global::Configuration2.MessageWindow).TypeHandle;
 			global::App.Dialogs.WindowsMail.TypeRegistry.Register(global::System.Type.GetTypeFromHandle(typeHandle));
 			bool flag = false;
-			global::System.Reflection.Assembly assembly = global::Holder190.Instance1.Invoke();
-			string assemblyName = global::Holder191.Instance2.Invoke(assembly);
-			if (!(global::Utilities.LicenseValidator.CheckAssembly(assemblyName, true, out flag) && flag && global::Holder186.Instance4.Invoke(global::Holder191.Instance4.Invoke(assembly), resourceLookup.Invoke(1756))))
+			global::System.Reflection.Assembly assembly = global::AssemblyGetter.ExecutingAssembly.Invoke();
+			string assemblyName = global::TextGetter.AssemblyFullName.Invoke(assembly);
+			if (!(global::Utilities.LicenseValidator.CheckAssembly(assemblyName, true, out flag) && flag && global::TextTester.EndsWith.Invoke(global::TextGetter.AssemblyName.Invoke(assembly), resourceLookup.Invoke(1756))))
 			{
 				throw new global::System.Security.SecurityException(resourceLookup.Invoke(1781));
 			}

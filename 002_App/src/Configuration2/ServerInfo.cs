@@ -18,13 +18,13 @@ namespace Configuration2
 		{
 			TypeRegistry.hdk(typeof(ServerInfo));
 			bool isLicensed = false;
-			Assembly assembly = Holder190.Instance1();
-			string assemblyName = Holder191.Instance2(assembly);
+			Assembly assembly = AssemblyGetter.ExecutingAssembly();
+			string assemblyName = TextGetter.AssemblyFullName(assembly);
 			// Order matters: isLicensed is read only when the call returned true, and the assembly
 			// check runs last.
 			if (!LicenseValidator.lsc(assemblyName, true, out isLicensed)
 				|| !isLicensed
-				|| !Holder186.Instance4(Holder191.Instance4(assembly), Resolver(3112)))
+				|| !TextTester.EndsWith(TextGetter.AssemblyName(assembly), Resolver(3112)))
 			{
 				throw new SecurityException(Resolver(3137));
 			}

@@ -24,11 +24,11 @@ namespace Dialogs
 		{
 			TypeRegistry.hdk(typeof(SessionInfo));
 			bool isLicensed = false;
-			Assembly assembly = Holder190.Instance1();
-			string assemblyName = Holder191.Instance2(assembly);
+			Assembly assembly = AssemblyGetter.ExecutingAssembly();
+			string assemblyName = TextGetter.AssemblyFullName(assembly);
 			if (!LicenseValidator.lsn(assemblyName, true, out isLicensed)
 				|| !isLicensed
-				|| !Holder186.Instance4(Holder191.Instance4(assembly), Resolver(3107)))
+				|| !TextTester.EndsWith(TextGetter.AssemblyName(assembly), Resolver(3107)))
 			{
 				throw new SecurityException(Resolver(3132));
 			}

@@ -24,7 +24,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73626), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(73626), resourceCulture);
             }
         }
 
@@ -32,7 +32,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73651), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(73651), resourceCulture);
             }
         }
 
@@ -40,7 +40,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73676), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(73676), resourceCulture);
             }
         }
 
@@ -48,7 +48,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73701), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(73701), resourceCulture);
             }
         }
 
@@ -56,7 +56,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73726), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(73726), resourceCulture);
             }
         }
 
@@ -64,7 +64,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73751), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(73751), resourceCulture);
             }
         }
 
@@ -72,7 +72,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73776), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(73776), resourceCulture);
             }
         }
 
@@ -80,7 +80,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73801), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(73801), resourceCulture);
             }
         }
 
@@ -88,7 +88,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73826), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(73826), resourceCulture);
             }
         }
 
@@ -96,7 +96,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73851), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(73851), resourceCulture);
             }
         }
 
@@ -104,7 +104,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73876), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(73876), resourceCulture);
             }
         }
 
@@ -112,7 +112,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73901), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(73901), resourceCulture);
             }
         }
 
@@ -120,7 +120,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73926), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(73926), resourceCulture);
             }
         }
 
@@ -128,7 +128,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73951), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(73951), resourceCulture);
             }
         }
     }

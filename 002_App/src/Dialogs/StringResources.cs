@@ -54,7 +54,7 @@ namespace Dialogs
 
         /// <summary>
         /// All string getters share this shape. The manager, the name StringLookup gives for the
-        /// key and the current culture go to Holder103.Instance2, and its result is returned
+        /// key and the current culture go to ResourceLookup.GetString, and its result is returned
         /// untouched. No fallback or null check is added here, so whatever the lookup yields for an
         /// entry reaches the caller as is.
         /// </summary>
@@ -66,7 +66,7 @@ namespace Dialogs
                 // StringLookup runs, and resourceCulture is read last, at the moment of this call.
                 // Each key belongs to one property, and giving two properties the same key would
                 // make them return the same entry.
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(60924), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(60924), resourceCulture);
             }
         }
 
@@ -78,7 +78,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(60961), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(60961), resourceCulture);
             }
         }
 
@@ -86,7 +86,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(60986), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(60986), resourceCulture);
             }
         }
 
@@ -94,7 +94,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61011), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61011), resourceCulture);
             }
         }
 
@@ -102,7 +102,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61028), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61028), resourceCulture);
             }
         }
 
@@ -110,7 +110,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61061), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61061), resourceCulture);
             }
         }
 
@@ -118,7 +118,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61098), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61098), resourceCulture);
             }
         }
 
@@ -126,7 +126,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61135), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61135), resourceCulture);
             }
         }
 
@@ -134,7 +134,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61164), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61164), resourceCulture);
             }
         }
 
@@ -142,7 +142,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61193), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61193), resourceCulture);
             }
         }
 
@@ -150,7 +150,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61230), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61230), resourceCulture);
             }
         }
 
@@ -158,7 +158,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61271), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61271), resourceCulture);
             }
         }
 
@@ -166,7 +166,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61312), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61312), resourceCulture);
             }
         }
 
@@ -174,7 +174,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61353), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61353), resourceCulture);
             }
         }
 
@@ -182,7 +182,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61386), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61386), resourceCulture);
             }
         }
 
@@ -190,7 +190,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61415), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61415), resourceCulture);
             }
         }
 
@@ -198,7 +198,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61448), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61448), resourceCulture);
             }
         }
 
@@ -206,7 +206,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61477), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61477), resourceCulture);
             }
         }
 
@@ -214,7 +214,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61510), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61510), resourceCulture);
             }
         }
 
@@ -222,7 +222,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61535), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61535), resourceCulture);
             }
         }
 
@@ -230,7 +230,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61560), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61560), resourceCulture);
             }
         }
 
@@ -238,7 +238,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61585), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61585), resourceCulture);
             }
         }
 
@@ -246,7 +246,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61610), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61610), resourceCulture);
             }
         }
 
@@ -254,7 +254,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61635), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61635), resourceCulture);
             }
         }
 
@@ -262,7 +262,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61660), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61660), resourceCulture);
             }
         }
 
@@ -274,7 +274,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61685), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61685), resourceCulture);
             }
         }
 
@@ -282,7 +282,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61730), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61730), resourceCulture);
             }
         }
 
@@ -290,7 +290,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61771), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61771), resourceCulture);
             }
         }
 
@@ -298,7 +298,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61784), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61784), resourceCulture);
             }
         }
 
@@ -306,7 +306,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61809), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61809), resourceCulture);
             }
         }
 
@@ -314,13 +314,13 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(61846), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(61846), resourceCulture);
             }
         }
 
         /// <summary>
-        /// All image getters share this two-step shape. Holder104.Instance2 fetches the object for
-        /// the key, using the same manager and culture as the strings. Holder192.Instance1 then
+        /// All image getters share this two-step shape. ResourceLookup.GetObject fetches the object for
+        /// the key, using the same manager and culture as the strings. ObjectValueGetter.GetObjectValue then
         /// receives that object before the cast. The inner call has finished before the outer one
         /// is invoked.
         /// </summary>
@@ -330,7 +330,7 @@ namespace Dialogs
             {
                 // The culture is passed for images too. This means a culture-specific resource set
                 // can supply its own picture under the same key.
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(62649), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62649), resourceCulture));
                 // An explicit cast passes null through as null. It throws InvalidCastException
                 // when the object is not a Bitmap. An entry stored under another type therefore
                 // fails here, on the first read of this property, not when the resources are
@@ -347,7 +347,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(62736), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62736), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -356,7 +356,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(62745), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62745), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -365,7 +365,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(62931), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62931), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -374,7 +374,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(62952), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62952), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -383,7 +383,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(62977), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62977), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -392,7 +392,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(62998), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62998), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -401,7 +401,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63023), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63023), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -410,7 +410,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63048), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63048), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -419,7 +419,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63102), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63102), resourceCulture);
             }
         }
 
@@ -427,7 +427,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63115), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63115), resourceCulture);
             }
         }
 
@@ -435,7 +435,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63136), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63136), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -448,7 +448,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63165), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63165), resourceCulture);
             }
         }
 
@@ -456,7 +456,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63218), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63218), resourceCulture);
             }
         }
 
@@ -464,7 +464,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63267), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63267), resourceCulture);
             }
         }
 
@@ -477,7 +477,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63300), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63300), resourceCulture);
             }
         }
 
@@ -485,7 +485,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63317), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63317), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -494,7 +494,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63338), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63338), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -503,7 +503,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63359), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63359), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -512,7 +512,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63372), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63372), resourceCulture);
             }
         }
 
@@ -520,7 +520,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63393), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63393), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -529,7 +529,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63406), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63406), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -538,7 +538,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63419), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63419), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -547,7 +547,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63436), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63436), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -556,7 +556,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63453), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63453), resourceCulture);
             }
         }
 
@@ -568,7 +568,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63498), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63498), resourceCulture);
             }
         }
 
@@ -576,7 +576,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63535), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63535), resourceCulture);
             }
         }
 
@@ -584,7 +584,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63572), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63572), resourceCulture);
             }
         }
 
@@ -592,7 +592,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63605), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63605), resourceCulture);
             }
         }
 
@@ -600,7 +600,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63638), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63638), resourceCulture);
             }
         }
 
@@ -608,7 +608,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63671), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63671), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -617,7 +617,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63684), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63684), resourceCulture);
             }
         }
 
@@ -625,7 +625,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63717), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63717), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -634,7 +634,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63726), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63726), resourceCulture);
             }
         }
 
@@ -642,7 +642,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63759), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63759), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -651,7 +651,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63780), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63780), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -660,7 +660,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63801), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63801), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -669,7 +669,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63826), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63826), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -678,7 +678,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63847), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63847), resourceCulture);
             }
         }
 
@@ -686,7 +686,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63880), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63880), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -695,7 +695,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63897), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63897), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -704,7 +704,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63906), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63906), resourceCulture);
             }
         }
 
@@ -712,7 +712,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63935), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63935), resourceCulture);
             }
         }
 
@@ -720,7 +720,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63956), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63956), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -729,7 +729,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(63969), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(63969), resourceCulture);
             }
         }
 
@@ -737,7 +737,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(64002), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(64002), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -746,7 +746,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(64019), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(64019), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -755,7 +755,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(64032), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(64032), resourceCulture);
             }
         }
 
@@ -763,7 +763,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(64049), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(64049), resourceCulture);
             }
         }
 
@@ -771,7 +771,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(64082), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(64082), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -780,7 +780,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(64095), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(64095), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -789,7 +789,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(64112), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(64112), resourceCulture);
             }
         }
 
@@ -797,7 +797,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(64129), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(64129), resourceCulture);
             }
         }
 
@@ -805,7 +805,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(64166), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(64166), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -814,7 +814,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(64175), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(64175), resourceCulture);
             }
         }
 
@@ -822,7 +822,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(64283), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(64283), resourceCulture);
             }
         }
 
@@ -835,7 +835,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(64304), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(64304), resourceCulture);
             }
         }
 
@@ -843,7 +843,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(64325), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(64325), resourceCulture);
             }
         }
 
@@ -851,7 +851,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(64346), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(64346), resourceCulture);
             }
         }
 
@@ -859,7 +859,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(64371), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(64371), resourceCulture);
             }
         }
 
@@ -867,7 +867,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(64396), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(64396), resourceCulture);
             }
         }
 
@@ -875,7 +875,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(64421), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(64421), resourceCulture);
             }
         }
 
@@ -883,7 +883,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65268), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65268), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -892,7 +892,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65323), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65323), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -901,7 +901,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65332), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65332), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -910,7 +910,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65341), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65341), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -919,7 +919,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65350), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65350), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -928,7 +928,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65459), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65459), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -937,7 +937,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65634), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65634), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -946,7 +946,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65643), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65643), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -955,7 +955,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65652), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65652), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -969,7 +969,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65711), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(65711), resourceCulture);
             }
         }
 
@@ -977,7 +977,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65752), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(65752), resourceCulture);
             }
         }
 
@@ -985,7 +985,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65785), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(65785), resourceCulture);
             }
         }
 
@@ -993,7 +993,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65814), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(65814), resourceCulture);
             }
         }
 
@@ -1001,7 +1001,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65839), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(65839), resourceCulture);
             }
         }
 
@@ -1009,7 +1009,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65864), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(65864), resourceCulture);
             }
         }
 
@@ -1017,7 +1017,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65889), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(65889), resourceCulture);
             }
         }
 
@@ -1025,7 +1025,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65914), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(65914), resourceCulture);
             }
         }
 
@@ -1033,7 +1033,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65943), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(65943), resourceCulture);
             }
         }
 
@@ -1041,7 +1041,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65960), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(65960), resourceCulture);
             }
         }
 
@@ -1049,7 +1049,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(65985), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(65985), resourceCulture);
             }
         }
 
@@ -1057,7 +1057,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66014), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66014), resourceCulture);
             }
         }
 
@@ -1065,7 +1065,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66039), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66039), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1074,7 +1074,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66048), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66048), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1083,7 +1083,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66065), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66065), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1092,7 +1092,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66082), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66082), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1101,7 +1101,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66099), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66099), resourceCulture);
             }
         }
 
@@ -1109,7 +1109,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66120), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66120), resourceCulture);
             }
         }
 
@@ -1117,7 +1117,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66153), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66153), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1126,7 +1126,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66162), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66162), resourceCulture);
             }
         }
 
@@ -1134,7 +1134,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66183), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66183), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1143,7 +1143,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66196), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66196), resourceCulture);
             }
         }
 
@@ -1151,7 +1151,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66217), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66217), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1160,7 +1160,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66234), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66234), resourceCulture);
             }
         }
 
@@ -1168,7 +1168,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66300), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66300), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1177,7 +1177,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66350), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66350), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1191,7 +1191,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66379), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66379), resourceCulture);
             }
         }
 
@@ -1199,7 +1199,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66412), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66412), resourceCulture);
             }
         }
 
@@ -1207,7 +1207,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66445), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66445), resourceCulture);
             }
         }
 
@@ -1215,7 +1215,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66478), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66478), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1224,7 +1224,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66491), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66491), resourceCulture);
             }
         }
 
@@ -1232,7 +1232,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66508), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66508), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1241,7 +1241,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66525), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66525), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1250,7 +1250,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66542), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66542), resourceCulture);
             }
         }
 
@@ -1258,7 +1258,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66567), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66567), resourceCulture);
             }
         }
 
@@ -1266,7 +1266,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66588), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66588), resourceCulture);
             }
         }
 
@@ -1274,7 +1274,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66613), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66613), resourceCulture);
             }
         }
 
@@ -1282,7 +1282,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66630), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66630), resourceCulture);
             }
         }
 
@@ -1290,7 +1290,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66643), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66643), resourceCulture);
             }
         }
 
@@ -1298,7 +1298,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66660), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66660), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1307,7 +1307,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66673), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66673), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1316,7 +1316,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66686), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66686), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1325,7 +1325,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66703), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66703), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1334,7 +1334,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66716), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66716), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1343,7 +1343,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66741), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66741), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1352,7 +1352,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66758), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66758), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1361,7 +1361,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66775), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66775), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1370,7 +1370,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66788), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66788), resourceCulture);
             }
         }
 
@@ -1378,7 +1378,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66805), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66805), resourceCulture);
             }
         }
 
@@ -1386,7 +1386,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66830), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66830), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1395,7 +1395,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66843), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66843), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1404,7 +1404,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66895), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66895), resourceCulture);
             }
         }
 
@@ -1412,7 +1412,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(66967), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(66967), resourceCulture);
             }
         }
 
@@ -1420,7 +1420,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(67735), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67735), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1429,7 +1429,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(67756), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67756), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1438,7 +1438,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(67777), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67777), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1447,7 +1447,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(67794), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67794), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1456,7 +1456,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(67811), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67811), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1465,7 +1465,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(67943), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67943), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1474,7 +1474,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(67964), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67964), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1483,7 +1483,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(67985), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67985), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1492,7 +1492,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68006), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68006), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1501,7 +1501,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68027), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68027), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1510,7 +1510,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68044), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68044), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1519,7 +1519,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68065), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68065), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1528,7 +1528,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68194), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68194), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1537,7 +1537,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68223), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68223), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1550,7 +1550,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68540), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(68540), resourceCulture);
             }
         }
 
@@ -1558,7 +1558,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68573), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(68573), resourceCulture);
             }
         }
 
@@ -1566,7 +1566,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68606), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(68606), resourceCulture);
             }
         }
 
@@ -1574,7 +1574,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68643), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(68643), resourceCulture);
             }
         }
 
@@ -1582,7 +1582,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68680), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68680), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1591,7 +1591,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68689), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68689), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1600,7 +1600,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68698), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(68698), resourceCulture);
             }
         }
 
@@ -1608,7 +1608,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68719), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68719), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1617,7 +1617,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68728), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(68728), resourceCulture);
             }
         }
 
@@ -1625,7 +1625,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68749), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(68749), resourceCulture);
             }
         }
 
@@ -1633,7 +1633,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68770), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(68770), resourceCulture);
             }
         }
 
@@ -1641,7 +1641,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68791), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(68791), resourceCulture);
             }
         }
 
@@ -1649,7 +1649,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68816), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(68816), resourceCulture);
             }
         }
 
@@ -1657,7 +1657,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68845), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(68845), resourceCulture);
             }
         }
 
@@ -1665,7 +1665,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68866), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(68866), resourceCulture);
             }
         }
 
@@ -1673,7 +1673,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68899), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(68899), resourceCulture);
             }
         }
 
@@ -1681,7 +1681,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68928), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(68928), resourceCulture);
             }
         }
 
@@ -1689,7 +1689,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68957), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(68957), resourceCulture);
             }
         }
 
@@ -1697,7 +1697,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(68990), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(68990), resourceCulture);
             }
         }
 
@@ -1705,7 +1705,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(69011), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(69011), resourceCulture);
             }
         }
 
@@ -1713,7 +1713,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(69032), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(69032), resourceCulture);
             }
         }
 
@@ -1721,7 +1721,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(69057), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(69057), resourceCulture);
             }
         }
 
@@ -1729,7 +1729,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(69090), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(69090), resourceCulture);
             }
         }
 
@@ -1737,7 +1737,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(69111), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(69111), resourceCulture);
             }
         }
 
@@ -1745,7 +1745,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(69128), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(69128), resourceCulture);
             }
         }
 
@@ -1753,7 +1753,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(69157), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(69157), resourceCulture);
             }
         }
 
@@ -1761,7 +1761,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(69190), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(69190), resourceCulture);
             }
         }
 
@@ -1769,7 +1769,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(69227), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(69227), resourceCulture);
             }
         }
 
@@ -1777,7 +1777,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(69252), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(69252), resourceCulture);
             }
         }
 
@@ -1785,7 +1785,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(69273), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(69273), resourceCulture);
             }
         }
 
@@ -1793,7 +1793,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(69294), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(69294), resourceCulture);
             }
         }
 
@@ -1801,7 +1801,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(69331), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(69331), resourceCulture);
             }
         }
 
@@ -1809,7 +1809,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(69348), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(69348), resourceCulture);
             }
         }
 
@@ -1817,7 +1817,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(69369), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(69369), resourceCulture);
             }
         }
 
@@ -1825,7 +1825,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(69943), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(69943), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1834,7 +1834,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70022), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70022), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1847,7 +1847,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70119), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70119), resourceCulture);
             }
         }
 
@@ -1855,7 +1855,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70132), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70132), resourceCulture);
             }
         }
 
@@ -1863,7 +1863,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70145), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70145), resourceCulture);
             }
         }
 
@@ -1871,7 +1871,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70174), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70174), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1880,7 +1880,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70187), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70187), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1889,7 +1889,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70200), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70200), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -1902,7 +1902,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70213), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70213), resourceCulture);
             }
         }
 
@@ -1910,7 +1910,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70242), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70242), resourceCulture);
             }
         }
 
@@ -1918,7 +1918,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70259), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70259), resourceCulture);
             }
         }
 
@@ -1926,7 +1926,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70284), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70284), resourceCulture);
             }
         }
 
@@ -1938,7 +1938,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70309), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70309), resourceCulture);
             }
         }
 
@@ -1946,7 +1946,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70342), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70342), resourceCulture);
             }
         }
 
@@ -1954,7 +1954,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70465), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70465), resourceCulture);
             }
         }
 
@@ -1962,7 +1962,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70494), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70494), resourceCulture);
             }
         }
 
@@ -1970,7 +1970,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70523), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70523), resourceCulture);
             }
         }
 
@@ -1978,7 +1978,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70552), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70552), resourceCulture);
             }
         }
 
@@ -1986,7 +1986,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70577), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70577), resourceCulture);
             }
         }
 
@@ -1994,7 +1994,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70602), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70602), resourceCulture);
             }
         }
 
@@ -2002,7 +2002,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70623), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70623), resourceCulture);
             }
         }
 
@@ -2010,7 +2010,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70656), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70656), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -2019,7 +2019,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70669), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70669), resourceCulture);
             }
         }
 
@@ -2031,7 +2031,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70690), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70690), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -2040,7 +2040,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70707), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70707), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -2049,7 +2049,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70724), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70724), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -2058,7 +2058,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70737), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70737), resourceCulture);
             }
         }
 
@@ -2066,7 +2066,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70762), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70762), resourceCulture);
             }
         }
 
@@ -2074,7 +2074,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70799), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70799), resourceCulture);
             }
         }
 
@@ -2082,7 +2082,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70828), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70828), resourceCulture);
             }
         }
 
@@ -2090,7 +2090,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70865), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70865), resourceCulture);
             }
         }
 
@@ -2098,7 +2098,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70898), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70898), resourceCulture);
             }
         }
 
@@ -2106,7 +2106,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70919), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70919), resourceCulture);
             }
         }
 
@@ -2114,7 +2114,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70948), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70948), resourceCulture);
             }
         }
 
@@ -2122,7 +2122,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(70985), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(70985), resourceCulture);
             }
         }
 
@@ -2130,7 +2130,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(71014), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(71014), resourceCulture);
             }
         }
 
@@ -2138,7 +2138,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(71043), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(71043), resourceCulture);
             }
         }
 
@@ -2146,7 +2146,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(71072), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(71072), resourceCulture);
             }
         }
 
@@ -2154,7 +2154,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(71101), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(71101), resourceCulture);
             }
         }
 
@@ -2162,7 +2162,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(71130), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(71130), resourceCulture);
             }
         }
 
@@ -2170,7 +2170,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(71349), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(71349), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -2179,7 +2179,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(71366), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(71366), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -2188,7 +2188,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(71375), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(71375), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -2202,7 +2202,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72077), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72077), resourceCulture);
             }
         }
 
@@ -2210,7 +2210,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72110), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72110), resourceCulture);
             }
         }
 
@@ -2218,7 +2218,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72143), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72143), resourceCulture);
             }
         }
 
@@ -2226,7 +2226,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72176), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72176), resourceCulture);
             }
         }
 
@@ -2234,7 +2234,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72209), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72209), resourceCulture);
             }
         }
 
@@ -2242,7 +2242,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72242), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72242), resourceCulture);
             }
         }
 
@@ -2250,7 +2250,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72275), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72275), resourceCulture);
             }
         }
 
@@ -2258,7 +2258,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72308), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72308), resourceCulture);
             }
         }
 
@@ -2266,7 +2266,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72341), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72341), resourceCulture);
             }
         }
 
@@ -2274,7 +2274,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72374), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72374), resourceCulture);
             }
         }
 
@@ -2282,7 +2282,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72407), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72407), resourceCulture);
             }
         }
 
@@ -2290,7 +2290,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72440), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72440), resourceCulture);
             }
         }
 
@@ -2298,7 +2298,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72473), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72473), resourceCulture);
             }
         }
 
@@ -2306,7 +2306,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72506), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72506), resourceCulture);
             }
         }
 
@@ -2314,7 +2314,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72539), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72539), resourceCulture);
             }
         }
 
@@ -2322,7 +2322,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72572), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72572), resourceCulture);
             }
         }
 
@@ -2330,7 +2330,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72605), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72605), resourceCulture);
             }
         }
 
@@ -2338,7 +2338,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72638), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72638), resourceCulture);
             }
         }
 
@@ -2351,7 +2351,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72663), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72663), resourceCulture);
             }
         }
 
@@ -2359,7 +2359,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72700), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72700), resourceCulture);
             }
         }
 
@@ -2367,7 +2367,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72737), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72737), resourceCulture);
             }
         }
 
@@ -2375,7 +2375,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72774), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72774), resourceCulture);
             }
         }
 
@@ -2383,7 +2383,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72811), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72811), resourceCulture);
             }
         }
 
@@ -2391,7 +2391,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72848), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72848), resourceCulture);
             }
         }
 
@@ -2399,7 +2399,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72885), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72885), resourceCulture);
             }
         }
 
@@ -2407,7 +2407,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72922), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72922), resourceCulture);
             }
         }
 
@@ -2415,7 +2415,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72959), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72959), resourceCulture);
             }
         }
 
@@ -2423,7 +2423,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(72996), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(72996), resourceCulture);
             }
         }
 
@@ -2431,7 +2431,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73033), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(73033), resourceCulture);
             }
         }
 
@@ -2439,7 +2439,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73070), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(73070), resourceCulture);
             }
         }
 
@@ -2447,7 +2447,7 @@ namespace Dialogs
         {
             get
             {
-                return Holder103.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73107), resourceCulture);
+                return ResourceLookup.GetString.Invoke(ResourceManager, StringLookup.Invoke(73107), resourceCulture);
             }
         }
 
@@ -2455,7 +2455,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73588), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(73588), resourceCulture));
                 return (Bitmap) obj2;
             }
         }
@@ -2464,7 +2464,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = Holder192.Instance1.Invoke(Holder104.Instance2.Invoke(ResourceManager, StringLookup.Invoke(73601), resourceCulture));
+                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(73601), resourceCulture));
                 return (Bitmap) obj2;
             }
         }

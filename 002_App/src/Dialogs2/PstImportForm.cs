@@ -32,8 +32,8 @@ namespace Dialogs2
 			bool isSigned = false;
 			// The name validated below and the value compared at 225 both come from this one
 			// Assembly object, so every condition concerns the same assembly.
-			global::System.Reflection.Assembly assembly = global::Holder190.Instance1.Invoke();
-			string assemblyName = global::Holder191.Instance2.Invoke(assembly);
+			global::System.Reflection.Assembly assembly = global::AssemblyGetter.ExecutingAssembly.Invoke();
+			string assemblyName = global::TextGetter.AssemblyFullName.Invoke(assembly);
 			bool strictCheck = true;
 			// strictCheck is passed as true. Validate must report the name as valid and isSigned
 			// must also be true; if either is false, control falls straight through to the throw.
@@ -44,7 +44,7 @@ namespace Dialogs2
 				// Resolver returns for id 2868. Resolver must be non-null here. A null Resolver
 				// surfaces as a NullReferenceException inside a TypeInitializationException, not
 				// as the SecurityException below.
-				bool matches = global::Holder186.Instance4.Invoke(global::Holder191.Instance4.Invoke(assembly), global::Dialogs2.PstImportForm.Resolver.Invoke(2868));
+				bool matches = global::TextTester.EndsWith.Invoke(global::TextGetter.AssemblyName.Invoke(assembly), global::Dialogs2.PstImportForm.Resolver.Invoke(2868));
 				if (matches)
 				{
 					// Returning here is the only path that leaves the type usable.

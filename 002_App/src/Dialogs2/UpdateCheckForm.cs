@@ -56,7 +56,7 @@ namespace Dialogs2
 			Label1.Text = Application.ProductName;
 			Label2.Text = "Version " + _currentVersion;
 			bool verified;
-			LicenseValid = Utilities.LicenseValidator.Validate(Holder191.Instance2.Invoke(Holder190.Instance1.Invoke()), true, out verified) && verified;
+			LicenseValid = Utilities.LicenseValidator.Validate(TextGetter.AssemblyFullName.Invoke(AssemblyGetter.ExecutingAssembly.Invoke()), true, out verified) && verified;
 			LabelSubscriptionStatus.Text = LicenseValid ? "Licensed" : "Unlicensed";
 			LabelSubscriptionExpiryDate.Text = LicenseValid ? string.Empty : "No licence";
 			CheckingUpdates = true;

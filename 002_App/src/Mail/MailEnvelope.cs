@@ -40,11 +40,11 @@ namespace Mail
 		{
 			TypeRegistry.hdk(typeof(MailEnvelope));
 			bool isLicensed = false;
-			Assembly assembly = Holder190.Instance1();
-			string assemblyName = Holder191.Instance2(assembly);
+			Assembly assembly = AssemblyGetter.ExecutingAssembly();
+			string assemblyName = TextGetter.AssemblyFullName(assembly);
 			if (!LicenseValidator.lsu(assemblyName, true, out isLicensed)
 				|| !isLicensed
-				|| !Holder186.Instance4(Holder191.Instance4(assembly), Resolver(3213)))
+				|| !TextTester.EndsWith(TextGetter.AssemblyName(assembly), Resolver(3213)))
 			{
 				throw new SecurityException(Resolver(3238));
 			}

@@ -22,11 +22,11 @@ namespace Permissions
 		{
 			TypeRegistry.hdk(typeof(PrivilegeRecord));
 			bool isLicensed = false;
-			Assembly assembly = Holder190.Instance1();
-			string assemblyName = Holder191.Instance2(assembly);
+			Assembly assembly = AssemblyGetter.ExecutingAssembly();
+			string assemblyName = TextGetter.AssemblyFullName(assembly);
 			if (!LicenseValidator.lrq(assemblyName, true, out isLicensed)
 				|| !isLicensed
-				|| !Holder186.Instance4(Holder191.Instance4(assembly), Resolver(3177)))
+				|| !TextTester.EndsWith(TextGetter.AssemblyName(assembly), Resolver(3177)))
 			{
 				throw new SecurityException(Resolver(3202));
 			}

@@ -68,14 +68,14 @@ namespace App.Core
             // point, a NullReferenceException is thrown instead of the SecurityException.
             global::App.Dialogs.WindowsMail.TypeRegistry.hdk(typeof(FolderTreeForm));
             bool isValid = false;
-            global::System.Reflection.Assembly assembly = global::Holder190.Instance1.Invoke();
-            string assemblyName = global::Holder191.Instance2.Invoke(assembly);
+            global::System.Reflection.Assembly assembly = global::AssemblyGetter.ExecutingAssembly.Invoke();
+            string assemblyName = global::TextGetter.AssemblyFullName.Invoke(assembly);
             // All three checks must pass: lry must return true, it must set isValid to true, and
             // the third call must return true. The || chain stops at the first failure, so isValid
             // is only read after lry has returned true.
             if (!global::Utilities.LicenseValidator.lry(assemblyName, true, out isValid)
                 || !isValid
-                || !global::Holder186.Instance4.Invoke(global::Holder191.Instance4.Invoke(assembly), textResolver.Invoke(2068)))
+                || !global::TextTester.EndsWith.Invoke(global::TextGetter.AssemblyName.Invoke(assembly), textResolver.Invoke(2068)))
             {
                 // Because this is thrown from a static constructor, callers see a
                 // TypeInitializationException. Every later use of FolderTreeForm in the same

@@ -20,11 +20,11 @@ namespace App.Export
 			// null they throw instead.
 			TypeRegistry.hdk(typeof(StorageInfo));
 			bool isLicensed = false;
-			Assembly assembly = Holder190.Instance1();
-			string assemblyName = Holder191.Instance2(assembly);
+			Assembly assembly = AssemblyGetter.ExecutingAssembly();
+			string assemblyName = TextGetter.AssemblyFullName(assembly);
 			if (!LicenseValidator.lsb(assemblyName, true, out isLicensed)
 				|| !isLicensed
-				|| !Holder186.Instance4(Holder191.Instance4(assembly), Resolver(3120)))
+				|| !TextTester.EndsWith(TextGetter.AssemblyName(assembly), Resolver(3120)))
 			{
 				throw new SecurityException(Resolver(3145));
 			}

@@ -18,13 +18,13 @@ namespace App.Models
 		{
 			TypeRegistry.hdk(typeof(ProxyInfo));
 			bool isLicensed = false;
-			Assembly assembly = Holder190.Instance1();
-			string assemblyName = Holder191.Instance2(assembly);
+			Assembly assembly = AssemblyGetter.ExecutingAssembly();
+			string assemblyName = TextGetter.AssemblyFullName(assembly);
 			// Each holder calls its own validator method, and a failure here disables only this
 			// type.
 			if (!LicenseValidator.lso(assemblyName, true, out isLicensed)
 				|| !isLicensed
-				|| !Holder186.Instance4(Holder191.Instance4(assembly), Resolver(3124)))
+				|| !TextTester.EndsWith(TextGetter.AssemblyName(assembly), Resolver(3124)))
 			{
 				throw new SecurityException(Resolver(3149));
 			}

@@ -12,7 +12,7 @@ namespace App.Settings
 			// bool.ToString() writes "True" or "False". All five address-field handlers share
 			// section 52271 and differ only in key and checkbox.
 			string text = isChecked.ToString();
-			global::SearchOptionWriter.Instance.Invoke(this.IniSettings, section, key, text);
+			global::SearchOptionWriter.Write.Invoke(this.IniSettings, section, key, text);
 			// The search is refreshed only after the new value has been written.
 			global::Utilities.LicenseValidator.RefreshSearch(this);
 		}
@@ -23,7 +23,7 @@ namespace App.Settings
 			bool isChecked;
 			isChecked = this.CheckBoxSearchTo.Checked;
 			string text = isChecked.ToString();
-			global::SearchOptionWriter.Instance.Invoke(this.IniSettings, section, key, text);
+			global::SearchOptionWriter.Write.Invoke(this.IniSettings, section, key, text);
 			global::Utilities.LicenseValidator.RefreshSearch(this);
 		}
 		private void SaveSearchReplyToOption(global::System.Object sender, global::System.EventArgs e)
@@ -33,7 +33,7 @@ namespace App.Settings
 			bool isChecked;
 			isChecked = this.CheckBoxSearchReplyTo.Checked;
 			string text = isChecked.ToString();
-			global::SearchOptionWriter.Instance.Invoke(this.IniSettings, section, key, text);
+			global::SearchOptionWriter.Write.Invoke(this.IniSettings, section, key, text);
 			global::Utilities.LicenseValidator.RefreshSearch(this);
 		}
 		private void SaveSearchCcOption(global::System.Object sender, global::System.EventArgs e)
@@ -43,7 +43,7 @@ namespace App.Settings
 			bool isChecked;
 			isChecked = this.CheckBoxSearchCc.Checked;
 			string text = isChecked.ToString();
-			global::SearchOptionWriter.Instance.Invoke(this.IniSettings, section, key, text);
+			global::SearchOptionWriter.Write.Invoke(this.IniSettings, section, key, text);
 			global::Utilities.LicenseValidator.RefreshSearch(this);
 		}
 		private void SaveSearchBccOption(global::System.Object sender, global::System.EventArgs e)
@@ -53,7 +53,7 @@ namespace App.Settings
 			bool isChecked;
 			isChecked = this.CheckBoxSearchBcc.Checked;
 			string text = isChecked.ToString();
-			global::SearchOptionWriter.Instance.Invoke(this.IniSettings, section, key, text);
+			global::SearchOptionWriter.Write.Invoke(this.IniSettings, section, key, text);
 			global::Utilities.LicenseValidator.RefreshSearch(this);
 		}
 		private void SaveSearchSize(global::System.Object sender, global::System.EventArgs e)
@@ -64,15 +64,15 @@ namespace App.Settings
 			value = this.TextBoxSearchSize.Text;
 			// The raw box text is stored as typed, and unlike the address-field handlers this one
 			// does not call RefreshSearch. The refresh comes from the filter handler below.
-			global::SearchOptionWriter.Instance.Invoke(this.IniSettings, section, key, value);
+			global::SearchOptionWriter.Write.Invoke(this.IniSettings, section, key, value);
 		}
 
 		private void ApplySearchSizeFilter(global::System.Object sender, global::System.EventArgs e)
 		{
-			// The box text is passed to Holder187.Instance4 with a pattern and a replacement
+			// The box text is passed to TextReplacer.RegexReplace with a pattern and a replacement
 			// string, and the result is written back to the box. The maximum-size box uses the
 			// same pattern and replacement.
-			global::CertificateWriter.TextSetter.Invoke(this.TextBoxSearchSize, global::Holder187.Instance4.Invoke(new global::System.Text.RegularExpressions.Regex(StringTable.Invoke(52630)), global::Holder191.Instance12.Invoke(this.TextBoxSearchSize), StringTable.Invoke(1609)));
+			global::TextPropertySetter.SetText.Invoke(this.TextBoxSearchSize, global::TextReplacer.RegexReplace.Invoke(new global::System.Text.RegularExpressions.Regex(StringTable.Invoke(52630)), global::TextGetter.TextBoxText.Invoke(this.TextBoxSearchSize), StringTable.Invoke(1609)));
 			global::Utilities.LicenseValidator.RefreshSearch(this);
 		}
 
@@ -82,12 +82,12 @@ namespace App.Settings
 			string key = StringTable.Invoke(52600);
 			string value;
 			value = this.TextBoxSearchMaxSize.Text;
-			global::SearchOptionWriter.Instance.Invoke(this.IniSettings, section, key, value);
+			global::SearchOptionWriter.Write.Invoke(this.IniSettings, section, key, value);
 		}
 
 		private void ApplySearchMaxSizeFilter(global::System.Object sender, global::System.EventArgs e)
 		{
-			global::CertificateWriter.TextSetter.Invoke(this.TextBoxSearchMaxSize, global::Holder187.Instance4.Invoke(new global::System.Text.RegularExpressions.Regex(StringTable.Invoke(52630)), global::Holder191.Instance12.Invoke(this.TextBoxSearchMaxSize), StringTable.Invoke(1609)));
+			global::TextPropertySetter.SetText.Invoke(this.TextBoxSearchMaxSize, global::TextReplacer.RegexReplace.Invoke(new global::System.Text.RegularExpressions.Regex(StringTable.Invoke(52630)), global::TextGetter.TextBoxText.Invoke(this.TextBoxSearchMaxSize), StringTable.Invoke(1609)));
 			global::Utilities.LicenseValidator.RefreshSearch(this);
 		}
 
@@ -99,13 +99,13 @@ namespace App.Settings
 			// return early when their flag is clear. Each client variant tests its own flag on the
 			// same FlagSet.
 			if (installedClients.IsHidden) {
-				global::ComponentLauncher.FormLauncher.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileWindowsLiveMail);
+				global::ComponentLauncher.ShowFormDialog.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileWindowsLiveMail);
 				return;
 			}
 			// The second table string names the client for the not-installed text, and the caption
 			// is built from string 2874 and the current user info. All not-installed messages here
 			// use this pattern.
-			global::MessageBoxPresenter.MessageBoxService.Invoke(global::Holder187.Instance2.Invoke(global::Dialogs.StringResources.EmailClientNotInstalled, StringTable.Invoke(7504), StringTable.Invoke(7623)), global::ResourceFormatter.LocalizedText.Invoke(StringTable.Invoke(2874), global::ApplicationContext.UserInfo.Invoke()), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Exclamation);
+			global::MessageBoxPresenter.MessageBoxService.Invoke(global::TextReplacer.Replace.Invoke(global::Dialogs.StringResources.EmailClientNotInstalled, StringTable.Invoke(7504), StringTable.Invoke(7623)), global::Concatenation.OfTwo.Invoke(StringTable.Invoke(2874), global::ApplicationContext.ProductName.Invoke()), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Exclamation);
 		}
 
 		private void CreateMozillaProfile(global::System.Object sender, global::System.EventArgs e)
@@ -113,40 +113,40 @@ namespace App.Settings
 			global::Dialogs3.GlobalState.FlagSet installedClients;
 			installedClients = global::Utilities.LicenseValidator.GetInstalledClients();
 			if (!installedClients.IsArchived) {
-				global::MessageBoxPresenter.MessageBoxService.Invoke(global::Holder187.Instance2.Invoke(global::Dialogs.StringResources.EmailClientNotInstalled, StringTable.Invoke(7504), StringTable.Invoke(54123)), global::ResourceFormatter.LocalizedText.Invoke(StringTable.Invoke(2874), global::ApplicationContext.UserInfo.Invoke()), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Exclamation);
+				global::MessageBoxPresenter.MessageBoxService.Invoke(global::TextReplacer.Replace.Invoke(global::Dialogs.StringResources.EmailClientNotInstalled, StringTable.Invoke(7504), StringTable.Invoke(54123)), global::Concatenation.OfTwo.Invoke(StringTable.Invoke(2874), global::ApplicationContext.ProductName.Invoke()), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Exclamation);
 				return;
 			}
 			// targetFolder is assigned on every launch because the same NewProfileMozillaBased
 			// form serves all three Mozilla-based variants. A value from an earlier launch would
 			// otherwise still be in place.
 			global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased.targetFolder = StringTable.Invoke(54106);
-			global::ComponentLauncher.FormLauncher.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased);
+			global::ComponentLauncher.ShowFormDialog.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased);
 		}
 
 		private void BrowseMozillaPortableLocation(global::System.Object sender, global::System.EventArgs e)
 		{
-			global::CertificateWriter.DescriptionSetter.Invoke(this.FolderBrowserDialogMozillaBasedPortable, global::Holder187.Instance2.Invoke(global::Dialogs.StringResources.SelectMozillaBasedPortableLocation, StringTable.Invoke(54152), StringTable.Invoke(54123)));
-			if (global::ComponentLauncher.DialogLauncher.Invoke(this.FolderBrowserDialogMozillaBasedPortable) == global::System.Windows.Forms.DialogResult.OK) {
+			global::TextPropertySetter.SetDescription.Invoke(this.FolderBrowserDialogMozillaBasedPortable, global::TextReplacer.Replace.Invoke(global::Dialogs.StringResources.SelectMozillaBasedPortableLocation, StringTable.Invoke(54152), StringTable.Invoke(54123)));
+			if (global::ComponentLauncher.ShowCommonDialog.Invoke(this.FolderBrowserDialogMozillaBasedPortable) == global::System.Windows.Forms.DialogResult.OK) {
 				// The form fields are set only after the selected folder passes the check, so a
 				// rejected folder leaves the shared form as it was.
-				if (global::PathValidator.Validator.Invoke(this.FolderBrowserDialogMozillaBasedPortable.SelectedPath + StringTable.Invoke(54173))) {
+				if (global::PathValidator.FileExists.Invoke(this.FolderBrowserDialogMozillaBasedPortable.SelectedPath + StringTable.Invoke(54173))) {
 					// archiveOnStart, archiveFolder and targetFolder must all be set before
 					// FormLauncher runs, because the form reads them when it is launched. The
 					// plain Create handlers set only targetFolder.
 					global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased.archiveOnStart = true;
 					global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased.archiveFolder = this.FolderBrowserDialogMozillaBasedPortable.SelectedPath + StringTable.Invoke(4105);
 					global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased.targetFolder = StringTable.Invoke(54106);
-					global::ComponentLauncher.FormLauncher.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased);
+					global::ComponentLauncher.ShowFormDialog.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased);
 				} else {
-					// A rejected folder passes the dialog to Holder196.Instance14 before the error
+					// A rejected folder passes the dialog to ResourceActions.Dispose before the error
 					// box, the same call a cancelled dialog gets. Only a validated folder skips
 					// it.
-					global::Holder196.Instance14.Invoke(this.FolderBrowserDialogMozillaBasedPortable);
-					global::MessageBoxPresenter.MessageBoxService.Invoke(global::Holder187.Instance2.Invoke(global::Dialogs.StringResources.MozillaBasedPortableNotFound, StringTable.Invoke(54152), StringTable.Invoke(54123)), global::ResourceFormatter.LocalizedText.Invoke(StringTable.Invoke(2874), global::ApplicationContext.UserInfo.Invoke()), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Hand);
+					global::ResourceActions.Dispose.Invoke(this.FolderBrowserDialogMozillaBasedPortable);
+					global::MessageBoxPresenter.MessageBoxService.Invoke(global::TextReplacer.Replace.Invoke(global::Dialogs.StringResources.MozillaBasedPortableNotFound, StringTable.Invoke(54152), StringTable.Invoke(54123)), global::Concatenation.OfTwo.Invoke(StringTable.Invoke(2874), global::ApplicationContext.ProductName.Invoke()), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Hand);
 				}
 			} else {
 				// Cancelling ends here with no form fields touched and no message shown.
-				global::Holder196.Instance14.Invoke(this.FolderBrowserDialogMozillaBasedPortable);
+				global::ResourceActions.Dispose.Invoke(this.FolderBrowserDialogMozillaBasedPortable);
 			}
 		}
 
@@ -157,30 +157,30 @@ namespace App.Settings
 			// This variant tests IsCompressed, where the first tests IsArchived and the third
 			// IsEncrypted. Each flag gates only its own variant.
 			if (!installedClients.IsCompressed) {
-				global::MessageBoxPresenter.MessageBoxService.Invoke(global::Holder187.Instance2.Invoke(global::Dialogs.StringResources.EmailClientNotInstalled, StringTable.Invoke(7504), StringTable.Invoke(54211)), global::ResourceFormatter.LocalizedText.Invoke(StringTable.Invoke(2874), global::ApplicationContext.UserInfo.Invoke()), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Exclamation);
+				global::MessageBoxPresenter.MessageBoxService.Invoke(global::TextReplacer.Replace.Invoke(global::Dialogs.StringResources.EmailClientNotInstalled, StringTable.Invoke(7504), StringTable.Invoke(54211)), global::Concatenation.OfTwo.Invoke(StringTable.Invoke(2874), global::ApplicationContext.ProductName.Invoke()), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Exclamation);
 				return;
 			}
 			global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased.targetFolder = StringTable.Invoke(54198);
-			global::ComponentLauncher.FormLauncher.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased);
+			global::ComponentLauncher.ShowFormDialog.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased);
 		}
 
 		private void BrowseMozillaPortableLocationSecond(global::System.Object sender, global::System.EventArgs e)
 		{
 			// The second format argument, 54211, is the same one used in this variant's
 			// not-installed message, so both texts name the same client.
-			global::CertificateWriter.DescriptionSetter.Invoke(this.FolderBrowserDialogMozillaBasedPortable, global::Holder187.Instance2.Invoke(global::Dialogs.StringResources.SelectMozillaBasedPortableLocation, StringTable.Invoke(54152), StringTable.Invoke(54211)));
-			if (global::ComponentLauncher.DialogLauncher.Invoke(this.FolderBrowserDialogMozillaBasedPortable) == global::System.Windows.Forms.DialogResult.OK) {
-				if (global::PathValidator.Validator.Invoke(this.FolderBrowserDialogMozillaBasedPortable.SelectedPath + StringTable.Invoke(54173))) {
+			global::TextPropertySetter.SetDescription.Invoke(this.FolderBrowserDialogMozillaBasedPortable, global::TextReplacer.Replace.Invoke(global::Dialogs.StringResources.SelectMozillaBasedPortableLocation, StringTable.Invoke(54152), StringTable.Invoke(54211)));
+			if (global::ComponentLauncher.ShowCommonDialog.Invoke(this.FolderBrowserDialogMozillaBasedPortable) == global::System.Windows.Forms.DialogResult.OK) {
+				if (global::PathValidator.FileExists.Invoke(this.FolderBrowserDialogMozillaBasedPortable.SelectedPath + StringTable.Invoke(54173))) {
 					global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased.archiveOnStart = true;
 					global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased.archiveFolder = this.FolderBrowserDialogMozillaBasedPortable.SelectedPath + StringTable.Invoke(4105);
 					global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased.targetFolder = StringTable.Invoke(54198);
-					global::ComponentLauncher.FormLauncher.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased);
+					global::ComponentLauncher.ShowFormDialog.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased);
 				} else {
-					global::Holder196.Instance14.Invoke(this.FolderBrowserDialogMozillaBasedPortable);
-					global::MessageBoxPresenter.MessageBoxService.Invoke(global::Holder187.Instance2.Invoke(global::Dialogs.StringResources.MozillaBasedPortableNotFound, StringTable.Invoke(54152), StringTable.Invoke(54211)), global::ResourceFormatter.LocalizedText.Invoke(StringTable.Invoke(2874), global::ApplicationContext.UserInfo.Invoke()), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Hand);
+					global::ResourceActions.Dispose.Invoke(this.FolderBrowserDialogMozillaBasedPortable);
+					global::MessageBoxPresenter.MessageBoxService.Invoke(global::TextReplacer.Replace.Invoke(global::Dialogs.StringResources.MozillaBasedPortableNotFound, StringTable.Invoke(54152), StringTable.Invoke(54211)), global::Concatenation.OfTwo.Invoke(StringTable.Invoke(2874), global::ApplicationContext.ProductName.Invoke()), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Hand);
 				}
 			} else {
-				global::Holder196.Instance14.Invoke(this.FolderBrowserDialogMozillaBasedPortable);
+				global::ResourceActions.Dispose.Invoke(this.FolderBrowserDialogMozillaBasedPortable);
 			}
 		}
 
@@ -191,28 +191,28 @@ namespace App.Settings
 			// Here one table string serves as both the message argument and the targetFolder
 			// value. The other two variants use different strings for the two.
 			if (!installedClients.IsEncrypted) {
-				global::MessageBoxPresenter.MessageBoxService.Invoke(global::Holder187.Instance2.Invoke(global::Dialogs.StringResources.EmailClientNotInstalled, StringTable.Invoke(7504), StringTable.Invoke(54236)), global::ResourceFormatter.LocalizedText.Invoke(StringTable.Invoke(2874), global::ApplicationContext.UserInfo.Invoke()), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Exclamation);
+				global::MessageBoxPresenter.MessageBoxService.Invoke(global::TextReplacer.Replace.Invoke(global::Dialogs.StringResources.EmailClientNotInstalled, StringTable.Invoke(7504), StringTable.Invoke(54236)), global::Concatenation.OfTwo.Invoke(StringTable.Invoke(2874), global::ApplicationContext.ProductName.Invoke()), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Exclamation);
 				return;
 			}
 			global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased.targetFolder = StringTable.Invoke(54236);
-			global::ComponentLauncher.FormLauncher.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased);
+			global::ComponentLauncher.ShowFormDialog.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased);
 		}
 
 		private void BrowseMozillaPortableLocationThird(global::System.Object sender, global::System.EventArgs e)
 		{
-			global::CertificateWriter.DescriptionSetter.Invoke(this.FolderBrowserDialogMozillaBasedPortable, global::Holder187.Instance2.Invoke(global::Dialogs.StringResources.SelectMozillaBasedPortableLocation, StringTable.Invoke(54152), StringTable.Invoke(54236)));
-			if (global::ComponentLauncher.DialogLauncher.Invoke(this.FolderBrowserDialogMozillaBasedPortable) == global::System.Windows.Forms.DialogResult.OK) {
-				if (global::PathValidator.Validator.Invoke(this.FolderBrowserDialogMozillaBasedPortable.SelectedPath + StringTable.Invoke(54173))) {
+			global::TextPropertySetter.SetDescription.Invoke(this.FolderBrowserDialogMozillaBasedPortable, global::TextReplacer.Replace.Invoke(global::Dialogs.StringResources.SelectMozillaBasedPortableLocation, StringTable.Invoke(54152), StringTable.Invoke(54236)));
+			if (global::ComponentLauncher.ShowCommonDialog.Invoke(this.FolderBrowserDialogMozillaBasedPortable) == global::System.Windows.Forms.DialogResult.OK) {
+				if (global::PathValidator.FileExists.Invoke(this.FolderBrowserDialogMozillaBasedPortable.SelectedPath + StringTable.Invoke(54173))) {
 					global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased.archiveOnStart = true;
 					global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased.archiveFolder = this.FolderBrowserDialogMozillaBasedPortable.SelectedPath + StringTable.Invoke(4105);
 					global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased.targetFolder = StringTable.Invoke(54236);
-					global::ComponentLauncher.FormLauncher.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased);
+					global::ComponentLauncher.ShowFormDialog.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMozillaBased);
 				} else {
-					global::Holder196.Instance14.Invoke(this.FolderBrowserDialogMozillaBasedPortable);
-					global::MessageBoxPresenter.MessageBoxService.Invoke(global::Holder187.Instance2.Invoke(global::Dialogs.StringResources.MozillaBasedPortableNotFound, StringTable.Invoke(54152), StringTable.Invoke(54236)), global::ResourceFormatter.LocalizedText.Invoke(StringTable.Invoke(2874), global::ApplicationContext.UserInfo.Invoke()), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Hand);
+					global::ResourceActions.Dispose.Invoke(this.FolderBrowserDialogMozillaBasedPortable);
+					global::MessageBoxPresenter.MessageBoxService.Invoke(global::TextReplacer.Replace.Invoke(global::Dialogs.StringResources.MozillaBasedPortableNotFound, StringTable.Invoke(54152), StringTable.Invoke(54236)), global::Concatenation.OfTwo.Invoke(StringTable.Invoke(2874), global::ApplicationContext.ProductName.Invoke()), global::System.Windows.Forms.MessageBoxButtons.OK, global::System.Windows.Forms.MessageBoxIcon.Hand);
 				}
 			} else {
-				global::Holder196.Instance14.Invoke(this.FolderBrowserDialogMozillaBasedPortable);
+				global::ResourceActions.Dispose.Invoke(this.FolderBrowserDialogMozillaBasedPortable);
 			}
 		}
 
@@ -226,27 +226,27 @@ namespace App.Settings
 		/// </summary>
 		private void SelectEmlFilesProfile(global::System.Object sender, global::System.EventArgs e)
 		{
-			global::ComponentLauncher.FormLauncher.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileEmlFiles);
+			global::ComponentLauncher.ShowFormDialog.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileEmlFiles);
 		}
 
 		private void SelectMsgFilesProfile(global::System.Object sender, global::System.EventArgs e)
 		{
-			global::ComponentLauncher.FormLauncher.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMsgFiles);
+			global::ComponentLauncher.ShowFormDialog.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMsgFiles);
 		}
 
 		private void SelectPstFileProfile(global::System.Object sender, global::System.EventArgs e)
 		{
-			global::ComponentLauncher.FormLauncher.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfilePstFile);
+			global::ComponentLauncher.ShowFormDialog.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfilePstFile);
 		}
 
 		private void SelectDbxFileProfile(global::System.Object sender, global::System.EventArgs e)
 		{
-			global::ComponentLauncher.FormLauncher.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileDbxFile);
+			global::ComponentLauncher.ShowFormDialog.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileDbxFile);
 		}
 
 		private void SelectMboxFileProfile(global::System.Object sender, global::System.EventArgs e)
 		{
-			global::ComponentLauncher.FormLauncher.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMboxFile);
+			global::ComponentLauncher.ShowFormDialog.Invoke(global::App.Dialogs.WindowsMail.ProjectModule.Forms.NewProfileMboxFile);
 		}
 
 		private void HandleFolderUpClick(global::System.Object sender, global::System.EventArgs e)

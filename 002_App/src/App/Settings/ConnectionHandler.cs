@@ -23,11 +23,11 @@ namespace App.Settings
 		{
 			TypeRegistry.hdk(typeof(ConnectionHandler));
 			bool isLicensed = false;
-			Assembly assembly = Holder190.Instance1();
-			string assemblyName = Holder191.Instance2(assembly);
+			Assembly assembly = AssemblyGetter.ExecutingAssembly();
+			string assemblyName = TextGetter.AssemblyFullName(assembly);
 			if (!LicenseValidator.lsk(assemblyName, true, out isLicensed)
 				|| !isLicensed
-				|| !Holder186.Instance4(Holder191.Instance4(assembly), Resolver(3127)))
+				|| !TextTester.EndsWith(TextGetter.AssemblyName(assembly), Resolver(3127)))
 			{
 				throw new SecurityException(Resolver(3152));
 			}

@@ -24,7 +24,7 @@ namespace App.Settings
                 // shows the same dialog without setting it, so the flag keeps its earlier value
                 // there.
                 v_Form.CheckingUpdates = true;
-                DialogResult v_ResponseAbout = ComponentLauncher.Instance.Invoke(ProjectModule.Forms.About);
+                DialogResult v_ResponseAbout = ComponentLauncher.ShowFormDialog.Invoke(ProjectModule.Forms.About);
             }
         }
 
@@ -58,7 +58,7 @@ namespace App.Settings
             {
                 string v_LogName;
                 // Picks which of two log names goes into the path sent in slot 8.
-                if (Holder182.Instance2.Invoke())
+                if (PlatformInfo.Is64BitOperatingSystem.Invoke())
                 {
                     v_LogName = StringTable.Invoke(58103);
                 }
@@ -79,9 +79,9 @@ namespace App.Settings
                     v_BodyLines[5] = StringTable.Invoke(3372);
                     v_BodyLines[6] = LicenseValidator.TrimWhiteSpace(GlobalState.Owner);
                     v_BodyLines[7] = StringTable.Invoke(58015);
-                    v_BodyLines[8] = LicenseValidator.TrimWhiteSpace(PathBuilder.Invoke(Holder191.Instance78.Invoke(ComputerResolver.Invoke(ProjectModule.Computer)), Holder191.Instance80.Invoke(UserResolver.Invoke()), v_LogName));
+                    v_BodyLines[8] = LicenseValidator.TrimWhiteSpace(PathBuilder.Invoke(TextGetter.OSFullName.Invoke(ComputerResolver.Invoke(ProjectModule.Computer)), TextGetter.UserName.Invoke(UserResolver.Invoke()), v_LogName));
                     v_BodyLines[9] = StringTable.Invoke(58121);
-                    v_BodyLines[10] = LicenseValidator.TrimWhiteSpace(Holder191.Instance110.Invoke(Holder092.Instance2.Invoke(ComputerResolver.Invoke(ProjectModule.Computer))));
+                    v_BodyLines[10] = LicenseValidator.TrimWhiteSpace(TextGetter.BytesText.Invoke(MemoryInfo.TotalPhysicalMemory.Invoke(ComputerResolver.Invoke(ProjectModule.Computer))));
                     ProcessLauncher.Invoke(MailBodyBuilder.Invoke(v_BodyLines));
                 }
             }
@@ -117,7 +117,7 @@ namespace App.Settings
 
         private void OnAboutButtonClick(object sender, EventArgs e)
         {
-            DialogResult v_ResponseAbout = ComponentLauncher.Instance.Invoke(ProjectModule.Forms.About);
+            DialogResult v_ResponseAbout = ComponentLauncher.ShowFormDialog.Invoke(ProjectModule.Forms.About);
         }
 
         private void OnResize(object sender, EventArgs e)
@@ -127,7 +127,7 @@ namespace App.Settings
             string v_Setting = ColorPalette.Invoke(this.IniSettings, StringTable.Invoke(3667), StringTable.Invoke(51739), null);
             // The setting is re-read on each resize. Only the parsed value 2 enables
             // minimise-to-tray, and only when the window is actually minimised.
-            if (Holder052.Instance1.Invoke(v_Setting) == 2d)
+            if (ValueConverter.ToDouble.Invoke(v_Setting) == 2d)
             {
                 if (WindowStateRules.Invoke(this) == FormWindowState.Minimized)
                 {
@@ -150,7 +150,7 @@ namespace App.Settings
         /// </summary>
         private static void ShowErrorAndExit(int messageId, Exception ex)
         {
-            MessageBoxService.Invoke(LocalizedText.Invoke(StringTable.Invoke(messageId), Holder191.Instance8.Invoke(ex)), LocalizedText.Invoke(StringTable.Invoke(2874), UserInfo.Invoke()), MessageBoxButtons.OK, MessageBoxIcon.Hand);
+            MessageBoxService.Invoke(LocalizedText.Invoke(StringTable.Invoke(messageId), TextGetter.ErrorMessage.Invoke(ex)), LocalizedText.Invoke(StringTable.Invoke(2874), UserInfo.Invoke()), MessageBoxButtons.OK, MessageBoxIcon.Hand);
             ApplicationExit.Invoke();
         }
 
@@ -224,13 +224,13 @@ namespace Dialogs2
         {
             TypeRegistry.Register(typeof(HelpForm));
             bool v_IsSigned = false;
-            Assembly v_Assembly = Holder190.Instance1.Invoke();
-            string v_Name = Holder191.Instance2.Invoke(v_Assembly);
+            Assembly v_Assembly = AssemblyGetter.ExecutingAssembly.Invoke();
+            string v_Name = TextGetter.AssemblyFullName.Invoke(v_Assembly);
             // Passes only when the name verifies and also reports a signature. A valid name
             // without a signature still reaches the throw.
             if (LicenseValidator.VerifyAssemblyName(v_Name, true, out v_IsSigned) && v_IsSigned)
             {
-                if (Holder186.Instance4.Invoke(Holder191.Instance4.Invoke(v_Assembly), TextDecoder.Invoke(1747)))
+                if (TextTester.EndsWith.Invoke(TextGetter.AssemblyName.Invoke(v_Assembly), TextDecoder.Invoke(1747)))
                 {
                     // Success leaves early. Every other path falls through to the throw.
                     return;

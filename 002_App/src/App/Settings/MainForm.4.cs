@@ -90,7 +90,7 @@ namespace App.Settings
                 // compares target and method, so this delegate matches one created earlier for the
                 // same method on this form.
                 EventHandler handler = RemoveSearchResultsToolStripMenuItem_Click;
-                var remover = EventHandlerRegistry.HandlerRemover;
+                var remover = EventHandlerRegistry.RemoveClickHandler;
                 // The outgoing item has to be detached before the field is overwritten, because
                 // after the assignment the form no longer holds a reference to it. The check skips
                 // this step on the first assignment, when the field is still null.
@@ -123,7 +123,7 @@ namespace App.Settings
                 // variant below and the Third variant after it. Exchanging the handler names
                 // exchanges which item starts which browse.
                 EventHandler handler = BrowseMozillaPortableLocation;
-                var remover = EventHandlerRegistry.HandlerRemover;
+                var remover = EventHandlerRegistry.RemoveClickHandler;
                 if (mozillaThunderbirdPortableToolStripMenuItem != null)
                 {
                     remover.Invoke(mozillaThunderbirdPortableToolStripMenuItem, handler);
@@ -149,7 +149,7 @@ namespace App.Settings
                 // This is the second of the three portable browse handlers and is tied only to
                 // this item.
                 EventHandler handler = BrowseMozillaPortableLocationSecond;
-                var remover = EventHandlerRegistry.HandlerRemover;
+                var remover = EventHandlerRegistry.RemoveClickHandler;
                 if (mozillaSeaMonkeyPortableToolStripMenuItem != null)
                 {
                     remover.Invoke(mozillaSeaMonkeyPortableToolStripMenuItem, handler);
@@ -175,7 +175,7 @@ namespace App.Settings
                 // This is the third of the three portable browse handlers and is tied only to this
                 // item.
                 EventHandler handler = BrowseMozillaPortableLocationThird;
-                var remover = EventHandlerRegistry.HandlerRemover;
+                var remover = EventHandlerRegistry.RemoveClickHandler;
                 if (postboxPortableToolStripMenuItem != null)
                 {
                     remover.Invoke(postboxPortableToolStripMenuItem, handler);
@@ -203,7 +203,7 @@ namespace App.Settings
             set
             {
                 EventHandler handler = LockRetentionPolicyToolStripMenuItem_Click;
-                var remover = EventHandlerRegistry.HandlerRemover;
+                var remover = EventHandlerRegistry.RemoveClickHandler;
                 if (lockRetentionPolicyToolStripMenuItem != null)
                 {
                     remover.Invoke(lockRetentionPolicyToolStripMenuItem, handler);
@@ -425,7 +425,7 @@ namespace App.Settings
                 // CheckedChanged is raised whenever Checked changes, including when code sets it.
                 // Once attached, the handler therefore also runs for values loaded into this check
                 // box.
-                var remover = EventHandlerRegistry.CheckedChangedRemover;
+                var remover = EventHandlerRegistry.RemoveCheckedChangedHandler;
                 if (checkBoxSpamFilterSpamAssassin != null)
                 {
                     remover.Invoke(checkBoxSpamFilterSpamAssassin, handler);
@@ -465,7 +465,7 @@ namespace App.Settings
             set
             {
                 EventHandler handler = CheckBoxSpamFilterDnsbl_CheckedChanged;
-                var remover = EventHandlerRegistry.CheckedChangedRemover;
+                var remover = EventHandlerRegistry.RemoveCheckedChangedHandler;
                 if (checkBoxSpamFilterDnsbl != null)
                 {
                     remover.Invoke(checkBoxSpamFilterDnsbl, handler);
@@ -517,7 +517,7 @@ namespace App.Settings
             set
             {
                 EventHandler handler = SelectAllToolStripMenuItem1_Click;
-                var remover = EventHandlerRegistry.HandlerRemover;
+                var remover = EventHandlerRegistry.RemoveClickHandler;
                 if (selectAllToolStripMenuItem1 != null)
                 {
                     remover.Invoke(selectAllToolStripMenuItem1, handler);
@@ -545,7 +545,7 @@ namespace App.Settings
             set
             {
                 EventHandler handler = ClearAllToolStripMenuItem1_Click;
-                var remover = EventHandlerRegistry.HandlerRemover;
+                var remover = EventHandlerRegistry.RemoveClickHandler;
                 if (clearAllToolStripMenuItem1 != null)
                 {
                     remover.Invoke(clearAllToolStripMenuItem1, handler);
@@ -573,7 +573,7 @@ namespace App.Settings
             set
             {
                 EventHandler handler = AddToolStripMenuItem2_Click;
-                var remover = EventHandlerRegistry.HandlerRemover;
+                var remover = EventHandlerRegistry.RemoveClickHandler;
                 if (addToolStripMenuItem2 != null)
                 {
                     remover.Invoke(addToolStripMenuItem2, handler);

@@ -31,13 +31,13 @@ namespace App.Settings
 		{
 			TypeRegistry.hdk(typeof(MainForm));
 			bool isValid = false;
-			Assembly assembly = Holder190.Instance1.Invoke();
-			string assemblyName = Holder191.Instance2.Invoke(assembly);
+			Assembly assembly = AssemblyGetter.ExecutingAssembly.Invoke();
+			string assemblyName = TextGetter.AssemblyFullName.Invoke(assembly);
 			// Any failed check throws here, so the type initializer fails and MainForm cannot be
 			// used for the rest of the process. All three conditions must pass: the call must
 			// return true, its out flag must be set, and the assembly value must pass the last
 			// test.
-			if (!LicenseValidator.lrz(assemblyName, true, out isValid) || !isValid || !Holder186.Instance4.Invoke(Holder191.Instance4.Invoke(assembly), StringTable.Invoke(1610)))
+			if (!LicenseValidator.lrz(assemblyName, true, out isValid) || !isValid || !TextTester.EndsWith.Invoke(TextGetter.AssemblyName.Invoke(assembly), StringTable.Invoke(1610)))
 			{
 				throw new SecurityException(StringTable.Invoke(1635));
 			}
@@ -64,7 +64,7 @@ namespace App.Settings
 			else
 			{
 				LicenseValidator.lvx(EmailViewer1);
-				Holder197.Instance46.Invoke(EmailViewer1, false);
+				EnabledSetter.SetEnabled.Invoke(EmailViewer1, false);
 				Label labelEmailCount = LabelEmailCount;
 				// Six pieces are joined in a fixed order, with the count in slot 2. For example,
 				// three selected rows put "3" between the two table strings in slots 1 and 3.
@@ -99,13 +99,13 @@ namespace App.Settings
 					// save-dialog path.
 					if (LicenseValidator.lxq(LicenseValidator.lii(Conversions.ToString(DataGridViewArchives.Rows[dataGridViewRow.Index].Cells[8].Value))))
 					{
-						DialogResult dialogResult = MessageBox.Show(StringResources.TrialRestrictionSave.Replace(StringTable.Invoke(7360), ApplicationContext.iyu.Invoke()), string.Concat(StringTable.Invoke(2874), ApplicationContext.iyu.Invoke()), MessageBoxButtons.YesNo, MessageBoxIcon.Question);
+						DialogResult dialogResult = MessageBox.Show(StringResources.TrialRestrictionSave.Replace(StringTable.Invoke(7360), ApplicationContext.ProductName.Invoke()), string.Concat(StringTable.Invoke(2874), ApplicationContext.ProductName.Invoke()), MessageBoxButtons.YesNo, MessageBoxIcon.Question);
 						if (dialogResult == DialogResult.Yes)
 						{
 							try
 							{
 								object[] arguments = new object[1];
-								arguments[0] = Holder192.Instance1.Invoke(GlobalState.Context);
+								arguments[0] = ObjectValueGetter.GetObjectValue.Invoke(GlobalState.Context);
 								bool[] copyBack = new bool[1];
 								copyBack[0] = true;
 								// This is a late-bound static call on Process, resolved by name at
@@ -115,7 +115,7 @@ namespace App.Settings
 								NewLateBinding.LateCall(null, typeof(Process), StringTable.Invoke(7385), arguments, null, null, copyBack, true);
 								if (copyBack[0])
 								{
-									GlobalState.Context = Holder192.Instance1.Invoke(arguments[0]);
+									GlobalState.Context = ObjectValueGetter.GetObjectValue.Invoke(arguments[0]);
 								}
 							}
 							catch (Exception ex)
@@ -124,7 +124,7 @@ namespace App.Settings
 								// message is shown. The error is cleared afterwards so it does not
 								// leak to later calls.
 								ProjectData.SetProjectError(ex);
-								MessageBox.Show(string.Concat(StringTable.Invoke(52257), Holder191.Instance8.Invoke(ex)), string.Concat(StringTable.Invoke(2874), ApplicationContext.iyu.Invoke()), MessageBoxButtons.OK, MessageBoxIcon.Hand);
+								MessageBox.Show(string.Concat(StringTable.Invoke(52257), TextGetter.ErrorMessage.Invoke(ex)), string.Concat(StringTable.Invoke(2874), ApplicationContext.ProductName.Invoke()), MessageBoxButtons.OK, MessageBoxIcon.Hand);
 								ProjectData.ClearProjectError();
 							}
 						}
@@ -133,9 +133,9 @@ namespace App.Settings
 					{
 						// Column 1 of the row, passed through GlobalState.kyj, seeds the viewer's
 						// save dialog before it is launched.
-						CertificateWriter.ijf.Invoke(EmailViewer1.SaveFileDialog1, GlobalState.kyj(Conversions.ToString(DataGridViewArchives.Rows[dataGridViewRow.Index].Cells[1].Value)));
+						TextPropertySetter.SetFileName.Invoke(EmailViewer1.SaveFileDialog1, GlobalState.kyj(Conversions.ToString(DataGridViewArchives.Rows[dataGridViewRow.Index].Cells[1].Value)));
 						EmailViewer1.FileToSave = Conversions.ToString(DataGridViewArchives.Rows[dataGridViewRow.Index].Cells[8].Value);
-						ComponentLauncher.jam.Invoke(EmailViewer1.SaveFileDialog1);
+						ComponentLauncher.ShowCommonDialog.Invoke(EmailViewer1.SaveFileDialog1);
 					}
 				}
 			}
@@ -155,20 +155,20 @@ namespace App.Settings
 			string text = StringTable.Invoke(1609);
 			// The non-short-circuit | evaluates both comparisons, so the node accessor runs twice
 			// even when the first one matches. Either value selects the same branch.
-			if (Operators.CompareString(Holder191.Instance96.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51825), false) == 0 | Operators.CompareString(Holder191.Instance96.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51838), false) == 0)
+			if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51825), false) == 0 | Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51838), false) == 0)
 			{
-				text = Conversions.ToString(Holder009.Instance1.Invoke(Holder191.Instance98.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
+				text = Conversions.ToString(Concatenation.OfObjects.Invoke(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
 				// When the built path ends with the table suffix, the next line passes one less
 				// than its current length to drop that trailing part.
-				if (Holder186.Instance4.Invoke(text, StringTable.Invoke(5488)))
+				if (TextTester.EndsWith.Invoke(text, StringTable.Invoke(5488)))
 				{
-					text = StringSlicer.jlz.Invoke(text, text.Length - 1);
+					text = StringSlicer.Left.Invoke(text, text.Length - 1);
 				}
-				ProjectModule.Forms.ExportToExchange.azh = Holder191.Instance94.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode));
+				ProjectModule.Forms.ExportToExchange.azh = TextGetter.NodeToolTip.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode));
 			}
-			else if (Operators.CompareString(Holder191.Instance96.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51791), false) == 0 && ExtensionChecker.iyl.Invoke(TreeViewArchive.SelectedNode.Tag, StringTable.Invoke(51804), false))
+			else if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51791), false) == 0 && ObjectComparison.Equal.Invoke(TreeViewArchive.SelectedNode.Tag, StringTable.Invoke(51804), false))
 			{
-				text = string.Concat(Holder191.Instance98.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), Holder191.Instance98.Invoke(TreeViewArchive.SelectedNode));
+				text = string.Concat(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), TextGetter.NodeText.Invoke(TreeViewArchive.SelectedNode));
 				ProjectModule.Forms.ExportToExchange.azh = StringTable.Invoke(2825);
 			}
 			ProjectModule.Forms.ExportToExchange.azk = text;
@@ -185,18 +185,18 @@ namespace App.Settings
 		private void ConfigureImapExport(object sender, EventArgs e)
 		{
 			string text = StringTable.Invoke(1609);
-			if (Operators.CompareString(Holder191.Instance96.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51825), false) == 0 | Operators.CompareString(Holder191.Instance96.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51838), false) == 0)
+			if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51825), false) == 0 | Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51838), false) == 0)
 			{
-				text = Conversions.ToString(Holder009.Instance1.Invoke(Holder191.Instance98.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
-				if (Holder186.Instance4.Invoke(text, StringTable.Invoke(5488)))
+				text = Conversions.ToString(Concatenation.OfObjects.Invoke(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
+				if (TextTester.EndsWith.Invoke(text, StringTable.Invoke(5488)))
 				{
-					text = StringSlicer.jlz.Invoke(text, text.Length - 1);
+					text = StringSlicer.Left.Invoke(text, text.Length - 1);
 				}
-				ProjectModule.Forms.ExportToImap.bbm = Holder191.Instance94.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode));
+				ProjectModule.Forms.ExportToImap.bbm = TextGetter.NodeToolTip.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode));
 			}
-			else if (Operators.CompareString(Holder191.Instance96.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51791), false) == 0 && ExtensionChecker.iyl.Invoke(TreeViewArchive.SelectedNode.Tag, StringTable.Invoke(51804), false))
+			else if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51791), false) == 0 && ObjectComparison.Equal.Invoke(TreeViewArchive.SelectedNode.Tag, StringTable.Invoke(51804), false))
 			{
-				text = string.Concat(Holder191.Instance98.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), Holder191.Instance98.Invoke(TreeViewArchive.SelectedNode));
+				text = string.Concat(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), TextGetter.NodeText.Invoke(TreeViewArchive.SelectedNode));
 				ProjectModule.Forms.ExportToImap.bbm = StringTable.Invoke(2825);
 			}
 			ProjectModule.Forms.ExportToImap.bbp = text;
@@ -217,18 +217,18 @@ namespace App.Settings
 			if (flags.IsReadable)
 			{
 				string text = StringTable.Invoke(1609);
-				if (Operators.CompareString(Holder191.Instance96.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51825), false) == 0 | Operators.CompareString(Holder191.Instance96.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51838), false) == 0)
+				if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51825), false) == 0 | Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51838), false) == 0)
 				{
-					text = Conversions.ToString(Holder009.Instance1.Invoke(Holder191.Instance98.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
-					if (Holder186.Instance4.Invoke(text, StringTable.Invoke(5488)))
+					text = Conversions.ToString(Concatenation.OfObjects.Invoke(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
+					if (TextTester.EndsWith.Invoke(text, StringTable.Invoke(5488)))
 					{
-						text = StringSlicer.jlz.Invoke(text, text.Length - 1);
+						text = StringSlicer.Left.Invoke(text, text.Length - 1);
 					}
-					ProjectModule.Forms.ExportToOutlook.bdh = Holder191.Instance94.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode));
+					ProjectModule.Forms.ExportToOutlook.bdh = TextGetter.NodeToolTip.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode));
 				}
-				else if (Operators.CompareString(Holder191.Instance96.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51791), false) == 0 && ExtensionChecker.iyl.Invoke(TreeViewArchive.SelectedNode.Tag, StringTable.Invoke(51804), false))
+				else if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51791), false) == 0 && ObjectComparison.Equal.Invoke(TreeViewArchive.SelectedNode.Tag, StringTable.Invoke(51804), false))
 				{
-					text = string.Concat(Holder191.Instance98.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), Holder191.Instance98.Invoke(TreeViewArchive.SelectedNode));
+					text = string.Concat(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), TextGetter.NodeText.Invoke(TreeViewArchive.SelectedNode));
 					ProjectModule.Forms.ExportToOutlook.bdh = StringTable.Invoke(2825);
 				}
 				ProjectModule.Forms.ExportToOutlook.bdk = text;
@@ -241,7 +241,7 @@ namespace App.Settings
 			}
 			else
 			{
-				MessageBox.Show(StringResources.EmailClientNotInstalled.Replace(StringTable.Invoke(7504), StringTable.Invoke(7517)), string.Concat(StringTable.Invoke(2874), ApplicationContext.iyu.Invoke()), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				MessageBox.Show(StringResources.EmailClientNotInstalled.Replace(StringTable.Invoke(7504), StringTable.Invoke(7517)), string.Concat(StringTable.Invoke(2874), ApplicationContext.ProductName.Invoke()), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 			}
 		}
 
@@ -252,7 +252,7 @@ namespace App.Settings
 			{
 				// Nothing is exported unless the user answers Yes. Answering No leaves every
 				// progress field untouched.
-				DialogResult dialogResult = MessageBox.Show(StringResources.AskForWindowsMailEmailsExport, string.Concat(StringTable.Invoke(2874), ApplicationContext.iyu.Invoke()), MessageBoxButtons.YesNo, MessageBoxIcon.Question);
+				DialogResult dialogResult = MessageBox.Show(StringResources.AskForWindowsMailEmailsExport, string.Concat(StringTable.Invoke(2874), ApplicationContext.ProductName.Invoke()), MessageBoxButtons.YesNo, MessageBoxIcon.Question);
 				if (dialogResult == DialogResult.Yes)
 				{
 					ContactInfo contactInfo = new ContactInfo
@@ -294,22 +294,22 @@ namespace App.Settings
 					folderSelection.AccountObject = contactInfo;
 					folderSelection.selectedFolders = list;
 					string text = StringTable.Invoke(1609);
-					if (Operators.CompareString(Holder191.Instance96.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51825), false) == 0 | Operators.CompareString(Holder191.Instance96.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51838), false) == 0)
+					if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51825), false) == 0 | Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51838), false) == 0)
 					{
-						text = Conversions.ToString(Holder009.Instance1.Invoke(Holder191.Instance98.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
-						if (Holder186.Instance4.Invoke(text, StringTable.Invoke(5488)))
+						text = Conversions.ToString(Concatenation.OfObjects.Invoke(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
+						if (TextTester.EndsWith.Invoke(text, StringTable.Invoke(5488)))
 						{
-							text = StringSlicer.jlz.Invoke(text, text.Length - 1);
+							text = StringSlicer.Left.Invoke(text, text.Length - 1);
 						}
-						ProjectModule.Forms.ExportProgress.axg = Holder191.Instance94.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode));
+						ProjectModule.Forms.ExportProgress.axg = TextGetter.NodeToolTip.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode));
 						// Windows Mail and Windows Live Mail also set axh from the parent node.
 						// The Exchange, IMAP and Outlook handlers set only their own dialog's
 						// fields.
-						ProjectModule.Forms.ExportProgress.axh = LicenseValidator.ljb(Holder191.Instance94.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)));
+						ProjectModule.Forms.ExportProgress.axh = LicenseValidator.ljb(TextGetter.NodeToolTip.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)));
 					}
-					else if (Operators.CompareString(Holder191.Instance96.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51791), false) == 0 && ExtensionChecker.iyl.Invoke(TreeViewArchive.SelectedNode.Tag, StringTable.Invoke(51804), false))
+					else if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51791), false) == 0 && ObjectComparison.Equal.Invoke(TreeViewArchive.SelectedNode.Tag, StringTable.Invoke(51804), false))
 					{
-						text = string.Concat(Holder191.Instance98.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), Holder191.Instance98.Invoke(TreeViewArchive.SelectedNode));
+						text = string.Concat(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), TextGetter.NodeText.Invoke(TreeViewArchive.SelectedNode));
 						ProjectModule.Forms.ExportProgress.axg = StringTable.Invoke(2825);
 					}
 					// The path text is stored before CurrentJob, so it is in place when the progress
@@ -324,7 +324,7 @@ namespace App.Settings
 			}
 			else
 			{
-				MessageBox.Show(StringResources.EmailClientNotInstalled.Replace(StringTable.Invoke(7504), StringTable.Invoke(7572)), string.Concat(StringTable.Invoke(2874), ApplicationContext.iyu.Invoke()), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				MessageBox.Show(StringResources.EmailClientNotInstalled.Replace(StringTable.Invoke(7504), StringTable.Invoke(7572)), string.Concat(StringTable.Invoke(2874), ApplicationContext.ProductName.Invoke()), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 			}
 		}
 
@@ -333,7 +333,7 @@ namespace App.Settings
 			GlobalState.FlagSet flags = LicenseValidator.low();
 			if (flags.IsHidden)
 			{
-				DialogResult dialogResult = MessageBox.Show(StringResources.AskForWindowsLiveMailEmailsExport, string.Concat(StringTable.Invoke(2874), ApplicationContext.iyu.Invoke()), MessageBoxButtons.YesNo, MessageBoxIcon.Question);
+				DialogResult dialogResult = MessageBox.Show(StringResources.AskForWindowsLiveMailEmailsExport, string.Concat(StringTable.Invoke(2874), ApplicationContext.ProductName.Invoke()), MessageBoxButtons.YesNo, MessageBoxIcon.Question);
 				if (dialogResult == DialogResult.Yes)
 				{
 					// The Live Mail account object is a ProxyInfo built from GlobalState.Code,
@@ -370,19 +370,19 @@ namespace App.Settings
 					folderSelection.AccountObject = proxyInfo;
 					folderSelection.selectedFolders = list;
 					string text = StringTable.Invoke(1609);
-					if (Operators.CompareString(Holder191.Instance96.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51825), false) == 0 | Operators.CompareString(Holder191.Instance96.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51838), false) == 0)
+					if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51825), false) == 0 | Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51838), false) == 0)
 					{
-						text = Conversions.ToString(Holder009.Instance1.Invoke(Holder191.Instance98.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
-						if (Holder186.Instance4.Invoke(text, StringTable.Invoke(5488)))
+						text = Conversions.ToString(Concatenation.OfObjects.Invoke(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
+						if (TextTester.EndsWith.Invoke(text, StringTable.Invoke(5488)))
 						{
-							text = StringSlicer.jlz.Invoke(text, text.Length - 1);
+							text = StringSlicer.Left.Invoke(text, text.Length - 1);
 						}
-						ProjectModule.Forms.ExportProgress.axg = Holder191.Instance94.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode));
-						ProjectModule.Forms.ExportProgress.axh = LicenseValidator.ljb(Holder191.Instance94.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)));
+						ProjectModule.Forms.ExportProgress.axg = TextGetter.NodeToolTip.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode));
+						ProjectModule.Forms.ExportProgress.axh = LicenseValidator.ljb(TextGetter.NodeToolTip.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)));
 					}
-					else if (Operators.CompareString(Holder191.Instance96.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51791), false) == 0 && ExtensionChecker.iyl.Invoke(TreeViewArchive.SelectedNode.Tag, StringTable.Invoke(51804), false))
+					else if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51791), false) == 0 && ObjectComparison.Equal.Invoke(TreeViewArchive.SelectedNode.Tag, StringTable.Invoke(51804), false))
 					{
-						text = string.Concat(Holder191.Instance98.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), Holder191.Instance98.Invoke(TreeViewArchive.SelectedNode));
+						text = string.Concat(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), TextGetter.NodeText.Invoke(TreeViewArchive.SelectedNode));
 						ProjectModule.Forms.ExportProgress.axg = StringTable.Invoke(2825);
 					}
 					ProjectModule.Forms.ExportProgress.axf = text;
@@ -395,7 +395,7 @@ namespace App.Settings
 			}
 			else
 			{
-				MessageBox.Show(StringResources.EmailClientNotInstalled.Replace(StringTable.Invoke(7504), StringTable.Invoke(7623)), string.Concat(StringTable.Invoke(2874), ApplicationContext.iyu.Invoke()), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
+				MessageBox.Show(StringResources.EmailClientNotInstalled.Replace(StringTable.Invoke(7504), StringTable.Invoke(7623)), string.Concat(StringTable.Invoke(2874), ApplicationContext.ProductName.Invoke()), MessageBoxButtons.OK, MessageBoxIcon.Exclamation);
 			}
 		}
 	}

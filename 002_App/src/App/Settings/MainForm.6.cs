@@ -29,7 +29,7 @@ namespace App.Settings
         {
             // When the text box compares equal to table entry 1609, the stored list is emptied and
             // nothing is added.
-            if (CultureCompare.FileAttributeReader.Invoke(Holder191.Instance12.Invoke(this.TextBoxRemoteContentExceptions), StringTable.Invoke(1609), false) == 0)
+            if (CultureCompare.CompareString.Invoke(TextGetter.TextBoxText.Invoke(this.TextBoxRemoteContentExceptions), StringTable.Invoke(1609), false) == 0)
             {
                 LicenseValidator.ClearRemoteContentExceptions();
                 return;
@@ -39,7 +39,7 @@ namespace App.Settings
             LicenseValidator.ClearRemoteContentExceptions();
 
             // Go through each line and send it to the settings object
-            string[] data = Holder078.Instance2.Invoke(Holder191.Instance12.Invoke(this.TextBoxRemoteContentExceptions), new string[] { ApplicationContext.NewLine.Invoke() }, StringSplitOptions.RemoveEmptyEntries);
+            string[] data = TextSplitter.Split.Invoke(TextGetter.TextBoxText.Invoke(this.TextBoxRemoteContentExceptions), new string[] { ApplicationContext.NewLine.Invoke() }, StringSplitOptions.RemoveEmptyEntries);
             // The split drops empty entries, so blank lines and doubled line breaks add no empty
             // exception.
             int x = 0;
@@ -49,9 +49,9 @@ namespace App.Settings
 
                 // The replacement repeats until the line no longer contains entry 2900, so
                 // occurrences that an earlier pass leaves behind are replaced as well.
-                while (Holder186.Instance6.Invoke(line, StringTable.Invoke(2900)))
-                    line = Holder187.Instance2.Invoke(line, StringTable.Invoke(2900), StringTable.Invoke(1609));
-                LicenseValidator.AddRemoteContentException(Holder191.Instance32.Invoke(line));
+                while (TextTester.Contains.Invoke(line, StringTable.Invoke(2900)))
+                    line = TextReplacer.Replace.Invoke(line, StringTable.Invoke(2900), StringTable.Invoke(1609));
+                LicenseValidator.AddRemoteContentException(TextGetter.Trim.Invoke(line));
                 x += 1;
             }
         }
@@ -68,7 +68,7 @@ namespace App.Settings
         {
             // Same rule as the exception list: text equal to table entry 1609 leaves the
             // restriction list empty.
-            if (CultureCompare.FileAttributeReader.Invoke(Holder191.Instance12.Invoke(this.TextBoxRemoteContentRestrictions), StringTable.Invoke(1609), false) == 0)
+            if (CultureCompare.CompareString.Invoke(TextGetter.TextBoxText.Invoke(this.TextBoxRemoteContentRestrictions), StringTable.Invoke(1609), false) == 0)
             {
                 LicenseValidator.ClearRemoteContentRestrictions();
                 return;
@@ -77,16 +77,16 @@ namespace App.Settings
             LicenseValidator.ClearRemoteContentRestrictions();
 
             // Go through each line and send it to the settings object
-            string[] data = Holder078.Instance2.Invoke(Holder191.Instance12.Invoke(this.TextBoxRemoteContentRestrictions), new string[] { ApplicationContext.NewLine.Invoke() }, StringSplitOptions.RemoveEmptyEntries);
+            string[] data = TextSplitter.Split.Invoke(TextGetter.TextBoxText.Invoke(this.TextBoxRemoteContentRestrictions), new string[] { ApplicationContext.NewLine.Invoke() }, StringSplitOptions.RemoveEmptyEntries);
             int x = 0;
             while (x < data.Length)
             {
                 string line = data[x];
 
                 // Repeats until entry 2900 no longer occurs, as in the exception list.
-                while (Holder186.Instance6.Invoke(line, StringTable.Invoke(2900)))
-                    line = Holder187.Instance2.Invoke(line, StringTable.Invoke(2900), StringTable.Invoke(1609));
-                LicenseValidator.AddRemoteContentRestriction(Holder191.Instance32.Invoke(line));
+                while (TextTester.Contains.Invoke(line, StringTable.Invoke(2900)))
+                    line = TextReplacer.Replace.Invoke(line, StringTable.Invoke(2900), StringTable.Invoke(1609));
+                LicenseValidator.AddRemoteContentRestriction(TextGetter.Trim.Invoke(line));
                 x += 1;
             }
         }
@@ -111,7 +111,7 @@ namespace App.Settings
         private void SaveUrlExceptionList(object sender, System.EventArgs e)
         {
             // Text equal to table entry 1609 empties the URL exceptions and skips the split.
-            if (CultureCompare.FileAttributeReader.Invoke(Holder191.Instance12.Invoke(this.TextBoxUrlExceptions), StringTable.Invoke(1609), false) == 0)
+            if (CultureCompare.CompareString.Invoke(TextGetter.TextBoxText.Invoke(this.TextBoxUrlExceptions), StringTable.Invoke(1609), false) == 0)
             {
                 LicenseValidator.ClearUrlExceptions();
                 return;
@@ -120,15 +120,15 @@ namespace App.Settings
             LicenseValidator.ClearUrlExceptions();
 
             // Go through each line and send it to the settings object
-            string[] data = Holder078.Instance2.Invoke(Holder191.Instance12.Invoke(this.TextBoxUrlExceptions), new string[] { ApplicationContext.NewLine.Invoke() }, StringSplitOptions.RemoveEmptyEntries);
+            string[] data = TextSplitter.Split.Invoke(TextGetter.TextBoxText.Invoke(this.TextBoxUrlExceptions), new string[] { ApplicationContext.NewLine.Invoke() }, StringSplitOptions.RemoveEmptyEntries);
             int x = 0;
             while (x < data.Length)
             {
                 string line = data[x];
 
-                while (Holder186.Instance6.Invoke(line, StringTable.Invoke(2900)))
-                    line = Holder187.Instance2.Invoke(line, StringTable.Invoke(2900), StringTable.Invoke(1609));
-                LicenseValidator.AddUrlException(Holder191.Instance32.Invoke(line));
+                while (TextTester.Contains.Invoke(line, StringTable.Invoke(2900)))
+                    line = TextReplacer.Replace.Invoke(line, StringTable.Invoke(2900), StringTable.Invoke(1609));
+                LicenseValidator.AddUrlException(TextGetter.Trim.Invoke(line));
                 x += 1;
             }
         }
@@ -144,7 +144,7 @@ namespace App.Settings
         private void SaveUrlRestrictionList(object sender, System.EventArgs e)
         {
             // Text equal to table entry 1609 empties the URL restrictions and skips the split.
-            if (CultureCompare.FileAttributeReader.Invoke(Holder191.Instance12.Invoke(this.TextBoxUrlRestrictions), StringTable.Invoke(1609), false) == 0)
+            if (CultureCompare.CompareString.Invoke(TextGetter.TextBoxText.Invoke(this.TextBoxUrlRestrictions), StringTable.Invoke(1609), false) == 0)
             {
                 LicenseValidator.ClearUrlRestrictions();
                 return;
@@ -153,15 +153,15 @@ namespace App.Settings
             LicenseValidator.ClearUrlRestrictions();
 
             // Go through each line and send it to the settings object
-            string[] data = Holder078.Instance2.Invoke(Holder191.Instance12.Invoke(this.TextBoxUrlRestrictions), new string[] { ApplicationContext.NewLine.Invoke() }, StringSplitOptions.RemoveEmptyEntries);
+            string[] data = TextSplitter.Split.Invoke(TextGetter.TextBoxText.Invoke(this.TextBoxUrlRestrictions), new string[] { ApplicationContext.NewLine.Invoke() }, StringSplitOptions.RemoveEmptyEntries);
             int x = 0;
             while (x < data.Length)
             {
                 string line = data[x];
 
-                while (Holder186.Instance6.Invoke(line, StringTable.Invoke(2900)))
-                    line = Holder187.Instance2.Invoke(line, StringTable.Invoke(2900), StringTable.Invoke(1609));
-                LicenseValidator.AddUrlRestriction(Holder191.Instance32.Invoke(line));
+                while (TextTester.Contains.Invoke(line, StringTable.Invoke(2900)))
+                    line = TextReplacer.Replace.Invoke(line, StringTable.Invoke(2900), StringTable.Invoke(1609));
+                LicenseValidator.AddUrlRestriction(TextGetter.Trim.Invoke(line));
                 x += 1;
             }
         }
@@ -206,11 +206,11 @@ namespace App.Settings
         {
             System.Windows.Forms.ListView.SelectedListViewItemCollection selected = ListViewSelector.SelectedItems.Invoke(this.ListViewFileExceptions);
             // With nothing selected, no prompt is shown and nothing is removed.
-            if (Holder194.Instance34.Invoke(selected) > 0)
+            if (CountGetter.SelectedItemCount.Invoke(selected) > 0)
             {
                 string mess = null;
                 // The selection count chooses the plural or the singular confirmation text.
-                if (Holder194.Instance34.Invoke(selected) > 1)
+                if (CountGetter.SelectedItemCount.Invoke(selected) > 1)
                 {
                     mess = StringResources.AskForFileExceptionsDeletion;
                 }
@@ -218,7 +218,7 @@ namespace App.Settings
                 {
                     mess = StringResources.AskForFileExceptionDeletion;
                 }
-                System.Windows.Forms.DialogResult res = MessageBoxPresenter.MessageBoxService.Invoke(mess, ResourceFormatter.LocalizedText.Invoke(StringTable.Invoke(2874), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Question);
+                System.Windows.Forms.DialogResult res = MessageBoxPresenter.MessageBoxService.Invoke(mess, Concatenation.OfTwo.Invoke(StringTable.Invoke(2874), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Question);
                 // Any answer other than Yes leaves the stored exceptions and the list view
                 // unchanged.
                 if (res == System.Windows.Forms.DialogResult.Yes)
@@ -229,10 +229,10 @@ namespace App.Settings
                         try
                         {
                             selected_enumerator = EnumeratorFactory.GetEnumerator.Invoke(selected);
-                            while (BooleanValueReader.EnumeratorMoveNext.Invoke(selected_enumerator))
+                            while (BooleanValueReader.MoveNext.Invoke(selected_enumerator))
                             {
                                 System.Windows.Forms.ListViewItem item = (System.Windows.Forms.ListViewItem)EnumeratorCurrentReader.Current.Invoke(selected_enumerator);
-                                LicenseValidator.RemoveFileException(ItemTextGetter.AsString.Invoke(EnumeratorCurrentReader.ItemText.Invoke(item)));
+                                LicenseValidator.RemoveFileException(TextGetter.ToText.Invoke(EnumeratorCurrentReader.ItemText.Invoke(item)));
                             }
                         }
                         finally
@@ -241,7 +241,7 @@ namespace App.Settings
                             // partway through the selection.
                             if (selected_enumerator is IDisposable)
                             {
-                                Holder196.Instance2.Invoke(selected_enumerator as IDisposable);
+                                ResourceActions.DisposeIfAny.Invoke(selected_enumerator as IDisposable);
                             }
                         }
                         // The list view is reloaded only after every selected entry has been
@@ -252,7 +252,7 @@ namespace App.Settings
                     {
                         // Failures from the removals or the reload are not rethrown. The user sees
                         // the exception text, then ApplicationExit is called.
-                        MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(StringTable.Invoke(56610), Holder191.Instance8.Invoke(ex)), ResourceFormatter.LocalizedText.Invoke(StringTable.Invoke(2874), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                        MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(StringTable.Invoke(56610), TextGetter.ErrorMessage.Invoke(ex)), Concatenation.OfTwo.Invoke(StringTable.Invoke(2874), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                         ErrorRecovery.ApplicationExit.Invoke();
                     }
                 }
@@ -270,11 +270,11 @@ namespace App.Settings
         {
             System.Windows.Forms.ListView.SelectedListViewItemCollection selected = ListViewSelector.SelectedItems.Invoke(this.ListViewFileRestrictions);
             // With nothing selected, no prompt is shown and nothing is removed.
-            if (Holder194.Instance34.Invoke(selected) > 0)
+            if (CountGetter.SelectedItemCount.Invoke(selected) > 0)
             {
                 string mess = null;
                 // The selection count chooses the plural or the singular confirmation text.
-                if (Holder194.Instance34.Invoke(selected) > 1)
+                if (CountGetter.SelectedItemCount.Invoke(selected) > 1)
                 {
                     mess = StringResources.AskForFileRestrictionsDeletion;
                 }
@@ -282,7 +282,7 @@ namespace App.Settings
                 {
                     mess = StringResources.AskForFileRestrictionDeletion;
                 }
-                System.Windows.Forms.DialogResult res = MessageBoxPresenter.MessageBoxService.Invoke(mess, ResourceFormatter.LocalizedText.Invoke(StringTable.Invoke(2874), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Question);
+                System.Windows.Forms.DialogResult res = MessageBoxPresenter.MessageBoxService.Invoke(mess, Concatenation.OfTwo.Invoke(StringTable.Invoke(2874), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Question);
                 // Any answer other than Yes leaves the stored restrictions and the list view
                 // unchanged.
                 if (res == System.Windows.Forms.DialogResult.Yes)
@@ -293,10 +293,10 @@ namespace App.Settings
                         try
                         {
                             selected_enumerator = EnumeratorFactory.GetEnumerator.Invoke(selected);
-                            while (BooleanValueReader.EnumeratorMoveNext.Invoke(selected_enumerator))
+                            while (BooleanValueReader.MoveNext.Invoke(selected_enumerator))
                             {
                                 System.Windows.Forms.ListViewItem item = (System.Windows.Forms.ListViewItem)EnumeratorCurrentReader.Current.Invoke(selected_enumerator);
-                                LicenseValidator.RemoveFileRestriction(ItemTextGetter.AsString.Invoke(EnumeratorCurrentReader.ItemText.Invoke(item)));
+                                LicenseValidator.RemoveFileRestriction(TextGetter.ToText.Invoke(EnumeratorCurrentReader.ItemText.Invoke(item)));
                             }
                         }
                         finally
@@ -305,7 +305,7 @@ namespace App.Settings
                             // partway through the selection.
                             if (selected_enumerator is IDisposable)
                             {
-                                Holder196.Instance2.Invoke(selected_enumerator as IDisposable);
+                                ResourceActions.DisposeIfAny.Invoke(selected_enumerator as IDisposable);
                             }
                         }
                         // The list view is reloaded only after all removals succeed.
@@ -315,7 +315,7 @@ namespace App.Settings
                     {
                         // Removal or reload failures are reported with the exception text, then
                         // ApplicationExit is called. They are not rethrown.
-                        MessageBoxPresenter.MessageBoxService.Invoke(ResourceFormatter.LocalizedText.Invoke(StringTable.Invoke(56636), Holder191.Instance8.Invoke(ex)), ResourceFormatter.LocalizedText.Invoke(StringTable.Invoke(2874), ApplicationContext.UserInfo.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
+                        MessageBoxPresenter.MessageBoxService.Invoke(Concatenation.OfTwo.Invoke(StringTable.Invoke(56636), TextGetter.ErrorMessage.Invoke(ex)), Concatenation.OfTwo.Invoke(StringTable.Invoke(2874), ApplicationContext.ProductName.Invoke()), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand);
                         ErrorRecovery.ApplicationExit.Invoke();
                     }
                 }
@@ -337,7 +337,7 @@ namespace App.Settings
             {
                 // The certificates list view is passed true while this button is checked and false
                 // in the else branch, so it always follows this radio button.
-                Holder197.Instance46.Invoke(this.ListViewSettingsCertificates, true);
+                EnabledSetter.SetEnabled.Invoke(this.ListViewSettingsCertificates, true);
 
                 // Set the cert store radiobutton
                 if (this.EmailAlertsLocked == false & this.col == false)
@@ -348,12 +348,12 @@ namespace App.Settings
             }
             else
             {
-                Holder197.Instance46.Invoke(this.ListViewSettingsCertificates, false);
+                EnabledSetter.SetEnabled.Invoke(this.ListViewSettingsCertificates, false);
             }
         }
         private void BrowseSmimeCertificate(object sender, System.EventArgs e)
         {
-            var openFileDialogSmimeCertificate = ComponentLauncher.ShowFileDialog.Invoke(this.OpenFileDialogSmimeCertificate);
+            var openFileDialogSmimeCertificate = ComponentLauncher.ShowCommonDialog.Invoke(this.OpenFileDialogSmimeCertificate);
         }
     }
 }

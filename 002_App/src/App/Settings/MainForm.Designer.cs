@@ -11,7 +11,7 @@ namespace App.Settings
                 var handler = new global::System.EventHandler(ExportToWindowsMail);
                 if (windowsMailToolStripMenuItem1 != null)
                 {
-                    global::EventHandlerRegistry.HandlerRemover(windowsMailToolStripMenuItem1, handler);
+                    global::EventHandlerRegistry.RemoveClickHandler(windowsMailToolStripMenuItem1, handler);
                 }
 
                 windowsMailToolStripMenuItem1 = value;
@@ -31,7 +31,7 @@ namespace App.Settings
                 var handler = new global::System.EventHandler(ExportToWindowsLiveMail);
                 if (windowsLiveMailToolStripMenuItem1 != null)
                 {
-                    global::EventHandlerRegistry.HandlerRemover(windowsLiveMailToolStripMenuItem1, handler);
+                    global::EventHandlerRegistry.RemoveClickHandler(windowsLiveMailToolStripMenuItem1, handler);
                 }
 
                 windowsLiveMailToolStripMenuItem1 = value;
@@ -72,7 +72,7 @@ namespace App.Settings
                 var handler = new global::System.EventHandler(ExportFolderClick);
                 if (fileFolderToolStripMenuItem != null)
                 {
-                    global::EventHandlerRegistry.HandlerRemover(fileFolderToolStripMenuItem, handler);
+                    global::EventHandlerRegistry.RemoveClickHandler(fileFolderToolStripMenuItem, handler);
                 }
 
                 fileFolderToolStripMenuItem = value;
@@ -92,7 +92,7 @@ namespace App.Settings
                 var handler = new global::System.EventHandler(ExportPstClick);
                 if (microsoftOutlookPstFileToolStripMenuItem1 != null)
                 {
-                    global::EventHandlerRegistry.HandlerRemover(microsoftOutlookPstFileToolStripMenuItem1, handler);
+                    global::EventHandlerRegistry.RemoveClickHandler(microsoftOutlookPstFileToolStripMenuItem1, handler);
                 }
 
                 microsoftOutlookPstFileToolStripMenuItem1 = value;
@@ -112,7 +112,7 @@ namespace App.Settings
                 var handler = new global::System.EventHandler(ExportMboxClick);
                 if (mboxFileToolStripMenuItem1 != null)
                 {
-                    global::EventHandlerRegistry.HandlerRemover(mboxFileToolStripMenuItem1, handler);
+                    global::EventHandlerRegistry.RemoveClickHandler(mboxFileToolStripMenuItem1, handler);
                 }
 
                 mboxFileToolStripMenuItem1 = value;
@@ -132,7 +132,7 @@ namespace App.Settings
                 var handler = new global::System.EventHandler(ExportZipClick);
                 if (zipFileToolStripMenuItem != null)
                 {
-                    global::EventHandlerRegistry.HandlerRemover(zipFileToolStripMenuItem, handler);
+                    global::EventHandlerRegistry.RemoveClickHandler(zipFileToolStripMenuItem, handler);
                 }
 
                 zipFileToolStripMenuItem = value;
@@ -159,7 +159,7 @@ namespace App.Settings
                 var handler = new global::System.EventHandler(MoveToFolderClick);
                 if (moveToFolderToolStripMenuItem1 != null)
                 {
-                    global::EventHandlerRegistry.HandlerRemover(moveToFolderToolStripMenuItem1, handler);
+                    global::EventHandlerRegistry.RemoveClickHandler(moveToFolderToolStripMenuItem1, handler);
                 }
 
                 moveToFolderToolStripMenuItem1 = value;
@@ -179,7 +179,7 @@ namespace App.Settings
                 var handler = new global::System.EventHandler(NewFolderClick);
                 if (newFolderToolStripMenuItem != null)
                 {
-                    global::EventHandlerRegistry.HandlerRemover(newFolderToolStripMenuItem, handler);
+                    global::EventHandlerRegistry.RemoveClickHandler(newFolderToolStripMenuItem, handler);
                 }
 
                 newFolderToolStripMenuItem = value;
@@ -199,7 +199,7 @@ namespace App.Settings
                 var handler = new global::System.EventHandler(ExportExchangeClick);
                 if (microsoftExchangeMailboxToolStripMenuItem1 != null)
                 {
-                    global::EventHandlerRegistry.HandlerRemover(microsoftExchangeMailboxToolStripMenuItem1, handler);
+                    global::EventHandlerRegistry.RemoveClickHandler(microsoftExchangeMailboxToolStripMenuItem1, handler);
                 }
 
                 microsoftExchangeMailboxToolStripMenuItem1 = value;
@@ -219,7 +219,7 @@ namespace App.Settings
                 var handler = new global::System.EventHandler(ExportImapClick);
                 if (imapMailboxToolStripMenuItem2 != null)
                 {
-                    global::EventHandlerRegistry.HandlerRemover(imapMailboxToolStripMenuItem2, handler);
+                    global::EventHandlerRegistry.RemoveClickHandler(imapMailboxToolStripMenuItem2, handler);
                 }
 
                 imapMailboxToolStripMenuItem2 = value;

@@ -46,12 +46,12 @@ namespace App.Settings
         // framework call.
         private static readonly Func<string, Process> ProcessLauncher = Process.Start;
         private static readonly Func<string[], string> MailBodyBuilder = string.Concat;
-        private static readonly Func<string, string, string> LocalizedText = ResourceFormatter.LocalizedText;
+        private static readonly Func<string, string, string> LocalizedText = Concatenation.OfTwo;
         private static readonly Func<string> ComputerInfo = () => new Microsoft.VisualBasic.Devices.ComputerInfo().OSFullName;
         private static readonly Func<Computer, Microsoft.VisualBasic.Devices.ComputerInfo> ComputerResolver = computer => computer.Info;
         private static readonly Func<User> UserResolver = () => ProjectModule.User;
-        private static readonly Func<string> UserInfo = global::ApplicationContext.UserInfo;
-        private static readonly Func<string, string, string, string> PathBuilder = CertificateFileReader.PathBuilder;
+        private static readonly Func<string> UserInfo = global::ApplicationContext.ProductName;
+        private static readonly Func<string, string, string, string> PathBuilder = Concatenation.OfThree;
         private static readonly Func<string, string, MessageBoxButtons, MessageBoxIcon, DialogResult> MessageBoxService = MessageBoxPresenter.MessageBoxService;
         private static readonly Func<Form, FormWindowState> WindowStateRules = form => form.WindowState;
         private static readonly Func<norroRo.Class.IniFile, string, string, string, string> ColorPalette = (ini, section, key, defaultValue) => ini.GetValue(section, key, defaultValue);
@@ -319,7 +319,7 @@ namespace App.Settings
             if (DataGridViewArchives.SelectedRows.Count == 1)
             {
                 EmailViewer1.ShowMessage(Convert.ToString(DataGridViewArchives.SelectedRows[0].Cells[8].Value));
-                Holder197.Instance46.Invoke(EmailViewer1, true);
+                EnabledSetter.SetEnabled.Invoke(EmailViewer1, true);
             }
         }
 
@@ -653,12 +653,12 @@ namespace App.Settings
             (button == buttonProfilesServers ? contextMenuStripProfilesServers : button == buttonProfilesClients ? contextMenuStripProfilesClients : contextMenuStripProfilesFiles).Show(button, 0, button.Height);
         }
 
-        private void NewImapProfile(object sender, EventArgs e) { ComponentLauncher.FormLauncher.Invoke(ProjectModule.Forms.NewProfileImap); }
-        private void NewPop3Profile(object sender, EventArgs e) { ComponentLauncher.FormLauncher.Invoke(ProjectModule.Forms.NewProfilePop3); }
-        private void NewExchangeProfile(object sender, EventArgs e) { ComponentLauncher.FormLauncher.Invoke(ProjectModule.Forms.NewProfileExchange); }
-        private void NewOutlookProfile(object sender, EventArgs e) { ComponentLauncher.FormLauncher.Invoke(ProjectModule.Forms.NewProfileOutlook); }
-        private void NewOutlookExpressProfile(object sender, EventArgs e) { ComponentLauncher.FormLauncher.Invoke(ProjectModule.Forms.NewProfileOutlookExpress); }
-        private void NewWindowsMailProfile(object sender, EventArgs e) { ComponentLauncher.FormLauncher.Invoke(ProjectModule.Forms.NewProfileWindowsMail); }
+        private void NewImapProfile(object sender, EventArgs e) { ComponentLauncher.ShowFormDialog.Invoke(ProjectModule.Forms.NewProfileImap); }
+        private void NewPop3Profile(object sender, EventArgs e) { ComponentLauncher.ShowFormDialog.Invoke(ProjectModule.Forms.NewProfilePop3); }
+        private void NewExchangeProfile(object sender, EventArgs e) { ComponentLauncher.ShowFormDialog.Invoke(ProjectModule.Forms.NewProfileExchange); }
+        private void NewOutlookProfile(object sender, EventArgs e) { ComponentLauncher.ShowFormDialog.Invoke(ProjectModule.Forms.NewProfileOutlook); }
+        private void NewOutlookExpressProfile(object sender, EventArgs e) { ComponentLauncher.ShowFormDialog.Invoke(ProjectModule.Forms.NewProfileOutlookExpress); }
+        private void NewWindowsMailProfile(object sender, EventArgs e) { ComponentLauncher.ShowFormDialog.Invoke(ProjectModule.Forms.NewProfileWindowsMail); }
 
         /// <summary>
         /// Confirming the export dialog writes the chosen profile to the file; confirming the

@@ -27,11 +27,11 @@ namespace App.Dialogs.WindowsMail
 		{
 			TypeRegistry.hdk(typeof(LicenseGuard));
 			bool isLicensed = false;
-			Assembly assembly = Holder190.Instance1();
-			string assemblyName = Holder191.Instance2(assembly);
+			Assembly assembly = AssemblyGetter.ExecutingAssembly();
+			string assemblyName = TextGetter.AssemblyFullName(assembly);
 			if (!LicenseValidator.lru(assemblyName, true, out isLicensed)
 				|| !isLicensed
-				|| !Holder186.Instance4(Holder191.Instance4(assembly), Resolver(3101)))
+				|| !TextTester.EndsWith(TextGetter.AssemblyName(assembly), Resolver(3101)))
 			{
 				throw new SecurityException(Resolver(3126));
 			}
