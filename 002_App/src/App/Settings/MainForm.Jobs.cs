@@ -42,7 +42,7 @@ namespace App.Settings
         private RadioButton[] MailDisplayRadios => new[] { radioButtonExpandTree1, radioButtonExpandTree2, radioButtonExpandTree3 };
         private RadioButton[] TrayRadios => new[] { radioButtonMinimizeToTrayNever, RadioButtonMinimizeToTrayInsteadOfClosing, radioButtonMinimizeToTrayWhenMinimizing };
 
-        // The names Main.Design.cs calls: the program's proxies where it has them, else the plain
+        // The names MainForm.HelpMenuAndWindow.cs calls: the program's proxies where it has them, else the plain
         // framework call.
         private static readonly Func<string, Process> ProcessLauncher = Process.Start;
         private static readonly Func<string[], string> MailBodyBuilder = string.Concat;
