@@ -10,7 +10,7 @@ Namespace App.Bootstrap
     Friend Module CultureNormalizer
         Friend ReadOnly ue As Func(Of Assembly, String) = Function(asm) asm.FullName
         Friend ReadOnly ug As Func(Of Assembly, String) = Function(asm) asm.GetName().Name
-        Friend ReadOnly ui As Func(Of String, String) = Function(culture) culture.ToUpperInvariant()
+        Friend ReadOnly Normalize As Func(Of String, String) = Function(culture) culture.ToUpperInvariant()
     End Module
 
     Friend Module PermissionCheck
@@ -18,6 +18,6 @@ Namespace App.Bootstrap
     End Module
 
     Friend Module Formatter
-        Friend ReadOnly uj As Func(Of String, String, String, String, String) = AddressOf String.Concat
+        Friend ReadOnly Concat As Func(Of String, String, String, String, String) = AddressOf String.Concat
     End Module
 End Namespace

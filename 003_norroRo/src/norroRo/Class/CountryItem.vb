@@ -22,7 +22,7 @@ Public Class CountryItem
     End Sub
 
  Public Overrides Function ToString() As String
-   Return Formatter.uj.Invoke(ISO, _stringResolver.Invoke(231), Name, _stringResolver.Invoke(236))
+   Return Formatter.Concat.Invoke(ISO, _stringResolver.Invoke(231), Name, _stringResolver.Invoke(236))
  End Function
 
 End Class

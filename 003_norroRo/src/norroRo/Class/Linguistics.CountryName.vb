@@ -22,7 +22,7 @@ Partial Public Module Linguistics
         ' Culture is passed ByVal, so reassigning it here leaves the caller's variable untouched.
         ' Every culture test below compares against this normalised value, never the raw argument.
         ' Spellings that the normaliser folds together are therefore treated alike.
-        Culture = CultureNormalizer.ui(Culture)
+        Culture = CultureNormalizer.Normalize(Culture)
 
         ' The arms are tested top to bottom and the first equal Iso wins. A later arm whose entry
         ' resolved to the same text as an earlier one could never be reached. Each ElseIf calls
