@@ -16,18 +16,4 @@ Namespace Global.Localization
         Friend ReadOnly Property CopyHS As New Bitmap(16, 16)
         Friend ReadOnly Property saveHS As New Bitmap(16, 16)
     End Module
-
-    Friend Class OsInfo
-        Inherits Microsoft.VisualBasic.Devices.ComputerInfo
-    End Class
-End Namespace
-
-Namespace Support
-    Friend Module ServiceProviders
-        Friend ReadOnly Property Computer As Microsoft.VisualBasic.Devices.Computer
-            Get
-                Return My.Computer
-            End Get
-        End Property
-    End Module
 End Namespace

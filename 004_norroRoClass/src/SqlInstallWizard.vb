@@ -3,7 +3,7 @@ Imports System.Net
 Public Class SqlInstallWizard
 
     Dim WC As New WebClient()
-    Friend _installFolder As String = ""
+    Friend _osVersion As String = ""
     Private InstallationTypeName As String = ""
     Private SqlServerDownloadUrl As String = ""
     Private SqlServerDownloadPath As String = ""
@@ -26,7 +26,7 @@ Public Class SqlInstallWizard
 
     End Sub
 
-    Private Sub Form2_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub SqlInstallWizard_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         If Serial = _productName Then
 
             Try
@@ -35,9 +35,9 @@ Public Class SqlInstallWizard
                 Hook = New MessageHook()
                 Hook.AssignHandle(TabControl1.Handle)
 
-                Dim OsVersion As New Localization.OsInfo()
-                Dim VersionParts As String() = CType(OsVersion.OSVersion.Split("."), String())
-                _installFolder = VersionParts(0) & "." & VersionParts(1)
+                Dim OsVersion As New Devices.ComputerInfo()
+                Dim VersionParts As String() = OsVersion.OSVersion.Split(".")
+                _osVersion = VersionParts(0) & "." & VersionParts(1)
 
                 AcceptButton = ButtonTabPage1Next
                 CancelButton = ButtonTabPage1Cancel
@@ -161,13 +161,13 @@ Public Class SqlInstallWizard
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        SaveFileDialog1.FileName = Support.ServiceProviders.Computer.Name
+        SaveFileDialog1.FileName = My.Computer.Name
         SaveFileDialog1.ShowDialog()
     End Sub
 
     Private Sub SaveFileDialog1_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
         Try
-            Support.ServiceProviders.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, TextBox2.Text, False)
+            My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, TextBox2.Text, False)
             MessageBox.Show(Localization.ResourceStrings.SavedInstallationSummary, "Avertissement - " & Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             MessageBox.Show("Erreur dans la sauvegarde, details : " & ex.ToString, "Avertissement - " & Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -176,12 +176,12 @@ Public Class SqlInstallWizard
 
     Private Sub WC_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
         If Not e.Cancelled AndAlso e.Error Is Nothing Then
-            Messages(TextBox1, Startup.AssemblyVerifier.GetLogHeader(Me))
+            Messages(TextBox1, Startup.WizardHelpers.GetLogHeader(Me))
             Messages(TextBox1, Localization.ResourceStrings.SqlServerDownloadCompleted)
             Messages(TextBox1, Nothing)
-            Startup.AssemblyVerifier.StartInstallation(Me)
+            Startup.WizardHelpers.StartInstallation(Me)
         ElseIf Not e.Cancelled Then
-            Messages(TextBox1, Startup.AssemblyVerifier.GetLogHeader(Me))
+            Messages(TextBox1, Startup.WizardHelpers.GetLogHeader(Me))
             Messages(TextBox1, "Erreur du téléchargement, details :" & e.Error.Message)
             Messages(TextBox1, Nothing)
         End If
@@ -194,11 +194,11 @@ Public Class SqlInstallWizard
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         If Serial = _productName Then
-            Messages(TextBox1, Startup.AssemblyVerifier.GetLogHeader(Me))
+            Messages(TextBox1, Startup.WizardHelpers.GetLogHeader(Me))
             Messages(TextBox1, Localization.ResourceStrings.SqlServerInstallation)
             Messages(TextBox1, Nothing)
             Try
-                SqlServerPassword = Startup.AssemblyVerifier.GeneratePassword()
+                SqlServerPassword = Startup.WizardHelpers.GeneratePassword()
                 Dim Proc As New Process
                 Proc.StartInfo.FileName = SqlServerDownloadPath
                 Proc.StartInfo.Arguments = "<SETUP_ARGUMENTS_BEFORE_PASSWORD>" & SqlServerPassword & "<SETUP_ARGUMENTS_AFTER_PASSWORD>"
@@ -212,7 +212,7 @@ Public Class SqlInstallWizard
                 End If
                 Proc.Close()
             Catch ex As Exception
-                Messages(TextBox1, Startup.AssemblyVerifier.GetLogHeader(Me))
+                Messages(TextBox1, Startup.WizardHelpers.GetLogHeader(Me))
                 Messages(TextBox1, "Erreur de l'installation, details :" & ex.ToString)
                 Messages(TextBox1, Nothing)
                 MessageBox.Show("Erreur de l'installation, details :" & ex.ToString, "Avertissement - " & Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -230,7 +230,7 @@ Public Class SqlInstallWizard
         Else
             ProgressBar1.Style = ProgressBarStyle.Blocks
             ProgressBar1.Value = 0
-            Messages(TextBox1, Startup.AssemblyVerifier.GetLogHeader(Me))
+            Messages(TextBox1, Startup.WizardHelpers.GetLogHeader(Me))
             Messages(TextBox1, Localization.ResourceStrings.SqlServerInstallationFailed)
             Messages(TextBox1, Nothing)
         End If
@@ -241,37 +241,37 @@ Public Class SqlInstallWizard
         If Serial = _productName Then
             Try
 
-                RadioButton1.Enabled = Startup.AssemblyVerifier.CanInstallOption1(Me)
+                RadioButton1.Enabled = Startup.WizardHelpers.CanInstallOption1(Me)
 
-                RadioButton2.Enabled = Startup.AssemblyVerifier.CanInstallOption2(Me)
+                RadioButton2.Enabled = Startup.WizardHelpers.CanInstallOption2(Me)
 
-                RadioButton3.Enabled = Startup.AssemblyVerifier.CanInstallOption3(Me)
+                RadioButton3.Enabled = Startup.WizardHelpers.CanInstallOption3(Me)
 
-                RadioButton4.Enabled = Startup.AssemblyVerifier.CanInstallOption4(Me)
+                RadioButton4.Enabled = Startup.WizardHelpers.CanInstallOption4(Me)
 
-                Label5.Enabled = Startup.AssemblyVerifier.CanInstallOption1(Me)
+                Label5.Enabled = Startup.WizardHelpers.CanInstallOption1(Me)
 
-                Label7.Enabled = Startup.AssemblyVerifier.CanInstallOption2(Me)
+                Label7.Enabled = Startup.WizardHelpers.CanInstallOption2(Me)
 
-                Label8.Enabled = Startup.AssemblyVerifier.CanInstallOption3(Me)
+                Label8.Enabled = Startup.WizardHelpers.CanInstallOption3(Me)
 
-                Label9.Enabled = Startup.AssemblyVerifier.CanInstallOption4(Me)
+                Label9.Enabled = Startup.WizardHelpers.CanInstallOption4(Me)
 
-                Dim m As New List(Of Object)
+                Dim radios As New List(Of Object)
 
-                m.Add(RadioButton1)
+                radios.Add(RadioButton1)
 
-                m.Add(RadioButton2)
+                radios.Add(RadioButton2)
 
-                m.Add(RadioButton3)
+                radios.Add(RadioButton3)
 
-                m.Add(RadioButton4)
+                radios.Add(RadioButton4)
 
-                For Each mb As RadioButton In m
+                For Each radio As RadioButton In radios
 
-                    If mb.Enabled Then
+                    If radio.Enabled Then
 
-                        mb.Checked = True
+                        radio.Checked = True
 
                         Exit For
 
@@ -331,8 +331,8 @@ Public Class SqlInstallWizard
                 If File.Exists(SqlServerDownloadPath) Then File.Delete(SqlServerDownloadPath)
 
                 Dim DownloadMessage As String = Localization.ResourceStrings.SqlServerDownload.Replace("{DownloadName}", InstallationTypeName)
-                DownloadMessage = DownloadMessage.Replace("{DownloadSize}", Startup.AssemblyVerifier.FormatDownloadSize(Startup.AssemblyVerifier.GetDownloadSize(Me, SqlServerDownloadUrl), Me))
-                Messages(TextBox1, Startup.AssemblyVerifier.GetLogHeader(Me))
+                DownloadMessage = DownloadMessage.Replace("{DownloadSize}", Startup.WizardHelpers.FormatDownloadSize(Startup.WizardHelpers.GetDownloadSize(Me, SqlServerDownloadUrl), Me))
+                Messages(TextBox1, Startup.WizardHelpers.GetLogHeader(Me))
                 Messages(TextBox1, DownloadMessage)
                 Messages(TextBox1, Nothing)
 
@@ -342,7 +342,7 @@ Public Class SqlInstallWizard
                 WC.Proxy = Nothing
                 WC.DownloadFileAsync(New Uri(SqlServerDownloadUrl), SqlServerDownloadPath)
             Catch ex As Exception
-                Messages(TextBox1, Startup.AssemblyVerifier.GetLogHeader(Me))
+                Messages(TextBox1, Startup.WizardHelpers.GetLogHeader(Me))
                 Messages(TextBox1, "Our Bad, Our Bad, Our Bad, Our Bad : Load>>>" & ex.ToString)
                 Messages(TextBox1, Nothing)
                 MessageBox.Show("Our Bad, Our Bad, Our Bad, Our Bad : Load>>>" & ex.ToString, "Avertissement - " & Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -7,15 +7,15 @@ Namespace Global.Startup
     ''' The install wizard's helpers: log lines, which editions this machine can take, the download
     ''' size, the SQL Server password and the start of the installation.
     ''' </summary>
-    Friend Module AssemblyVerifier
+    Friend Module WizardHelpers
         Friend Function GetLogHeader(wizard As SqlInstallWizard) As String
             Return String.Format("[{0:yyyy-MM-dd HH:mm:ss}] {1}", DateTime.Now, wizard.ReqAppName)
         End Function
 
-        ' _installFolder holds the OS version as major.minor; each edition needs a newer system,
+        ' _osVersion holds the OS version as major.minor; each edition needs a newer system,
         ' and the fourth has a 64-bit setup only.
         Private Function OsAtLeast(wizard As SqlInstallWizard, minimum As String) As Boolean
-            Return New Version(wizard._installFolder) >= New Version(minimum)
+            Return New Version(wizard._osVersion) >= New Version(minimum)
         End Function
 
         Friend Function CanInstallOption1(wizard As SqlInstallWizard) As Boolean
