@@ -79,7 +79,7 @@ public class MainFormTests : DialogTest
 			viewer.ShowMessage(null);
 			Assert.Null(viewer.MessageFile);
 		}
-		Assert.Equal("Re ab.eml", GlobalState.kyj("Re: a/b"));
+		Assert.Equal("Re ab.eml", GlobalState.MessageFileName("Re: a/b"));
 	}
 
 	/// <summary>

@@ -330,12 +330,11 @@ namespace Dialogs
             {
                 // The culture is passed for images too. This means a culture-specific resource set
                 // can supply its own picture under the same key.
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62649), resourceCulture));
                 // An explicit cast passes null through as null. It throws InvalidCastException
                 // when the object is not a Bitmap. An entry stored under another type therefore
                 // fails here, on the first read of this property, not when the resources are
                 // loaded.
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62649), resourceCulture));
             }
         }
 
@@ -347,8 +346,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62736), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62736), resourceCulture));
             }
         }
 
@@ -356,8 +354,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62745), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62745), resourceCulture));
             }
         }
 
@@ -365,8 +362,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62931), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62931), resourceCulture));
             }
         }
 
@@ -374,8 +370,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62952), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62952), resourceCulture));
             }
         }
 
@@ -383,8 +378,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62977), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62977), resourceCulture));
             }
         }
 
@@ -392,8 +386,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62998), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(62998), resourceCulture));
             }
         }
 
@@ -401,8 +394,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63023), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63023), resourceCulture));
             }
         }
 
@@ -410,8 +402,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63048), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63048), resourceCulture));
             }
         }
 
@@ -435,8 +426,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63136), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63136), resourceCulture));
             }
         }
 
@@ -485,8 +475,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63317), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63317), resourceCulture));
             }
         }
 
@@ -494,8 +483,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63338), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63338), resourceCulture));
             }
         }
 
@@ -503,8 +491,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63359), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63359), resourceCulture));
             }
         }
 
@@ -520,8 +507,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63393), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63393), resourceCulture));
             }
         }
 
@@ -529,8 +515,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63406), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63406), resourceCulture));
             }
         }
 
@@ -538,8 +523,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63419), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63419), resourceCulture));
             }
         }
 
@@ -547,8 +531,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63436), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63436), resourceCulture));
             }
         }
 
@@ -608,8 +591,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63671), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63671), resourceCulture));
             }
         }
 
@@ -625,8 +607,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63717), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63717), resourceCulture));
             }
         }
 
@@ -642,8 +623,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63759), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63759), resourceCulture));
             }
         }
 
@@ -651,8 +631,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63780), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63780), resourceCulture));
             }
         }
 
@@ -660,8 +639,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63801), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63801), resourceCulture));
             }
         }
 
@@ -669,8 +647,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63826), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63826), resourceCulture));
             }
         }
 
@@ -686,8 +663,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63880), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63880), resourceCulture));
             }
         }
 
@@ -695,8 +671,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63897), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63897), resourceCulture));
             }
         }
 
@@ -720,8 +695,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63956), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(63956), resourceCulture));
             }
         }
 
@@ -737,8 +711,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(64002), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(64002), resourceCulture));
             }
         }
 
@@ -746,8 +719,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(64019), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(64019), resourceCulture));
             }
         }
 
@@ -771,8 +743,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(64082), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(64082), resourceCulture));
             }
         }
 
@@ -780,8 +751,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(64095), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(64095), resourceCulture));
             }
         }
 
@@ -805,8 +775,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(64166), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(64166), resourceCulture));
             }
         }
 
@@ -883,8 +852,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65268), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65268), resourceCulture));
             }
         }
 
@@ -892,8 +860,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65323), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65323), resourceCulture));
             }
         }
 
@@ -901,8 +868,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65332), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65332), resourceCulture));
             }
         }
 
@@ -910,8 +876,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65341), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65341), resourceCulture));
             }
         }
 
@@ -919,8 +884,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65350), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65350), resourceCulture));
             }
         }
 
@@ -928,8 +892,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65459), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65459), resourceCulture));
             }
         }
 
@@ -937,8 +900,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65634), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65634), resourceCulture));
             }
         }
 
@@ -946,8 +908,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65643), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65643), resourceCulture));
             }
         }
 
@@ -955,8 +916,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65652), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(65652), resourceCulture));
             }
         }
 
@@ -1065,8 +1025,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66039), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66039), resourceCulture));
             }
         }
 
@@ -1074,8 +1033,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66048), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66048), resourceCulture));
             }
         }
 
@@ -1083,8 +1041,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66065), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66065), resourceCulture));
             }
         }
 
@@ -1092,8 +1049,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66082), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66082), resourceCulture));
             }
         }
 
@@ -1117,8 +1073,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66153), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66153), resourceCulture));
             }
         }
 
@@ -1134,8 +1089,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66183), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66183), resourceCulture));
             }
         }
 
@@ -1151,8 +1105,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66217), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66217), resourceCulture));
             }
         }
 
@@ -1168,8 +1121,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66300), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66300), resourceCulture));
             }
         }
 
@@ -1177,8 +1129,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66350), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66350), resourceCulture));
             }
         }
 
@@ -1215,8 +1166,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66478), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66478), resourceCulture));
             }
         }
 
@@ -1232,8 +1182,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66508), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66508), resourceCulture));
             }
         }
 
@@ -1241,8 +1190,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66525), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66525), resourceCulture));
             }
         }
 
@@ -1298,8 +1246,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66660), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66660), resourceCulture));
             }
         }
 
@@ -1307,8 +1254,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66673), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66673), resourceCulture));
             }
         }
 
@@ -1316,8 +1262,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66686), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66686), resourceCulture));
             }
         }
 
@@ -1325,8 +1270,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66703), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66703), resourceCulture));
             }
         }
 
@@ -1334,8 +1278,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66716), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66716), resourceCulture));
             }
         }
 
@@ -1343,8 +1286,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66741), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66741), resourceCulture));
             }
         }
 
@@ -1352,8 +1294,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66758), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66758), resourceCulture));
             }
         }
 
@@ -1361,8 +1302,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66775), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66775), resourceCulture));
             }
         }
 
@@ -1386,8 +1326,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66830), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66830), resourceCulture));
             }
         }
 
@@ -1395,8 +1334,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66843), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(66843), resourceCulture));
             }
         }
 
@@ -1420,8 +1358,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67735), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67735), resourceCulture));
             }
         }
 
@@ -1429,8 +1366,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67756), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67756), resourceCulture));
             }
         }
 
@@ -1438,8 +1374,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67777), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67777), resourceCulture));
             }
         }
 
@@ -1447,8 +1382,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67794), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67794), resourceCulture));
             }
         }
 
@@ -1456,8 +1390,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67811), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67811), resourceCulture));
             }
         }
 
@@ -1465,8 +1398,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67943), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67943), resourceCulture));
             }
         }
 
@@ -1474,8 +1406,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67964), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67964), resourceCulture));
             }
         }
 
@@ -1483,8 +1414,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67985), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(67985), resourceCulture));
             }
         }
 
@@ -1492,8 +1422,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68006), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68006), resourceCulture));
             }
         }
 
@@ -1501,8 +1430,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68027), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68027), resourceCulture));
             }
         }
 
@@ -1510,8 +1438,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68044), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68044), resourceCulture));
             }
         }
 
@@ -1519,8 +1446,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68065), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68065), resourceCulture));
             }
         }
 
@@ -1528,8 +1454,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68194), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68194), resourceCulture));
             }
         }
 
@@ -1537,8 +1462,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68223), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68223), resourceCulture));
             }
         }
 
@@ -1582,8 +1506,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68680), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68680), resourceCulture));
             }
         }
 
@@ -1591,8 +1514,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68689), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68689), resourceCulture));
             }
         }
 
@@ -1608,8 +1530,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68719), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(68719), resourceCulture));
             }
         }
 
@@ -1825,8 +1746,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(69943), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(69943), resourceCulture));
             }
         }
 
@@ -1834,8 +1754,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70022), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70022), resourceCulture));
             }
         }
 
@@ -1871,8 +1790,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70174), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70174), resourceCulture));
             }
         }
 
@@ -1880,8 +1798,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70187), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70187), resourceCulture));
             }
         }
 
@@ -1889,8 +1806,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70200), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70200), resourceCulture));
             }
         }
 
@@ -2010,8 +1926,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70656), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70656), resourceCulture));
             }
         }
 
@@ -2031,8 +1946,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70690), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70690), resourceCulture));
             }
         }
 
@@ -2040,8 +1954,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70707), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70707), resourceCulture));
             }
         }
 
@@ -2049,8 +1962,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70724), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(70724), resourceCulture));
             }
         }
 
@@ -2170,8 +2082,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(71349), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(71349), resourceCulture));
             }
         }
 
@@ -2179,8 +2090,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(71366), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(71366), resourceCulture));
             }
         }
 
@@ -2188,8 +2098,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(71375), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(71375), resourceCulture));
             }
         }
 
@@ -2455,8 +2364,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(73588), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(73588), resourceCulture));
             }
         }
 
@@ -2464,8 +2372,7 @@ namespace Dialogs
         {
             get
             {
-                object obj2 = ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(73601), resourceCulture));
-                return (Bitmap) obj2;
+                return (Bitmap)ObjectValueGetter.GetObjectValue.Invoke(ResourceLookup.GetObject.Invoke(ResourceManager, StringLookup.Invoke(73601), resourceCulture));
             }
         }
     }

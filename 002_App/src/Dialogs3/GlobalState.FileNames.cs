@@ -7,13 +7,13 @@ namespace Dialogs3
         /// </summary>
         internal static string RemoveIllegalCharactersForFileName(string text)
         {
-            return global::Utilities.LicenseValidator.ljb(text);
+            return global::Utilities.LicenseValidator.RemoveIllegalCharacters(text);
         }
 
         /// <summary>
         /// The file name that a message with this subject is saved under.
         /// </summary>
-        internal static string kyj(string subject)
+        internal static string MessageFileName(string subject)
         {
             return RemoveIllegalCharactersForFileName(subject) + ".eml";
         }

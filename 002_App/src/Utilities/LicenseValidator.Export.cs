@@ -27,16 +27,11 @@ namespace Utilities
 			return node.Parent == null ? node : GetArchiveNode(node.Parent);
 		}
 
-		internal static TreeNode gvy(TreeNode node)
-		{
-			return GetArchiveNode(node);
-		}
-
 		/// <summary>
 		/// The archive's name as a folder name in a mail client's store: without the characters
 		/// that Windows does not allow in one.
 		/// </summary>
-		internal static string ljb(string archiveName)
+		internal static string RemoveIllegalCharacters(string archiveName)
 		{
 			return string.Concat(archiveName.Where(c => "\\/:*?\"<>|".IndexOf(c) < 0 && !char.IsControl(c)));
 		}

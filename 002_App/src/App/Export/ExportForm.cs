@@ -115,7 +115,7 @@ namespace App.Export
 				}
 				return;
 			}
-			using (SaveFileDialog dialog = new SaveFileDialog { FileName = LicenseValidator.ljb(ArchiveName ?? string.Empty), DefaultExt = kind == ExportKind.Zip ? "zip" : kind == ExportKind.Mbox ? "mbox" : "pst" })
+			using (SaveFileDialog dialog = new SaveFileDialog { FileName = LicenseValidator.RemoveIllegalCharacters(ArchiveName ?? string.Empty), DefaultExt = kind == ExportKind.Zip ? "zip" : kind == ExportKind.Mbox ? "mbox" : "pst" })
 			{
 				if (dialog.ShowDialog(this) == DialogResult.OK)
 				{

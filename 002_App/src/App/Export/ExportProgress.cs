@@ -70,7 +70,7 @@ namespace App.Export
 
 		private void BackgroundWorker1_DoWork(object sender, DoWorkEventArgs e)
 		{
-			LicenseValidator.ExportMessages((FolderSelection)e.Argument, axf, axh ?? LicenseValidator.ljb(axg ?? string.Empty), BackgroundWorker1, e);
+			LicenseValidator.ExportMessages((FolderSelection)e.Argument, axf, axh ?? LicenseValidator.RemoveIllegalCharacters(axg ?? string.Empty), BackgroundWorker1, e);
 		}
 
 		private void BackgroundWorker1_ProgressChanged(object sender, ProgressChangedEventArgs e)

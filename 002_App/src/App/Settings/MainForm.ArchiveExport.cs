@@ -131,9 +131,9 @@ namespace App.Settings
 					}
 					else
 					{
-						// Column 1 of the row, passed through GlobalState.kyj, seeds the viewer's
+						// Column 1 of the row, passed through GlobalState.MessageFileName, seeds the viewer's
 						// save dialog before it is launched.
-						TextPropertySetter.SetFileName.Invoke(EmailViewer1.SaveFileDialog1, GlobalState.kyj(Conversions.ToString(DataGridViewArchives.Rows[dataGridViewRow.Index].Cells[1].Value)));
+						TextPropertySetter.SetFileName.Invoke(EmailViewer1.SaveFileDialog1, GlobalState.MessageFileName(Conversions.ToString(DataGridViewArchives.Rows[dataGridViewRow.Index].Cells[1].Value)));
 						EmailViewer1.FileToSave = Conversions.ToString(DataGridViewArchives.Rows[dataGridViewRow.Index].Cells[8].Value);
 						ComponentLauncher.ShowCommonDialog.Invoke(EmailViewer1.SaveFileDialog1);
 					}
@@ -157,18 +157,18 @@ namespace App.Settings
 			// even when the first one matches. Either value selects the same branch.
 			if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51825), false) == 0 | Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51838), false) == 0)
 			{
-				text = Conversions.ToString(Concatenation.OfObjects.Invoke(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
+				text = Conversions.ToString(Concatenation.OfObjects.Invoke(TextGetter.NodeText.Invoke(LicenseValidator.GetArchiveNode(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
 				// When the built path ends with the table suffix, the next line passes one less
 				// than its current length to drop that trailing part.
 				if (TextTester.EndsWith.Invoke(text, StringTable.Invoke(5488)))
 				{
 					text = StringSlicer.Left.Invoke(text, text.Length - 1);
 				}
-				ProjectModule.Forms.ExportToExchange.azh = TextGetter.NodeToolTip.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode));
+				ProjectModule.Forms.ExportToExchange.azh = TextGetter.NodeToolTip.Invoke(LicenseValidator.GetArchiveNode(TreeViewArchive.SelectedNode));
 			}
 			else if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51791), false) == 0 && ObjectComparison.Equal.Invoke(TreeViewArchive.SelectedNode.Tag, StringTable.Invoke(51804), false))
 			{
-				text = string.Concat(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), TextGetter.NodeText.Invoke(TreeViewArchive.SelectedNode));
+				text = string.Concat(TextGetter.NodeText.Invoke(LicenseValidator.GetArchiveNode(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), TextGetter.NodeText.Invoke(TreeViewArchive.SelectedNode));
 				ProjectModule.Forms.ExportToExchange.azh = StringTable.Invoke(2825);
 			}
 			ProjectModule.Forms.ExportToExchange.azk = text;
@@ -187,16 +187,16 @@ namespace App.Settings
 			string text = StringTable.Invoke(1609);
 			if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51825), false) == 0 | Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51838), false) == 0)
 			{
-				text = Conversions.ToString(Concatenation.OfObjects.Invoke(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
+				text = Conversions.ToString(Concatenation.OfObjects.Invoke(TextGetter.NodeText.Invoke(LicenseValidator.GetArchiveNode(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
 				if (TextTester.EndsWith.Invoke(text, StringTable.Invoke(5488)))
 				{
 					text = StringSlicer.Left.Invoke(text, text.Length - 1);
 				}
-				ProjectModule.Forms.ExportToImap.bbm = TextGetter.NodeToolTip.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode));
+				ProjectModule.Forms.ExportToImap.bbm = TextGetter.NodeToolTip.Invoke(LicenseValidator.GetArchiveNode(TreeViewArchive.SelectedNode));
 			}
 			else if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51791), false) == 0 && ObjectComparison.Equal.Invoke(TreeViewArchive.SelectedNode.Tag, StringTable.Invoke(51804), false))
 			{
-				text = string.Concat(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), TextGetter.NodeText.Invoke(TreeViewArchive.SelectedNode));
+				text = string.Concat(TextGetter.NodeText.Invoke(LicenseValidator.GetArchiveNode(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), TextGetter.NodeText.Invoke(TreeViewArchive.SelectedNode));
 				ProjectModule.Forms.ExportToImap.bbm = StringTable.Invoke(2825);
 			}
 			ProjectModule.Forms.ExportToImap.bbp = text;
@@ -219,16 +219,16 @@ namespace App.Settings
 				string text = StringTable.Invoke(1609);
 				if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51825), false) == 0 | Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51838), false) == 0)
 				{
-					text = Conversions.ToString(Concatenation.OfObjects.Invoke(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
+					text = Conversions.ToString(Concatenation.OfObjects.Invoke(TextGetter.NodeText.Invoke(LicenseValidator.GetArchiveNode(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
 					if (TextTester.EndsWith.Invoke(text, StringTable.Invoke(5488)))
 					{
 						text = StringSlicer.Left.Invoke(text, text.Length - 1);
 					}
-					ProjectModule.Forms.ExportToOutlook.bdh = TextGetter.NodeToolTip.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode));
+					ProjectModule.Forms.ExportToOutlook.bdh = TextGetter.NodeToolTip.Invoke(LicenseValidator.GetArchiveNode(TreeViewArchive.SelectedNode));
 				}
 				else if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51791), false) == 0 && ObjectComparison.Equal.Invoke(TreeViewArchive.SelectedNode.Tag, StringTable.Invoke(51804), false))
 				{
-					text = string.Concat(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), TextGetter.NodeText.Invoke(TreeViewArchive.SelectedNode));
+					text = string.Concat(TextGetter.NodeText.Invoke(LicenseValidator.GetArchiveNode(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), TextGetter.NodeText.Invoke(TreeViewArchive.SelectedNode));
 					ProjectModule.Forms.ExportToOutlook.bdh = StringTable.Invoke(2825);
 				}
 				ProjectModule.Forms.ExportToOutlook.bdk = text;
@@ -296,20 +296,20 @@ namespace App.Settings
 					string text = StringTable.Invoke(1609);
 					if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51825), false) == 0 | Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51838), false) == 0)
 					{
-						text = Conversions.ToString(Concatenation.OfObjects.Invoke(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
+						text = Conversions.ToString(Concatenation.OfObjects.Invoke(TextGetter.NodeText.Invoke(LicenseValidator.GetArchiveNode(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
 						if (TextTester.EndsWith.Invoke(text, StringTable.Invoke(5488)))
 						{
 							text = StringSlicer.Left.Invoke(text, text.Length - 1);
 						}
-						ProjectModule.Forms.ExportProgress.axg = TextGetter.NodeToolTip.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode));
+						ProjectModule.Forms.ExportProgress.axg = TextGetter.NodeToolTip.Invoke(LicenseValidator.GetArchiveNode(TreeViewArchive.SelectedNode));
 						// Windows Mail and Windows Live Mail also set axh from the parent node.
 						// The Exchange, IMAP and Outlook handlers set only their own dialog's
 						// fields.
-						ProjectModule.Forms.ExportProgress.axh = LicenseValidator.ljb(TextGetter.NodeToolTip.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)));
+						ProjectModule.Forms.ExportProgress.axh = LicenseValidator.RemoveIllegalCharacters(TextGetter.NodeToolTip.Invoke(LicenseValidator.GetArchiveNode(TreeViewArchive.SelectedNode)));
 					}
 					else if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51791), false) == 0 && ObjectComparison.Equal.Invoke(TreeViewArchive.SelectedNode.Tag, StringTable.Invoke(51804), false))
 					{
-						text = string.Concat(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), TextGetter.NodeText.Invoke(TreeViewArchive.SelectedNode));
+						text = string.Concat(TextGetter.NodeText.Invoke(LicenseValidator.GetArchiveNode(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), TextGetter.NodeText.Invoke(TreeViewArchive.SelectedNode));
 						ProjectModule.Forms.ExportProgress.axg = StringTable.Invoke(2825);
 					}
 					// The path text is stored before CurrentJob, so it is in place when the progress
@@ -372,17 +372,17 @@ namespace App.Settings
 					string text = StringTable.Invoke(1609);
 					if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51825), false) == 0 | Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51838), false) == 0)
 					{
-						text = Conversions.ToString(Concatenation.OfObjects.Invoke(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
+						text = Conversions.ToString(Concatenation.OfObjects.Invoke(TextGetter.NodeText.Invoke(LicenseValidator.GetArchiveNode(TreeViewArchive.SelectedNode)), TreeViewArchive.SelectedNode.Tag));
 						if (TextTester.EndsWith.Invoke(text, StringTable.Invoke(5488)))
 						{
 							text = StringSlicer.Left.Invoke(text, text.Length - 1);
 						}
-						ProjectModule.Forms.ExportProgress.axg = TextGetter.NodeToolTip.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode));
-						ProjectModule.Forms.ExportProgress.axh = LicenseValidator.ljb(TextGetter.NodeToolTip.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)));
+						ProjectModule.Forms.ExportProgress.axg = TextGetter.NodeToolTip.Invoke(LicenseValidator.GetArchiveNode(TreeViewArchive.SelectedNode));
+						ProjectModule.Forms.ExportProgress.axh = LicenseValidator.RemoveIllegalCharacters(TextGetter.NodeToolTip.Invoke(LicenseValidator.GetArchiveNode(TreeViewArchive.SelectedNode)));
 					}
 					else if (Operators.CompareString(TextGetter.NodeName.Invoke(TreeViewArchive.SelectedNode), StringTable.Invoke(51791), false) == 0 && ObjectComparison.Equal.Invoke(TreeViewArchive.SelectedNode.Tag, StringTable.Invoke(51804), false))
 					{
-						text = string.Concat(TextGetter.NodeText.Invoke(LicenseValidator.gvy(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), TextGetter.NodeText.Invoke(TreeViewArchive.SelectedNode));
+						text = string.Concat(TextGetter.NodeText.Invoke(LicenseValidator.GetArchiveNode(TreeViewArchive.SelectedNode)), StringTable.Invoke(52266), TextGetter.NodeText.Invoke(TreeViewArchive.SelectedNode));
 						ProjectModule.Forms.ExportProgress.axg = StringTable.Invoke(2825);
 					}
 					ProjectModule.Forms.ExportProgress.axf = text;
