@@ -100,9 +100,13 @@ internal sealed class ImapServer : IDisposable
 							int size = int.Parse(Regex.Match(args.Last(), @"\{(\d+)\+?\}").Groups[1].Value);
 							writer.WriteLine("+ Ready");
 							byte[] message = new byte[size];
-							for (int read = 0; read < size;)
+							for (int read = 0, count; read < size; read += count)
 							{
-								read += stream.Read(message, read, size - read);
+								// A client that leaves in the middle of the message ends the session.
+								if ((count = stream.Read(message, read, size - read)) == 0)
+								{
+									return;
+								}
 							}
 							ReadLine(stream);
 							Folders[args[0]].Add(Encoding.UTF8.GetString(message));

@@ -39,8 +39,13 @@ internal sealed class UpdateServer : IDisposable
 					}
 					context.Response.Close();
 				}
-				catch (Exception error) when (error is HttpListenerException || error is ObjectDisposedException)
+				catch (HttpListenerException)
 				{
+				}
+				catch (ObjectDisposedException)
+				{
+					// Closed: IsListening stays true under Mono, so the loop ends here.
+					return;
 				}
 			}
 		}) { IsBackground = true }.Start();
