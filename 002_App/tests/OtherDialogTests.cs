@@ -32,6 +32,7 @@ public class OtherDialogTests : DialogTest
 		Base.ColorChooserForm edit = ProjectModule.Forms.AddOrEditTag;
 		edit.Accepted = true;
 		edit.ColorName = add.ColorName;
+		edit.ColorCode = null;
 		Show(edit, () => edit.ColorCode != null, () =>
 		{
 			TextBox name = (TextBox)edit.Controls.Find("TextBox1", true)[0];
